@@ -1,0 +1,97 @@
+Namespace App.Records4
+Module RecordHelpers
+    ''' <summary>
+    ''' Both arrays are Nothing until ReDim'd, so readers must check first.
+    ''' </summary>
+    Public PrimaryEntries() As RecordEntry
+    Public SecondaryEntries() As RecordEntry
+    Friend Structure RecordEntry
+        Dim Name As String
+        Dim Id As Integer
+        Dim Path As String
+        Dim Author As String
+        Dim Description As String
+        Dim Category As String
+        Dim Position As Integer
+        Dim Size As Integer
+        Dim Kind As Integer
+        Dim Selected As Boolean
+    End Structure
+End Module
+End Namespace
+
+
+Namespace App.Common
+Module CommonHelpers
+    Public CurrentId As Integer
+    ''' <summary>
+    ''' Starts empty rather than Nothing, so it can be compared before any name is set.
+    ''' </summary>
+    Public CurrentName As String = ""
+
+End Module
+End Namespace
+
+Namespace App.Messages
+Friend Class MessageItem
+    Public Key As String
+    Public Number As Integer
+    Public Kind As Integer
+    Public Source As String
+    Public Target As String
+    Public Comment As String
+    Public Author As String
+    Public Created As String
+    Public Modified As String
+    Public Category As String
+    Public Context As String
+    Public Status As Short
+    Public Checked As Boolean
+    Public Title As String
+    Public Length As Integer
+End Class
+End Namespace
+
+Namespace App.Xml
+Friend Class XmlImporter
+    Friend Messages As App.Collections2.MessageList
+    Friend Warnings As App.Collections2.MessageList
+End Class
+End Namespace
+Namespace App.Collections2
+Friend Class MessageList
+    Private mItems As Collection
+End Class
+End Namespace
+Namespace App.Time
+Module TimeHelpers
+    Public Structure TimeRecord
+        Dim Hour As Integer
+        Dim Minute As Integer
+        Dim Second As Integer
+        Dim Label As String
+        Dim Text As String
+        Dim Active As Boolean
+        Dim Note As String
+    End Structure
+    Public Records() As TimeRecord
+    ''' <summary>
+    ''' Field order and Short widths match the Win32 SYSTEMTIME layout; reordering or widening them
+    ''' misplaces what GetSystemTime writes.
+    ''' </summary>
+    Public Structure SystemTime
+        Dim Year As Short
+        Dim Month As Short
+        Dim DayOfWeek As Short
+        Dim Day As Short
+        Dim HourOfDay As Short
+        Dim Minute As Short
+        Dim Second As Short
+        Dim Milliseconds As Short
+    End Structure
+    ''' <summary>
+    ''' Fills the passed structure with the current time in UTC, not local time.
+    ''' </summary>
+    Public Declare Sub GetSystemTime Lib "kernel32" (ByRef lpSystemTime As SystemTime)
+End Module
+End Namespace

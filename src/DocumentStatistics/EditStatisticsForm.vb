@@ -1,0 +1,77 @@
+Namespace DocumentStatistics
+Friend Class EditStatisticsForm
+    Public Model As TerminologyEditor.TerminologyForm
+    Private stateFlag As Boolean
+    Public ReportTitle As String
+    Public ShowDetails As Boolean
+
+    Dim stateText As String
+    Shared defaultInstance As EditStatisticsForm
+
+    Private Sub CommandButton_Help_Click(ByVal i As Object, ByVal m As System.EventArgs) Handles CommandButton_Help.Click
+        If Not hf.gpf(Me.CommandButton_Help) Then
+            Return
+        End If
+        gc.gqe(46000)
+    End Sub
+
+    Private Sub CommandButton_OK_Click(ByVal i As Object, ByVal m As System.EventArgs) Handles CommandButton_OK.Click
+
+        wd()
+
+    End Sub
+    Private Sub Label_LetzterBearbeiter_DoubleClick(ByVal i As Object, ByVal m As System.EventArgs) Handles Label_LetzterBearbeiter.DoubleClick
+        ' Places the label 2 pixels right of the text box, e.g. 119 + 199 + 2 = 320.
+        Label_LetzterBearbeiter.Location = New Point(TextBox_LetzterBearbeiter.Left + TextBox_LetzterBearbeiter.Width + 2, Label_LetzterBearbeiter.Top)
+        Label_LetzterBearbeiter.Visible = True
+
+        hk.vq(Me.Label_LetzterBearbeiter)
+    End Sub
+
+    ''' <summary>
+    ''' KeyPreview is set in the designer, so this handler sees keys before the focused control
+    ''' does.
+    ''' </summary>
+    Private Sub EditStatisticsForm_KeyDown(ByVal i As Object, ByVal m As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
+        ' Any error while handling a key is swallowed, so a keystroke never raises out of the
+        ' form.
+        On Error GoTo ExitHandler
+
+        ProcessKeyPress(m)
+ExitHandler:
+    End Sub
+
+    Private Sub EditStatisticsForm_Deactivate(ByVal i As Object, ByVal m As System.EventArgs) Handles MyBase.Deactivate
+        ' Same call as the OK button, so leaving the form acts like pressing OK.
+        wd()
+
+    End Sub
+
+    Public Sub ProcessKeyPress(ByVal i As System.Windows.Forms.KeyEventArgs)
+        On Error GoTo ExitHandler
+
+        If i.Control AndAlso i.KeyCode = Keys.A Then
+            hk.up(Me.ActiveControl)
+        End If
+ExitHandler:
+    End Sub
+
+    Public Sub SelectHistoryEntry(ByVal i As Integer)
+        On Error GoTo ExitHandler
+
+        hg.hn("00B7", i)
+ExitHandler:
+    End Sub
+    Private Sub EditStatisticsForm_Activated(ByVal i As Object, ByVal m As System.EventArgs) Handles MyBase.Activated
+        TextBox_WordCountSource.Focus()
+    End Sub
+
+    Private Structure EditCounters
+        Public WordCount As Integer
+        Public ChangeCount As Integer
+        Public AccessCount As Integer
+        Public ChangeAccessCount As Integer
+        Public Seconds As Integer
+    End Structure
+End Class
+End Namespace

@@ -1,0 +1,5 @@
+Namespace ap
+Module GeneralUtils
+
+End Module
+End Namespace

@@ -1,0 +1,5 @@
+Namespace ar
+Module ActionHelpers
+
+End Module
+End Namespace

@@ -1,0 +1,5 @@
+Namespace at
+Module ColorUtils
+
+End Module
+End Namespace

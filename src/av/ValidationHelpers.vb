@@ -1,0 +1,5 @@
+Namespace av
+Module ValidationHelpers
+
+End Module
+End Namespace
