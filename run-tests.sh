@@ -1,0 +1,8 @@
+#!/usr/bin/env bash
+# Builds the program and its tests, then runs the tests under Mono inside a virtual display.
+set -euo pipefail
+cd "$(dirname "$0")"
+dotnet build tests/Tests.vbproj -nologo -v q
+PAKETE=$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')
+export MONO_IOMAP=all
+xvfb-run -a -s "-screen 0 1280x1024x24" mono "$PAKETE/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe" tests/bin/Debug/Tests.dll -parallel none "$@"

@@ -1,0 +1,7 @@
+''' Ribbon buttons of the screens J7-J14.
+Partial Public Class QuerierRibbon
+
+    Private Sub DokumentKnöpfe()
+    End Sub
+
+End Class
