@@ -1,0 +1,5 @@
+Namespace App.Records
+    ''' One record of a database table.
+    Public Class RecordData
+    End Class
+End Namespace

@@ -1,0 +1,5 @@
+Namespace bg
+    ''' Options of a document (optimisation, conversion, brackets).
+    Public Class DocumentOptions
+    End Class
+End Namespace
