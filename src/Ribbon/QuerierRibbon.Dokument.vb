@@ -1,4 +1,4 @@
-''' Ribbon buttons of the screens J7-J14.
+''' Ribbon buttons of the screens J7-J10.
 Partial Public Class QuerierRibbon
 
     Private Sub DokumentKnöpfe()

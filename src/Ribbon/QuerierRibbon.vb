@@ -13,6 +13,7 @@ Partial Public Class QuerierRibbon
         Me.Controls.Add(Leiste)
         ExportKnöpfe()
         DokumentKnöpfe()
+        TerminologieKnöpfe()
         BilderKnöpfe()
         OptionenKnöpfe()
         DatenbankKnöpfe()
