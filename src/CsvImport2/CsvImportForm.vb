@@ -161,6 +161,7 @@ Partial Friend Class CsvImportForm
     End Function
 
     Friend Shared Function GetInstance() As CsvImportForm
+        If SharedInstance Is Nothing OrElse SharedInstance.IsDisposed Then SharedInstance = New CsvImportForm
         Return SharedInstance
     End Function
 

@@ -82,14 +82,15 @@ Partial Friend Class DateTimeInputForm
         TextBox_Minute.Text = emptyText
         TextBox_Second.Text = emptyText
         ' The caller gets OK with every field blank.
+        ErgebnisÜbernehmen()
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.Close()
     End Sub
 
     Public Sub ApplyValues()
-        ' Runs first so key preview is on before the fields are filled from the current time.
+        ' Runs first so key preview is on before the fields are filled from the caller's date.
         ResetValues()
-        Dim currentDate = System.DateTime.Now()
+        Dim currentDate = Me.SelectedDate
         If currentDate.Year <> 1600 Then
             TextBox_Year.Text = currentDate.Year
             TextBox_Month.Text = currentDate.Month
@@ -116,28 +117,40 @@ Partial Friend Class DateTimeInputForm
                 Dim dayValue As Double = Val(TextBox_Day.Text)
                 ' And binds tighter than Or, so this reads (valid And day < 1) Or day > 31. Either
                 ' way it only ever clears valid.
-                If valid And dayValue < 1 Or dayValue > 31 Then valid = False
+                If valid And dayValue < 1 Or dayValue > 31 Then
+                    Meldung(TextBox_Day, "Der Tag muss zwischen 1 und 31 liegen.", valid)
+                End If
             End If
             If Trim(TextBox_Month.Text) <> "" Then
                 Dim monthValue As Double = Val(TextBox_Month.Text)
-                If valid And monthValue < 1 Or monthValue > 12 Then valid = False
+                If valid And monthValue < 1 Or monthValue > 12 Then
+                    Meldung(TextBox_Month, "Der Monat muss zwischen 1 und 12 liegen.", valid)
+                End If
             End If
             Dim yearValue As Double = Val(TextBox_Year.Text)
             If Trim(TextBox_Year.Text) <> "" Then
                 ' Only the magnitude is checked: "99" fails, while "-1500" passes.
-                If valid And Math.Abs(yearValue) < 1000 Then valid = False
+                If valid And Math.Abs(yearValue) < 1000 Then
+                    Meldung(TextBox_Year, "Das Jahr muss vierstellig sein.", valid)
+                End If
             End If
             Dim hourValue As Double = Val(TextBox_Hour.Text)
             If Trim(TextBox_Hour.Text) <> "" Then
-                If valid And hourValue < 0 Or hourValue > 23 Then valid = False
+                If valid And hourValue < 0 Or hourValue > 23 Then
+                    Meldung(TextBox_Hour, "Die Stunde muss zwischen 0 und 23 liegen.", valid)
+                End If
             End If
             Dim minuteValue As Double = Val(TextBox_Minute.Text)
             If Trim(TextBox_Minute.Text) <> "" Then
-                If valid And minuteValue < 0 Or minuteValue > 59 Then valid = False
+                If valid And minuteValue < 0 Or minuteValue > 59 Then
+                    Meldung(TextBox_Minute, "Die Minute muss zwischen 0 und 59 liegen.", valid)
+                End If
             End If
             Dim secondValue As Double = Val(TextBox_Second.Text)
             If Trim(TextBox_Second.Text) <> "" Then
-                If valid And secondValue < 0 Or secondValue > 59 Then valid = False
+                If valid And secondValue < 0 Or secondValue > 59 Then
+                    Meldung(TextBox_Second, "Die Sekunde muss zwischen 0 und 59 liegen.", valid)
+                End If
             End If
             If Not valid Then
                 ' The OK button's DialogResult is OK, so clicking it would close the form.
@@ -146,6 +159,7 @@ Partial Friend Class DateTimeInputForm
                 isValidating = False
                 Return
             End If
+            ErgebnisÜbernehmen()
             Me.DialogResult = System.Windows.Forms.DialogResult.OK
             Me.Close()
 			isValidating = False
@@ -175,6 +189,25 @@ Partial Friend Class DateTimeInputForm
 		End If
 	End Sub
 	Public Sub Normalize(ByRef value As Integer)
+	End Sub
+
+	' Shows the message of the first wrong field only and puts the cursor there.
+	Private Sub Meldung(ByVal Feld As TextBox, ByVal Text As String, ByRef valid As Boolean)
+		If valid Then
+			MsgBox(Text, MsgBoxStyle.Exclamation, Me.Text)
+			Feld.Focus()
+		End If
+		valid = False
+	End Sub
+
+	' Hands the fields to the caller: a blank date or time part leaves HasDate/HasTime False.
+	Private Sub ErgebnisÜbernehmen()
+		HasDate = Trim(TextBox_Year.Text) <> "" And Trim(TextBox_Month.Text) <> "" And Trim(TextBox_Day.Text) <> ""
+		HasTime = Trim(TextBox_Hour.Text) <> "" And Trim(TextBox_Minute.Text) <> ""
+		IsEmpty = Not HasDate And Not HasTime
+		SelectedDate = Nothing
+		If HasDate Then SelectedDate = DateSerial(Val(TextBox_Year.Text), Val(TextBox_Month.Text), Val(TextBox_Day.Text))
+		If HasTime Then SelectedDate = SelectedDate.Add(New TimeSpan(Val(TextBox_Hour.Text), Val(TextBox_Minute.Text), Val(TextBox_Second.Text)))
 	End Sub
 
 End Class

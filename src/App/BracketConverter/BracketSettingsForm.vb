@@ -1,6 +1,6 @@
 Namespace App.BracketConverter
 Friend Class BracketSettingsForm
-    Public Settings As DocumentOptions
+    Public Settings As bg.DocumentOptions
     Public BracketsOnly As Boolean
     Public DoNotTranslateUpTo As Boolean
     Public DoNotTranslateFirstChars As Boolean
@@ -17,7 +17,8 @@ Friend Class BracketSettingsForm
             Me.TextBox_NeueKlammer2.Text = ""
         Else
             If Me.TextBox_NeueKlammer2.Text = "" Then Me.TextBox_NeueKlammer2.Text = Me.TextBox_NeueKlammer1.Text
-            item = Me.ListView_Klammern.FindItemWithText(Me.TextBox_NeueKlammer1.Text, False, 0, False)
+            ' Mono's FindItemWithText throws on an empty list where .NET returns Nothing.
+            If Me.ListView_Klammern.Items.Count > 0 Then item = Me.ListView_Klammern.FindItemWithText(Me.TextBox_NeueKlammer1.Text, False, 0, False)
             If item Is Nothing Then
                 lastIndex = Me.ListView_Klammern.Items.Count - 1
                 Me.ListView_Klammern.Items.Add(Me.TextBox_NeueKlammer1.Text)
@@ -30,7 +31,7 @@ Friend Class BracketSettingsForm
     End Sub
     Private Sub CommandButton_KlammernEntfernen_Click(ByVal sender As Object, ByVal e As EventArgs) Handles CommandButton_KlammernEntfernen.Click
         Dim item As ListViewItem
-        item = Me.ListView_Klammern.FindItemWithText(Me.TextBox_NeueKlammer1.Text, False, 0, False)
+        If Me.ListView_Klammern.Items.Count > 0 Then item = Me.ListView_Klammern.FindItemWithText(Me.TextBox_NeueKlammer1.Text, False, 0, False)
         If Not item Is Nothing Then
             Me.ListView_Klammern.Items.Remove(item)
             Me.ListView_Klammern.Refresh()
