@@ -176,7 +176,7 @@ Namespace Microsoft.Office.Interop.Word
             Return b
         End Function
 
-        Public Function Exists(ByVal Name As String) As Boolean
+        Public Overloads Function Exists(ByVal Name As String) As Boolean
             Return Item(Name) IsNot Nothing
         End Function
 
