@@ -47,11 +47,11 @@ Public Class ExportTests
                                                               d.CommandButton_AddBrackets.PerformClick()
                                                               Assert.Equal("<", d.ListView_Klammern.Items(1).SubItems(1).Text)
                                                               d.CommandButton_KlammernEntfernen.PerformClick()
+                                                              Assert.Equal(1, d.ListView_Klammern.Items.Count)
+                                                              Assert.Equal("[", d.ListView_Klammern.Items(0).Text)
+                                                              Assert.Equal("}", d.ListView_Klammern.Items(0).SubItems(1).Text)
                                                               d.CommandButton_OK.PerformClick()
                                                           End Sub), App.BracketConverter.BracketSettingsForm)
-        Assert.Equal(1, Dialog.ListView_Klammern.Items.Count)
-        Assert.Equal("[", Dialog.ListView_Klammern.Items(0).Text)
-        Assert.Equal("}", Dialog.ListView_Klammern.Items(0).SubItems(1).Text)
         Assert.True(Dialog.DoNotTranslateUpTo)
     End Sub
 

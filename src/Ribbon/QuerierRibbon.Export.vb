@@ -11,6 +11,7 @@ Partial Public Class QuerierRibbon
     Private Sub ExportOptionenEinfach_Click(ByVal sender As Object, ByVal e As EventArgs)
         Dim Dialog As New App.ExportOptions.ExportOptionsForm
         Dialog.ShowDialog()
+        Dialog.Dispose()
     End Sub
 
     Private Sub CsvImport_Click(ByVal sender As Object, ByVal e As EventArgs)
@@ -20,12 +21,14 @@ Partial Public Class QuerierRibbon
     Private Sub Klammerpaare_Click(ByVal sender As Object, ByVal e As EventArgs)
         Dim Dialog As New App.BracketConverter.BracketSettingsForm
         Dialog.ShowDialog()
+        Dialog.Dispose()
     End Sub
 
     Private Sub DatumZeit_Click(ByVal sender As Object, ByVal e As EventArgs)
         Dim Dialog As New DateTimeInput.DateTimeInputForm
         Dialog.SelectedDate = Now
         Dialog.ShowDialog()
+        Dialog.Dispose()
     End Sub
 
 End Class
