@@ -275,6 +275,7 @@ Namespace ExportTool
             '
             Me.ComboBox_Typ.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
             Me.ComboBox_Typ.FormattingEnabled = True
+            Me.ComboBox_Typ.Items.AddRange(New Object() {"CSV", "TAB", "XLIFF", "TMX", "RTF", "Datenbank Excel"})
             Me.ComboBox_Typ.Location = New System.Drawing.Point(63, 315)
             Me.ComboBox_Typ.Name = "ComboBox_Typ"
             Me.ComboBox_Typ.Size = New System.Drawing.Size(270, 24)
@@ -512,6 +513,13 @@ Namespace ExportTool
             '
             'TextBox_DateinameKurz
             '
+            Me.TextBox_DateinameKurz.Enabled = False
+            Me.TextBox_DateinameKurz.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+            Me.TextBox_DateinameKurz.Location = New System.Drawing.Point(520, 372)
+            Me.TextBox_DateinameKurz.Name = "TextBox_DateinameKurz"
+            Me.TextBox_DateinameKurz.ReadOnly = True
+            Me.TextBox_DateinameKurz.Size = New System.Drawing.Size(125, 22)
+            Me.TextBox_DateinameKurz.TabIndex = 94
             '
             'Label_AktiveDatenbank
             '

@@ -31,7 +31,7 @@ Namespace ExportTool
 
         Private abbruch As Boolean = False
 
-        Private Quelldatei As SearchSession 'Als File
+        Private Quelldatei As String 'Als File
         Public TemplateName As String
 
         Private QuelleBezeichnung As String
@@ -88,6 +88,12 @@ Namespace ExportTool
 
             ' weitere Initialisierungen nach dem Laden füge hie hinzu
             Me.isDisposed = False
+
+        End Sub
+
+        Private Sub ExportOptionsForm_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
+            ' The options name under which "Optionen sichern"/"laden" write and read the .opt file.
+            Me.MultiPage1.Tag = Me.TemplateName
 
         End Sub
 
@@ -161,7 +167,8 @@ Namespace ExportTool
                     Dim typFeld As Integer
                     Dim itemListeExport As ListViewItem
 
-                    itemListeExport = Me.ListView_ListeExport.FindItemWithText("_insmaltext", False, 0)
+                    ' Mono's FindItemWithText throws on an empty list where .NET returns Nothing.
+                    If Me.ListView_ListeExport.Items.Count > 0 Then itemListeExport = Me.ListView_ListeExport.FindItemWithText("_insmaltext", False, 0)
 
 
                     Dim SR As IO.StreamReader
@@ -254,7 +261,7 @@ Namespace ExportTool
 
                 Dim itemListeExport As ListViewItem
 
-                itemListeExport = Me.ListView_ListeExport.FindItemWithText("_insmaltext", False, 0)
+                If Me.ListView_ListeExport.Items.Count > 0 Then itemListeExport = Me.ListView_ListeExport.FindItemWithText("_insmaltext", False, 0)
 
                 For Each itemListeExport In Me.ListView_ListeExport.Items
 
@@ -415,6 +422,12 @@ Namespace ExportTool
 
         End Sub
 
+        Private Sub ComboBox_VordefinierteFormate_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox_VordefinierteFormate.SelectedIndexChanged
+
+            OptionsfelderVordefinierterFormate()
+
+        End Sub
+
         Private Sub CheckBox_Unicode_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox_Unicode.CheckedChanged
             Trace.WriteLine("CheckBox_Unicode_CheckedChanged")
 
@@ -471,7 +484,8 @@ Namespace ExportTool
 
                 'Kontrolle, ob Datenbankname mit dem aktuellen Text korrespondiert
                 Me.QuelleBezeichnung = DateiFunktionen.Kopieren(Me.Quelldatei)
-                ErstesZeichen = 1
+                ' The database name ends at the first dot of the options file name.
+                ErstesZeichen = InStr(Me.QuelleBezeichnung, ".")
                 Me.QuelleBezeichnung = Strings.Left(Me.QuelleBezeichnung, ErstesZeichen - 1)
                 If Me.QuelleBezeichnung <> IO.Path.GetFileNameWithoutExtension(Me.TextBox_DateinameKurz.Text) Then
                     Trace.WriteLine("Quelle: ", Me.QuelleBezeichnung)
@@ -542,6 +556,153 @@ Namespace ExportTool
         End Sub
 
 #End Region 'ListView-Klickverhalten
+
+#Region "Felder und Optionen"
+
+        ''' <summary>
+        ''' Offers the fields of the calling system's table: name, type and the column number as Tag.
+        ''' Returns False when the fields cannot be read.
+        ''' </summary>
+        Private Function ListeFuellen(ByVal Liste As ListView) As Boolean
+
+            Try
+                Liste.Items.Clear()
+                Me.AnzahlFelder = 0
+                If Quellsystem.Tabelle Is Nothing Then Return True
+
+                For Each Spalte As DataColumn In Quellsystem.Tabelle.Columns
+                    Dim Eintrag As ListViewItem = Liste.Items.Add(Spalte.ColumnName)
+                    Eintrag.SubItems.Add(Spalte.DataType.Name)
+                    Eintrag.Tag = Spalte.Ordinal
+                Next
+
+                Me.AnzahlFelder = Liste.Items.Count
+                Return True
+
+            Catch ex As Exception
+
+                Return False
+
+            End Try
+
+        End Function
+
+        Private Sub Verschieben(ByVal Von As ListView, ByVal Nach As ListView, ByVal Einträge As IEnumerable)
+
+            For Each Eintrag As ListViewItem In Einträge.Cast(Of ListViewItem)().ToArray()
+                Von.Items.Remove(Eintrag)
+                Nach.Items.Add(Eintrag)
+            Next
+
+        End Sub
+
+        Private Sub ZeileÜbertragen()
+            Me.Verschieben(Me.ListView_Liste, Me.ListView_ListeExport, Me.ListView_Liste.SelectedItems)
+        End Sub
+
+        Private Sub AlleInZielübertragen()
+            Me.Verschieben(Me.ListView_Liste, Me.ListView_ListeExport, Me.ListView_Liste.Items)
+        End Sub
+
+        Private Sub ZeileEntfernen()
+            Me.Verschieben(Me.ListView_ListeExport, Me.ListView_Liste, Me.ListView_ListeExport.SelectedItems)
+        End Sub
+
+        Private Sub AlleEntfernen()
+            Me.Verschieben(Me.ListView_ListeExport, Me.ListView_Liste, Me.ListView_ListeExport.Items)
+        End Sub
+
+        ''' <summary>
+        ''' Keeps the chosen export fields with the active document, in its variable "Exportfelder".
+        ''' </summary>
+        Private Sub WordDokumentAnpassen()
+
+            Dim Dokument As Word.Document = Globals.ThisAddIn.Application.ActiveDocument
+            Dim Namen As String = String.Join(";", Me.ListView_ListeExport.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text))
+
+            If Dokument.Variables("Exportfelder") Is Nothing Then
+                Dokument.Variables.Add("Exportfelder", Namen)
+            Else
+                Dokument.Variables("Exportfelder").Value = Namen
+            End If
+
+        End Sub
+
+        ''' <summary>
+        ''' The preset (CSV, TAB, XLIFF, TMX) sets separator and qualifier. While it is disabled
+        ''' (RTF) or none is chosen, both stay as typed.
+        ''' </summary>
+        Private Sub OptionsfelderVordefinierterFormate()
+
+            If Me.ComboBox_VordefinierteFormate.Enabled = False Then Return
+
+            Select Case Me.ComboBox_VordefinierteFormate.SelectedIndex
+                Case 0 'CSV
+                    Me.TextBox_FieldSeparator.Text = ";"
+                    Me.TextBox_ContentDelimiter.Text = """"
+                Case 1, 2, 3 'TAB, XLIFF, TMX
+                    Me.TextBox_FieldSeparator.Text = "{TAB}"
+                    Me.TextBox_ContentDelimiter.Text = """"
+            End Select
+
+        End Sub
+
+        ''' <summary>
+        ''' Reads the "Key TAB Value" lines that the Save handler writes back into the controls.
+        ''' The export fields of the file replace the current ones. Returns False on a read error.
+        ''' </summary>
+        Private Function OptionenWählen(ByVal SR As IO.StreamReader) As Boolean
+
+            Try
+                Me.AlleEntfernen()
+
+                Do While Not SR.EndOfStream
+                    Dim Zeile() As String = Split(SR.ReadLine(), Chr(9), 2)
+                    If Zeile.Length < 2 Then Continue Do
+                    Dim Wert As String = Zeile(1)
+
+                    Select Case Zeile(0)
+                        Case "ExportTyp" : Me.ComboBox_Typ.Text = Wert
+                        Case "Zeichensatz" : Me.CheckBox_Unicode.Checked = CBool(Wert)
+                        Case "VorformateIndex" : Me.ComboBox_VordefinierteFormate.SelectedIndex = CInt(Wert)
+                        Case "Spaltentrennzeichen" : Me.TextBox_FieldSeparator.Text = Wert
+                        Case "TextBegrenzer" : Me.TextBox_ContentDelimiter.Text = Wert
+                        Case "Feldnamenzeile" : Me.CheckBox_FirstLineWithFieldNames.Checked = CBool(Wert)
+                        Case "RTFInclude" : Me.CheckBox_IncludeRTF.Checked = CBool(Wert)
+                        Case "MarkerZeichenErsatzBegrenzer" : Me.TextBox_ContentDelimiterRepl.Text = Wert
+                        Case "ZeichenErsatzSpaltentrennzeichen" : Me.TextBox_FieldSeparatorRepl.Text = Wert
+                        Case "LanguagesChecked" : Me.CheckBox_Languages.Checked = CBool(Wert)
+                        Case "SourceLanguage" : Me.ComboBox_SourceLang.SelectedValue = Wert
+                        Case "TargetLanguage" : Me.ComboBox_TargetLang.SelectedValue = Wert
+                        Case "InvertOpposite" : Me.CheckBox_InvertOpposite.Checked = CBool(Wert)
+                        Case "IDasPrimaryKey" : Me.CheckBox_IDAsPrimaryKey.Checked = CBool(Wert)
+                        Case "AutoIncrementID" : Me.CheckBox_AddAutoIncrementID.Checked = CBool(Wert)
+                        Case "Bedingung" : Me.TextBox_ConditionForTakingOverDataset.Text = Replace(Wert, "<vbNewLine>", vbNewLine)
+                        Case "TMXVersion" : Me.ComboBox_TMXVersion.Text = Wert
+                        Case "Exportfelder"
+                            ' The field name comes first; its type and Tag follow after a TAB.
+                            Dim Feldname As String = Split(Wert, Chr(9))(0)
+                            Me.Verschieben(Me.ListView_Liste, Me.ListView_ListeExport, Me.ListView_Liste.Items.Cast(Of ListViewItem)().Where(Function(i) i.Text = Feldname))
+                    End Select
+                Loop
+
+                Return True
+
+            Catch ex As Exception
+
+                Return False
+
+            End Try
+
+        End Function
+
+        Public Sub ProcessKeyDown(ByVal e As KeyEventArgs)
+
+            If e.KeyCode = Keys.Escape Then Me.Close()
+
+        End Sub
+
+#End Region 'Felder und Optionen
 
     End Class
 End Namespace

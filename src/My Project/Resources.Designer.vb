@@ -41,6 +41,24 @@ Namespace My.Resources
         End Property
 
         ' Export and import (J1-J6)
+        Friend ReadOnly Property Datenexport_StringNoDatabase() As String
+            Get
+                Return ResourceManager.GetString("Datenexport_StringNoDatabase", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property Datenexport_StringFileNameDoesNotMatchSystem() As String
+            Get
+                Return ResourceManager.GetString("Datenexport_StringFileNameDoesNotMatchSystem", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property Datenexport_StringFileDoesNotExist() As String
+            Get
+                Return ResourceManager.GetString("Datenexport_StringFileDoesNotExist", resourceCulture)
+            End Get
+        End Property
+
 
         ' Statistics, document and translation (J7-J14)
 

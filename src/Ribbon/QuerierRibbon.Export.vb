@@ -2,10 +2,32 @@
 Partial Public Class QuerierRibbon
 
     Private Sub ExportKnöpfe()
+        Knopf("Button_ExportOptionen", "Exportoptionen", AddressOf ExportOptionen_Click)
         Knopf("Button_ExportOptionenEinfach", "Exportoptionen (einfach)", AddressOf ExportOptionenEinfach_Click)
         Knopf("Button_CsvImport", "CSV-Importformat", AddressOf CsvImport_Click)
         Knopf("Button_Klammerpaare", "Klammerpaare", AddressOf Klammerpaare_Click)
         Knopf("Button_DatumZeit", "Datum/Uhrzeit", AddressOf DatumZeit_Click)
+    End Sub
+
+    ' Asks for the SQLite database to work on (TableWizard.ExportSettings.dbName).
+    Private Function DatenbankWählen() As Boolean
+        Using Auswahl As New OpenFileDialog With {.Filter = "SQLite-Datenbanken (*.db;*.db3;*.sqlite)|*.db;*.db3;*.sqlite|Alle Dateien (*.*)|*.*", .FileName = TableWizard.ExportSettings.dbName}
+            If Auswahl.ShowDialog() <> DialogResult.OK Then Return False
+            TableWizard.ExportSettings.dbName = Auswahl.FileName
+        End Using
+        Return True
+    End Function
+
+    ' The export options offer the fields of the chosen database's first table.
+    Private Sub ExportOptionen_Click(ByVal sender As Object, ByVal e As EventArgs)
+        If Not DatenbankWählen() Then Return
+        ExportTool.Quellsystem.Tabelle = TableWizard.TableCatalog.Tables.FirstOrDefault()
+        Dim Dialog As New ExportTool.ExportOptionsForm
+        Dialog.TemplateName = IO.Path.GetFileNameWithoutExtension(TableWizard.ExportSettings.dbName)
+        Dialog.TextBox_DateinameKurz.Text = IO.Path.GetFileName(TableWizard.ExportSettings.dbName)
+        Dialog.TextBox_Dateiname.Text = TableWizard.ExportSettings.dbName
+        Dialog.ShowDialog()
+        Dialog.Dispose()
     End Sub
 
     Private Sub ExportOptionenEinfach_Click(ByVal sender As Object, ByVal e As EventArgs)
