@@ -7,6 +7,86 @@ Public Class ExportTests
         Return CStr(Feld.GetValue(f))
     End Function
 
+    ' Clicks a ribbon button that first asks for a database file: answers the file dialog with
+    ' Datei, hands the screen that opens next to Pruefen and closes it. Returns that screen.
+    Private Shared Function MitDatenbank(ByVal Knopf As String, ByVal Datei As String, ByVal Pruefen As Action(Of Form)) As Form
+        Dim Flags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        Dim Ergebnis As Form = Nothing
+        Dim Fehler As Exception = Nothing
+        Klicken(Knopf, Sub(Dateiwahl)
+                           Dim Vorher As New List(Of Form)(Application.OpenForms.Cast(Of Form)())
+                           Dim Uhr As New Timer With {.Interval = 50}
+                           AddHandler Uhr.Tick, Sub()
+                                                    Dim Neu As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) Not Vorher.Contains(f) AndAlso f.Visible)
+                                                    If Neu Is Nothing Then Return
+                                                    Uhr.Stop()
+                                                    Ergebnis = Neu
+                                                    Try
+                                                        Pruefen(Neu)
+                                                    Catch ex As Exception
+                                                        Fehler = ex
+                                                    End Try
+                                                    If Not Neu.IsDisposed AndAlso Neu.Visible Then Neu.Close()
+                                                End Sub
+                           Uhr.Start()
+                           Dim Dialog = CType(Dateiwahl.GetType().GetField("owner", Flags).GetValue(Dateiwahl), FileDialog)
+                           CType(GetType(FileDialog).GetField("fileNameComboBox", Flags).GetValue(Dialog), ComboBox).Text = Datei
+                           CType(GetType(FileDialog).GetField("openSaveButton", Flags).GetValue(Dialog), Button).PerformClick()
+                       End Sub)
+        If Fehler IsNot Nothing Then Throw New Exception("Prüfung fehlgeschlagen", Fehler)
+        Return Ergebnis
+    End Function
+
+    ' A new SQLite database file with the given CREATE TABLE statements
+    Private Shared Function Datenbank(ByVal ParamArray Tabellen() As String) As String
+        Dim Datei As String = IO.Path.Combine(IO.Path.GetTempPath(), "Export" & Guid.NewGuid().ToString("N") & ".db")
+        Using Verbindung As New Data.SQLite.SQLiteConnection("Data Source=" & Datei)
+            Verbindung.Open()
+            For Each Befehl In Tabellen
+                Using c As New Data.SQLite.SQLiteCommand(Befehl, Verbindung)
+                    c.ExecuteNonQuery()
+                End Using
+            Next
+        End Using
+        Return Datei
+    End Function
+
+    ' Clicks the Yes button of a message box
+    Private Shared Sub Ja(ByVal f As Form)
+        f.Controls.OfType(Of Button)().First(Function(b) b.DialogResult = DialogResult.Yes).PerformClick()
+    End Sub
+
+    ' J1: fields listed from the chosen database, moved, preset applied; OK hands the choices over
+    <Fact>
+    Public Sub J1_ExportOptionen_UebergibtAuswahl()
+        Starten()
+        Dim Datei = Datenbank("CREATE TABLE Segmente (ID INTEGER, quelle_insmaltext TEXT, ziel TEXT)")
+        MitDatenbank("Button_ExportOptionen", Datei, Sub(f)
+                                                          Dim d = CType(f, ExportTool.ExportOptionsForm)
+                                                          Assert.Equal({"ID", "quelle_insmaltext", "ziel"}, d.ListView_Liste.Items.Cast(Of ListViewItem).Select(Function(i) i.Text))
+                                                          Assert.Equal("String", d.ListView_Liste.Items(1).SubItems(1).Text)
+                                                          d.MultiPage1.SelectedTab = d.Page_Page1
+                                                          d.ListView_Liste.Items(1).Selected = True
+                                                          d.CommandButton_Add.PerformClick()
+                                                          Assert.Equal("quelle_insmaltext", d.ListView_ListeExport.Items(0).Text)
+                                                          d.CommandButton_Entfernen.PerformClick()
+                                                          Assert.Equal(0, d.ListView_ListeExport.Items.Count)
+                                                          d.CommandButton_AddAll.PerformClick()
+                                                          d.CommandButton_AlleEntfernen.PerformClick()
+                                                          Assert.Equal(3, d.ListView_Liste.Items.Count)
+                                                          d.CommandButton_AddAll.PerformClick()
+                                                          Assert.Equal(0, d.ListView_Liste.Items.Count)
+                                                          d.MultiPage1.SelectedTab = d.Page_Page2
+                                                          d.ComboBox_VordefinierteFormate.SelectedIndex = 0
+                                                          Assert.Equal(";", d.TextBox_FieldSeparator.Text)
+                                                          d.CommandButton_OK.PerformClick()
+                                                      End Sub)
+        Assert.Equal("3", ExportTool.Quellsystem.ExportFelder)
+        Assert.Equal("CSV", ExportTool.Quellsystem.ComboBox_Export.Text)
+        Assert.Equal(Datei, ExportTool.Quellsystem.TextBox_Dateiname.Text)
+        Assert.Equal("ID;ziel;quelle_insmaltext", Globals.ThisAddIn.Application.ActiveDocument.Variables("Exportfelder").Value)
+    End Sub
+
     ' J2: the simple export options open and Cancel closes them with Cancel
     <Fact>
     Public Sub J2_ExportOptionenEinfach_AbbrechenSchliesst()
