@@ -53,7 +53,7 @@ Public Class ExportTests
 
     ' Clicks the Yes button of a message box
     Private Shared Sub Ja(ByVal f As Form)
-        f.Controls.OfType(Of Button)().First(Function(b) b.DialogResult = DialogResult.Yes).PerformClick()
+        f.GetType().GetMethod("YesClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {f, EventArgs.Empty})
     End Sub
 
     ' J1: fields listed from the chosen database, moved, preset applied; OK hands the choices over
@@ -85,6 +85,86 @@ Public Class ExportTests
         Assert.Equal("CSV", ExportTool.Quellsystem.ComboBox_Export.Text)
         Assert.Equal(Datei, ExportTool.Quellsystem.TextBox_Dateiname.Text)
         Assert.Equal("ID;ziel;quelle_insmaltext", Globals.ThisAddIn.Application.ActiveDocument.Variables("Exportfelder").Value)
+    End Sub
+
+    ' Runs Aktion, which shows a message box titled Programmname; returns the message
+    Private Shared Function MeldungVon(ByVal Aktion As Action) As String
+        Dim Text As String = Nothing
+        MitDialog(Aktion, Sub(m)
+                              Assert.Equal(ExportTool.Programmname, m.Text)
+                              Text = Meldung(m)
+                          End Sub)
+        Return Text
+    End Function
+
+    ' J1 rules: OK refuses an empty list, a missing qualifier or separator, a separator holding
+    ' the qualifier and a missing _insmaltext field (except for TMX), each with its message
+    <Fact>
+    Public Sub J1_OkPrueftSeineRegeln()
+        Starten()
+        Dim Datei = Datenbank("CREATE TABLE T (a TEXT, b_insmaltext TEXT)")
+        MitDatenbank("Button_ExportOptionen", Datei, Sub(f)
+                                                          Dim d = CType(f, ExportTool.ExportOptionsForm)
+                                                          Dim OK As Action = Sub() d.CommandButton_OK.PerformClick()
+                                                          Assert.Contains("keine auszugebenden Werte", MeldungVon(OK))
+                                                          d.MultiPage1.SelectedTab = d.Page_Page1
+                                                          d.CommandButton_AddAll.PerformClick()
+                                                          d.ListView_ListeExport.Items(1).Selected = True
+                                                          d.CommandButton_Entfernen.PerformClick()
+                                                          d.MultiPage1.SelectedTab = d.Page_Page2
+                                                          d.TextBox_ContentDelimiter.Text = ""
+                                                          Assert.Contains("Feldbegrenzer", MeldungVon(OK))
+                                                          d.TextBox_ContentDelimiter.Text = """"
+                                                          d.TextBox_FieldSeparator.Text = ""
+                                                          Assert.Contains("Feldtrennzeichen ist nicht", MeldungVon(OK))
+                                                          d.TextBox_FieldSeparator.Text = ";"""
+                                                          Assert.Contains("verschieden", MeldungVon(OK))
+                                                          d.TextBox_FieldSeparator.Text = ";"
+                                                          Assert.Contains("Quelltext", MeldungVon(OK))
+                                                          d.ComboBox_Typ.Text = "TMX"
+                                                          OK()
+                                                          Assert.False(d.Visible)
+                                                      End Sub)
+        Assert.Equal("TMX", ExportTool.Quellsystem.ComboBox_Export.Text)
+        Assert.Equal("1", ExportTool.Quellsystem.ExportFelder)
+    End Sub
+
+    ' J1 .opt file: "Optionen sichern" writes Key TAB Value lines, "Optionen laden" reads them
+    ' back, and DatenbankExportieren loads the file of the chosen database (or reports it missing)
+    <Fact>
+    Public Sub J1_OptionenSichernLadenUndDatenbankExportieren()
+        Starten()
+        Dim Datei = Datenbank("CREATE TABLE T (a TEXT, b_insmaltext TEXT)")
+        MitDatenbank("Button_ExportOptionen", Datei, Sub(f)
+                                                          Dim d = CType(f, ExportTool.ExportOptionsForm)
+                                                          d.MultiPage1.SelectedTab = d.Page_Page1
+                                                          d.ListView_Liste.Items(1).Selected = True
+                                                          d.CommandButton_Add.PerformClick()
+                                                          d.MultiPage1.SelectedTab = d.Page_Page2
+                                                          d.TextBox_FieldSeparator.Text = "|"
+                                                          d.TextBox_ConditionForTakingOverDataset.Text = "a" & vbNewLine & "b"
+                                                          MitDialog(Sub() d.CommandButton_OptionenSichern.PerformClick(), AddressOf Ja)
+                                                          Dim Opt = IO.Path.Combine(ExportTool.DateienPfad, IO.Path.GetFileNameWithoutExtension(Datei) & ".opt")
+                                                          Dim Zeilen = IO.File.ReadAllLines(Opt, Text.Encoding.Default)
+                                                          Assert.Contains("Spaltentrennzeichen" & vbTab & "|", Zeilen)
+                                                          Assert.Contains("Bedingung" & vbTab & "a<vbNewLine>b", Zeilen)
+                                                          Assert.Contains("Exportfelder" & vbTab & "b_insmaltext" & vbTab & "String1", Zeilen)
+
+                                                          d.TextBox_FieldSeparator.Text = ","
+                                                          d.TextBox_ConditionForTakingOverDataset.Text = ""
+                                                          d.CommandButton_OptionenLaden.PerformClick()
+                                                          Assert.Equal("|", d.TextBox_FieldSeparator.Text)
+                                                          Assert.Equal("a" & vbNewLine & "b", d.TextBox_ConditionForTakingOverDataset.Text)
+                                                          Assert.Equal("b_insmaltext", d.ListView_ListeExport.Items.Cast(Of ListViewItem).Single().Text)
+
+                                                          Dim DbOpt = IO.Path.Combine(ExportTool.DateienPfad, IO.Path.GetFileName(Datei) & ".CSV.opt")
+                                                          Assert.Contains("existiert nicht", MeldungVon(AddressOf d.DatenbankExportieren))
+                                                          IO.File.Copy(Opt, DbOpt)
+                                                          d.TextBox_FieldSeparator.Text = ","
+                                                          d.DatenbankExportieren()
+                                                          Assert.Equal("|", d.TextBox_FieldSeparator.Text)
+                                                          Assert.Equal(Datei, d.TextBox_Dateiname.Text)
+                                                      End Sub)
     End Sub
 
     ' J2: the simple export options open and Cancel closes them with Cancel
