@@ -2,7 +2,7 @@ Namespace FieldMapping
 Friend Class ImportMappingForm
 	Inherits System.Windows.Forms.Form
 	
-    Public ClientRegistry As TableSelectionUi.TableSelectionForm
+    Public ClientRegistry As TableWizard.TableSelectionForm
 	
     Public UserDirectory As CsvImport2.CsvImportForm
 	
@@ -48,6 +48,46 @@ Friend Class ImportMappingForm
 	
     Private Sub CommandButton_ZuordnungenLaden_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CommandButton_ZuordnungenLaden.Click
         Einstellungen_Zuordnungen_Laden()
+    End Sub
+
+    ' The file of the saved mappings, in the program's settings folder
+    Private ReadOnly Property Zuordnungsdatei As String
+        Get
+            Return IO.Path.Combine(ExportTool.GlobaleKonstanten.DateienPfad, "Importzuordnungen.txt")
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' Saves the If/Then mapping (rule and value) and the default value, one "Key TAB Value" line
+    ''' each; line breaks are written as "<vbNewLine>".
+    ''' </summary>
+    Private Sub Einstellungen_Zuordnungen_speichern()
+        Dim Inhalt As String = ""
+        Inhalt = Inhalt & "Regel" & Chr(9) & Replace(TextBox_Regel.Text, vbNewLine, "<vbNewLine>") & vbNewLine
+        Inhalt = Inhalt & "Wert" & Chr(9) & Replace(TextBox_Wert.Text, vbNewLine, "<vbNewLine>") & vbNewLine
+        Inhalt = Inhalt & "Standardwert" & Chr(9) & Replace(TextBox_Standardwert.Text, vbNewLine, "<vbNewLine>") & vbNewLine
+        IO.File.WriteAllText(Zuordnungsdatei, Inhalt, System.Text.Encoding.Default)
+    End Sub
+
+    ''' <summary>
+    ''' Reads the saved mapping back into its fields; without a saved file nothing changes.
+    ''' </summary>
+    Private Sub Einstellungen_Zuordnungen_Laden()
+        If Not IO.File.Exists(Zuordnungsdatei) Then Return
+        For Each Zeile As String In IO.File.ReadAllLines(Zuordnungsdatei, System.Text.Encoding.Default)
+            Dim Teile() As String = Split(Zeile, Chr(9), 2)
+            If Teile.Length < 2 Then Continue For
+            Dim Wert As String = Replace(Teile(1), "<vbNewLine>", vbNewLine)
+            Select Case Teile(0)
+                Case "Regel" : TextBox_Regel.Text = Wert
+                Case "Wert" : TextBox_Wert.Text = Wert
+                Case "Standardwert" : TextBox_Standardwert.Text = Wert
+            End Select
+        Next
+    End Sub
+
+    Private Sub Hilfe_anzeigen(ByVal Thema As String)
+        HelpViewer.Anzeigen(IO.Path.Combine(My.Application.Info.DirectoryPath, "Hilfe.chm"), Thema)
     End Sub
 
 End Class
