@@ -8,7 +8,7 @@ export MONO_IOMAP=all
 AUSGABE=$(mktemp)
 STATUS=0
 xvfb-run -a -s "-screen 0 1280x1024x24" mono "$PAKETE/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe" \
-  tests/bin/Debug/Tests.dll -parallel none "$@" | tee "$AUSGABE" || STATUS=$?
+  tests/bin/Debug/Tests.dll -parallel none -noshadow "$@" | tee "$AUSGABE" || STATUS=$?
 # the plain closing line: N passed, N failed
 grep -oE 'Total: [0-9]+, Errors: [0-9]+, Failed: [0-9]+, Skipped: [0-9]+' "$AUSGABE" | tail -1 |
   awk -F'[:,] *' '{print $2-$4-$6-$8 " passed, " $4+$6 " failed, " $8 " skipped"}'

@@ -146,7 +146,7 @@ Module DatabaseHelper
         Public RowIndex As Integer
         Public ColumnIndex As Integer
         Public PageIndex As Integer
-        Public Owner As App.Indexing.KeyIndexMap
+        Public Owner As App.Registry.HashRegistry
     End Structure
 
     Friend Structure LayoutInfo
@@ -166,7 +166,7 @@ Module DatabaseHelper
     Friend Structure ItemSet
         Public Items() As App.Counters.CounterSet
         Public ItemCount As Integer
-        Public Maps() As App.Indexing.KeyIndexMap
+        Public Maps() As App.Registry.HashRegistry
     End Structure
 
 End Module

@@ -72,6 +72,8 @@ Friend Class RasDialerForm
 
     End Sub
     Public Sub RefreshRasEntries()
+        ListBox_AvailableRAS.Items.Clear()
+        ListBox_AvailableRAS.Items.AddRange(CtlAutoDial.CtlAutoDial.FktGetEntries())
     End Sub
     Public Sub SelectRasIndex(ByVal intIndex As Integer)
     End Sub

@@ -2,6 +2,28 @@
 Partial Public Class QuerierRibbon
 
     Private Sub VerwaltungKnöpfe()
+        Knopf("Button_Waehlverbindung", "DFÜ-Verbindung", AddressOf Waehlverbindung_Click)
+        Knopf("Button_Standardmandant", "Standardmandant", AddressOf Standardmandant_Click)
+        Knopf("Button_Personen", "Personen", AddressOf Personen_Click)
+    End Sub
+
+    Private Sub Waehlverbindung_Click(ByVal sender As Object, ByVal e As EventArgs)
+        Dim Dialog As New RasDialer.RasDialerForm
+        Dialog.RefreshRasEntries()
+        Dialog.ShowDialog()
+        ' The dialog ends by hiding itself; under Mono that leaves the document window disabled
+        Me.FindForm().Enabled = True
+    End Sub
+
+    Private Sub Standardmandant_Click(ByVal sender As Object, ByVal e As EventArgs)
+        Dim Dialog As New App.ClientSelection.ClientSelectionForm
+        Dialog.ReloadClients()
+        Dialog.ShowDialog()
+    End Sub
+
+    Private Sub Personen_Click(ByVal sender As Object, ByVal e As EventArgs)
+        Dim Dialog As New App.Editor.ProfileEditorForm
+        Dialog.ShowDialog()
     End Sub
 
 End Class

@@ -13,13 +13,13 @@ Friend Module SegmentImporter
     ''' All seven parameters are ByRef, so an assignment here would replace the caller's arrays and
     ''' maps, not just their contents. Export and merge share this exact signature.
     ''' </summary>
-    Public Sub ImportSegments(ByRef count As Integer, ByRef pairs As App.FileUtils.FileUtils2.TextPair(), ByRef infos As App.FileUtils.FileUtils2.SegmentInfo(), ByRef startIndex As Integer, ByRef endIndex As Integer, ByRef sourceMap As App.Indexing.KeyIndexMap, ByRef targetMap As App.Indexing.KeyIndexMap)
+    Public Sub ImportSegments(ByRef count As Integer, ByRef pairs As App.FileUtils.FileUtils2.TextPair(), ByRef infos As App.FileUtils.FileUtils2.SegmentInfo(), ByRef startIndex As Integer, ByRef endIndex As Integer, ByRef sourceMap As App.Registry.HashRegistry, ByRef targetMap As App.Registry.HashRegistry)
     End Sub
 
-    Public Sub ExportSegments(ByRef count As Integer, ByRef pairs As App.FileUtils.FileUtils2.TextPair(), ByRef infos As App.FileUtils.FileUtils2.SegmentInfo(), ByRef startIndex As Integer, ByRef endIndex As Integer, ByRef sourceMap As App.Indexing.KeyIndexMap, ByRef targetMap As App.Indexing.KeyIndexMap)
+    Public Sub ExportSegments(ByRef count As Integer, ByRef pairs As App.FileUtils.FileUtils2.TextPair(), ByRef infos As App.FileUtils.FileUtils2.SegmentInfo(), ByRef startIndex As Integer, ByRef endIndex As Integer, ByRef sourceMap As App.Registry.HashRegistry, ByRef targetMap As App.Registry.HashRegistry)
     End Sub
 
-    Public Sub MergeSegments(ByRef count As Integer, ByRef pairs As App.FileUtils.FileUtils2.TextPair(), ByRef infos As App.FileUtils.FileUtils2.SegmentInfo(), ByRef startIndex As Integer, ByRef endIndex As Integer, ByRef sourceMap As App.Indexing.KeyIndexMap, ByRef targetMap As App.Indexing.KeyIndexMap)
+    Public Sub MergeSegments(ByRef count As Integer, ByRef pairs As App.FileUtils.FileUtils2.TextPair(), ByRef infos As App.FileUtils.FileUtils2.SegmentInfo(), ByRef startIndex As Integer, ByRef endIndex As Integer, ByRef sourceMap As App.Registry.HashRegistry, ByRef targetMap As App.Registry.HashRegistry)
     End Sub
 
 #End Region

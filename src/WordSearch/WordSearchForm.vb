@@ -14,10 +14,10 @@ Friend Class WordSearchForm
     Private Tuewas As Boolean
     Private _databasePath As String
     Private fts_connect As SQLiteConnection
-    Private _wordIndex As App.Indexing.KeyIndexMap
-    Private _languageIndex As App.Indexing.KeyIndexMap
-    Private _areaIndex As App.Indexing.KeyIndexMap
-    Private _sorterIndex As App.Indexing.KeyIndexMap
+    Private _wordIndex As App.Registry.HashRegistry
+    Private _languageIndex As App.Registry.HashRegistry
+    Private _areaIndex As App.Registry.HashRegistry
+    Private _sorterIndex As App.Registry.HashRegistry
     Private FTStabellenname As String
     Private fqdn_der_FTSTabelle As String
     Private restrict As Boolean
@@ -54,7 +54,7 @@ Friend Class WordSearchForm
     ''' </summary>
     Private Structure SegmentState
         Public _entries() As SegmentInfo
-        Public _origin As App.Indexing.KeyIndexMap
+        Public _origin As App.Registry.HashRegistry
         Public _entryCount As Integer
     End Structure
     ''' <summary>

@@ -14,6 +14,24 @@ Friend Class ClientSelectionForm
 
     Public Sub ReloadClients()
 
+        ' Each client is checked first (RefreshClients reports and unlinks a missing database
+        ' file and loads the table again), then the combo and the list are filled.
+        Dim row As Integer
+        CurrentDb.anml(xd.wf3)
+        Do While CurrentDb.awff(row, xd.wf3)
+            Call Me.RefreshClients()
+            row += 1
+        Loop
+
+        Me.ComboBox_Clients.Items.Clear()
+        Me.ListView_Clients.Items.Clear()
+        row = 0
+        Do While CurrentDb.awff(row, xd.wf3)
+            Me.ComboBox_Clients.Items.Add(CurrentDb.adro(1, xd.wf3))
+            Me.ListView_Clients.Items.Add(New System.Windows.Forms.ListViewItem(New String() {CStr(CurrentDb.adro(1, xd.wf3)), CStr(If(IsDBNull(CurrentDb.adro(3, xd.wf3)), "", CurrentDb.adro(3, xd.wf3)))}))
+            row += 1
+        Loop
+
     End Sub
 
     Private Sub CommandButton_DeleteClient_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CommandButton_DeleteClient.Click
@@ -36,7 +54,7 @@ Friend Class ClientSelectionForm
 
         ' The database path in column 3 is checked on disk only when column 2 holds neither True
         ' nor a null value.
-        If CurrentDb.adro(2, xd.wf3) = True Or CurrentDb.adro(2, xd.wf3) = System.DBNull.Value Then
+        If IsDBNull(CurrentDb.adro(2, xd.wf3)) OrElse CurrentDb.adro(2, xd.wf3) = True Then
         Else
             ' A missing file is reported with the client from column 1 and the path from column 3,
             ' then amnc is given the row's column 0 value.
@@ -127,7 +145,8 @@ Friend Class ClientSelectionForm
 
         ElseIf keyArgs.KeyData = System.Windows.Forms.Keys.Enter Then
             If Me.CommandButton_OK.Enabled Then
-
+                Me.SelectionConfirmed = True
+                Call Me.Close()
             End If
         ElseIf keyArgs.KeyData = System.Windows.Forms.Keys.Delete Then
 

@@ -1,12 +1,12 @@
-Imports App.Indexing
+Imports App.Registry
 
 Namespace App.Editor
 Partial Friend Class ProfileEditorForm
 
 #Region "Attributes"
 
-	Private _currentMap As KeyIndexMap
-	Private _editMap As KeyIndexMap
+	Private _currentMap As HashRegistry
+	Private _editMap As HashRegistry
 	Private _isLoaded As Boolean
 
 #End Region
@@ -55,7 +55,12 @@ Partial Friend Class ProfileEditorForm
 		If TypeOf Me.ListBox_Available.SelectedItem Is ko.Class_String = False Then
 			Exit Sub
 		End If
-		Me._editMap = New KeyIndexMap
+		Me._editMap = New HashRegistry
+		My.Application.gj.RegisterFuellen("human", Me._editMap)
+		' The chosen human is renamed; an empty answer keeps the name.
+		Dim humanName As String = Me.ListBox_Available.SelectedItem.ToString()
+		Dim newName As String = InputBox("Name:", Me.Text, humanName)
+		If newName <> "" Then My.Application.gj.EintragUmbenennen(Me._editMap(Me._editMap.FindIndexByName(humanName)), newName)
 
 		If Me._editMap Is Nothing = True Then
 			Me.RefreshList()
@@ -71,8 +76,11 @@ Partial Friend Class ProfileEditorForm
 		' A map set by Create or Edit is kept; a new one is made only when none exists, such as
 		' after Delete.
 		If Me._editMap Is Nothing = True Then
-			Me._editMap = New KeyIndexMap
+			Me._editMap = New HashRegistry
 		End If
+		' Saved as a new human under the name given; an empty answer saves nothing.
+		Dim newName As String = InputBox("Save as:", Me.Text)
+		If newName <> "" Then My.Application.gj.EintragAnlegen("human", newName)
 
 		Me.RefreshList()
 
@@ -80,7 +88,13 @@ Partial Friend Class ProfileEditorForm
 
 	Private Sub CommandButton_Create_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CommandButton_Create.Click
 
-		Me._editMap = New KeyIndexMap
+		Me._editMap = New HashRegistry
+		' The new human is stored under the name given; an empty answer creates none.
+		Dim newName As String = InputBox("Name of the new human:", Me.Text)
+		If newName <> "" Then
+			My.Application.gj.EintragAnlegen("human", newName)
+			Me.RefreshList()
+		End If
 
 	End Sub
 
@@ -93,11 +107,14 @@ Partial Friend Class ProfileEditorForm
 		If TypeOf Me.ListBox_Available.SelectedItem Is ko.Class_String = False Then
 			Exit Sub
 		End If
-		Dim map As New KeyIndexMap
+		Dim map As New HashRegistry
 		If map Is Nothing = True Then
 			Me.RefreshList()
 			Exit Sub
 		End If
+		My.Application.gj.RegisterFuellen("human", map)
+		Dim humanName As String = Me.ListBox_Available.SelectedItem.ToString()
+		My.Application.gj.EintragLoeschen(map(map.FindIndexByName(humanName)))
 		' Clearing _editMap means a later Save As starts from a new map.
 		Me._editMap = Nothing
 

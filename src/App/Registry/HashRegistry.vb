@@ -66,7 +66,12 @@ Friend Class HashRegistry
 	End Sub
 
 	Public Function NextIndex(ByRef index As Integer) As Integer
-
+		' The smallest position above index; -1 after the last one
+		Dim nextKey As Integer = -1
+		For Each key In _indexById.Keys
+			If CInt(key) > index AndAlso (nextKey = -1 OrElse CInt(key) < nextKey) Then nextKey = CInt(key)
+		Next
+		Return nextKey
 	End Function
 
 	Default Public ReadOnly Property GetIndexID(ByVal index As Integer) As Integer
@@ -119,7 +124,9 @@ Friend Class HashRegistry
 	End Sub
 
 	Public Function FindIndexByName(ByRef name As String) As Integer
-
+		' -1 for an unknown name
+		If _indexByName.ContainsKey(name) = True Then Return CInt(_indexByName(name))
+		Return -1
 	End Function
 
 	Default Public ReadOnly Property GetIndexID(ByVal name As String) As Integer
@@ -160,6 +167,25 @@ Friend Class HashRegistry
 			Throw
 		End Try
 	End Function
+
+	''' <summary>
+	''' The name at a position; Nothing when no name has it.
+	''' </summary>
+	Public Function l_r(ByVal index As Integer) As String
+		For Each entry As DictionaryEntry In _indexByName
+			If CInt(entry.Value) = index Then Return CStr(entry.Key)
+		Next
+		Return Nothing
+	End Function
+
+	''' <summary>
+	''' Adds an entry at the next position: its id and its name.
+	''' </summary>
+	Public Sub Add(ByVal id As Integer, ByVal name As String)
+		Dim index As Integer = _indexById.Count
+		_indexById(index) = id
+		_indexByName(name) = index
+	End Sub
 
 #End Region
 

@@ -1,7 +1,7 @@
 Namespace App.Sessions4
 Class SessionStore
 
-    Dim entryIndex As App.Indexing.KeyIndexMap
+    Dim entryIndex As App.Registry.HashRegistry
     Dim entries() As SessionEntry
     Dim entryCount As Integer
     Dim capacity As Integer

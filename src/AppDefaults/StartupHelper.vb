@@ -1,0 +1,18 @@
+Namespace AppDefaults
+''' <summary>
+''' Help and notices of the program's screens.
+''' </summary>
+Friend Module StartupHelper
+
+    ' Shows a topic of the program's help
+    Public Sub pntk(ByVal Thema As Object)
+        Call HelpViewer.Anzeigen(My.Application.Info.AssemblyName & ".chm", Thema)
+    End Sub
+
+    ' Shows a notice
+    Public Sub ears(ByVal Hinweis As String)
+        Call MsgBox(Hinweis, MsgBoxStyle.Information)
+    End Sub
+
+End Module
+End Namespace
