@@ -4,9 +4,7 @@ Public Class VerwaltungTests
 
     ' A phonebook of the RAS stand-in with these entries
     Private Shared Sub Telefonbuch(ByVal ParamArray Eintraege() As String)
-        If CtlAutoDial.CtlAutoDial.Telefonbuch Is Nothing OrElse Not CtlAutoDial.CtlAutoDial.Telefonbuch.StartsWith(IO.Path.GetTempPath()) Then
-            CtlAutoDial.CtlAutoDial.Telefonbuch = IO.Path.Combine(IO.Path.GetTempPath(), "rasphone" & Guid.NewGuid().ToString("N") & ".pbk")
-        End If
+        CtlAutoDial.CtlAutoDial.Telefonbuch = IO.Path.Combine(IO.Path.GetTempPath(), "rasphone" & Guid.NewGuid().ToString("N") & ".pbk")
         IO.File.WriteAllLines(CtlAutoDial.CtlAutoDial.Telefonbuch, Eintraege.Select(Function(e) "[" & e & "]" & vbLf & "PhoneNumber=0305550"))
         CtlAutoDial.CtlAutoDial.SubHangUp()
     End Sub
