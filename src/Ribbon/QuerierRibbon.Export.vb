@@ -38,11 +38,15 @@ Partial Public Class QuerierRibbon
 
     Private Sub CsvImport_Click(ByVal sender As Object, ByVal e As EventArgs)
         CsvImport2.CsvImportForm.GetInstance().ShowDialog()
+        ' Mono leaves the owner disabled when a dialog ends with Hide instead of Close.
+        Me.FindForm().Enabled = True
     End Sub
 
     Private Sub Klammerpaare_Click(ByVal sender As Object, ByVal e As EventArgs)
         Dim Dialog As New App.BracketConverter.BracketSettingsForm
         Dialog.ShowDialog()
+        ' Mono leaves the owner disabled when a dialog ends with Hide instead of Close.
+        Me.FindForm().Enabled = True
         Dialog.Dispose()
     End Sub
 
