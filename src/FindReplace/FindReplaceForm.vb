@@ -1,5 +1,5 @@
 Namespace FindReplace
-Partial Public Class FindReplaceForm
+Partial Friend Class FindReplaceForm
     Private isInitializing As Boolean
 
 #Region "Globale Variablen"

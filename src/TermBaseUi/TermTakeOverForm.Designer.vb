@@ -51,12 +51,15 @@ Partial Class TermTakeOverForm
         Me.CommandButton_TakeOverTranslation.Location = New System.Drawing.Point(338, 354)
         Me.CommandButton_TakeOverTranslation.Name = "CommandButton_TakeOverTranslation"
         Me.CommandButton_TakeOverTranslation.Size = New System.Drawing.Size(165, 23)
+        Me.CommandButton_TakeOverTranslation.Text = "Übersetzung übernehmen"
+        Me.CommandButton_TakeOverTranslation.DialogResult = System.Windows.Forms.DialogResult.OK
         '
         'CommandButton_Cancel
         '
         Me.CommandButton_Cancel.Location = New System.Drawing.Point(548, 354)
         Me.CommandButton_Cancel.Name = "CommandButton_Cancel"
         Me.CommandButton_Cancel.Size = New System.Drawing.Size(91, 23)
+        Me.CommandButton_Cancel.Text = "Abbrechen"
         Me.CommandButton_Cancel.DialogResult = System.Windows.Forms.DialogResult.Cancel
         '
         'Label_Terminologie
@@ -72,6 +75,7 @@ Partial Class TermTakeOverForm
         Me.CommandButton_Help.Location = New System.Drawing.Point(11, 355)
         Me.CommandButton_Help.Name = "CommandButton_Help"
         Me.CommandButton_Help.Size = New System.Drawing.Size(91, 23)
+        Me.CommandButton_Help.Text = "Hilfe"
         '
         'CommandButton_TakeOverTerm
         '
@@ -79,6 +83,8 @@ Partial Class TermTakeOverForm
         Me.CommandButton_TakeOverTerm.Location = New System.Drawing.Point(338, 317)
         Me.CommandButton_TakeOverTerm.Name = "CommandButton_TakeOverTerm"
         Me.CommandButton_TakeOverTerm.Size = New System.Drawing.Size(165, 23)
+        Me.CommandButton_TakeOverTerm.Text = "Begriff übernehmen"
+        Me.CommandButton_TakeOverTerm.DialogResult = System.Windows.Forms.DialogResult.Yes
         '
         'Label_Translation
         '
@@ -116,9 +122,11 @@ Partial Class TermTakeOverForm
         Me.Controls.Add(Me.Label_Terminologie)
         Me.Controls.Add(Me.ListView_Liste)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+        Me.KeyPreview = True
         Me.MaximizeBox = False
         Me.MinimizeBox = False
         Me.Name = "TermTakeOverForm"
+        Me.Text = "Terminologie übernehmen"
         Me.ShowInTaskbar = False
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.ResumeLayout(False)

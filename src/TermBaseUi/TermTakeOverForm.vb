@@ -14,7 +14,7 @@ Friend Class TermTakeOverForm
     Private originalBackColor As Color
 
     'current record list
-    Private currentRecords As Persistence.Collections.RecordList
+    Private currentRecords As RecordCollections.RecordList
 
     '<summary>The ID of the translation (guid) in the current state/iteration</summary>
     Private translationId As String

@@ -91,6 +91,8 @@ Partial Friend Class TerminologyForm
 
   Friend Shared _defaultInstance As TerminologyForm
 
+  Private TextMDir As IO.FileStream  'Die geöffnete Terminologiedatei FileName
+
 #End Region
 
   Public Sub New()
@@ -115,6 +117,27 @@ Partial Friend Class TerminologyForm
 
     ' This message only appears if both deletions and the rebuild finished without raising.
     MsgBox("Index Directory wurde erneuert")
+  End Sub
+
+  ''' <summary>Legt das Indexverzeichnis der Terminologiedatei an (FileName & ".idx").</summary>
+  Private Sub CreateIndexDirectory()
+    MyXML.SchreibeIndex(FileName)
+  End Sub
+
+  ''' <summary>
+  ''' Legt in der Terminologiedatei einen neuen Begriff mit der nächsten freien ID und den
+  ''' angezeigten Kategorien an und macht ihn zum aktuellen Begriff.
+  ''' </summary>
+  Private Sub NeueTextID()
+    Dim NeueID As Integer = Integer.MinValue
+    MyXML.ValueNachID_Exist(FileName, NeueID, True)
+    MyMetaTerm.Add(FileName, NeueID, "B_1", TextBox_Kategorien.Text, True, True)
+    _aktuelleTextID = NeueID
+    _datensaetzeAvailable = True
+    Me.TextBox_Ausgangstext.Text = ""
+  End Sub
+
+  Private Sub AbspeichernANZEIGEN()
   End Sub
 #End Region
 
@@ -149,6 +172,14 @@ Partial Friend Class TerminologyForm
 #Region "Operatoren / Neu / Delete Begriff"
 
   Private Sub TerminologyForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    ' Die Terminologiedatei bleibt geöffnet (TextMDir), solange das Fenster offen ist; eine
+    ' fehlende wird leer angelegt. Ihr erster Begriff ist der aktuelle.
+    TextMDir = New IO.FileStream(FileName, IO.FileMode.OpenOrCreate, IO.FileAccess.Read, IO.FileShare.ReadWrite)
+    Me.TextBox_Dateiname.Text = FileName
+    Me.TextBox_DateinameKurz.Text = ShortFileName
+    Dim Begriffe As List(Of Integer) = MyXML.IDs(FileName, True)
+    _datensaetzeAvailable = Begriffe.Count > 0
+    If _datensaetzeAvailable Then _aktuelleTextID = Begriffe(0)
   End Sub
 
 #End Region

@@ -98,7 +98,20 @@ Partial Friend Class TranslationEditorForm
 
     End Sub
 
+    ''' <summary>
+    ''' Fills the list anew from CurrentEntry, one row "Nummer|Übersetzung|Übersetzer|Datum" per
+    ''' existing translation, and empties the new translation.
+    ''' </summary>
     Public Sub ResetForm()
+        isLoading = True
+        Me.ListBox_ExistingTranslations.Items.Clear()
+        For i As Integer = 1 To CurrentEntry.ebm().Count
+            With CurrentEntry.ebm().Item(i)
+                Me.ListBox_ExistingTranslations.Items.Add(.Key & "|" & .hap() & "|" & .Author & "|" & .Created)
+            End With
+        Next
+        Me.TextBox_NewTranslation.Text = ""
+        isLoading = False
     End Sub
 
     Public Sub ClearInputs()

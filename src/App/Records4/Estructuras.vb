@@ -49,6 +49,21 @@ Friend Class MessageItem
     Public Checked As Boolean
     Public Title As String
     Public Length As Integer
+
+    ''' <summary>Der Ausgangstext.</summary>
+    Public Function hao() As String
+        Return Source
+    End Function
+
+    ''' <summary>Die Übersetzung.</summary>
+    Public Function hap() As String
+        Return Target
+    End Function
+
+    ''' <summary>Der Übersetzer der Übersetzung.</summary>
+    Public Function hap2() As String
+        Return Author
+    End Function
 End Class
 End Namespace
 
@@ -56,11 +71,68 @@ Namespace App.Xml
 Friend Class XmlImporter
     Friend Messages As App.Collections2.MessageList
     Friend Warnings As App.Collections2.MessageList
+
+    ''' <summary>Die vorhandenen Übersetzungen (Messages).</summary>
+    Public Function ebm() As App.Collections2.MessageList
+        If Messages Is Nothing Then Messages = New App.Collections2.MessageList
+        Return Messages
+    End Function
+
+    ''' <summary>Position (ab 1) der Übersetzung mit dem Schlüssel; 0, wenn es keine gibt.</summary>
+    Public Function hae(ByVal Schluessel As String) As Integer
+        For i As Integer = 1 To ebm().Count
+            If ebm().Item(i).Key = Schluessel Then Return i
+        Next
+        Return 0
+    End Function
+
+    ''' <summary>
+    ''' Nimmt eine neue Übersetzung auf (Schlüssel = fortlaufende Nummer); mit Übersetzer auch das
+    ''' aktuelle Datum. Mit Pruefen wird eine leere oder schon vorhandene Übersetzung abgelehnt
+    ''' (False).
+    ''' </summary>
+    Public Function ein(ByVal Uebersetzung As String, ByVal Uebersetzer As String, ByVal Kommentar As String, ByVal Ausgangstext As String, ByVal Pruefen As Boolean) As Boolean
+        If Pruefen Then
+            If Uebersetzung.Trim = "" Then Return False
+            For i As Integer = 1 To ebm().Count
+                If ebm().Item(i).Target = Uebersetzung Then Return False
+            Next
+        End If
+        Dim Eintrag As New App.Messages.MessageItem
+        Eintrag.Number = ebm().Count + 1
+        Eintrag.Key = CStr(Eintrag.Number)
+        Eintrag.Source = Ausgangstext
+        Eintrag.Target = Uebersetzung
+        Eintrag.Comment = Kommentar
+        Eintrag.Author = Uebersetzer
+        If Uebersetzer <> "" Then Eintrag.Created = Now.ToString("dd.MM.yyyy HH:mm")
+        ebm().Add(Eintrag)
+        Return True
+    End Function
 End Class
 End Namespace
 Namespace App.Collections2
 Friend Class MessageList
     Private mItems As Collection
+
+    Public Sub New()
+        mItems = New Collection
+    End Sub
+
+    Public Sub Add(ByVal Eintrag As App.Messages.MessageItem)
+        mItems.Add(Eintrag)
+    End Sub
+
+    ''' <summary>Der Eintrag an der Position (ab 1).</summary>
+    Public Function Item(ByVal Index As Integer) As App.Messages.MessageItem
+        Return mItems(Index)
+    End Function
+
+    Public ReadOnly Property Count As Integer
+        Get
+            Return mItems.Count
+        End Get
+    End Property
 End Class
 End Namespace
 Namespace App.Time
