@@ -25,7 +25,7 @@ Public Class TerminologieTests
     ' J11: the list shows the existing translations; Overwrite loads one, TakeOver stores a new one
     <Fact>
     Public Sub VorhandeneUebersetzungen_UeberschreibenUndUebernehmen()
-        Starten("Quelle" & vbCr & "Eins" & vbCr & "Zwei")
+        Dim Word As Form = Starten("Quelle" & vbCr & "Eins" & vbCr & "Zwei")
         Dim Dialog As TranslationDialogs.TranslationEditorForm = Nothing
         Klicken("Button_VorhandeneUebersetzungen", Sub(f)
                                                         Dialog = CType(f, TranslationDialogs.TranslationEditorForm)
@@ -40,6 +40,7 @@ Public Class TerminologieTests
                                                         Dialog.CommandButton_TakeOver.PerformClick()
                                                         Assert.False(Dialog.Visible)
                                                     End Sub)
+        Assert.True(Word.Enabled)
         Dim Neu As App.Messages.MessageItem = Dialog.CurrentEntry.ebm().Item(3)
         Assert.Equal("Drei", Neu.hap())
         Assert.Equal("Quelle", Neu.hao())

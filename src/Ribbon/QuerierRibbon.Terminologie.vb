@@ -27,6 +27,8 @@ Partial Public Class QuerierRibbon
         Dialog.TranslationIndex = Dialog.CurrentEntry.ebm().Count
         Dialog.ResetForm()
         Dialog.ShowDialog()
+        ' The dialog ends with Hide; Mono then leaves the other windows disabled.
+        Me.FindForm().Enabled = True
     End Sub
 
     ' Lists the entries of the document's terminology that occur in the document.

@@ -123,7 +123,7 @@ Module MyMetaTerm
     End If
     Dim Alt As XmlNode = Knoten.SelectSingleNode(Feld & "[not(@ID)]")
     Dim Neu As XmlElement = Dokument.CreateElement(Feld)
-    Neu.InnerText = Wert
+    If Not String.IsNullOrEmpty(Wert) Then Neu.InnerText = Wert
     If Ersetzen AndAlso Alt IsNot Nothing Then
       Knoten.ReplaceChild(Neu, Alt)
     Else
