@@ -52,15 +52,17 @@ Friend Class OptionsDialog
     End Sub
 
     ''' <summary>
-    ''' Only records the name; nothing is written here.
+    ''' Records the name and writes the two settings into that file, one Key=Value line each.
     ''' </summary>
     Public Sub SaveSettings(ID As String)
         Me.settingsFileName = ID
+        IO.File.WriteAllLines(ID, New String() {"OptimizeInternal=" & CStr(Me.CheckBox_InterneOptimieren.Checked), _
+                                                "OptimizeAggressively=" & CStr(Me.CheckBox_InterneAggressivOptimieren.Checked)})
     End Sub
 
     Private Sub CommandButton_LoadSettings_Click(sender As Object, e As System.EventArgs) Handles CommandButton_LoadSettings.Click
         Dim openDialog As New OpenFileDialog()
-        Dim extension As UInt32
+        Dim extension As String
 
         ' Blocks a second file dialog. A cancelled dialog clears the flag; after a file is chosen
         ' it stays set until ResetToDefaults.
@@ -90,8 +92,19 @@ Friend Class OptionsDialog
     End Sub
 
     Public Sub LoadSettings(fileName As String)
+        Dim parts() As String
         Me.Hide()
         Me.settingsFileName = Nothing
+        For Each line As String In IO.File.ReadAllLines(fileName)
+            parts = line.Split("="c)
+            Select Case parts(0)
+                Case "OptimizeInternal"
+                    Me.CheckBox_InterneOptimieren.Checked = CBool(parts(1))
+                Case "OptimizeAggressively"
+                    Me.CheckBox_InterneAggressivOptimieren.Checked = CBool(parts(1))
+            End Select
+        Next
+        Me.CheckBox_InterneAggressivOptimieren.Enabled = Me.CheckBox_InterneOptimieren.Checked
 
         Me.Show()
     End Sub
@@ -121,7 +134,7 @@ Friend Class OptionsDialog
 
     Private Sub CommandButton_SaveSettings_Click(sender As Object, e As System.EventArgs) Handles CommandButton_SaveSettings.Click
         Dim saveDialog As New SaveFileDialog()
-        Dim extension As UInt32
+        Dim extension As String
 
         If Me.isFileDialogBusy = True Then
             Return

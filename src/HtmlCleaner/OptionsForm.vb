@@ -1,7 +1,7 @@
 Namespace HtmlCleaner
 Partial Friend Class OptionsForm
 
-    Public CurrentOptions As DocumentOptions
+    Public CurrentOptions As bg.DocumentOptions
     Public OptimizeInternal, OptimizeAggressive, DeleteSpanTags As Boolean
     Dim SuppressChange As Boolean ' normalerweise False; bei True wird Change-Routine übersprungen
     Dim PresetName As String

@@ -2,6 +2,33 @@
 Partial Public Class QuerierRibbon
 
     Private Sub OptionenKnöpfe()
+        Knopf("Button_Optimierungseinstellungen", "Optimierungseinstellungen", AddressOf Optimierungseinstellungen_Click)
+        Knopf("Button_Metadatenumfang", "Metadaten-Umfang", AddressOf Metadatenumfang_Click)
+        Knopf("Button_Aktualisierungshinweis", "Aktualisierungshinweis", AddressOf Aktualisierungshinweis_Click)
+        Knopf("Button_GoogleApiSchluessel", "Google-API-Schlüssel", AddressOf GoogleApiSchluessel_Click)
+    End Sub
+
+    Private Sub Optimierungseinstellungen_Click(ByVal sender As Object, ByVal e As EventArgs)
+        Dim Dialog As New Configuration.OptionsDialog
+        Dialog.ShowDialog()
+        ' OK, Laden und Speichern beenden den Dialog mit Hide(); Mono gibt danach das Word-Fenster
+        ' nicht wieder frei (Windows schon)
+        Me.FindForm().Enabled = True
+    End Sub
+
+    Private Sub Metadatenumfang_Click(ByVal sender As Object, ByVal e As EventArgs)
+        Dim Dialog As New ao.OptionsForm
+        Dialog.ShowDialog()
+    End Sub
+
+    Private Sub Aktualisierungshinweis_Click(ByVal sender As Object, ByVal e As EventArgs)
+        Dim Dialog As New Dialogs.UpgradeNoticeForm
+        Dialog.ShowDialog()
+    End Sub
+
+    Private Sub GoogleApiSchluessel_Click(ByVal sender As Object, ByVal e As EventArgs)
+        Dim Dialog As New App.GoogleApi.GoogleApiKeyForm
+        Dialog.ShowDialog()
     End Sub
 
 End Class

@@ -1,0 +1,77 @@
+Imports System.Reflection
+
+''' Options screens (J18-J24).
+Public Class OptionenTests
+
+    ' Clicks a check box or option button as the user does (Checked changes, then Click fires)
+    Private Shared Sub Anklicken(ByVal Element As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Element, New Object() {EventArgs.Empty})
+    End Sub
+
+    ' J18: unticking "Optimieren" clears and disables "Aggressiv"; Defaults restores bg.DocumentOptions
+    <Fact>
+    Public Sub Optimierung_RegelUndDefaults()
+        Starten()
+        Dim Dialog As Form = Klicken("Button_Optimierungseinstellungen",
+            Sub(f)
+                Dim d As Configuration.OptionsDialog = CType(f, Configuration.OptionsDialog)
+                d.CheckBox_InterneOptimieren.Checked = True
+                Anklicken(d.CheckBox_InterneOptimieren)
+                Assert.False(d.CheckBox_InterneAggressivOptimieren.Checked)
+                Assert.False(d.CheckBox_InterneAggressivOptimieren.Enabled)
+                d.CommandButton_Default.PerformClick()
+                Dim Vorgabe As New bg.DocumentOptions
+                Assert.Equal(Vorgabe.OptimizeInternal, d.CheckBox_InterneOptimieren.Checked)
+                Assert.Equal(Vorgabe.OptimizeAggressively, d.CheckBox_InterneAggressivOptimieren.Checked)
+                Assert.Equal(Vorgabe.OptimizeInternal, d.CheckBox_InterneAggressivOptimieren.Enabled)
+            End Sub)
+        Assert.IsType(Of Configuration.OptionsDialog)(Dialog)
+    End Sub
+
+    ' J18: a settings file written by SaveSettings is read back by LoadSettings
+    <Fact>
+    Public Sub Optimierung_DateiHinUndZurueck()
+        Dim Datei As String = IO.Path.Combine(IO.Path.GetTempPath(), "Optimierung" & Guid.NewGuid().ToString("N") & "." & bg.DocumentOptions.FileExtension())
+        Using Quelle As New Configuration.OptionsDialog
+            Quelle.CheckBox_InterneOptimieren.Checked = True
+            Quelle.CheckBox_InterneAggressivOptimieren.Checked = True
+            Quelle.SaveSettings(Datei)
+        End Using
+        Using Ziel As New Configuration.OptionsDialog
+            Ziel.CheckBox_InterneOptimieren.Checked = False
+            Ziel.CheckBox_InterneAggressivOptimieren.Checked = False
+            Ziel.LoadSettings(Datei)
+            Assert.True(Ziel.CheckBox_InterneOptimieren.Checked)
+            Assert.True(Ziel.CheckBox_InterneAggressivOptimieren.Checked)
+            Assert.True(Ziel.CheckBox_InterneAggressivOptimieren.Enabled)
+            Ziel.Close()
+        End Using
+        IO.File.Delete(Datei)
+    End Sub
+
+    ' J20: the metadata scope opens with "Ausgewählt"
+    <Fact>
+    Public Sub Metadatenumfang_OeffnetMitAusgewaehlt()
+        Starten()
+        Klicken("Button_Metadatenumfang", Sub(f) Assert.True(CType(f, ao.OptionsForm).OptionButton_Selected.Checked))
+    End Sub
+
+    ' J23: the upgrade notice opens with the base font set
+    <Fact>
+    Public Sub Aktualisierungshinweis_Oeffnet()
+        Starten()
+        Klicken("Button_Aktualisierungshinweis", Sub(f) Assert.Equal(10.0!, CType(f, Dialogs.UpgradeNoticeForm).Label_Header.Font.Size))
+    End Sub
+
+    ' J24: the Google API key screen opens, Cancel closes it
+    <Fact>
+    Public Sub GoogleApiSchluessel_AbbrechenSchliesst()
+        Starten()
+        Klicken("Button_GoogleApiSchluessel",
+            Sub(f)
+                CType(f, App.GoogleApi.GoogleApiKeyForm).CommandButton_Cancel.PerformClick()
+                Assert.Equal(DialogResult.Cancel, f.DialogResult)
+            End Sub)
+    End Sub
+
+End Class
