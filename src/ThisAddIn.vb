@@ -20,4 +20,12 @@ Public Class ThisAddIn
 End Class
 
 Public Class TransSuchOptionen
+
+    ' Terminologiesuche (TermOptions.OptionsForm)
+    Public DBOption_PreserveSourceTerms As Boolean
+    Public DBOption_DisplayResults As Boolean
+    Public DBOption_AlsoSearchTermbases As Boolean
+    Public DBOption_OnlyExact As Boolean
+    Public DBOption_InsertTermsInCopy As Boolean
+    Public DBOption_CopySourceForNonHits As Boolean
 End Class

@@ -49,6 +49,56 @@ Public Class OptionenTests
         IO.File.Delete(Datei)
     End Sub
 
+    ' Activates a screen as a window manager does (Xvfb has none, so Mono raises no Activated)
+    Private Shared Sub Aktivieren(ByVal Fenster As Form)
+        GetType(Form).GetMethod("OnActivated", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Fenster, New Object() {EventArgs.Empty})
+    End Sub
+
+    ' J19: each click writes ThisAddIn.TransSuchOptionen, reopening shows it; Help
+    <Fact>
+    Public Sub Suchoptionen_KlickSchreibtUndWirdWiederGezeigt()
+        Starten()
+        ThisAddIn.TransSuchOptionen = New TransSuchOptionen
+        Klicken("Button_Suchoptionen",
+            Sub(f)
+                Dim d As TermOptions.OptionsForm = CType(f, TermOptions.OptionsForm)
+                Aktivieren(d)
+                Assert.True(d.OptionButton_MinMatchValue.Checked)
+                Anklicken(d.CheckBox_TerminologiepaareAnzeigen)
+                Anklicken(d.OptionButton_NurHundertprozentige)
+                d.CommandButton_Help.PerformClick()
+                d.CommandButton_OK.PerformClick()
+            End Sub)
+        Assert.True(ThisAddIn.TransSuchOptionen.DBOption_DisplayResults)
+        Assert.True(ThisAddIn.TransSuchOptionen.DBOption_OnlyExact)
+        Assert.Equal("Suchoptionen", HelpViewer.LetztesThema)
+        Klicken("Button_Suchoptionen",
+            Sub(f)
+                Dim d As TermOptions.OptionsForm = CType(f, TermOptions.OptionsForm)
+                Aktivieren(d)
+                Assert.True(d.CheckBox_TerminologiepaareAnzeigen.Checked)
+                Assert.True(d.OptionButton_NurHundertprozentige.Checked)
+                Assert.False(d.CheckBox_AuchTerminologieDatenbanken.Checked)
+            End Sub)
+    End Sub
+
+    ' J19: Tab and Shift+Tab follow HandleKey's chains
+    <Fact>
+    Public Sub Suchoptionen_TabFolge()
+        Starten()
+        Klicken("Button_Suchoptionen",
+            Sub(f)
+                Dim d As TermOptions.OptionsForm = CType(f, TermOptions.OptionsForm)
+                d.CommandButton_OK.Focus()
+                d.HandleKey(New KeyEventArgs(Keys.Tab))
+                Assert.Same(d.CommandButton_Cancel, d.ActiveControl)
+                d.HandleKey(New KeyEventArgs(Keys.Tab Or Keys.Shift))
+                Assert.Same(d.CommandButton_OK, d.ActiveControl)
+                d.HandleKey(New KeyEventArgs(Keys.Tab Or Keys.Shift))
+                Assert.Same(d.OptionButton_MinMatchValue, d.ActiveControl)
+            End Sub)
+    End Sub
+
     ' J20: the metadata scope opens with "Ausgewählt"
     <Fact>
     Public Sub Metadatenumfang_OeffnetMitAusgewaehlt()

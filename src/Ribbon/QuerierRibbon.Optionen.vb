@@ -3,6 +3,7 @@ Partial Public Class QuerierRibbon
 
     Private Sub OptionenKnöpfe()
         Knopf("Button_Optimierungseinstellungen", "Optimierungseinstellungen", AddressOf Optimierungseinstellungen_Click)
+        Knopf("Button_Suchoptionen", "Suchoptionen", AddressOf Suchoptionen_Click)
         Knopf("Button_Metadatenumfang", "Metadaten-Umfang", AddressOf Metadatenumfang_Click)
         Knopf("Button_Aktualisierungshinweis", "Aktualisierungshinweis", AddressOf Aktualisierungshinweis_Click)
         Knopf("Button_GoogleApiSchluessel", "Google-API-Schlüssel", AddressOf GoogleApiSchluessel_Click)
@@ -10,10 +11,12 @@ Partial Public Class QuerierRibbon
 
     Private Sub Optimierungseinstellungen_Click(ByVal sender As Object, ByVal e As EventArgs)
         Dim Dialog As New Configuration.OptionsDialog
-        Dialog.ShowDialog()
-        ' OK, Laden und Speichern beenden den Dialog mit Hide(); Mono gibt danach das Word-Fenster
-        ' nicht wieder frei (Windows schon)
-        Me.FindForm().Enabled = True
+        Modal(Dialog)
+    End Sub
+
+    Private Sub Suchoptionen_Click(ByVal sender As Object, ByVal e As EventArgs)
+        Dim Dialog As New TermOptions.OptionsForm
+        Modal(Dialog)
     End Sub
 
     Private Sub Metadatenumfang_Click(ByVal sender As Object, ByVal e As EventArgs)
@@ -29,6 +32,13 @@ Partial Public Class QuerierRibbon
     Private Sub GoogleApiSchluessel_Click(ByVal sender As Object, ByVal e As EventArgs)
         Dim Dialog As New App.GoogleApi.GoogleApiKeyForm
         Dialog.ShowDialog()
+    End Sub
+
+    ' Zeigt einen Dialog modal. Endet er mit Hide() oder Dispose() statt Close(), gibt Mono das
+    ' Word-Fenster danach nicht wieder frei (Windows schon): das geschieht hier.
+    Private Sub Modal(ByVal Dialog As Form)
+        Dialog.ShowDialog()
+        Me.FindForm().Enabled = True
     End Sub
 
 End Class

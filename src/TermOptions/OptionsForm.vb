@@ -282,6 +282,21 @@ Friend Class OptionsForm
 
     Private Sub OptionsForm_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
 
+        ' Die aktuellen Werte anzeigen
+        CheckBox_AusgangsbegriffeErhaltenKopie.Checked = ThisAddIn.TransSuchOptionen.DBOption_PreserveSourceTerms
+        CheckBox_TerminologiepaareAnzeigen.Checked = ThisAddIn.TransSuchOptionen.DBOption_DisplayResults
+        CheckBox_AuchTerminologieDatenbanken.Checked = ThisAddIn.TransSuchOptionen.DBOption_AlsoSearchTermbases
+        CheckBox_InsertTermsInCopy.Checked = ThisAddIn.TransSuchOptionen.DBOption_InsertTermsInCopy
+        CheckBox_CopySourceForNonHits.Checked = ThisAddIn.TransSuchOptionen.DBOption_CopySourceForNonHits
+        OptionButton_NurHundertprozentige.Checked = ThisAddIn.TransSuchOptionen.DBOption_OnlyExact
+        OptionButton_MinMatchValue.Checked = Not ThisAddIn.TransSuchOptionen.DBOption_OnlyExact
+
+    End Sub
+
+    Private Sub LinkHelpAnzeige()
+
+        HelpViewer.Anzeigen("Hilfe.chm", "Suchoptionen")
+
     End Sub
 
 #End Region
