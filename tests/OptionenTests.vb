@@ -106,6 +106,37 @@ Public Class OptionenTests
         Klicken("Button_Metadatenumfang", Sub(f) Assert.True(CType(f, ao.OptionsForm).OptionButton_Selected.Checked))
     End Sub
 
+    ' J22: the storage mode is stored and shown again; OK closes
+    <Fact>
+    Public Sub Speichermodus_WahlGespeichertUndWiederGezeigt()
+        Starten()
+        nst.Dat_TMP.chv(False)
+        Klicken("Button_Speichermodus",
+            Sub(f)
+                Dim d As cj.StorageModeDialog = CType(f, cj.StorageModeDialog)
+                Assert.True(d.OptionButton_Dauerhaft.Checked)
+                Anklicken(d.OptionButton_Temporary)
+                d.CommandButton_OK.PerformClick()
+                Assert.Equal(DialogResult.OK, d.DialogResult)
+            End Sub)
+        Assert.True(nst.Dat_TMP.chu)
+        Klicken("Button_Speichermodus", Sub(f) Assert.True(CType(f, cj.StorageModeDialog).OptionButton_Temporary.Checked))
+    End Sub
+
+    ' J22: F1 shows help, Esc cancels
+    <Fact>
+    Public Sub Speichermodus_Tasten()
+        Starten()
+        Klicken("Button_Speichermodus",
+            Sub(f)
+                Dim d As cj.StorageModeDialog = CType(f, cj.StorageModeDialog)
+                d.HandleKeyDown(New KeyEventArgs(Keys.F1))
+                Assert.Equal("Speichermodus", HelpViewer.LetztesThema)
+                d.HandleKeyDown(New KeyEventArgs(Keys.Escape))
+                Assert.Equal(DialogResult.Cancel, d.DialogResult)
+            End Sub)
+    End Sub
+
     ' J23: the upgrade notice opens with the base font set
     <Fact>
     Public Sub Aktualisierungshinweis_Oeffnet()

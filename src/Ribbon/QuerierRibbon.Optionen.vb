@@ -5,6 +5,7 @@ Partial Public Class QuerierRibbon
         Knopf("Button_Optimierungseinstellungen", "Optimierungseinstellungen", AddressOf Optimierungseinstellungen_Click)
         Knopf("Button_Suchoptionen", "Suchoptionen", AddressOf Suchoptionen_Click)
         Knopf("Button_Metadatenumfang", "Metadaten-Umfang", AddressOf Metadatenumfang_Click)
+        Knopf("Button_Speichermodus", "Speichermodus", AddressOf Speichermodus_Click)
         Knopf("Button_Aktualisierungshinweis", "Aktualisierungshinweis", AddressOf Aktualisierungshinweis_Click)
         Knopf("Button_GoogleApiSchluessel", "Google-API-Schlüssel", AddressOf GoogleApiSchluessel_Click)
     End Sub
@@ -22,6 +23,12 @@ Partial Public Class QuerierRibbon
     Private Sub Metadatenumfang_Click(ByVal sender As Object, ByVal e As EventArgs)
         Dim Dialog As New ao.OptionsForm
         Dialog.ShowDialog()
+    End Sub
+
+    Private Sub Speichermodus_Click(ByVal sender As Object, ByVal e As EventArgs)
+        cj.StorageModeDialog._defaultInstance = New cj.StorageModeDialog
+        cj.StorageModeDialog._defaultInstance.ApplySelection()
+        cj.StorageModeDialog._defaultInstance.ShowDialog()
     End Sub
 
     Private Sub Aktualisierungshinweis_Click(ByVal sender As Object, ByVal e As EventArgs)
