@@ -106,6 +106,62 @@ Public Class OptionenTests
         Klicken("Button_Metadatenumfang", Sub(f) Assert.True(CType(f, ao.OptionsForm).OptionButton_Selected.Checked))
     End Sub
 
+    ' J21: opens where the registry says, charsets filled (Autocad: disabled and logged); closing
+    ' stores the position and deletes conversion.log
+    <Fact>
+    Public Sub Cap2ML_FensterPositionUndProtokoll()
+        Starten()
+        SaveSetting("cap2ml", "Options", "FensterPosX", "20")
+        SaveSetting("cap2ml", "Options", "FensterPosY", "120")
+        SaveSetting("cap2ml", "Options", "FensterPosH", "600")
+        SaveSetting("cap2ml", "Options", "FensterPosB", "560")
+        HtmlCleaner.qz.rd.kx = True
+        Try
+            Klicken("Button_Cap2MLOptionen",
+                Sub(f)
+                    Dim d As HtmlCleaner.OptionsForm = CType(f, HtmlCleaner.OptionsForm)
+                    Assert.Equal(New Rectangle(20, 120, 560, 600), d.Bounds)
+                    Assert.Equal("Windows 1252", d.ComboBox_Zeichensatz1.SelectedItem)
+                    Assert.Contains("iso-8859-2", d.ComboBox_Zeichensatz2.Items.Cast(Of String)())
+                    Assert.False(d.Frame_Charsets.Enabled)
+                    Assert.Contains("Autocad", IO.File.ReadAllText(HtmlCleaner.uh.ol))
+                    d.Left = 33
+                End Sub)
+        Finally
+            HtmlCleaner.qz.rd.kx = False
+        End Try
+        Assert.Equal("33", GetSetting("cap2ml", "Options", "FensterPosX", ""))
+        Assert.False(IO.File.Exists(HtmlCleaner.uh.ol))
+    End Sub
+
+    ' J21: the checkboxes refresh the options (Change_Value); "Als Standard-Preset speichern" writes
+    ' the keys into mtsettings.ini, a second save replaces them
+    <Fact>
+    Public Sub Cap2ML_PresetInMtsettings()
+        Starten()
+        Dim Datei As String = IO.Path.Combine(HtmlCleaner.oz.iha.DateiPfad, "mtsettings.ini")
+        IO.File.Delete(Datei)
+        Klicken("Button_Cap2MLOptionen",
+            Sub(f)
+                Dim d As HtmlCleaner.OptionsForm = CType(f, HtmlCleaner.OptionsForm)
+                d.ListBox_Interne.Items.Add(" b ")
+                d.CheckBox_InterneOptimieren.Checked = True
+                d.CheckBox_OnlyInPTags.Checked = True
+                Assert.True(d.OptimizeInternal)
+                d.CommandButton_SaveAsDefault.PerformClick()
+                d.CheckBox_InterneOptimieren.Checked = False
+                d.CommandButton_SaveAsDefault.PerformClick()
+            End Sub)
+        Dim Zeilen() As String = IO.File.ReadAllLines(Datei)
+        Assert.Equal("[Tags]", Zeilen(0))
+        Assert.Contains("Verarbeitet=b", Zeilen)
+        Assert.Equal(1, Zeilen.Count(Function(z) z.StartsWith("Optimieren=")))
+        Assert.Contains("Optimieren=Nein", Zeilen)
+        Assert.Contains("AggressivOptimieren=Nein", Zeilen)
+        Assert.Contains("SpanTagsEntfernen=Nein", Zeilen)
+        Assert.Contains("AddNewLine=Ja", Zeilen)
+    End Sub
+
     ' J22: the storage mode is stored and shown again; OK closes
     <Fact>
     Public Sub Speichermodus_WahlGespeichertUndWiederGezeigt()

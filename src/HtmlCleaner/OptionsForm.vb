@@ -380,6 +380,33 @@ Partial Friend Class OptionsForm
         Exit Sub
 
     End Sub
+
+    ' Schreibt die Einstellungen als Standard-Preset in mtsettings.ini
+    Private Sub CommandButton_SaveAsDefault_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CommandButton_SaveAsDefault.Click
+        SaveSettings(System.IO.Path.Combine(oz.iha.DateiPfad, "mtsettings.ini"))
+    End Sub
+
+    ' Übernimmt die Optionen aus den Checkboxen (nicht während des Ladens)
+    Public Sub Change_Value()
+        If SuppressChange Then Exit Sub
+        OptimizeInternal = Me.CheckBox_InterneOptimieren.Checked
+        OptimizeAggressive = Me.CheckBox_InterneAggressivOptimieren.Checked
+        DeleteSpanTags = Me.CheckBox_DeleteSPANTags.Checked
+        IsModified = True
+    End Sub
+
+    ' Setzt Position, Höhe und Breite des Fensters
+    Private Sub myZalriDexSetpos(ByVal posX As Long, ByVal posY As Long, ByVal posH As Long, ByVal posB As Long)
+        Me.Left = CInt(posX)
+        Me.Top = CInt(posY)
+        Me.Height = CInt(posH)
+        Me.Width = CInt(posB)
+    End Sub
+
+    ' Löscht die Datei
+    Private Sub DeleteShell(ByVal Datei As String)
+        System.IO.File.Delete(Datei)
+    End Sub
 #End Region
 
 End Class

@@ -5,6 +5,7 @@ Partial Public Class QuerierRibbon
         Knopf("Button_Optimierungseinstellungen", "Optimierungseinstellungen", AddressOf Optimierungseinstellungen_Click)
         Knopf("Button_Suchoptionen", "Suchoptionen", AddressOf Suchoptionen_Click)
         Knopf("Button_Metadatenumfang", "Metadaten-Umfang", AddressOf Metadatenumfang_Click)
+        Knopf("Button_Cap2MLOptionen", "Cap2ML-Optionen", AddressOf Cap2MLOptionen_Click)
         Knopf("Button_Speichermodus", "Speichermodus", AddressOf Speichermodus_Click)
         Knopf("Button_Aktualisierungshinweis", "Aktualisierungshinweis", AddressOf Aktualisierungshinweis_Click)
         Knopf("Button_GoogleApiSchluessel", "Google-API-Schlüssel", AddressOf GoogleApiSchluessel_Click)
@@ -23,6 +24,11 @@ Partial Public Class QuerierRibbon
     Private Sub Metadatenumfang_Click(ByVal sender As Object, ByVal e As EventArgs)
         Dim Dialog As New ao.OptionsForm
         Dialog.ShowDialog()
+    End Sub
+
+    Private Sub Cap2MLOptionen_Click(ByVal sender As Object, ByVal e As EventArgs)
+        HtmlCleaner.OptionsForm.ResetLayout()
+        HtmlCleaner.OptionsForm.GetInstance.ShowDialog()
     End Sub
 
     Private Sub Speichermodus_Click(ByVal sender As Object, ByVal e As EventArgs)
