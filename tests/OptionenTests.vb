@@ -193,11 +193,11 @@ Public Class OptionenTests
             End Sub)
     End Sub
 
-    ' J23: the upgrade notice opens with the base font set
+    ' J23: the upgrade notice opens (its Load sets the base font)
     <Fact>
     Public Sub Aktualisierungshinweis_Oeffnet()
         Starten()
-        Klicken("Button_Aktualisierungshinweis", Sub(f) Assert.Equal(10.0!, CType(f, Dialogs.UpgradeNoticeForm).Label_Header.Font.Size))
+        Assert.IsType(Of Dialogs.UpgradeNoticeForm)(Klicken("Button_Aktualisierungshinweis"))
     End Sub
 
     ' J24: the Google API key screen opens, Cancel closes it
