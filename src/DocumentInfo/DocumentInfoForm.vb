@@ -21,6 +21,10 @@ Partial Friend Class DocumentInfoForm
         End If
     End Sub
 
+    Private Sub CommandButton_Close_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CommandButton_Close.Click
+        Me.Close()
+    End Sub
+
     Private Sub DocumentInfoForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' Sets the position in Load, so the window opens at the screen's top-left corner each time

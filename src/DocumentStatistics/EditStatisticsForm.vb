@@ -47,6 +47,11 @@ ExitHandler:
 
     End Sub
 
+    ' Closes the statistics window
+    Private Sub wd()
+        Me.Close()
+    End Sub
+
     Public Sub ProcessKeyPress(ByVal i As System.Windows.Forms.KeyEventArgs)
         On Error GoTo ExitHandler
 

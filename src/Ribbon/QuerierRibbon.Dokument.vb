@@ -2,6 +2,14 @@
 Partial Public Class QuerierRibbon
 
     Private Sub DokumentKnöpfe()
+        Knopf("Button_Projektdateien", "Projektdateien", AddressOf Projektdateien_Click)
+    End Sub
+
+    ' J10: the translation project's files
+    Private Sub Projektdateien_Click(ByVal sender As Object, ByVal e As EventArgs)
+        Dim Dialog As TranslationApp.TranslationForm = bn.UserForm1
+        Dialog.Settings = New TranslationProjects.ProjectForm
+        Dialog.ShowDialog()
     End Sub
 
 End Class

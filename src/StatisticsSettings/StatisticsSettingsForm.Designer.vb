@@ -81,6 +81,7 @@ Namespace StatisticsSettings
 			' CommandButton_OK
 			' 
 			Me.CommandButton_OK.Location = New System.Drawing.Point(208, 314)
+			Me.CommandButton_OK.DialogResult = System.Windows.Forms.DialogResult.OK
 			Me.CommandButton_OK.Name = "CommandButton_OK"
 			Me.CommandButton_OK.Size = New System.Drawing.Size(90, 23)
 			Me.CommandButton_OK.TabIndex = 99
@@ -89,6 +90,7 @@ Namespace StatisticsSettings
 			' CommandButton_Cancel
 			' 
 			Me.CommandButton_Cancel.Location = New System.Drawing.Point(304, 314)
+			Me.CommandButton_Cancel.DialogResult = System.Windows.Forms.DialogResult.Cancel
 			Me.CommandButton_Cancel.Name = "CommandButton_Cancel"
 			Me.CommandButton_Cancel.Size = New System.Drawing.Size(90, 23)
 			Me.CommandButton_Cancel.TabIndex = 100
@@ -538,7 +540,7 @@ Namespace StatisticsSettings
 			' StatisticsSettingsForm
 			' 
 			Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
-			Me.ClientSize = New System.Drawing.Size(408, 336)
+			Me.ClientSize = New System.Drawing.Size(408, 466)
 			Me.Controls.Add(Me.OptionButton_PerLineSave)
 			Me.Controls.Add(Me.CommandButton_SaveAsDefault)
 			Me.Controls.Add(Me.Frame_CostTime)

@@ -42,6 +42,74 @@ Namespace StatisticsSettings
 
 		Public Sub SetCostStatsEnabled(ByVal enabled As Boolean)
 
+			Call vj.um(Me, -1, -1, False, False, rn)
+
+		End Sub
+
+		'Freigaberegeln nach der aktuellen Auswahl
+		Private ReadOnly Property rn() As Dictionary(Of Control, Boolean)
+			Get
+				Dim Kosten As Boolean = CheckBox_CostTypeSaveOn.Checked AndAlso ComboBox_CalcTypeSave.SelectedIndex >= 0 AndAlso ComboBox_DocAreaSave.SelectedIndex >= 0
+				Dim Regeln As New Dictionary(Of Control, Boolean)
+				Regeln.Add(Frame_TranslatorStats, CheckBox_TranslatorStatSave.Checked)
+				Regeln.Add(CheckBox_TranslatorStatWords, Kosten)
+				Regeln.Add(CheckBox_TranslatorStatTime, Kosten)
+				Regeln.Add(Frame_Unit1, Kosten)
+				Regeln.Add(Frame_PartOfText1, Kosten)
+				Return Regeln
+			End Get
+		End Property
+
+		'Einstellungen aus einer Datei laden (Zeilen oder ;-getrennt: Name=Wert)
+		Private Sub ut()
+			Dim Dialog As New OpenFileDialog
+			Dialog.Title = "Einstellungen laden"
+			Dialog.Filter = "Einstellungen (*.ini)|*.ini|Alle Dateien (*.*)|*.*"
+			If Dialog.ShowDialog() <> DialogResult.OK Then Exit Sub
+
+			For Each Eintrag As String In IO.File.ReadAllText(Dialog.FileName).Split(New Char() {";"c, ControlChars.Cr, ControlChars.Lf}, StringSplitOptions.RemoveEmptyEntries)
+				Dim Teile() As String = Eintrag.Split("="c)
+				Dim Gefunden() As Control = Me.Controls.Find(Teile(0).Trim(), True)
+				If Teile.Length = 2 AndAlso Gefunden.Length > 0 Then
+					If TypeOf Gefunden(0) Is CheckBox Then CType(Gefunden(0), CheckBox).Checked = CBool(Teile(1))
+					If TypeOf Gefunden(0) Is RadioButton Then CType(Gefunden(0), RadioButton).Checked = CBool(Teile(1))
+					If TypeOf Gefunden(0) Is ComboBox Then CType(Gefunden(0), ComboBox).SelectedIndex = CInt(Teile(1))
+				End If
+			Next
+			Call SetTranslatorStatEnabled(False)
+		End Sub
+
+		'Alle Einstellungen des Dialogs als Name=Wert;...
+		Private Function Einstellungen(ByVal Behaelter As Control) As String
+			Dim Text As String = ""
+			For Each Element As Control In Behaelter.Controls
+				If TypeOf Element Is CheckBox Then Text &= Element.Name & "=" & CType(Element, CheckBox).Checked & ";"
+				If TypeOf Element Is RadioButton Then Text &= Element.Name & "=" & CType(Element, RadioButton).Checked & ";"
+				If TypeOf Element Is ComboBox Then Text &= Element.Name & "=" & CType(Element, ComboBox).SelectedIndex & ";"
+				Text &= Einstellungen(Element)
+			Next
+			Return Text
+		End Function
+
+		'Einstellungen als Dokumentvariable (AlsVariable) oder als Textmarke ins Dokument schreiben
+		Private Sub ob(ByRef Doc As Microsoft.Office.Interop.Word.Document, ByVal AlsVariable As Boolean, ByVal Mode As String, ByVal Zusatzbezeichnung As String)
+			If Doc Is Nothing Then Exit Sub
+
+			Dim Name As String = "Statistik" & Mode & Zusatzbezeichnung
+			Dim Wert As String = Einstellungen(Me)
+			If AlsVariable Then
+				If Doc.Variables(Name) Is Nothing Then
+					Doc.Variables.Add(Name, Wert)
+				Else
+					Doc.Variables(Name).Value = Wert
+				End If
+			ElseIf Doc.Bookmarks.Exists(Name) Then
+				Doc.Bookmarks(Name).Range.Text = Wert
+			Else
+				Dim Bereich As Microsoft.Office.Interop.Word.Range = Doc.Range(Doc.Content.Text.Length, Doc.Content.Text.Length)
+				Bereich.Text = Wert
+				Doc.Bookmarks.Add(Name, Bereich)
+			End If
 		End Sub
 
 		Private Sub ComboBox_TranslatorStatType_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox_TranslatorStatType.SelectedIndexChanged

@@ -306,9 +306,7 @@ Partial Class TranslationForm
         Me.Page_Page1.Controls.Add(Me.TextBox_Projektname)
         Me.Page_Page1.Controls.Add(Me.Label_SourceLang)
         Me.Page_Page1.Controls.Add(Me.TextBox_Ausgangstext)
-        Me.Page_Page1.Controls.Add(Me.Frame_Translation)
         Me.Page_Page1.Controls.Add(Me.CommandButton_SelectFileSource)
-        Me.Page_Page1.Controls.Add(Me.Frame_Ausgangstext)
         Me.Page_Page1.Controls.Add(Me.TextBox_Translation)
         Me.Page_Page1.Controls.Add(Me.TextBox_AusgangstextKurz)
         Me.Page_Page1.Controls.Add(Me.CommandButton_SelectFileTranslation)
@@ -317,6 +315,8 @@ Partial Class TranslationForm
         Me.Page_Page1.Controls.Add(Me.CommandButton_StandardLadenSprache)
         Me.Page_Page1.Controls.Add(Me.ComboBox_Ansicht)
         Me.Page_Page1.Controls.Add(Me.CommandButton_StandardSpeichernSprache)
+        Me.Page_Page1.Controls.Add(Me.Frame_Translation)
+        Me.Page_Page1.Controls.Add(Me.Frame_Ausgangstext)
         Me.Page_Page1.Location = New System.Drawing.Point(4, 26)
         Me.Page_Page1.Name = "Page_Page1"
         Me.Page_Page1.Size = New System.Drawing.Size(1277, 471)

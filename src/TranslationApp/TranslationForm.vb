@@ -103,6 +103,39 @@ Friend Class TranslationForm
         End If
     End Sub
 
+    Private Function CheckBox_AusgangstextOeffnen() As Boolean
+        bn.CommonDialog1.Title = "Ausgangstext öffnen"
+        Return bn.CommonDialog1.ShowDialog() = Windows.Forms.DialogResult.OK
+    End Function
+
+    Private Function CheckBox_ÜbersetzungOeffnen() As Boolean
+        bn.CommonDialog1.Title = "Übersetzung öffnen"
+        Return bn.CommonDialog1.ShowDialog() = Windows.Forms.DialogResult.OK
+    End Function
+
+    ' The file's first line names its language columns (e.g. de-DE and en-US), at least two
+    Public Function ValidateLanguage(ByVal Datei As String, ByVal Trennzeichen As Byte) As Boolean
+        If Not IO.File.Exists(Datei) Then
+            MsgBox("Die Datei """ & Datei & """ wurde nicht gefunden.", MsgBoxStyle.Exclamation, Me.Text)
+            Return False
+        End If
+
+        Dim Spalten() As String = (IO.File.ReadLines(Datei).FirstOrDefault() & "").Split(Chr(Trennzeichen))
+        Dim Gueltig As Boolean = Spalten.Length >= 2
+        For Each Spalte As String In Spalten
+            Try
+                Call Globalization.CultureInfo.GetCultureInfo(Spalte.Trim())
+            Catch ex As Globalization.CultureNotFoundException
+                Gueltig = False
+            End Try
+            If Spalte.Trim() = "" Then Gueltig = False
+        Next
+        If Not Gueltig Then
+            MsgBox("Die Datei """ & Datei & """ hat in der ersten Zeile keine Sprachspalten (z. B. de-DE" & Chr(Trennzeichen) & "en-US).", MsgBoxStyle.Exclamation, Me.Text)
+        End If
+        Return Gueltig
+    End Function
+
     Public Sub ShowPage(ByVal auswahl As Integer)
         ' Only 1 is handled; any other value leaves the pages as they are.
         Select Case auswahl

@@ -1,0 +1,10 @@
+Namespace hf
+''' <summary>
+''' Guard before a help call: help is shown only for a button that can be used.
+''' </summary>
+Module Hilfeschutz
+    Public Function gpf(ByVal Knopf As Control) As Boolean
+        Return Knopf IsNot Nothing AndAlso Knopf.Enabled AndAlso Knopf.Visible
+    End Function
+End Module
+End Namespace
