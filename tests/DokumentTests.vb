@@ -1,0 +1,104 @@
+''' Statistics, document and translation screens (J7-J10), opened from the ribbon.
+Public Class DokumentTests
+
+    ' Picks a file in the file dialog that Ausloesen opens (Mono's dialog: the editable combo box
+    ' takes the name, the first button opens it).
+    Private Shared Sub DateiWaehlen(ByVal Ausloesen As Action, ByVal Datei As String)
+        MitDialog(Ausloesen, Sub(d)
+                                 Dim Alle As New List(Of Control)
+                                 Dim Sammeln As Action(Of Control) = Sub(c)
+                                                                         Alle.Add(c)
+                                                                         For Each k As Control In c.Controls : Sammeln(k) : Next
+                                                                     End Sub
+                                 Sammeln(d)
+                                 Alle.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = Datei
+                                 Alle.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "Open").PerformClick()
+                             End Sub)
+    End Sub
+
+    Private Shared Function Datei(ByVal Name As String, ByVal Inhalt As String) As String
+        Dim Pfad As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N") & Name)
+        IO.File.WriteAllText(Pfad, Inhalt)
+        Return Pfad
+    End Function
+
+    ' J8: enable rules, then OK writes the settings into the active document as a document
+    ' variable and as a bookmark
+    <Fact>
+    Public Sub Kostenkalkulation_RegelnUndDokumentvariablen()
+        Starten("Text")
+        Klicken("Button_Kostenkalkulation", Sub(f)
+                                                Dim s As StatisticsSettings.StatisticsSettingsForm = CType(f, StatisticsSettings.StatisticsSettingsForm)
+                                                Assert.False(s.Frame_TranslatorStats.Enabled)
+                                                s.CheckBox_TranslatorStatSave.CheckState = CheckState.Checked
+                                                Assert.True(s.Frame_TranslatorStats.Enabled)
+                                                s.ComboBox_CalcTypeSave.SelectedIndex = 1
+                                                Assert.False(s.Frame_Unit1.Enabled)
+                                                s.ComboBox_DocAreaSave.SelectedIndex = 0
+                                                Assert.True(s.Frame_Unit1.Enabled)
+                                                Assert.True(s.CheckBox_TranslatorStatTime.Enabled)
+                                                s.CommandButton_OK.PerformClick()
+                                            End Sub)
+        Dim Doc As Microsoft.Office.Interop.Word.Document = Globals.ThisAddIn.Application.ActiveDocument
+        Assert.Contains("CheckBox_TranslatorStatSave=True;", Doc.Variables("StatistikKosten").Value)
+        Assert.Contains("ComboBox_CalcTypeSave=1;", Doc.Variables("StatistikKosten").Value)
+        Assert.Equal(Doc.Variables("StatistikKosten").Value, Doc.Bookmarks("StatistikKosten").Range.Text)
+        Assert.StartsWith("Text", Doc.Content.Text)
+    End Sub
+
+    ' J8: "aus Datei laden" sets the controls from the file; SaveSettings without a document
+    ' writes nothing and does not fail
+    <Fact>
+    Public Sub Kostenkalkulation_AusDateiLadenUndOhneDokument()
+        Starten()
+        Dim Pfad As String = Datei(".ini", "CheckBox_Overview2=True;ComboBox_CalcTypeSave=2" & vbCrLf & "OptionButton_PerCharSave=True")
+        Klicken("Button_Kostenkalkulation", Sub(f)
+                                                Dim s As StatisticsSettings.StatisticsSettingsForm = CType(f, StatisticsSettings.StatisticsSettingsForm)
+                                                DateiWaehlen(Sub() s.CommandButton_LoadSettings.PerformClick(), Pfad)
+                                                Assert.True(s.CheckBox_Overview2.Checked)
+                                                Assert.Equal(2, s.ComboBox_CalcTypeSave.SelectedIndex)
+                                                Assert.True(s.OptionButton_PerCharSave.Checked)
+                                                s.SaveSettings(Nothing, "Kosten")
+                                            End Sub)
+    End Sub
+
+    ' J10: both files picked, OK checks them and opens the project form
+    <Fact>
+    Public Sub Projektdateien_OeffnenProjekt()
+        Starten()
+        Dim Quelle As String = Datei(".csv", "de-DE,en-US" & vbCrLf & "Hallo,Hello")
+        Dim Ziel As String = Datei(".csv", "de-DE,en-US" & vbCrLf & "Welt,World")
+        Dim Projekt As Form = Nothing
+        Klicken("Button_Projektdateien", Sub(f)
+                                             Dim t As TranslationApp.TranslationForm = CType(f, TranslationApp.TranslationForm)
+                                             DateiWaehlen(Sub() t.CommandButton_SelectFileSource.PerformClick(), Quelle)
+                                             DateiWaehlen(Sub() t.CommandButton_SelectFileTranslation.PerformClick(), Ziel)
+                                             Assert.Equal(Quelle, t.TextBox_Ausgangstext.Text)
+                                             Assert.Equal(IO.Path.GetFileName(Ziel), t.TextBox_TranslationKurz.Text)
+                                             Projekt = MitDialog(Sub() t.CommandButton_OK.PerformClick())
+                                         End Sub)
+        Assert.IsType(Of TranslationProjects.ProjectForm)(Projekt)
+    End Sub
+
+    ' J10 rules: language columns checked with the given separator; a wrong or missing file
+    ' gives its message and False
+    <Fact>
+    Public Sub Projektdateien_SprachspaltenPruefen()
+        Starten()
+        Dim t As TranslationApp.TranslationForm = bn.UserForm1
+        Assert.True(t.ValidateLanguage(Datei(".txt", "de-DE" & vbTab & "fr-FR" & vbCrLf & "a" & vbTab & "b"), 9))
+        Dim Ergebnis As Boolean = True
+        Dim Meldung As Form = MitDialog(Sub() Ergebnis = t.ValidateLanguage(Datei(".csv", "de-DE" & vbTab & "fr-FR"), 44))
+        Assert.False(Ergebnis)
+        Assert.NotNull(Meldung)
+        Ergebnis = True
+        Meldung = MitDialog(Sub() Ergebnis = t.ValidateLanguage(Datei(".csv", "Wort,Word"), 44))
+        Assert.False(Ergebnis)
+        Assert.NotNull(Meldung)
+        Ergebnis = True
+        Meldung = MitDialog(Sub() Ergebnis = t.ValidateLanguage("/gibt/es/nicht.csv", 44))
+        Assert.False(Ergebnis)
+        Assert.NotNull(Meldung)
+    End Sub
+
+End Class
