@@ -80,6 +80,21 @@ Public Class DokumentTests
         Assert.IsType(Of TranslationProjects.ProjectForm)(Projekt)
     End Sub
 
+    ' J10: Cancel closes the dialog and tells the project form
+    <Fact>
+    Public Sub Projektdateien_Abbrechen()
+        Starten()
+        Dim Offen As Boolean = True
+        Dim t As TranslationApp.TranslationForm = Nothing
+        Klicken("Button_Projektdateien", Sub(f)
+                                             t = CType(f, TranslationApp.TranslationForm)
+                                             t.CommandButton_Cancel.PerformClick()
+                                             Offen = t.Visible
+                                         End Sub)
+        Assert.False(Offen)
+        Assert.Equal(DialogResult.Cancel, t.Settings.DialogResult)
+    End Sub
+
     ' J10 rules: language columns checked with the given separator; a wrong or missing file
     ' gives its message and False
     <Fact>
