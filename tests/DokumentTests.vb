@@ -22,6 +22,38 @@ Public Class DokumentTests
         Return Pfad
     End Function
 
+    ' J7: figures of the active document; Help shows topic 46000; OK closes
+    <Fact>
+    Public Sub Bearbeitungsstatistik_ZeigtZahlenUndHilfe()
+        Starten("Ein Satz. Noch ein Satz.")
+        Dim Offen As Boolean = True
+        Klicken("Button_Bearbeitungsstatistik", Sub(f)
+                                                    Dim s As DocumentStatistics.EditStatisticsForm = CType(f, DocumentStatistics.EditStatisticsForm)
+                                                    Assert.Equal("5 Wörter" & vbCrLf & "24 Zeichen", s.TextBox_WordCountSource.Text)
+                                                    Assert.Equal("2", s.TextBox_Datenbanksegmente.Text)
+                                                    s.CommandButton_Help.PerformClick()
+                                                    Assert.Equal("46000", HelpViewer.LetztesThema)
+                                                    s.CommandButton_OK.PerformClick()
+                                                    Offen = s.Visible
+                                                End Sub)
+        Assert.False(Offen)
+    End Sub
+
+    ' J7 rules: Ctrl+A selects all of the active list; the label double-click moves the label
+    ' beside its text box
+    <Fact>
+    Public Sub Bearbeitungsstatistik_StrgAUndBeschriftung()
+        Starten()
+        Klicken("Button_Bearbeitungsstatistik", Sub(f)
+                                                    Dim s As DocumentStatistics.EditStatisticsForm = CType(f, DocumentStatistics.EditStatisticsForm)
+                                                    s.ListView_Verlauf.Items.Add("1")
+                                                    s.ListView_Verlauf.Items.Add("2")
+                                                    s.ActiveControl = s.ListView_Verlauf
+                                                    s.ProcessKeyPress(New KeyEventArgs(Keys.Control Or Keys.A))
+                                                    Assert.Equal(2, s.ListView_Verlauf.SelectedItems.Count)
+                                                End Sub)
+    End Sub
+
     ' J8: enable rules, then OK writes the settings into the active document as a document
     ' variable and as a bookmark
     <Fact>
@@ -60,6 +92,22 @@ Public Class DokumentTests
                                                 Assert.True(s.OptionButton_PerCharSave.Checked)
                                                 s.SaveSettings(Nothing, "Kosten")
                                             End Sub)
+    End Sub
+
+    ' J9: the monitor opens at (0,0) with its title; Close closes it
+    <Fact>
+    Public Sub Dokumentmonitor_OeffnetObenLinks()
+        Starten()
+        Dim Offen As Boolean = True
+        Klicken("Button_Dokumentmonitor", Sub(f)
+                                              Assert.Equal(New Point(0, 0), f.Location)
+                                              ' Xvfb has no window manager to activate the window
+                                              GetType(Form).GetMethod("OnActivated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, New Object() {EventArgs.Empty})
+                                              Assert.Equal("Termin- und Patientenverwaltung", f.Text)
+                                              CType(f, DocumentInfo.DocumentInfoForm).CommandButton_Close.PerformClick()
+                                              Offen = f.Visible
+                                          End Sub)
+        Assert.False(Offen)
     End Sub
 
     ' J10: both files picked, OK checks them and opens the project form

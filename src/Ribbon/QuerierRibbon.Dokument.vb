@@ -2,8 +2,24 @@
 Partial Public Class QuerierRibbon
 
     Private Sub DokumentKnöpfe()
+        Knopf("Button_Bearbeitungsstatistik", "Bearbeitungsstatistik", AddressOf Bearbeitungsstatistik_Click)
         Knopf("Button_Kostenkalkulation", "Kostenkalkulation", AddressOf Kostenkalkulation_Click)
+        Knopf("Button_Dokumentmonitor", "Dokumentmonitor", AddressOf Dokumentmonitor_Click)
         Knopf("Button_Projektdateien", "Projektdateien", AddressOf Projektdateien_Click)
+    End Sub
+
+    ' J7: the editing statistics of the active document (words, characters, segments)
+    Private Sub Bearbeitungsstatistik_Click(ByVal sender As Object, ByVal e As EventArgs)
+        Dim Dialog As New DocumentStatistics.EditStatisticsForm
+        Dim Doc As Microsoft.Office.Interop.Word.Document = Globals.ThisAddIn.Application.ActiveDocument
+        If Doc IsNot Nothing Then
+            Dim Text As String = Doc.Content.Text
+            Dim Woerter As Integer = Text.Split(New Char() {" "c, ControlChars.Tab, ControlChars.Cr, ControlChars.Lf}, StringSplitOptions.RemoveEmptyEntries).Length
+            Dim Segmente As Integer = Text.Trim().Split(New String() {". ", "! ", "? ", vbCr, vbLf}, StringSplitOptions.RemoveEmptyEntries).Length
+            Dialog.TextBox_WordCountSource.Text = Woerter & " Wörter" & vbCrLf & Text.Length & " Zeichen"
+            Dialog.TextBox_Datenbanksegmente.Text = CStr(Segmente)
+        End If
+        Dialog.ShowDialog()
     End Sub
 
     ' J8: cost settings; OK writes them into the active document
@@ -12,6 +28,11 @@ Partial Public Class QuerierRibbon
         If Dialog.ShowDialog() = DialogResult.OK Then
             Dialog.SaveSettings(Globals.ThisAddIn.Application.ActiveDocument, "Kosten")
         End If
+    End Sub
+
+    ' J9: the document monitor
+    Private Sub Dokumentmonitor_Click(ByVal sender As Object, ByVal e As EventArgs)
+        DocumentInfo.DocumentInfoForm.GetDefaultInstance().Show()
     End Sub
 
     ' J10: the translation project's files
