@@ -47,11 +47,4 @@ Partial Public Class QuerierRibbon
         Dialog.ShowDialog()
     End Sub
 
-    ' Zeigt einen Dialog modal. Endet er mit Hide() oder Dispose() statt Close(), gibt Mono das
-    ' Word-Fenster danach nicht wieder frei (Windows schon): das geschieht hier.
-    Private Sub Modal(ByVal Dialog As Form)
-        Dialog.ShowDialog()
-        Me.FindForm().Enabled = True
-    End Sub
-
 End Class

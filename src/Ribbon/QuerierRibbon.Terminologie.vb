@@ -26,9 +26,7 @@ Partial Public Class QuerierRibbon
         Next
         Dialog.TranslationIndex = Dialog.CurrentEntry.ebm().Count
         Dialog.ResetForm()
-        Dialog.ShowDialog()
-        ' The dialog ends with Hide; Mono then leaves the other windows disabled.
-        Me.FindForm().Enabled = True
+        Modal(Dialog)
     End Sub
 
     ' Lists the entries of the document's terminology that occur in the document.

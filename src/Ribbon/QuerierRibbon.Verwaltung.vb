@@ -10,9 +10,7 @@ Partial Public Class QuerierRibbon
     Private Sub Waehlverbindung_Click(ByVal sender As Object, ByVal e As EventArgs)
         Dim Dialog As New RasDialer.RasDialerForm
         Dialog.RefreshRasEntries()
-        Dialog.ShowDialog()
-        ' The dialog ends by hiding itself; under Mono that leaves the document window disabled
-        Me.FindForm().Enabled = True
+        Modal(Dialog)
     End Sub
 
     Private Sub Standardmandant_Click(ByVal sender As Object, ByVal e As EventArgs)

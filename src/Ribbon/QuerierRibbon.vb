@@ -26,6 +26,13 @@ Partial Public Class QuerierRibbon
         Leiste.Controls.Add(b)
     End Sub
 
+    ' Zeigt einen Dialog modal. Endet er mit Hide() oder Dispose() statt Close(), gibt Mono das
+    ' Word-Fenster danach nicht wieder frei (Windows schon): das geschieht hier.
+    Private Sub Modal(ByVal Dialog As Form)
+        Dialog.ShowDialog()
+        Me.FindForm().Enabled = True
+    End Sub
+
     Public Sub MenuSettingsMadeChanged(ByVal Changed As Boolean)
         MenuSettingsChanged = Changed
     End Sub
