@@ -1,7 +1,7 @@
 Namespace HtmlCleaner
 Partial Friend Class OptionsForm
 
-    Public CurrentOptions As DocumentOptions
+    Public CurrentOptions As bg.DocumentOptions
     Public OptimizeInternal, OptimizeAggressive, DeleteSpanTags As Boolean
     Dim SuppressChange As Boolean ' normalerweise False; bei True wird Change-Routine übersprungen
     Dim PresetName As String
@@ -379,6 +379,33 @@ Partial Friend Class OptionsForm
         SaveSetting("cap2ml", "Options", "PresetText", "Vorlage.dat")
         Exit Sub
 
+    End Sub
+
+    ' Schreibt die Einstellungen als Standard-Preset in mtsettings.ini
+    Private Sub CommandButton_SaveAsDefault_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CommandButton_SaveAsDefault.Click
+        SaveSettings(System.IO.Path.Combine(oz.iha.DateiPfad, "mtsettings.ini"))
+    End Sub
+
+    ' Übernimmt die Optionen aus den Checkboxen (nicht während des Ladens)
+    Public Sub Change_Value()
+        If SuppressChange Then Exit Sub
+        OptimizeInternal = Me.CheckBox_InterneOptimieren.Checked
+        OptimizeAggressive = Me.CheckBox_InterneAggressivOptimieren.Checked
+        DeleteSpanTags = Me.CheckBox_DeleteSPANTags.Checked
+        IsModified = True
+    End Sub
+
+    ' Setzt Position, Höhe und Breite des Fensters
+    Private Sub myZalriDexSetpos(ByVal posX As Long, ByVal posY As Long, ByVal posH As Long, ByVal posB As Long)
+        Me.Left = CInt(posX)
+        Me.Top = CInt(posY)
+        Me.Height = CInt(posH)
+        Me.Width = CInt(posB)
+    End Sub
+
+    ' Löscht die Datei
+    Private Sub DeleteShell(ByVal Datei As String)
+        System.IO.File.Delete(Datei)
     End Sub
 #End Region
 

@@ -37,16 +37,12 @@ Partial Public Class QuerierRibbon
     End Sub
 
     Private Sub CsvImport_Click(ByVal sender As Object, ByVal e As EventArgs)
-        CsvImport2.CsvImportForm.GetInstance().ShowDialog()
-        ' Mono leaves the owner disabled when a dialog ends with Hide instead of Close.
-        Me.FindForm().Enabled = True
+        Modal(CsvImport2.CsvImportForm.GetInstance())
     End Sub
 
     Private Sub Klammerpaare_Click(ByVal sender As Object, ByVal e As EventArgs)
         Dim Dialog As New App.BracketConverter.BracketSettingsForm
-        Dialog.ShowDialog()
-        ' Mono leaves the owner disabled when a dialog ends with Hide instead of Close.
-        Me.FindForm().Enabled = True
+        Modal(Dialog)
         Dialog.Dispose()
     End Sub
 
