@@ -256,4 +256,22 @@ Public Class ExportTests
         Assert.False(Dialog.HasDate Or Dialog.HasTime)
     End Sub
 
+    ' J31: the tables of the chosen database are listed; Weiter needs a selected table
+    <Fact>
+    Public Sub J31_Tabellenauswahl_ListetTabellen()
+        Starten()
+        Dim Datei = Datenbank("CREATE TABLE Segmente (a TEXT)", "CREATE TABLE Kunden (b TEXT)")
+        Dim Dialog = CType(MitDatenbank("Button_Tabellenauswahl", Datei, Sub(f)
+                                                                               Dim d = CType(f, TableWizard.TableSelectionForm)
+                                                                               Assert.Equal({"Kunden", "Segmente"}, d.ListBox_Tabellen.Items.Cast(Of String)())
+                                                                               Assert.Equal(Datei, d.Text)
+                                                                               d.CommandButton_Weiter.PerformClick()
+                                                                               Assert.True(d.Visible)
+                                                                               d.ListBox_Tabellen.SelectedIndex = 1
+                                                                               d.CommandButton_Weiter.PerformClick()
+                                                                               Assert.False(d.Visible)
+                                                                           End Sub), TableWizard.TableSelectionForm)
+        Assert.Equal("Segmente", TableWizard.TableCatalog.Tables(1).TableName)
+    End Sub
+
 End Class

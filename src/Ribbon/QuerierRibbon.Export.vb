@@ -7,6 +7,7 @@ Partial Public Class QuerierRibbon
         Knopf("Button_CsvImport", "CSV-Importformat", AddressOf CsvImport_Click)
         Knopf("Button_Klammerpaare", "Klammerpaare", AddressOf Klammerpaare_Click)
         Knopf("Button_DatumZeit", "Datum/Uhrzeit", AddressOf DatumZeit_Click)
+        Knopf("Button_Tabellenauswahl", "Tabellenauswahl", AddressOf Tabellenauswahl_Click)
     End Sub
 
     ' Asks for the SQLite database to work on (TableWizard.ExportSettings.dbName).
@@ -49,6 +50,16 @@ Partial Public Class QuerierRibbon
     Private Sub DatumZeit_Click(ByVal sender As Object, ByVal e As EventArgs)
         Dim Dialog As New DateTimeInput.DateTimeInputForm
         Dialog.SelectedDate = Now
+        Dialog.ShowDialog()
+        Dialog.Dispose()
+    End Sub
+
+    ' J31: the tables of the chosen database
+    Private Sub Tabellenauswahl_Click(ByVal sender As Object, ByVal e As EventArgs)
+        If Not DatenbankWählen() Then Return
+        Dim Dialog As New TableWizard.TableSelectionForm
+        ' Filled before it shows: without a window manager (Xvfb) the form gets no Activated event.
+        Dialog.RefreshTables()
         Dialog.ShowDialog()
         Dialog.Dispose()
     End Sub
