@@ -19,7 +19,7 @@ Module DatabaseHelper
     Public PageSizes() As Integer
     Public PrimaryCursor As CursorState
     Public SecondaryCursor As CursorState
-    Public ResultList As Persistence.Collections.RecordList = New Persistence.Collections.RecordList
+    Public ResultList As RecordCollections.RecordList = New RecordCollections.RecordList
     Public LastPath As String = ""
     Public LastTable As String = ""
     Public LastMessage As String = ""
@@ -55,6 +55,33 @@ Module DatabaseHelper
         Public Source As String
         Public Summary As String
         Public Thumbnail() As Byte
+
+        ' The image object of record Nummer of Liste: its stored bytes, as the preview shows them.
+        Public Function akx(ByVal Liste As PageRecord(), ByVal Nummer As Integer) As ZalriDex.ImageObject
+            Dim Objekt As New ZalriDex.ImageObject
+            Objekt.ObjektDaten = Liste(Nummer).Thumbnail
+            Objekt.pzz = Objekt.ObjektDaten
+            Objekt.ahx()
+            Return Objekt
+        End Function
+
+        ' The image object of a stored image, read anew from the image store by its place there.
+        Public Function aky(ByVal Schluessel As ZalriDex.aaq) As ZalriDex.ImageObject
+            Dim Objekt As New ZalriDex.ImageObject
+            Objekt.ObjektDaten = TerminologyEditor2.TermEditorForm.Bildspeicher()(Schluessel.Index).Thumbnail
+            Return Objekt
+        End Function
+
+        ' The record of Liste whose image is Breite pixels wide, or Nothing.
+        Public Shared Function akz(ByVal Liste As PageRecord(), ByVal Breite As String) As ZalriDex.ImageObjektListe
+            If Liste Is Nothing Then Return Nothing
+            For Nummer As Integer = 0 To Liste.Length - 1
+                Using Bild As Image = Image.FromStream(New IO.MemoryStream(Liste(Nummer).Thumbnail))
+                    If Bild.Width.ToString = Breite Then Return New ZalriDex.ImageObjektListe With {.Id_Nummer = Nummer + 1}
+                End Using
+            Next
+            Return Nothing
+        End Function
     End Structure
 
     Friend Structure PathPair

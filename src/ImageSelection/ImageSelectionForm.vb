@@ -26,6 +26,7 @@ Partial Friend Class ImageSelectionForm
         Dim k As Integer
         Dim myPart As Integer
         Dim myVersion As String
+        Dim Versionsteile() As String
 
         ' This sets the index of the last version field used for the folder suffix. It is 11 when
         ' bpw equals bhs and 12 otherwise.
@@ -35,11 +36,12 @@ Partial Friend Class ImageSelectionForm
             myPart = 12
         End If
         myVersion = ""
-        ' Each pass appends "." plus the k-th dot-separated field of the product version, counting
-        ' from zero. Fields 0 and 1 are never used, so the fields 2, 3 and 4 of "a.b.c.d.e" would
-        ' give ".c.d.e".
-        For k = 2 To myPart
-            myVersion = myVersion & "." & Split(System.Diagnostics.FileVersionInfo.GetVersionInfo(My.Application.Info.DirectoryPath & "\" & My.Application.Info.AssemblyName & ".dll").ProductVersion, ".")(k)
+        ' Each pass appends "." plus the k-th dot-separated field of the add-in's product version,
+        ' counting from zero, up to myPart or the last field the version has. Fields 0 and 1 are
+        ' never used, so the fields 2, 3 and 4 of "a.b.c.d.e" would give ".c.d.e".
+        Versionsteile = Split(System.Diagnostics.FileVersionInfo.GetVersionInfo(System.Reflection.Assembly.GetExecutingAssembly().Location).ProductVersion, ".")
+        For k = 2 To Math.Min(myPart, UBound(Versionsteile))
+            myVersion = myVersion & "." & Versionsteile(k)
         Next
 
         Dim Pfad As String
@@ -70,6 +72,14 @@ Partial Friend Class ImageSelectionForm
         _availableImages = Nothing
         _imageBytes = Nothing
         _remarkInfo = New App.Images.ImagePickerForm
+
+        ' Die Liste der vorhandenen Bilder aus dem Bildspeicher füllen
+        _availableImages = TerminologyEditor2.TermEditorForm.Bildspeicher()
+        Me.ListView_AvailableImages.Items.Clear()
+        For k = 0 To _availableImages.Length - 1
+            Me.ListView_AvailableImages.Items.Add(New ListViewItem(New String() {_availableImages(k).Title, _availableImages(k).Summary, _availableImages(k).Source}))
+        Next
+        Me.ListView_AvailableImages.Tag = ImageObjektListeToDataTable(_availableImages)
 
         Me._isClosing = False
 
@@ -506,7 +516,7 @@ Partial Friend Class ImageSelectionForm
 
     End Sub
 
-    Private Sub CommandButton_SelectAndClose_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CommandButton_SelectAndClose_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CommandButton_SelectAndClose.Click
         Dim Aussehen As String
 
         Dim Ausgelesen As aaq
@@ -523,7 +533,7 @@ Partial Friend Class ImageSelectionForm
 
             If _imageOptions.crn(_isAvailableSource) Then
                 _remarkInfo = _imageOptions.aaf
-                Me.Image1.Image = System.Drawing.Image.FromFile(_remarkInfo.nrp.req_format)
+                Me.Image1.Image = System.Drawing.Image.FromStream(New System.IO.MemoryStream(_remarkInfo.nrp.ibild_request.bild))
 
                 Me.Image1.Tag = GetImageObjektFromReqImageClass(Me.Image1.Image, _remarkInfo)
 
@@ -682,6 +692,10 @@ Fehler_CommandButton_SelectAndClose:
     End Sub
 
     Public Sub SelectImageIndex(ByVal index As Integer)
+
+        Me.ListView_AvailableImages.SelectedIndices.Clear()
+        Me.ListView_AvailableImages.SelectedIndices.Add(index)
+        Me.ListView_AvailableImages.EnsureVisible(index)
 
     End Sub
 

@@ -45,6 +45,43 @@ Namespace My.Resources
         ' Statistics, document and translation (J7-J14)
 
         ' Images, vocabulary, full text (J15-J17)
+        Friend ReadOnly Property FrmImageSelection_ListView_Columns_Heading1() As String
+            Get
+                Return ResourceManager.GetString("FrmImageSelection_ListView_Columns_Heading1", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property FrmImageSelection_Caption() As String
+            Get
+                Return ResourceManager.GetString("FrmImageSelection_Caption", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property Common_CancelButtonCaption() As String
+            Get
+                Return ResourceManager.GetString("Common_CancelButtonCaption", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property Common_Annotations() As String
+            Get
+                Return ResourceManager.GetString("Common_Annotations", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property Common_MsgBox_FehlerBeimLadenEinesBilddatensatzesDenInt() As String
+            Get
+                Return ResourceManager.GetString("Common_MsgBox_FehlerBeimLadenEinesBilddatensatzesDenInt", resourceCulture)
+            End Get
+        End Property
+
+        Friend ReadOnly Property meinBigICON() As System.Drawing.Icon
+            Get
+                Dim obj As Object = ResourceManager.GetObject("meinBigICON", resourceCulture)
+                Return CType(obj, System.Drawing.Icon)
+            End Get
+        End Property
+
 
         ' Options (J18-J24)
 

@@ -1,0 +1,33 @@
+Namespace TerminologyEditor
+''' The terminology editor's part of the image selection: the image request of the open image
+''' selection (ImageSelectionForm._instance) and the user settings.
+Partial Friend Class TerminologyForm
+
+  ' The image request of the open image selection.
+  Public ReadOnly Property aaf As App.Images.ImagePickerForm
+    Get
+      Return ImageSelection.ImageSelectionForm._instance._remarkInfo
+    End Get
+  End Property
+
+  ' True when the image selection is open (Verfuegbar) and its request holds an image.
+  Public Function crn(ByVal Verfuegbar As Boolean) As Boolean
+    Return Verfuegbar AndAlso Not aaf Is Nothing AndAlso Not aaf.nrp Is Nothing AndAlso Not aaf.nrp.ibild_request.bild Is Nothing
+  End Function
+
+  ' The user settings (Benutzereinstellungen.xml in the app data folder); Nothing when missing.
+  Public Function crf() As XmlDocument
+    Dim Datei As String = App.Search.SearchSession.ici.crp & "Benutzereinstellungen.xml"
+    If Not IO.File.Exists(Datei) Then Return Nothing
+    Dim Dokument As New XmlDocument
+    Dokument.Load(Datei)
+    Return Dokument
+  End Function
+
+  ' The image is taken from the existing images: the selection starts a new request.
+  Public Sub cro()
+    ImageSelection.ImageSelectionForm._instance._remarkInfo = New App.Images.ImagePickerForm
+  End Sub
+
+End Class
+End Namespace

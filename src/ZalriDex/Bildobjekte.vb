@@ -1,0 +1,84 @@
+Imports System.Drawing.Imaging
+Namespace ZalriDex
+
+    ''' An image as the image selection previews it: its data, its payload and its width in pixels.
+    Friend Class ImageObject
+        Public Width As Integer
+        Public ObjektDaten As Byte()
+        Public pzz As Object
+
+        ' Takes the data of Quelle as this object's payload.
+        Public Sub akv(ByVal Quelle As ImageObject)
+            Me.pzz = Quelle.ObjektDaten
+        End Sub
+
+        ' Reads the width of the payload image.
+        Public Sub ahx()
+            Using Bild As Image = Image.FromStream(New IO.MemoryStream(CType(Me.pzz, Byte())))
+                Me.Width = Bild.Width
+            End Using
+        End Sub
+    End Class
+
+    ''' A found record of the image list; Id_Nummer counts from 1.
+    Friend Class ImageObjektListe
+        Public Id_Nummer As Integer
+    End Class
+
+    ''' The key of a stored image: its place in the image store or its title.
+    Friend Class aaq
+        Public Index As Integer
+        Public Titel As String
+
+        Public Sub New(ByVal Index As Integer)
+            Me.Index = Index
+        End Sub
+
+        Public Sub New(ByVal Titel As String)
+            Me.Titel = Titel
+        End Sub
+    End Class
+
+    Friend Module Bildfunktionen
+
+        ' The image object of a loaded image, its data written in the format of its file.
+        Public Function GetImageObjektFromReqImageClass(ByVal Bild As Image, ByVal Format As ImageFormat) As ImageObject
+            Dim Objekt As New ImageObject
+            Using Puffer As New IO.MemoryStream
+                Bild.Save(Puffer, Format)
+                Objekt.ObjektDaten = Puffer.ToArray()
+            End Using
+            Objekt.pzz = Objekt.ObjektDaten
+            Objekt.Width = Bild.Width
+            Return Objekt
+        End Function
+
+        ' The image object of an image request: its data are the request's image bytes.
+        Public Function GetImageObjektFromReqImageClass(ByVal Bild As Image, ByVal Anfrage As App.Images.ImagePickerForm) As ImageObject
+            Dim Objekt As New ImageObject
+            Objekt.ObjektDaten = Anfrage.nrp.ibild_request.bild
+            Objekt.pzz = Objekt.ObjektDaten
+            Objekt.Width = Bild.Width
+            Return Objekt
+        End Function
+
+        ' The image list as a table named xyd(cad): Titel, Anmerkung, Extern (all images of the store
+        ' lie in it), HinzugefuegtVon, Pfad.
+        Public Function ImageObjektListeToDataTable(ByVal Liste As DbTools.DatabaseHelper.PageRecord()) As DataTable
+            Dim Tabelle As New DataTable(xv.bzv.[with].xyd(xv.cbm.cad))
+            Tabelle.Columns.Add("Titel", GetType(String))
+            Tabelle.Columns.Add("Anmerkung", GetType(String))
+            Tabelle.Columns.Add("Extern", GetType(Boolean))
+            Tabelle.Columns.Add("HinzugefuegtVon", GetType(String))
+            Tabelle.Columns.Add("Pfad", GetType(String))
+            If Not Liste Is Nothing Then
+                For Each Eintrag As DbTools.DatabaseHelper.PageRecord In Liste
+                    Tabelle.Rows.Add(Eintrag.Title, Eintrag.Summary, False, Eintrag.Source, Eintrag.Path)
+                Next
+            End If
+            Return Tabelle
+        End Function
+
+    End Module
+
+End Namespace
