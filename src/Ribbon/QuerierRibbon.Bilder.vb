@@ -2,8 +2,22 @@
 Partial Public Class QuerierRibbon
 
     Private Sub BilderKnöpfe()
+        Knopf("Button_BildAuswahl", "Bild auswählen", AddressOf BildAuswahl_Click)
         Knopf("Button_Vokabeltrainer", "Vokabeltrainer", AddressOf Vokabeltrainer_Click)
         Knopf("Button_FtsEintraege", "FTS-Einträge", AddressOf FtsEintraege_Click)
+    End Sub
+
+    Private Sub BildAuswahl_Click(ByVal sender As Object, ByVal e As EventArgs)
+        Dim Dialog As New ImageSelection.ImageSelectionForm
+        ImageSelection.ImageSelectionForm._instance = Dialog
+        Dialog._imageOptions = New TerminologyEditor.TerminologyForm
+        ' The OLE placeholder of an image names the active document's OLE file (document path
+        ' without extension).
+        With Globals.ThisAddIn.Application.ActiveDocument
+            Dialog._imagePath = IO.Path.Combine(.Path, IO.Path.GetFileNameWithoutExtension(.Name))
+        End With
+        Dialog.RefreshImageList()
+        Dialog.ShowDialog()
     End Sub
 
     Private Sub Vokabeltrainer_Click(ByVal sender As Object, ByVal e As EventArgs)

@@ -1,0 +1,127 @@
+Imports System.Data.SQLite
+
+Public Class BilderTests
+
+    ' An app data folder of its own: user settings (user anna), the address book mapping and an
+    ' image store with a blue image 30 and a red one 50 pixels wide. Returns the store's folder.
+    Private Shared Function Bildspeicher() As String
+        Dim Ordner As String = IO.Path.Combine(IO.Path.GetTempPath(), "AppDaten" & Guid.NewGuid().ToString("N"))
+        App.Search.SearchSession.ici.crp = Ordner & IO.Path.DirectorySeparatorChar
+        TerminologyEditor2.TermEditorForm.coz = IO.Path.Combine(Ordner, "Bilder")
+        IO.Directory.CreateDirectory(TerminologyEditor2.TermEditorForm.coz)
+        IO.File.WriteAllText(IO.Path.Combine(Ordner, "Benutzereinstellungen.xml"), "<Einstellungen><Benutzereinstellungen><BearbeitetFür>anna</BearbeitetFür></Benutzereinstellungen></Einstellungen>")
+        Using v As New SQLiteConnection("Data Source=" & IO.Path.Combine(Ordner, "Adressbuch.db3"))
+            v.Open()
+            Using b As New SQLiteCommand("CREATE TABLE AddressbookMapping (ContactId TEXT, UserId TEXT); INSERT INTO AddressbookMapping VALUES ('anna', '1')", v)
+                b.ExecuteNonQuery()
+            End Using
+        End Using
+        Bild(TerminologyEditor2.TermEditorForm.coz, "Blau", 30, Color.Blue)
+        Bild(TerminologyEditor2.TermEditorForm.coz, "Rot", 50, Color.Red)
+        Return TerminologyEditor2.TermEditorForm.coz
+    End Function
+
+    ' A PNG file Name.png, Breite pixels wide
+    Private Shared Function Bild(ByVal Ordner As String, ByVal Name As String, ByVal Breite As Integer, ByVal Farbe As Color) As String
+        Dim Datei As String = IO.Path.Combine(Ordner, Name & ".png")
+        Using b As New Bitmap(Breite, 20)
+            Using g As Graphics = Graphics.FromImage(b)
+                g.Clear(Farbe)
+            End Using
+            b.Save(Datei, Imaging.ImageFormat.Png)
+        End Using
+        Return Datei
+    End Function
+
+    ' A click on the image list
+    Private Shared Sub ListeKlicken(ByVal d As ImageSelection.ImageSelectionForm, ByVal Zeile As Integer)
+        d.ListView_AvailableImages.SelectedIndices.Clear()
+        d.ListView_AvailableImages.SelectedIndices.Add(Zeile)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(d.ListView_AvailableImages, New Object() {EventArgs.Empty})
+    End Sub
+
+    ' The text of a message box
+    Private Shared Function Meldungstext(ByVal f As Form) As String
+        Return CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f))
+    End Function
+
+    ' J15: the store's images listed, a click previews one; a loaded file becomes the request and
+    ' is inserted (the user looked up in the address book without a message)
+    <Fact>
+    Public Sub Bildauswahl_ListeVorschauLadenEinfuegen()
+        Starten()
+        Bildspeicher()
+        Dim Neu As String = Bild(IO.Path.GetTempPath(), "Neu" & Guid.NewGuid().ToString("N"), 70, Color.Green)
+        Klicken("Button_BildAuswahl", Sub(f)
+                                          Dim d = CType(f, ImageSelection.ImageSelectionForm)
+                                          Assert.Equal(New String() {"Blau", "Rot"}, d.ListView_AvailableImages.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).ToArray())
+                                          ListeKlicken(d, 1)
+                                          Assert.Equal(50, d.Image1.Image.Width)
+                                          d.TextBox_Titel.Text = "Neu"
+                                          d.TextBox_GeladenesBild.Text = Neu
+                                          d.CommandButton_BildLaden.PerformClick()
+                                          Assert.Equal(70, d.Image1.Image.Width)
+                                          Assert.Equal(IO.File.ReadAllBytes(Neu), d._remarkInfo.nrp.ibild_request.bild)
+                                          Assert.Equal("png", d._remarkInfo.nrp.req_format)
+                                          Assert.Matches("^\{OM:\[Image:Neu:.*Testdokument[0-9a-f]+\.Ole\]OM\}$", d._remarkInfo.nrl)
+                                      End Sub)
+    End Sub
+
+    ' J15: Delete and Auswählen with no row chosen give message 45
+    <Fact>
+    Public Sub Bildauswahl_NichtsAusgewaehlt()
+        Starten()
+        Bildspeicher()
+        Klicken("Button_BildAuswahl", Sub(f)
+                                          Dim d = CType(f, ImageSelection.ImageSelectionForm)
+                                          Using Meldung = MitDialog(Sub() d.HandleKeyPress(New KeyEventArgs(Keys.Delete)))
+                                              Assert.Equal(ZalriDex.StringOperations.NACHRICHTEN_DIALOGE(45, ZalriDex.qde.bhk), Meldungstext(Meldung))
+                                          End Using
+                                      End Sub)
+    End Sub
+
+    ' J15: Delete asks (message 46); No keeps the image, Yes removes it from the store and closes
+    <Fact>
+    Public Sub Bildauswahl_LoeschenNachRueckfrage()
+        Starten()
+        Dim Ordner As String = Bildspeicher()
+        For Each Antwort As DialogResult In {DialogResult.No, DialogResult.Yes}
+            Klicken("Button_BildAuswahl", Sub(f)
+                                              Dim d = CType(f, ImageSelection.ImageSelectionForm)
+                                              ListeKlicken(d, 0)
+                                              MitDialog(Sub() d.HandleKeyPress(New KeyEventArgs(Keys.Delete)),
+                                                        Sub(m)
+                                                            Assert.Equal(ZalriDex.StringOperations.NACHRICHTEN_DIALOGE(46, ZalriDex.qde.bhk), Meldungstext(m))
+                                                            m.Controls.OfType(Of Button)().First(Function(b) b.Text = Antwort.ToString()).PerformClick()
+                                                        End Sub).Dispose()
+                                              Assert.Equal(Antwort = DialogResult.Yes, d.IsDisposed OrElse Not d.Visible)
+                                          End Sub)
+            Assert.Equal(Antwort = DialogResult.No, IO.File.Exists(IO.Path.Combine(Ordner, "Blau.png")))
+        Next
+    End Sub
+
+    ' J16: the trainer opens with the layout of its .resx
+    <Fact>
+    Public Sub Vokabeltrainer_OeffnetMitLayout()
+        Starten()
+        Klicken("Button_Vokabeltrainer", Sub(f)
+                                             Dim d = CType(f, VocabularyTrainer.VocabularyForm)
+                                             Assert.Equal("Vokabeltrainer", d.Text)
+                                             Assert.Equal("OK", d.CommandButton_OK.Text)
+                                             Assert.Equal(New Point(345, 366), d.CommandButton_OK.Location)
+                                             Assert.Equal("Übersetzung", d.ListView_Liste.Columns(1).Text)
+                                         End Sub)
+    End Sub
+
+    ' J17: the full-text entries open
+    <Fact>
+    Public Sub FtsEintraege_Oeffnet()
+        Starten()
+        Klicken("Button_FtsEintraege", Sub(f)
+                                           Dim d = CType(f, WordSearch.WordSearchForm)
+                                           Assert.Equal("FTS-Einträge", d.Text)
+                                           Assert.Equal(4, d.ListView_Index.Columns.Count)
+                                       End Sub)
+    End Sub
+
+End Class
