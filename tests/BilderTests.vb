@@ -9,8 +9,9 @@ Public Class BilderTests
         App.Search.SearchSession.ici.crp = Ordner & IO.Path.DirectorySeparatorChar
         TerminologyEditor2.TermEditorForm.coz = IO.Path.Combine(Ordner, "Bilder")
         IO.Directory.CreateDirectory(TerminologyEditor2.TermEditorForm.coz)
-        IO.File.WriteAllText(IO.Path.Combine(Ordner, "Benutzereinstellungen.xml"), "<Einstellungen><Benutzereinstellungen><BearbeitetFür>anna</BearbeitetFür></Benutzereinstellungen></Einstellungen>")
-        Using v As New SQLiteConnection("Data Source=" & IO.Path.Combine(Ordner, "Adressbuch.db3"))
+        IO.Directory.CreateDirectory(IO.Path.Combine(Ordner, "App"))
+        IO.File.WriteAllText(IO.Path.Combine(Ordner, "App", "Benutzereinstellungen.xml"), "<Einstellungen><Benutzereinstellungen><BearbeitetFür>anna</BearbeitetFür></Benutzereinstellungen></Einstellungen>")
+        Using v As New SQLiteConnection("Data Source=" & IO.Path.Combine(Ordner, "App", "Adressbuch.db3"))
             v.Open()
             Using b As New SQLiteCommand("CREATE TABLE AddressbookMapping (ContactId TEXT, UserId TEXT); INSERT INTO AddressbookMapping VALUES ('anna', '1')", v)
                 b.ExecuteNonQuery()
@@ -45,6 +46,21 @@ Public Class BilderTests
         Return CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f))
     End Function
 
+    ' Runs Ausloesen and fails if it shows a message (which is closed)
+    Private Shared Sub OhneMeldung(ByVal Ausloesen As Action)
+        Dim Vorher As New List(Of Form)(Application.OpenForms.Cast(Of Form)())
+        Dim Meldung As Form = Nothing
+        Dim Uhr As New Timer With {.Interval = 50}
+        AddHandler Uhr.Tick, Sub()
+                                 Meldung = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) Not Vorher.Contains(f) AndAlso f.Visible)
+                                 If Meldung IsNot Nothing Then Uhr.Stop() : Meldung.Close()
+                             End Sub
+        Uhr.Start()
+        Ausloesen()
+        Uhr.Stop()
+        Assert.Null(Meldung)
+    End Sub
+
     ' J15: the store's images listed, a click previews one; a loaded file becomes the request and
     ' is inserted (the user looked up in the address book without a message)
     <Fact>
@@ -59,7 +75,7 @@ Public Class BilderTests
                                           Assert.Equal(50, d.Image1.Image.Width)
                                           d.TextBox_Titel.Text = "Neu"
                                           d.TextBox_GeladenesBild.Text = Neu
-                                          d.CommandButton_BildLaden.PerformClick()
+                                          OhneMeldung(Sub() d.CommandButton_BildLaden.PerformClick())
                                           Assert.Equal(70, d.Image1.Image.Width)
                                           Assert.Equal(IO.File.ReadAllBytes(Neu), d._remarkInfo.nrp.ibild_request.bild)
                                           Assert.Equal("png", d._remarkInfo.nrp.req_format)
@@ -67,14 +83,18 @@ Public Class BilderTests
                                       End Sub)
     End Sub
 
-    ' J15: Delete and Auswählen with no row chosen give message 45
+    ' J15: the switch to the existing images shows Auswählen instead of Bild laden; Auswählen with
+    ' no row chosen gives message 45
     <Fact>
-    Public Sub Bildauswahl_NichtsAusgewaehlt()
+    Public Sub Bildauswahl_QuelleWechselnNichtsAusgewaehlt()
         Starten()
         Bildspeicher()
         Klicken("Button_BildAuswahl", Sub(f)
                                           Dim d = CType(f, ImageSelection.ImageSelectionForm)
-                                          Using Meldung = MitDialog(Sub() d.HandleKeyPress(New KeyEventArgs(Keys.Delete)))
+                                          d.OptionButton_Available.PerformClick()
+                                          Assert.False(d.CommandButton_BildLaden.Visible)
+                                          Assert.True(d.CommandButton_Select.Visible)
+                                          Using Meldung = MitDialog(Sub() d.CommandButton_Select.PerformClick())
                                               Assert.Equal(ZalriDex.StringOperations.NACHRICHTEN_DIALOGE(45, ZalriDex.qde.bhk), Meldungstext(Meldung))
                                           End Using
                                       End Sub)

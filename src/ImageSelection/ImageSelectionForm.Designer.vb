@@ -199,7 +199,7 @@ Partial Class ImageSelectionForm
         'OptionButton_Available
         '
         Me.OptionButton_Available.AutoSize = True
-        Me.OptionButton_Available.Location = New System.Drawing.Point(7, 252)
+        Me.OptionButton_Available.Location = New System.Drawing.Point(100, 10)
         Me.OptionButton_Available.Name = "OptionButton_Available"
         Me.OptionButton_Available.Size = New System.Drawing.Size(86, 17)
         Me.OptionButton_Available.TabIndex = 1

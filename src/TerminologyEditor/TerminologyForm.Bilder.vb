@@ -15,9 +15,10 @@ Partial Friend Class TerminologyForm
     Return Verfuegbar AndAlso Not aaf Is Nothing AndAlso Not aaf.nrp Is Nothing AndAlso Not aaf.nrp.ibild_request.bild Is Nothing
   End Function
 
-  ' The user settings (Benutzereinstellungen.xml in the app data folder); Nothing when missing.
+  ' The user settings (Benutzereinstellungen.xml in the program's app data folder); Nothing when
+  ' missing.
   Public Function crf() As XmlDocument
-    Dim Datei As String = App.Search.SearchSession.ici.crp & "Benutzereinstellungen.xml"
+    Dim Datei As String = App.Search.SearchSession.ici.crp & My.Application.Info.AssemblyName & IO.Path.DirectorySeparatorChar & "Benutzereinstellungen.xml"
     If Not IO.File.Exists(Datei) Then Return Nothing
     Dim Dokument As New XmlDocument
     Dokument.Load(Datei)

@@ -1,6 +1,6 @@
 Namespace ZalriDex.iTM
 
-    ''' Access to the program's SQLite database (the address book mapping) in the app data folder.
+    ''' Access to the program's SQLite database (the address book mapping) in its app data folder.
     Friend Class SQLiteZugriff
         Public Datei As String
 
@@ -22,14 +22,10 @@ Namespace ZalriDex.iTM
     End Class
 
     Friend Module Datenbank
-        Private _zugriff As SQLiteZugriff
 
         Public ReadOnly Property DatenbankZugriff As SQLiteZugriff
             Get
-                If _zugriff Is Nothing Then
-                    _zugriff = New SQLiteZugriff With {.Datei = App.Search.SearchSession.ici.crp & "Adressbuch.db3"}
-                End If
-                Return _zugriff
+                Return New SQLiteZugriff With {.Datei = App.Search.SearchSession.ici.crp & My.Application.Info.AssemblyName & IO.Path.DirectorySeparatorChar & "Adressbuch.db3"}
             End Get
         End Property
     End Module
