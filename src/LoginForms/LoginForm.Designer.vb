@@ -159,6 +159,7 @@ Partial Class LoginForm
         Me.Controls.Add(Me.CommandButton_Cancel)
         Me.Controls.Add(Me.CommandButton_Help)
         Me.Controls.Add(Me.Label_Server)
+        Me.KeyPreview = True
         Me.Name = "LoginForm"
         Me.ShowInTaskbar = False
         Me.ResumeLayout(False)

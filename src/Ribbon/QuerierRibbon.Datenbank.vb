@@ -2,6 +2,40 @@
 Partial Public Class QuerierRibbon
 
     Private Sub DatenbankKnöpfe()
+        Knopf("Button_RepositoryEinstellungen", "Repository-Einstellungen", AddressOf RepositoryEinstellungen_Click)
+        Knopf("Button_Serververbindung", "Serververbindung", AddressOf Serververbindung_Click)
+        Knopf("Button_Anmeldung", "Anmeldedaten", AddressOf Anmeldung_Click)
+        Knopf("Button_Datenbanktyp", "Datenbanktyp", AddressOf Datenbanktyp_Click)
+        Knopf("Button_Verbindungstyp", "Verbindungstyp", AddressOf Verbindungstyp_Click)
+    End Sub
+
+    Private Sub RepositoryEinstellungen_Click(ByVal sender As Object, ByVal e As EventArgs)
+        Dim Dialog As New DatabaseSettings.SettingsForm
+        Dialog.ShowDialog()
+    End Sub
+
+    Private Sub Serververbindung_Click(ByVal sender As Object, ByVal e As EventArgs)
+        Dim Dialog As New App.Connection.ConnectionDialog
+        Dialog.ApplyInput()
+        Dialog.LoadSettings()
+        Dialog.ShowDialog()
+    End Sub
+
+    Private Sub Anmeldung_Click(ByVal sender As Object, ByVal e As EventArgs)
+        Dim Dialog As New LoginForms.LoginForm With {.ConnectionServer = "127.0.0.1"}
+        Dialog.ShowDialog()
+    End Sub
+
+    Private Sub Datenbanktyp_Click(ByVal sender As Object, ByVal e As EventArgs)
+        Dim Dialog As New App.DatabaseSetup.DatabaseTypeDialog
+        App.DatabaseSetup.DatabaseTypeDialog.CurrentInstance = Dialog
+        Dialog.ShowDialog()
+    End Sub
+
+    Private Sub Verbindungstyp_Click(ByVal sender As Object, ByVal e As EventArgs)
+        Dim Dialog As New ConnectionDialogs.ConnectionTypeForm
+        Dialog.ApplySelection()
+        Dialog.ShowDialog()
     End Sub
 
 End Class

@@ -3,7 +3,7 @@ Friend Class DatabaseTypeDialog
     Inherits System.Windows.Forms.Form
     Private isRepainting As Boolean
     Public Flags As App.FlagSet.ProjectFlags
-    Private exportOptions As ReportSettings.ExportOptions2
+    Private exportOptions As New ReportSettings.ExportOptions2
     Public DatabaseTypeChanged As Boolean
     Public UseAccess As String
     Public UseSqlServer As String

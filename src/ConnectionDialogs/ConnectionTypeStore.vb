@@ -1,0 +1,43 @@
+Namespace ConnectionDialogs
+
+''' <summary>
+''' The connection type chosen: 1 local, 5 Logoport, 6 MySQL, 7 server. It is kept in the app config
+''' (section "ConnectionType"); local until one is saved.
+''' </summary>
+Friend Module aod
+
+    Private Verbindungsart As Integer = 1
+
+    Public Sub aodbf()
+        Verbindungsart = 1
+    End Sub
+
+    Public Sub aodbg()
+        Verbindungsart = 7
+    End Sub
+
+    Public Sub aodbh()
+        Verbindungsart = 5
+    End Sub
+
+    Public Sub aodbi()
+        Verbindungsart = 6
+    End Sub
+
+    ''' <summary>
+    ''' Saves the connection type chosen.
+    ''' </summary>
+    Public Sub aodas()
+        App.Connection.sr.ApplyAppConfig("ConnectionType", "DatabaseType", CStr(Verbindungsart))
+    End Sub
+
+    ''' <summary>
+    ''' The connection type saved.
+    ''' </summary>
+    Public Function aodbd() As Integer
+        Return CInt(App.Connection.sr.ReadAppConfig("ConnectionType", "DatabaseType", "1"))
+    End Function
+
+End Module
+
+End Namespace
