@@ -39,13 +39,17 @@ Partial Class ConnectionTypeForm
         '
         'Frame_Types
         '
+        Me.Frame_Types.Controls.Add(Me.OptionButton_MySQL)
+        Me.Frame_Types.Controls.Add(Me.OptionButton_Local)
+        Me.Frame_Types.Controls.Add(Me.OptionButton_Logoport)
+        Me.Frame_Types.Controls.Add(Me.OptionButton_MetaTexisServer)
         Me.Frame_Types.BackColor = System.Drawing.SystemColors.Control
         Me.Frame_Types.FlatStyle = System.Windows.Forms.FlatStyle.System
         Me.Frame_Types.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.Frame_Types.Location = New System.Drawing.Point(8, 58)
+        Me.Frame_Types.Location = New System.Drawing.Point(8, 8)
         Me.Frame_Types.Name = "Frame_Types"
         Me.Frame_Types.Padding = New System.Windows.Forms.Padding(0)
-        Me.Frame_Types.Size = New System.Drawing.Size(226, 87)
+        Me.Frame_Types.Size = New System.Drawing.Size(226, 112)
         Me.Frame_Types.TabIndex = 279
         Me.Frame_Types.TabStop = False
         Me.Frame_Types.Text = "Database Type"
@@ -69,6 +73,7 @@ Partial Class ConnectionTypeForm
         Me.CommandButton_OK.Cursor = System.Windows.Forms.Cursors.Default
         Me.CommandButton_OK.ForeColor = System.Drawing.SystemColors.ControlText
         Me.CommandButton_OK.Location = New System.Drawing.Point(235, 58)
+        Me.CommandButton_OK.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.CommandButton_OK.Name = "CommandButton_OK"
         Me.CommandButton_OK.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.CommandButton_OK.Size = New System.Drawing.Size(81, 22)
@@ -82,6 +87,7 @@ Partial Class ConnectionTypeForm
         Me.CommandButton_Cancel.Cursor = System.Windows.Forms.Cursors.Default
         Me.CommandButton_Cancel.ForeColor = System.Drawing.SystemColors.ControlText
         Me.CommandButton_Cancel.Location = New System.Drawing.Point(235, 87)
+        Me.CommandButton_Cancel.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.CommandButton_Cancel.Name = "CommandButton_Cancel"
         Me.CommandButton_Cancel.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.CommandButton_Cancel.Size = New System.Drawing.Size(81, 22)
@@ -95,7 +101,7 @@ Partial Class ConnectionTypeForm
         Me.CheckBox_DoNotShowAgain.Cursor = System.Windows.Forms.Cursors.Default
         Me.CheckBox_DoNotShowAgain.FlatStyle = System.Windows.Forms.FlatStyle.Standard
         Me.CheckBox_DoNotShowAgain.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.CheckBox_DoNotShowAgain.Location = New System.Drawing.Point(8, 29)
+        Me.CheckBox_DoNotShowAgain.Location = New System.Drawing.Point(8, 124)
         Me.CheckBox_DoNotShowAgain.Name = "CheckBox_DoNotShowAgain"
         Me.CheckBox_DoNotShowAgain.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.CheckBox_DoNotShowAgain.Size = New System.Drawing.Size(141, 22)
@@ -108,7 +114,7 @@ Partial Class ConnectionTypeForm
         Me.OptionButton_MetaTexisServer.BackColor = System.Drawing.SystemColors.Control
         Me.OptionButton_MetaTexisServer.Cursor = System.Windows.Forms.Cursors.Default
         Me.OptionButton_MetaTexisServer.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.OptionButton_MetaTexisServer.Location = New System.Drawing.Point(16, 74)
+        Me.OptionButton_MetaTexisServer.Location = New System.Drawing.Point(16, 62)
         Me.OptionButton_MetaTexisServer.Name = "OptionButton_MetaTexisServer"
         Me.OptionButton_MetaTexisServer.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.OptionButton_MetaTexisServer.Size = New System.Drawing.Size(208, 20)
@@ -121,7 +127,7 @@ Partial Class ConnectionTypeForm
         Me.OptionButton_Logoport.BackColor = System.Drawing.SystemColors.Control
         Me.OptionButton_Logoport.Cursor = System.Windows.Forms.Cursors.Default
         Me.OptionButton_Logoport.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.OptionButton_Logoport.Location = New System.Drawing.Point(16, 99)
+        Me.OptionButton_Logoport.Location = New System.Drawing.Point(16, 84)
         Me.OptionButton_Logoport.Name = "OptionButton_Logoport"
         Me.OptionButton_Logoport.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.OptionButton_Logoport.Size = New System.Drawing.Size(208, 21)
@@ -134,7 +140,7 @@ Partial Class ConnectionTypeForm
         Me.OptionButton_Local.BackColor = System.Drawing.SystemColors.Control
         Me.OptionButton_Local.Cursor = System.Windows.Forms.Cursors.Default
         Me.OptionButton_Local.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.OptionButton_Local.Location = New System.Drawing.Point(16, 12)
+        Me.OptionButton_Local.Location = New System.Drawing.Point(16, 18)
         Me.OptionButton_Local.Name = "OptionButton_Local"
         Me.OptionButton_Local.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.OptionButton_Local.Size = New System.Drawing.Size(208, 21)
@@ -160,7 +166,7 @@ Partial Class ConnectionTypeForm
         Me.OptionButton_MySQL.BackColor = System.Drawing.SystemColors.Control
         Me.OptionButton_MySQL.Cursor = System.Windows.Forms.Cursors.Default
         Me.OptionButton_MySQL.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.OptionButton_MySQL.Location = New System.Drawing.Point(16, 33)
+        Me.OptionButton_MySQL.Location = New System.Drawing.Point(16, 40)
         Me.OptionButton_MySQL.Name = "OptionButton_MySQL"
         Me.OptionButton_MySQL.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.OptionButton_MySQL.Size = New System.Drawing.Size(208, 21)
@@ -170,12 +176,9 @@ Partial Class ConnectionTypeForm
         '
         'ConnectionTypeForm
         '
+        Me.CancelButton = Me.CommandButton_Cancel
         Me.ClientSize = New System.Drawing.Size(323, 154)
-        Me.Controls.Add(Me.OptionButton_MySQL)
         Me.Controls.Add(Me.OptionButton_TradosWorkbench)
-        Me.Controls.Add(Me.OptionButton_Local)
-        Me.Controls.Add(Me.OptionButton_Logoport)
-        Me.Controls.Add(Me.OptionButton_MetaTexisServer)
         Me.Controls.Add(Me.Frame_Types)
         Me.Controls.Add(Me.CommandButton_Help)
         Me.Controls.Add(Me.CommandButton_OK)

@@ -165,6 +165,12 @@ Partial Class DatabaseTypeDialog
         '
         'Frame_Types
         '
+        Me.Frame_Types.Controls.Add(Me.OptionButton_SQLite)
+        Me.Frame_Types.Controls.Add(Me.OptionButton_PostGreSQLODBC)
+        Me.Frame_Types.Controls.Add(Me.OptionButton_MySQLODBC)
+        Me.Frame_Types.Controls.Add(Me.OptionButton_MySQL)
+        Me.Frame_Types.Controls.Add(Me.OptionButton_MSSQLServer)
+        Me.Frame_Types.Controls.Add(Me.OptionButton_Access)
         Me.Frame_Types.Cursor = System.Windows.Forms.Cursors.Default
         Me.Frame_Types.ForeColor = System.Drawing.SystemColors.ControlText
         Me.Frame_Types.Location = New System.Drawing.Point(8, 0)
@@ -221,15 +227,9 @@ Partial Class DatabaseTypeDialog
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 12)
         Me.BackColor = System.Drawing.SystemColors.Control
         Me.ClientSize = New System.Drawing.Size(304, 247)
-        Me.Controls.Add(Me.OptionButton_SQLite)
         Me.Controls.Add(Me.CheckBox_DoNotShowAgain)
         Me.Controls.Add(Me.CheckBox_EnableInverseFeatures)
         Me.Controls.Add(Me.Frame_Types)
-        Me.Controls.Add(Me.OptionButton_PostGreSQLODBC)
-        Me.Controls.Add(Me.OptionButton_MySQLODBC)
-        Me.Controls.Add(Me.OptionButton_MySQL)
-        Me.Controls.Add(Me.OptionButton_MSSQLServer)
-        Me.Controls.Add(Me.OptionButton_Access)
         Me.Controls.Add(Me.CommandButton_Help)
         Me.Controls.Add(Me.CommandButton_OK)
         Me.Controls.Add(Me.CommandButton_Cancel)
