@@ -4,7 +4,7 @@ Namespace ReportSettings
 
 #Region "INI options (App.DatabaseSetup.DatabaseTypeDialog)"
         ' The INI file of the options, in the program folder
-        Public Shared Datei As String = IO.Path.Combine(System.Windows.Forms.Application.StartupPath, "Optionen.ini")
+        Public Shared Datei As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Optionen.ini")
 
         ''' <summary>
         ''' The value of Schluessel in [Abschnitt] of the INI file; Vorgabe when it is not there.

@@ -1,0 +1,200 @@
+''' Database and connection screens (J25-J30), opened from the ribbon against the local PostgreSQL
+''' server and SQLite files.
+Public Class DatenbankTests
+
+    ' The text of a message box (on Mono a form that keeps its text in msgbox_text)
+    Private Shared Function Meldung(ByVal f As Form) As String
+        Return CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f))
+    End Function
+
+    ' Clicks OK in a message box
+    Private Shared Sub Ok(ByVal f As Form)
+        f.GetType().GetMethod("OkClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {f, EventArgs.Empty})
+    End Sub
+
+    Private Shared Function Eintraege(ByVal Liste As ListBox) As String()
+        Return Liste.Items.Cast(Of Object).Select(Function(i) i.ToString()).ToArray()
+    End Function
+
+    ' J25: "List..." lists the server's databases; selecting one stores it; OK saves the encodings
+    <Fact>
+    Public Sub J25_Repository_ListetUndWaehlt()
+        Starten()
+        Klicken("Button_RepositoryEinstellungen", Sub(f)
+                                                      Dim d = CType(f, DatabaseSettings.SettingsForm)
+                                                      Assert.Equal("127.0.0.1", d.TextBox_Server.Text)
+                                                      d.CommandButton_GetDBprofiles.PerformClick()
+                                                      Assert.Contains("postgres", Eintraege(d.ListBox_DBprofiles))
+                                                      d.ListBox_DBprofiles.SelectedIndex = Array.IndexOf(Eintraege(d.ListBox_DBprofiles), "postgres")
+                                                      Assert.Equal(d.ListBox_DBprofiles.SelectedIndex, CInt(Globals.ThisAddIn.Application.Item("ServerDataLast")))
+                                                      d.ComboBox_EncodingMethod.SelectedIndex = 1
+                                                      d.CommandButton_OK.PerformClick()
+                                                  End Sub)
+        Assert.Equal("UNICODE", Globals.ThisAddIn.Application.Item("StringEncoding"))
+    End Sub
+
+    ' J25: a refused login shows the driver's error, lists nothing and keeps the stored password
+    <Fact>
+    Public Sub J25_Repository_FalschesPasswort()
+        Starten()
+        Klicken("Button_RepositoryEinstellungen", Sub(f)
+                                                      Dim d = CType(f, DatabaseSettings.SettingsForm)
+                                                      Dim Box = MitDialog(Sub() d.TextBox_Password.Text = "falsch", Sub(m) Assert.Contains("28P01", Meldung(m)))
+                                                      Assert.NotNull(Box)
+                                                      Assert.Empty(d.ListBox_DBprofiles.Items)
+                                                  End Sub)
+        Assert.Equal("postgres", Globals.ThisAddIn.Application.Item("Password"))
+    End Sub
+
+    ' Runs Ausloesen; each message box it shows in turn goes to Antwort (with its number, from 0),
+    ' which answers or closes it. Returns their texts.
+    Private Shared Function Meldungen(ByVal Ausloesen As Action, ByVal Antwort As Action(Of Form, Integer)) As List(Of String)
+        Dim Texte As New List(Of String)
+        Dim Gesehen As New List(Of Form)(Application.OpenForms.Cast(Of Form)())
+        Dim Uhr As New Timer With {.Interval = 50}
+        AddHandler Uhr.Tick, Sub()
+                                 Dim Neu As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) Not Gesehen.Contains(f) AndAlso f.Visible)
+                                 If Neu Is Nothing Then Return
+                                 Gesehen.Add(Neu)
+                                 Texte.Add(Meldung(Neu))
+                                 Antwort(Neu, Texte.Count - 1)
+                             End Sub
+        Uhr.Start()
+        Ausloesen()
+        Uhr.Stop()
+        Return Texte
+    End Function
+
+    ' J25: deleting the last used repository asks twice; OK on the first removes it and clears the index
+    <Fact>
+    Public Sub J25_Repository_LoeschenFragtZweimal()
+        Starten()
+        Klicken("Button_RepositoryEinstellungen", Sub(f)
+                                                      Dim d = CType(f, DatabaseSettings.SettingsForm)
+                                                      d.CommandButton_GetDBprofiles.PerformClick()
+                                                      d.ListBox_DBprofiles.SelectedIndex = Array.IndexOf(Eintraege(d.ListBox_DBprofiles), "postgres")
+                                                      Dim Texte = Meldungen(Sub() d.CommandButton_EditUserData.PerformClick(), Sub(m, i) If i = 0 Then Ok(m) Else m.Close())
+                                                      Assert.Equal(2, Texte.Count)
+                                                      Assert.Equal(My.Resources.ResourceManager.GetString("cdMsg_Delete_Previously"), Texte(0))
+                                                      Assert.Contains("""Delete...""", Texte(1))
+                                                      Assert.DoesNotContain("%", Texte(1))
+                                                      Assert.DoesNotContain("postgres", Eintraege(d.ListBox_DBprofiles))
+                                                      Assert.Equal(-1, CInt(Globals.ThisAddIn.Application.Item("ServerDataLast")))
+                                                  End Sub)
+    End Sub
+
+    ' J26: OK checks the connection and saves the values (password encoded); reopening shows them
+    <Fact>
+    Public Sub J26_Serververbindung_SpeichertUndZeigt()
+        Starten()
+        Klicken("Button_Serververbindung", Sub(f)
+                                               Dim d = CType(f, App.Connection.ConnectionDialog)
+                                               d.TextBox_Server.Text = "127.0.0.1"
+                                               d.TextBox_Port.Text = "5432"
+                                               d.TextBox_UserID.Text = "postgres"
+                                               d.TextBox_Password.Text = "postgres"
+                                               d.TextBox_Database.Text = "postgres"
+                                               d.CommandButton_OK.PerformClick()
+                                           End Sub)
+        Assert.NotEqual("postgres", App.Connection.sr.ReadAppConfig(App.Connection.nk.nic, "Password", ""))
+        Klicken("Button_Serververbindung", Sub(f)
+                                               Dim d = CType(f, App.Connection.ConnectionDialog)
+                                               Assert.Equal("5432", d.TextBox_Port.Text)
+                                               Assert.Equal("postgres", d.TextBox_Password.Text)
+                                           End Sub)
+    End Sub
+
+    ' J26: a connection that fails shows the driver's message, keeps the dialog open and saves nothing
+    <Fact>
+    Public Sub J26_Serververbindung_FehlschlagSpeichertNicht()
+        Starten()
+        Klicken("Button_Serververbindung", Sub(f)
+                                               Dim d = CType(f, App.Connection.ConnectionDialog)
+                                               d.TextBox_Server.Text = "127.0.0.1"
+                                               d.TextBox_UserID.Text = "postgres"
+                                               d.TextBox_Password.Text = "falsch"
+                                               d.TextBox_Database.Text = "nicht_gespeichert"
+                                               MitDialog(Sub() d.CommandButton_OK.PerformClick(), Sub(m) Assert.Contains("28P01", Meldung(m)))
+                                               Assert.True(d.Visible)
+                                           End Sub)
+        Assert.NotEqual("nicht_gespeichert", App.Connection.sr.ReadAppConfig(App.Connection.nk.nic, "DB_Name", ""))
+    End Sub
+
+    ' J27: Enter saves the fields under the server's key; an empty field deletes its value
+    <Fact>
+    Public Sub J27_Anmeldung_SpeichertUndLoescht()
+        Starten()
+        Klicken("Button_Anmeldung", Sub(f)
+                                        Dim d = CType(f, LoginForms.LoginForm)
+                                        d.TextBox_Server.Text = "127.0.0.1"
+                                        d.TextBox_UserID.Text = "postgres"
+                                        d.TextBox_Port.Text = "5432"
+                                        d.TextBox_Password.Text = "postgres"
+                                        d.CommandButton_OK.PerformClick()
+                                    End Sub)
+        Assert.Equal("5432", GetSetting(My.Settings.defaultProgID, "127.0.0.1", "Port", ""))
+        Klicken("Button_Anmeldung", Sub(f)
+                                        Dim d = CType(f, LoginForms.LoginForm)
+                                        Assert.Equal("postgres", d.TextBox_UserID.Text)
+                                        d.TextBox_Port.Text = ""
+                                        d.CommandButton_OK.PerformClick()
+                                    End Sub)
+        Assert.Equal("fehlt", GetSetting(My.Settings.defaultProgID, "127.0.0.1", "Port", "fehlt"))
+        Assert.Equal("postgres", GetSetting(My.Settings.defaultProgID, "127.0.0.1", "UserID", ""))
+    End Sub
+
+    ' J28: OK hands over the codes of the choice; Help opens its topic
+    <Fact>
+    Public Sub J28_Datenbanktyp_OkUndHilfe()
+        Starten()
+        Dim Dialog = CType(Klicken("Button_Datenbanktyp", Sub(f)
+                                                              Dim d = CType(f, App.DatabaseSetup.DatabaseTypeDialog)
+                                                              d.CommandButton_Help.PerformClick()
+                                                              d.OptionButton_PostGreSQLODBC.Checked = True
+                                                              d.CheckBox_EnableInverseFeatures.Checked = True
+                                                              d.CommandButton_OK.PerformClick()
+                                                          End Sub), App.DatabaseSetup.DatabaseTypeDialog)
+        Assert.Equal("DatabaseType", HelpViewer.LetztesThema)
+        Assert.Equal("5", Dialog.DatabaseKind)
+        Assert.Equal("0", Dialog.UseAccess)
+        Assert.Equal("1", Dialog.InverseFeaturesEnabled)
+        Assert.False(Dialog.DatabaseTypeChanged)
+    End Sub
+
+    ' J28: with bit 1 of the stored type set, choosing MySQL marks the type as changed; Cancel returns Cancel
+    <Fact>
+    Public Sub J28_Datenbanktyp_GespeicherterTypUndAbbrechen()
+        Starten()
+        Dim Vorher As String = ReportSettings.ExportOptions2.Datei
+        ReportSettings.ExportOptions2.Datei = IO.Path.GetTempFileName()
+        IO.File.WriteAllText(ReportSettings.ExportOptions2.Datei, "[GlobalOptions]" & vbCrLf & "DatabaseType=3" & vbCrLf)
+        Try
+            Dim Dialog = CType(Klicken("Button_Datenbanktyp", Sub(f)
+                                                                  CType(f, App.DatabaseSetup.DatabaseTypeDialog).OptionButton_MySQL.Checked = True
+                                                                  CType(f, App.DatabaseSetup.DatabaseTypeDialog).CommandButton_OK.PerformClick()
+                                                              End Sub), App.DatabaseSetup.DatabaseTypeDialog)
+            Assert.True(Dialog.DatabaseTypeChanged)
+            Assert.Equal("2", Dialog.DatabaseKind)
+            Dialog = CType(Klicken("Button_Datenbanktyp", Sub(f) CType(f, App.DatabaseSetup.DatabaseTypeDialog).CommandButton_Cancel.PerformClick()), App.DatabaseSetup.DatabaseTypeDialog)
+            Assert.Equal(DialogResult.Cancel, Dialog.DialogResult)
+            Assert.Null(Dialog.DatabaseKind)
+        Finally
+            ReportSettings.ExportOptions2.Datei = Vorher
+        End Try
+    End Sub
+
+    ' J29: choosing an option stores its type; reopening shows it
+    <Fact>
+    Public Sub J29_Verbindungstyp_GespeichertUndGezeigt()
+        Starten()
+        Klicken("Button_Verbindungstyp", Sub(f) CType(f, ConnectionDialogs.ConnectionTypeForm).OptionButton_MySQL.PerformClick())
+        Assert.Equal(6, ConnectionDialogs.aod.aodbd())
+        Klicken("Button_Verbindungstyp", Sub(f)
+                                             Dim d = CType(f, ConnectionDialogs.ConnectionTypeForm)
+                                             Assert.True(d.OptionButton_MySQL.Checked)
+                                             d.OptionButton_Local.PerformClick()
+                                         End Sub)
+        Assert.Equal(1, ConnectionDialogs.aod.aodbd())
+    End Sub
+
+End Class
