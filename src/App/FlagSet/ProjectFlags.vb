@@ -1,7 +1,5 @@
 Namespace App.FlagSet
-''' <summary>
-''' The flags of a project; the database type dialog only tells whether its caller set them.
-''' </summary>
-Friend Class ProjectFlags
-End Class
+    ''' The flags of a project.
+    Public Class ProjectFlags
+    End Class
 End Namespace
