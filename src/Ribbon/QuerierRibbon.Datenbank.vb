@@ -11,7 +11,7 @@ Partial Public Class QuerierRibbon
 
     Private Sub RepositoryEinstellungen_Click(ByVal sender As Object, ByVal e As EventArgs)
         Dim Dialog As New DatabaseSettings.SettingsForm
-        Dialog.ShowDialog()
+        Modal(Dialog)
     End Sub
 
     Private Sub Serververbindung_Click(ByVal sender As Object, ByVal e As EventArgs)
