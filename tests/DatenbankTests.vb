@@ -16,7 +16,7 @@ Public Class DatenbankTests
         Return Liste.Items.Cast(Of Object).Select(Function(i) i.ToString()).ToArray()
     End Function
 
-    ' J25: "List..." lists the server's databases; selecting one stores it; OK saves the encodings
+    ' J25: "List..." lists the server's databases; selecting one stores it; Help; OK saves the encodings
     <Fact>
     Public Sub J25_Repository_ListetUndWaehlt()
         Starten()
@@ -28,9 +28,11 @@ Public Class DatenbankTests
                                                       d.ListBox_DBprofiles.SelectedIndex = Array.IndexOf(Eintraege(d.ListBox_DBprofiles), "postgres")
                                                       Assert.Equal(d.ListBox_DBprofiles.SelectedIndex, CInt(Globals.ThisAddIn.Application.Item("ServerDataLast")))
                                                       d.ComboBox_EncodingMethod.SelectedIndex = 1
+                                                      d.CommandButton_Help.PerformClick()
                                                       d.CommandButton_OK.PerformClick()
                                                   End Sub)
         Assert.Equal("UNICODE", Globals.ThisAddIn.Application.Item("StringEncoding"))
+        Assert.Equal(CStr(CInt(DatabaseSettings.rdbC1_V3Help.HelpIndex_WindowConnectionStringToADatabase)), HelpViewer.LetztesThema)
     End Sub
 
     ' J25: a refused login shows the driver's error, lists nothing and keeps the stored password
