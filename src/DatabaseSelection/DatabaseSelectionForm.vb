@@ -13,7 +13,7 @@ Friend Class DatabaseSelectionForm
     Public _selectedDbIndex As Byte
     Public _selectedDbName As String
     Public _selectedDbPath As String
-    Public _selectedDbInfo As FormFiller
+    Public _selectedDbInfo As be.FormFiller
     Public _selectedDbDescription As String
 
     Private Sub CommandButton_Cancel_Click(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -114,6 +114,19 @@ Friend Class DatabaseSelectionForm
     Private Sub DatabaseSelectionForm_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
 
         Me.HandleKey(e)
+
+    End Sub
+
+    Private Sub SelectIndex(ByVal Schritt As Integer)
+
+        ' Moves the selection in the database list by Schritt, staying within the list.
+        If ListView_DBs.Items.Count = 0 Then Exit Sub
+        Dim Index As Integer = 0
+        If ListView_DBs.SelectedIndices.Count > 0 Then Index = ListView_DBs.SelectedIndices(0) + Schritt
+        Index = Math.Max(0, Math.Min(ListView_DBs.Items.Count - 1, Index))
+        ListView_DBs.SelectedItems.Clear()
+        ListView_DBs.Items(Index).Selected = True
+        ListView_DBs.Items(Index).EnsureVisible()
 
     End Sub
 #End Region

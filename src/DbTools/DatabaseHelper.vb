@@ -19,7 +19,7 @@ Module DatabaseHelper
     Public PageSizes() As Integer
     Public PrimaryCursor As CursorState
     Public SecondaryCursor As CursorState
-    Public ResultList As Persistence.Collections.RecordList = New Persistence.Collections.RecordList
+    Public ResultList As RecordCollections.RecordList = New RecordCollections.RecordList
     Public LastPath As String = ""
     Public LastTable As String = ""
     Public LastMessage As String = ""

@@ -24,7 +24,7 @@ Partial Friend Class TcpServer
 
 		Public ClientSocket As Socket
 		Public Buffer() As Byte
-		Public Received As ReceiveBuffer
+		Public Received As kt.ReceiveBuffer
 
 #End Region
 

@@ -91,7 +91,7 @@ Module DataHelpers
 		''' The flag is ByVal, unlike the state and the two lists, so any change the callee makes to
 		''' it stays local.
 		''' </summary>
-		Public Sub MergeBlocks(ByRef state As App.Session.Dialer.DownloadState, ByRef source As Persistence.Collections.RecordList, ByRef target As Persistence.Collections.RecordList, ByVal flag As Boolean)
+		Public Sub MergeBlocks(ByRef state As App.Session.Dialer.DownloadState, ByRef source As RecordCollections.RecordList, ByRef target As RecordCollections.RecordList, ByVal flag As Boolean)
 		End Sub
 
 		Public Function BuildQuery(ByRef text1 As String, ByRef text2 As String, ByRef text3 As String, ByRef text4 As String, ByRef text5 As String, ByVal flag As Boolean) As String
@@ -117,7 +117,7 @@ Module DataHelpers
 		''' <summary>
 		''' Because mode is a Byte, it only holds values from 0 to 255.
 		''' </summary>
-		Public Function TryApplyOptions(ByRef flag1 As Boolean, ByRef flag2 As Boolean, ByRef flag3 As Boolean, ByRef flag4 As Boolean, ByRef session As App.Search.SearchSession, ByRef mode As Byte, ByRef source As jr.RecordSource, ByRef list1 As Persistence.Collections.RecordList, ByRef list2 As Persistence.Collections.RecordList, ByRef flag5 As Boolean, ByRef importer As App.Xml.XmlImporter, ByVal silent As Boolean) As Boolean
+		Public Function TryApplyOptions(ByRef flag1 As Boolean, ByRef flag2 As Boolean, ByRef flag3 As Boolean, ByRef flag4 As Boolean, ByRef session As App.Search.SearchSession, ByRef mode As Byte, ByRef source As jr.RecordSource, ByRef list1 As RecordCollections.RecordList, ByRef list2 As RecordCollections.RecordList, ByRef flag5 As Boolean, ByRef importer As App.Xml.XmlImporter, ByVal silent As Boolean) As Boolean
 			Return True
 		End Function
 
@@ -128,7 +128,7 @@ Module DataHelpers
 		Public Sub WriteEntry(ByRef settings As App.Settings2.XmlSettings, ByVal mode As Byte, ByVal flag1 As Boolean, ByVal flag2 As Boolean, ByVal source As jr.RecordSource, ByVal number1 As Integer, ByVal number2 As Integer)
 		End Sub
 
-		Public Sub WriteBlock(ByRef settings As App.Settings2.XmlSettings, ByRef session As App.Search.SearchSession, ByRef list1 As Persistence.Collections.RecordList, ByRef list2 As Persistence.Collections.RecordList)
+		Public Sub WriteBlock(ByRef settings As App.Settings2.XmlSettings, ByRef session As App.Search.SearchSession, ByRef list1 As RecordCollections.RecordList, ByRef list2 As RecordCollections.RecordList)
 		End Sub
 
 		Public Sub FlushBuffer(ByRef session As App.Search.SearchSession)
@@ -138,7 +138,7 @@ Module DataHelpers
 			Return Nothing
 		End Function
 
-		Public Sub ImportXmlNode(ByRef settings As App.Settings2.XmlSettings, ByRef node As System.Xml.XmlNode, ByRef session As App.Search.SearchSession, ByRef mode As Byte, ByRef list1 As Persistence.Collections.RecordList, ByRef list2 As Persistence.Collections.RecordList)
+		Public Sub ImportXmlNode(ByRef settings As App.Settings2.XmlSettings, ByRef node As System.Xml.XmlNode, ByRef session As App.Search.SearchSession, ByRef mode As Byte, ByRef list1 As RecordCollections.RecordList, ByRef list2 As RecordCollections.RecordList)
 		End Sub
 
 		Public Function ParseHeader(ByRef session As App.Search.SearchSession, ByRef flag1 As Boolean, ByRef flag2 As Boolean, ByRef flag3 As Boolean, ByRef flag4 As Boolean, ByRef flag5 As Boolean, ByRef flag6 As Boolean, ByRef flag7 As Boolean, ByRef flag8 As Boolean, ByRef flag9 As Boolean, ByRef flag10 As Boolean, ByRef flag11 As Boolean, ByRef document As App.Documents.DocumentInfo, ByRef flag12 As Boolean, ByRef flag13 As Boolean, ByRef text As String, ByRef importer As App.Xml.XmlImporter, ByVal silent As Boolean) As Integer

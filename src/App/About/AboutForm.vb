@@ -1,0 +1,6 @@
+Namespace App.About
+    ''' The about window with the licence data.
+    Friend Class AboutForm
+        Inherits System.Windows.Forms.Form
+    End Class
+End Namespace

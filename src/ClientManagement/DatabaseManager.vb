@@ -1,0 +1,5 @@
+Namespace ClientManagement
+    ''' The client database an import writes into.
+    Friend Class DatabaseManager
+    End Class
+End Namespace

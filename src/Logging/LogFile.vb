@@ -1,0 +1,5 @@
+Namespace Logging
+    ''' A log file.
+    Friend Class LogFile
+    End Class
+End Namespace

@@ -1,0 +1,5 @@
+Namespace ReportModel
+    ''' Settings of a statistics report.
+    Friend Class StatisticsSettings
+    End Class
+End Namespace

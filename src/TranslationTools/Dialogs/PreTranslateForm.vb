@@ -1,0 +1,6 @@
+Namespace TranslationTools.Dialogs
+    ''' The pre-translation dialog.
+    Friend Class PreTranslateForm
+        Inherits System.Windows.Forms.Form
+    End Class
+End Namespace

@@ -1,0 +1,5 @@
+Namespace jr
+    ''' The source a block of records is read from.
+    Friend Class RecordSource
+    End Class
+End Namespace
