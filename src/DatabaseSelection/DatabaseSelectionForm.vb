@@ -28,6 +28,12 @@ Friend Class DatabaseSelectionForm
 
     End Sub
 
+    Private Sub LinkHelpAnzeige()
+
+        Call HelpViewer.Anzeigen("Hilfe.chm", "Datenbankauswahl")
+
+    End Sub
+
     Private Sub CheckBox_NurAktDB_Click(ByVal sender As Object, ByVal e As System.EventArgs)
 
     End Sub

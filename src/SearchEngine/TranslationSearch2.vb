@@ -1,5 +1,5 @@
 Namespace SearchEngine
-    ''' Searches the translation databases.
-    Friend Class TranslationSearch2
+    ''' The search for translations.
+    Public Class TranslationSearch2
     End Class
 End Namespace

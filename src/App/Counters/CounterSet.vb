@@ -1,5 +1,5 @@
 Namespace App.Counters
     ''' A set of counters.
-    Friend Class CounterSet
+    Public Class CounterSet
     End Class
 End Namespace

@@ -1,5 +1,5 @@
 Namespace App.FlagSet
     ''' The flags of a project.
-    Friend Class ProjectFlags
+    Public Class ProjectFlags
     End Class
 End Namespace
