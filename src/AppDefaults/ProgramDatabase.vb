@@ -103,4 +103,9 @@ End Class
 Friend Module ProgramData
     ' The program's database
     Public CurrentDb As New ProgramDatabase(IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), My.Application.Info.AssemblyName, "Programmdaten.db"))
+
+    ' Ends the connection to a program database: ProgramDatabase opens and closes a connection
+    ' for each statement, so none is left open.
+    Public Sub LINQ_Disconnect(ByVal Datenbank As ProgramDatabase)
+    End Sub
 End Module

@@ -14,5 +14,10 @@ Friend Module StartupHelper
         Call MsgBox(Hinweis, MsgBoxStyle.Information)
     End Sub
 
+    ' Lets the screens redraw while a long run goes on (progress window)
+    Public Sub greq()
+        Call Application.DoEvents()
+    End Sub
+
 End Module
 End Namespace
