@@ -193,6 +193,30 @@ Public Class ExportTests
         Assert.Equal("'", Dialog.ContentDelimiter)
     End Sub
 
+    ' J4: opens with its .resx layout; mappings saved and loaded, Help, Start closes
+    <Fact>
+    Public Sub J4_Importzuordnung_SichernLadenHilfeStart()
+        Starten()
+        Dim Dialog = CType(Klicken("Button_Importzuordnung", Sub(f)
+                                                                 Dim d = CType(f, FieldMapping.ImportMappingForm)
+                                                                 Assert.Equal("Importzuordnungen", d.Text)
+                                                                 Assert.Equal(New Point(424, 388), d.CommandButton_ImportvorgangStarten.Location)
+                                                                 d.TextBox_Regel.Text = "Sprache = 'de'" & vbNewLine & "Status = 1"
+                                                                 d.TextBox_Standardwert.Text = "unbekannt"
+                                                                 d.CommandButton_ZuordnungenSichern.PerformClick()
+                                                                 d.TextBox_Regel.Text = ""
+                                                                 d.TextBox_Standardwert.Text = ""
+                                                                 d.CommandButton_ZuordnungenLaden.PerformClick()
+                                                                 Assert.Equal("Sprache = 'de'" & vbNewLine & "Status = 1", d.TextBox_Regel.Text)
+                                                                 Assert.Equal("unbekannt", d.TextBox_Standardwert.Text)
+                                                                 d.CommandButton_Help.PerformClick()
+                                                                 Assert.Equal("Zuordnungseinstellungen", HelpViewer.LetztesThema)
+                                                                 d.CommandButton_ImportvorgangStarten.PerformClick()
+                                                                 Assert.False(d.Visible)
+                                                             End Sub), FieldMapping.ImportMappingForm)
+        Assert.IsType(Of FieldMapping.ImportMappingForm)(Dialog)
+    End Sub
+
     ' J5: pairs are added, updated and removed; OK sets the flags
     <Fact>
     Public Sub J5_Klammerpaare_HinzufuegenAendernEntfernen()

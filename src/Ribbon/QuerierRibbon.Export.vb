@@ -5,6 +5,7 @@ Partial Public Class QuerierRibbon
         Knopf("Button_ExportOptionen", "Exportoptionen", AddressOf ExportOptionen_Click)
         Knopf("Button_ExportOptionenEinfach", "Exportoptionen (einfach)", AddressOf ExportOptionenEinfach_Click)
         Knopf("Button_CsvImport", "CSV-Importformat", AddressOf CsvImport_Click)
+        Knopf("Button_Importzuordnung", "Importzuordnung", AddressOf Importzuordnung_Click)
         Knopf("Button_Klammerpaare", "Klammerpaare", AddressOf Klammerpaare_Click)
         Knopf("Button_DatumZeit", "Datum/Uhrzeit", AddressOf DatumZeit_Click)
         Knopf("Button_Tabellenauswahl", "Tabellenauswahl", AddressOf Tabellenauswahl_Click)
@@ -39,6 +40,12 @@ Partial Public Class QuerierRibbon
 
     Private Sub CsvImport_Click(ByVal sender As Object, ByVal e As EventArgs)
         Modal(CsvImport2.CsvImportForm.GetInstance())
+    End Sub
+
+    Private Sub Importzuordnung_Click(ByVal sender As Object, ByVal e As EventArgs)
+        Dim Dialog As New FieldMapping.ImportMappingForm
+        Dialog.ShowDialog()
+        Dialog.Dispose()
     End Sub
 
     Private Sub Klammerpaare_Click(ByVal sender As Object, ByVal e As EventArgs)
