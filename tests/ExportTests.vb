@@ -201,7 +201,7 @@ Public Class ExportTests
                                                                  Dim d = CType(f, FieldMapping.ImportMappingForm)
                                                                  Assert.Equal("Importzuordnungen", d.Text)
                                                                  Assert.Equal(New Point(424, 388), d.CommandButton_ImportvorgangStarten.Location)
-                                                                 d.TextBox_Regel.Text = "Sprache = 'de'" & vbNewLine & "Status = 1"
+                                                                 d.TextBox_Regel.Text = "Sprache = 'de'" & vbLf & "Status = 1"
                                                                  d.TextBox_Standardwert.Text = "unbekannt"
                                                                  d.CommandButton_ZuordnungenSichern.PerformClick()
                                                                  d.TextBox_Regel.Text = ""

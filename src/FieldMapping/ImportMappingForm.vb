@@ -59,13 +59,13 @@ Friend Class ImportMappingForm
 
     ''' <summary>
     ''' Saves the If/Then mapping (rule and value) and the default value, one "Key TAB Value" line
-    ''' each; line breaks are written as "<vbNewLine>".
+    ''' each; line breaks (CR LF, or LF as Mono's text box gives them) are written as "<vbNewLine>".
     ''' </summary>
     Private Sub Einstellungen_Zuordnungen_speichern()
         Dim Inhalt As String = ""
-        Inhalt = Inhalt & "Regel" & Chr(9) & Replace(TextBox_Regel.Text, vbNewLine, "<vbNewLine>") & vbNewLine
-        Inhalt = Inhalt & "Wert" & Chr(9) & Replace(TextBox_Wert.Text, vbNewLine, "<vbNewLine>") & vbNewLine
-        Inhalt = Inhalt & "Standardwert" & Chr(9) & Replace(TextBox_Standardwert.Text, vbNewLine, "<vbNewLine>") & vbNewLine
+        Inhalt = Inhalt & "Regel" & Chr(9) & Replace(Replace(TextBox_Regel.Text, vbCrLf, vbLf), vbLf, "<vbNewLine>") & vbNewLine
+        Inhalt = Inhalt & "Wert" & Chr(9) & Replace(Replace(TextBox_Wert.Text, vbCrLf, vbLf), vbLf, "<vbNewLine>") & vbNewLine
+        Inhalt = Inhalt & "Standardwert" & Chr(9) & Replace(Replace(TextBox_Standardwert.Text, vbCrLf, vbLf), vbLf, "<vbNewLine>") & vbNewLine
         IO.File.WriteAllText(Zuordnungsdatei, Inhalt, System.Text.Encoding.Default)
     End Sub
 
