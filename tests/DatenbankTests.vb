@@ -199,4 +199,68 @@ Public Class DatenbankTests
         Assert.Equal(1, ConnectionDialogs.aod.aodbd())
     End Sub
 
+    ' Answers the file dialog that Ausloesen opens with Datei
+    Private Shared Sub DateiWaehlen(ByVal Ausloesen As Action, ByVal Datei As String)
+        Dim Flags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        MitDialog(Ausloesen, Sub(Dateiwahl)
+                                 Dim Dialog = CType(Dateiwahl.GetType().GetField("owner", Flags).GetValue(Dateiwahl), FileDialog)
+                                 CType(GetType(FileDialog).GetField("fileNameComboBox", Flags).GetValue(Dialog), ComboBox).Text = Datei
+                                 CType(GetType(FileDialog).GetField("openSaveButton", Flags).GetValue(Dialog), Button).PerformClick()
+                             End Sub)
+    End Sub
+
+    Private Shared Sub Ausfuehren(ByVal Datei As String, ByVal Befehl As String)
+        Using Verbindung As New Data.SQLite.SQLiteConnection("Data Source=" & Datei)
+            Verbindung.Open()
+            Using c As New Data.SQLite.SQLiteCommand(Befehl, Verbindung)
+                c.ExecuteNonQuery()
+            End Using
+        End Using
+    End Sub
+
+    ' J30: "Neue Datenbank" creates the file named and shows it; "Statistik erstellen" counts its
+    ' records, and without a database asks for one first
+    <Fact>
+    Public Sub J30_Datenbankwerkzeug_NeuUndStatistik()
+        Starten()
+        TableWizard.ExportSettings.dbName = ""
+        Dim Datei As String = IO.Path.Combine(IO.Path.GetTempPath(), "Werkzeug" & Guid.NewGuid().ToString("N") & ".db")
+        Klicken("Button_Datenbankwerkzeug", Sub(f)
+                                                Dim d = CType(f, DatabaseTool.DatabaseDialog)
+                                                MitDialog(Sub() d.CommandButton_CreateStatistics.PerformClick(), Sub(m) Assert.Contains("Datenbank", Meldung(m)))
+                                                DateiWaehlen(Sub() d.CommandButton_Neu.PerformClick(), Datei)
+                                                Assert.True(IO.File.Exists(Datei))
+                                                Assert.Equal(Datei, d.TextBox_Dateiname.Text)
+                                                Ausfuehren(Datei, "CREATE TABLE Termini (Wort TEXT); INSERT INTO Termini VALUES ('Haus'), ('Baum'), ('Auto')")
+                                                MitDialog(Sub() d.CommandButton_CreateStatistics.PerformClick(), Sub(m) Assert.Contains("Gesamt: 3 Datensätze", Meldung(m)))
+                                            End Sub)
+        Assert.Equal(3, DatabaseTool.PubVars.vpmen.grvset.Datensaetze("Termini"))
+    End Sub
+
+    ' J30: "..." selects a database; its data, the import and export screens, Help and Esc
+    <Fact>
+    Public Sub J30_Datenbankwerkzeug_AuswahlDatenImportExport()
+        Starten()
+        Dim Datei As String = IO.Path.Combine(IO.Path.GetTempPath(), "Werkzeug" & Guid.NewGuid().ToString("N") & ".db")
+        Ausfuehren(Datei, "CREATE TABLE Kunden (Name TEXT); INSERT INTO Kunden VALUES ('Muster')")
+        Klicken("Button_Datenbankwerkzeug", Sub(f)
+                                                Dim d = CType(f, DatabaseTool.DatabaseDialog)
+                                                DateiWaehlen(Sub() d.CommandButton_SelectDatabase.PerformClick(), Datei)
+                                                Assert.Equal(IO.Path.GetFileName(Datei), d.TextBox_DateinameKurz.Text)
+                                                MitDialog(Sub() d.CommandButton_View.PerformClick(),
+                                                          Sub(v)
+                                                              Dim Raster = v.Controls.OfType(Of TabControl)().Single().TabPages(0).Controls.OfType(Of DataGridView)().Single()
+                                                              Assert.Equal("Muster", CType(Raster.DataSource, DataTable).Rows(0)("Name"))
+                                                          End Sub)
+                                                Dim Export = CType(MitDialog(Sub() d.CommandButton_Exportieren.PerformClick()), ExportTool.ExportOptionsForm)
+                                                Assert.Equal(Datei, Export.TextBox_Dateiname.Text)
+                                                Assert.IsType(Of CsvImport2.CsvImportForm)(MitDialog(Sub() d.CommandButton_Importieren.PerformClick()))
+                                                Assert.True(d.Enabled)
+                                                d.CommandButton_Help.PerformClick()
+                                                Assert.EndsWith("Dateien.html", HelpViewer.LetzteDatei)
+                                                d.GetType().GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(d, {New KeyEventArgs(Keys.Escape)})
+                                                Assert.True(DatabaseTool.SearchTools.axAR)
+                                            End Sub)
+    End Sub
+
 End Class

@@ -93,7 +93,7 @@ Partial Class DatabaseDialog
         '
         'CommandButton_Cancel
         '
-        Me.CommandButton_Cancel.Location = New System.Drawing.Point(301, 204)
+        Me.CommandButton_Cancel.Location = New System.Drawing.Point(301, 222)
         Me.CommandButton_Cancel.Name = "CommandButton_Cancel"
         Me.CommandButton_Cancel.Size = New System.Drawing.Size(134, 26)
         Me.CommandButton_Cancel.TabIndex = 64
@@ -110,7 +110,7 @@ Partial Class DatabaseDialog
         '
         'CommandButton_Help
         '
-        Me.CommandButton_Help.Location = New System.Drawing.Point(17, 204)
+        Me.CommandButton_Help.Location = New System.Drawing.Point(17, 222)
         Me.CommandButton_Help.Name = "CommandButton_Help"
         Me.CommandButton_Help.Size = New System.Drawing.Size(134, 26)
         Me.CommandButton_Help.TabIndex = 66
@@ -130,7 +130,7 @@ Partial Class DatabaseDialog
         '
         Me.CommandButton_CreateStatistics.Location = New System.Drawing.Point(150, 186)
         Me.CommandButton_CreateStatistics.Name = "CommandButton_CreateStatistics"
-        Me.CommandButton_CreateStatistics.Size = New System.Drawing.Size(285, 44)
+        Me.CommandButton_CreateStatistics.Size = New System.Drawing.Size(285, 26)
         Me.CommandButton_CreateStatistics.TabIndex = 68
         Me.CommandButton_CreateStatistics.Text = "Statistik erstellen"
         Me.CommandButton_CreateStatistics.UseVisualStyleBackColor = True
@@ -139,7 +139,7 @@ Partial Class DatabaseDialog
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(9.0!, 18.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(517, 248)
+        Me.ClientSize = New System.Drawing.Size(517, 258)
         Me.Controls.Add(Me.CommandButton_CreateStatistics)
         Me.Controls.Add(Me.CommandButton_View)
         Me.Controls.Add(Me.CommandButton_Help)
@@ -153,6 +153,7 @@ Partial Class DatabaseDialog
         Me.Controls.Add(Me.Label_Dateiname)
         Me.Font = New System.Drawing.Font("Garamond", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedToolWindow
+        Me.KeyPreview = True
         Me.Name = "DatabaseDialog"
         Me.Text = "Daten in Tabellenblatt eingeben"
         Me.ResumeLayout(False)

@@ -3,8 +3,8 @@ Imports System.Data.SQLite
 Namespace DatabaseTool
 
 ''' <summary>
-''' The state of the database tool: the program folder, the database file chosen and the figures
-''' of the last statistics.
+''' The state of the database tool: the program folder and the figures of the last statistics. The
+''' database file chosen is TableWizard.ExportSettings.dbName.
 ''' </summary>
 Friend Module PubVars
 
@@ -13,8 +13,6 @@ Friend Module PubVars
     Friend Class Menue
         ' The program folder (help files beside App.exe)
         Public vpufil As String = AppDomain.CurrentDomain.BaseDirectory.TrimEnd(IO.Path.DirectorySeparatorChar)
-        ' The SQLite database file chosen
-        Public Datenbank As String = ""
         Public ReadOnly grvset As New Statistik
     End Class
 
@@ -68,11 +66,11 @@ Friend Module DBTools
 
     ' Keeps the database chosen and shows it in the file boxes of the database tool
     Private Sub Anzeigen(ByVal Datei As String)
-        PubVars.vpmen.Datenbank = Datei
-        Dim Dialog As Form = System.Windows.Forms.Application.OpenForms("DatabaseDialog")
-        If Dialog Is Nothing Then Exit Sub
-        Dialog.Controls("TextBox_Dateiname").Text = Datei
-        Dialog.Controls("TextBox_DateinameKurz").Text = IO.Path.GetFileName(Datei)
+        TableWizard.ExportSettings.dbName = Datei
+        For Each Dialog As DatabaseDialog In System.Windows.Forms.Application.OpenForms.OfType(Of DatabaseDialog)()
+            Dialog.TextBox_Dateiname.Text = Datei
+            Dialog.TextBox_DateinameKurz.Text = IO.Path.GetFileName(Datei)
+        Next
     End Sub
 
     ''' <summary>
@@ -80,15 +78,14 @@ Friend Module DBTools
     ''' </summary>
     Public Sub butg()
         If Not Gewaehlt() Then Exit Sub
-        Using Ansicht As New Form With {.Text = "Daten: " & IO.Path.GetFileName(PubVars.vpmen.Datenbank), .Size = New Size(700, 450), .StartPosition = FormStartPosition.CenterParent}
+        Using Ansicht As New Form With {.Text = "Daten: " & IO.Path.GetFileName(TableWizard.ExportSettings.dbName), .Size = New Size(700, 450), .StartPosition = FormStartPosition.CenterParent}
             Dim Reiter As New TabControl With {.Dock = DockStyle.Fill}
             Using Verbindung As SQLiteConnection = Oeffnen()
-                For Each Name As String In Tabellennamen(Verbindung)
-                    Dim Tabelle As New DataTable(Name)
-                    Using Adapter As New SQLiteDataAdapter("SELECT * FROM " & Bezeichner(Name), Verbindung)
+                For Each Tabelle As DataTable In TableWizard.TableCatalog.Tables
+                    Using Adapter As New SQLiteDataAdapter("SELECT * FROM " & Bezeichner(Tabelle.TableName), Verbindung)
                         Adapter.Fill(Tabelle)
                     End Using
-                    Dim Seite As New TabPage(Name)
+                    Dim Seite As New TabPage(Tabelle.TableName)
                     Seite.Controls.Add(New DataGridView With {.Dock = DockStyle.Fill, .DataSource = Tabelle, .ReadOnly = True, .AllowUserToAddRows = False})
                     Reiter.TabPages.Add(Seite)
                 Next
@@ -107,7 +104,7 @@ Friend Module DBTools
         Dim Summe As Long = 0
         PubVars.vpmen.grvset.ClearAggregate()
         Using Verbindung As SQLiteConnection = Oeffnen()
-            For Each Name As String In Tabellennamen(Verbindung)
+            For Each Name As String In TableWizard.TableCatalog.Tables.Select(Function(t) t.TableName)
                 Using Befehl As New SQLiteCommand("SELECT COUNT(*) FROM " & Bezeichner(Name), Verbindung)
                     PubVars.vpmen.grvset.Datensaetze(Name) = CLng(Befehl.ExecuteScalar())
                 End Using
@@ -119,28 +116,16 @@ Friend Module DBTools
         MsgBox(Text.ToString(), MsgBoxStyle.Information, "Statistik")
     End Sub
 
-    Private Function Gewaehlt() As Boolean
-        If PubVars.vpmen.Datenbank <> "" AndAlso IO.File.Exists(PubVars.vpmen.Datenbank) Then Return True
+    Friend Function Gewaehlt() As Boolean
+        If TableWizard.ExportSettings.dbName <> "" AndAlso IO.File.Exists(TableWizard.ExportSettings.dbName) Then Return True
         MsgBox("Bitte zuerst eine Datenbank anlegen oder auswählen.", MsgBoxStyle.Exclamation)
         Return False
     End Function
 
     Private Function Oeffnen() As SQLiteConnection
-        Dim Verbindung As New SQLiteConnection(New SQLiteConnectionStringBuilder With {.DataSource = PubVars.vpmen.Datenbank, .FailIfMissing = True}.ConnectionString)
+        Dim Verbindung As New SQLiteConnection(New SQLiteConnectionStringBuilder With {.DataSource = TableWizard.ExportSettings.dbName, .FailIfMissing = True}.ConnectionString)
         Verbindung.Open()
         Return Verbindung
-    End Function
-
-    Private Function Tabellennamen(ByVal Verbindung As SQLiteConnection) As List(Of String)
-        Dim Namen As New List(Of String)
-        Using Befehl As New SQLiteCommand("SELECT name FROM sqlite_master WHERE type = 'table' AND name NOT LIKE 'sqlite_%' ORDER BY name", Verbindung)
-            Using Leser As SQLiteDataReader = Befehl.ExecuteReader()
-                While Leser.Read()
-                    Namen.Add(Leser.GetString(0))
-                End While
-            End Using
-        End Using
-        Return Namen
     End Function
 
     ' A table name quoted for SQL (names cannot be parameters)

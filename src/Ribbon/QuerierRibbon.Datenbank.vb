@@ -7,11 +7,13 @@ Partial Public Class QuerierRibbon
         Knopf("Button_Anmeldung", "Anmeldedaten", AddressOf Anmeldung_Click)
         Knopf("Button_Datenbanktyp", "Datenbanktyp", AddressOf Datenbanktyp_Click)
         Knopf("Button_Verbindungstyp", "Verbindungstyp", AddressOf Verbindungstyp_Click)
+        Knopf("Button_Datenbankwerkzeug", "Datenbankwerkzeug", AddressOf Datenbankwerkzeug_Click)
     End Sub
 
     Private Sub RepositoryEinstellungen_Click(ByVal sender As Object, ByVal e As EventArgs)
         Dim Dialog As New DatabaseSettings.SettingsForm
         Modal(Dialog)
+        Dialog.Dispose()
     End Sub
 
     Private Sub Serververbindung_Click(ByVal sender As Object, ByVal e As EventArgs)
@@ -19,23 +21,33 @@ Partial Public Class QuerierRibbon
         Dialog.ApplyInput()
         Dialog.LoadSettings()
         Dialog.ShowDialog()
+        Dialog.Dispose()
     End Sub
 
     Private Sub Anmeldung_Click(ByVal sender As Object, ByVal e As EventArgs)
         Dim Dialog As New LoginForms.LoginForm With {.ConnectionServer = "127.0.0.1"}
         Dialog.ShowDialog()
+        Dialog.Dispose()
     End Sub
 
     Private Sub Datenbanktyp_Click(ByVal sender As Object, ByVal e As EventArgs)
         Dim Dialog As New App.DatabaseSetup.DatabaseTypeDialog
         App.DatabaseSetup.DatabaseTypeDialog.CurrentInstance = Dialog
         Dialog.ShowDialog()
+        Dialog.Dispose()
     End Sub
 
     Private Sub Verbindungstyp_Click(ByVal sender As Object, ByVal e As EventArgs)
         Dim Dialog As New ConnectionDialogs.ConnectionTypeForm
         Dialog.ApplySelection()
         Dialog.ShowDialog()
+        Dialog.Dispose()
+    End Sub
+
+    Private Sub Datenbankwerkzeug_Click(ByVal sender As Object, ByVal e As EventArgs)
+        Dim Dialog As New DatabaseTool.DatabaseDialog
+        Dialog.ShowDialog()
+        Dialog.Dispose()
     End Sub
 
 End Class
