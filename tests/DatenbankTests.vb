@@ -48,23 +48,23 @@ Public Class DatenbankTests
         Assert.Equal("postgres", Globals.ThisAddIn.Application.Item("Password"))
     End Sub
 
-    ' Runs Ausloesen; each message box it shows in turn goes to Antwort (with its number, from 0),
-    ' which answers or closes it. Returns their texts.
-    Private Shared Function Meldungen(ByVal Ausloesen As Action, ByVal Antwort As Action(Of Form, Integer)) As List(Of String)
-        Dim Texte As New List(Of String)
+    ' Runs Ausloesen; each screen it shows in turn goes to Antwort (with its number, from 0), which
+    ' answers or closes it. Returns those screens.
+    Private Shared Function Nacheinander(ByVal Ausloesen As Action, ByVal Antwort As Action(Of Form, Integer)) As List(Of Form)
+        Dim Fenster As New List(Of Form)
         Dim Gesehen As New List(Of Form)(Application.OpenForms.Cast(Of Form)())
         Dim Uhr As New Timer With {.Interval = 50}
         AddHandler Uhr.Tick, Sub()
                                  Dim Neu As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) Not Gesehen.Contains(f) AndAlso f.Visible)
                                  If Neu Is Nothing Then Return
                                  Gesehen.Add(Neu)
-                                 Texte.Add(Meldung(Neu))
-                                 Antwort(Neu, Texte.Count - 1)
+                                 Fenster.Add(Neu)
+                                 Antwort(Neu, Fenster.Count - 1)
                              End Sub
         Uhr.Start()
         Ausloesen()
         Uhr.Stop()
-        Return Texte
+        Return Fenster
     End Function
 
     ' J25: deleting the last used repository asks twice; OK on the first removes it and clears the index
@@ -75,7 +75,7 @@ Public Class DatenbankTests
                                                       Dim d = CType(f, DatabaseSettings.SettingsForm)
                                                       d.CommandButton_GetDBprofiles.PerformClick()
                                                       d.ListBox_DBprofiles.SelectedIndex = Array.IndexOf(Eintraege(d.ListBox_DBprofiles), "postgres")
-                                                      Dim Texte = Meldungen(Sub() d.CommandButton_EditUserData.PerformClick(), Sub(m, i) If i = 0 Then Ok(m) Else m.Close())
+                                                      Dim Texte = Nacheinander(Sub() d.CommandButton_EditUserData.PerformClick(), Sub(m, i) If i = 0 Then Ok(m) Else m.Close()).Select(AddressOf Meldung).ToList()
                                                       Assert.Equal(2, Texte.Count)
                                                       Assert.Equal(My.Resources.ResourceManager.GetString("cdMsg_Delete_Previously"), Texte(0))
                                                       Assert.Contains("""Delete...""", Texte(1))
@@ -254,7 +254,9 @@ Public Class DatenbankTests
                                                           End Sub)
                                                 Dim Export = CType(MitDialog(Sub() d.CommandButton_Exportieren.PerformClick()), ExportTool.ExportOptionsForm)
                                                 Assert.Equal(Datei, Export.TextBox_Dateiname.Text)
-                                                Assert.IsType(Of CsvImport2.CsvImportForm)(MitDialog(Sub() d.CommandButton_Importieren.PerformClick()))
+                                                Dim Import = Nacheinander(Sub() d.CommandButton_Importieren.PerformClick(), Sub(i, n) i.Close())
+                                                Assert.IsType(Of CsvImport2.CsvImportForm)(Import(0))
+                                                Assert.IsType(Of FieldMapping.ImportMappingForm)(Import(1))
                                                 Assert.True(d.Enabled)
                                                 d.CommandButton_Help.PerformClick()
                                                 Assert.EndsWith("Dateien.html", HelpViewer.LetzteDatei)

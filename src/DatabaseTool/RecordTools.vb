@@ -6,8 +6,8 @@ Namespace DatabaseTool
 Friend Module RecordTools
 
     ''' <summary>
-    ''' Exportieren False: the CSV import format; True: the export options with the fields of the
-    ''' database's first table.
+    ''' Exportieren False: the CSV import format, then the import field mapping; True: the export
+    ''' options with the fields of the database's first table.
     ''' </summary>
     Public Sub cvbn(ByVal Exportieren As Boolean)
         If Not DBTools.Gewaehlt() Then Exit Sub
@@ -25,6 +25,9 @@ Friend Module RecordTools
             For Each Werkzeug As DatabaseDialog In System.Windows.Forms.Application.OpenForms.OfType(Of DatabaseDialog)()
                 Werkzeug.Enabled = True
             Next
+            Using Zuordnung As New FieldMapping.ImportMappingForm
+                Zuordnung.ShowDialog()
+            End Using
         End If
     End Sub
 
