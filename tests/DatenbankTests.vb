@@ -48,23 +48,23 @@ Public Class DatenbankTests
         Assert.Equal("postgres", Globals.ThisAddIn.Application.Item("Password"))
     End Sub
 
-    ' Runs Ausloesen; each message box it shows in turn goes to Antwort (with its number, from 0),
-    ' which answers or closes it. Returns their texts.
-    Private Shared Function Meldungen(ByVal Ausloesen As Action, ByVal Antwort As Action(Of Form, Integer)) As List(Of String)
-        Dim Texte As New List(Of String)
+    ' Runs Ausloesen; each screen it shows in turn goes to Antwort (with its number, from 0), which
+    ' answers or closes it. Returns those screens.
+    Private Shared Function Nacheinander(ByVal Ausloesen As Action, ByVal Antwort As Action(Of Form, Integer)) As List(Of Form)
+        Dim Fenster As New List(Of Form)
         Dim Gesehen As New List(Of Form)(Application.OpenForms.Cast(Of Form)())
         Dim Uhr As New Timer With {.Interval = 50}
         AddHandler Uhr.Tick, Sub()
                                  Dim Neu As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) Not Gesehen.Contains(f) AndAlso f.Visible)
                                  If Neu Is Nothing Then Return
                                  Gesehen.Add(Neu)
-                                 Texte.Add(Meldung(Neu))
-                                 Antwort(Neu, Texte.Count - 1)
+                                 Fenster.Add(Neu)
+                                 Antwort(Neu, Fenster.Count - 1)
                              End Sub
         Uhr.Start()
         Ausloesen()
         Uhr.Stop()
-        Return Texte
+        Return Fenster
     End Function
 
     ' J25: deleting the last used repository asks twice; OK on the first removes it and clears the index
@@ -75,7 +75,7 @@ Public Class DatenbankTests
                                                       Dim d = CType(f, DatabaseSettings.SettingsForm)
                                                       d.CommandButton_GetDBprofiles.PerformClick()
                                                       d.ListBox_DBprofiles.SelectedIndex = Array.IndexOf(Eintraege(d.ListBox_DBprofiles), "postgres")
-                                                      Dim Texte = Meldungen(Sub() d.CommandButton_EditUserData.PerformClick(), Sub(m, i) If i = 0 Then Ok(m) Else m.Close())
+                                                      Dim Texte = Nacheinander(Sub() d.CommandButton_EditUserData.PerformClick(), Sub(m, i) If i = 0 Then Ok(m) Else m.Close()).Select(AddressOf Meldung).ToList()
                                                       Assert.Equal(2, Texte.Count)
                                                       Assert.Equal(My.Resources.ResourceManager.GetString("cdMsg_Delete_Previously"), Texte(0))
                                                       Assert.Contains("""Delete...""", Texte(1))
@@ -197,6 +197,72 @@ Public Class DatenbankTests
                                              d.OptionButton_Local.PerformClick()
                                          End Sub)
         Assert.Equal(1, ConnectionDialogs.aod.aodbd())
+    End Sub
+
+    ' Answers the file dialog that Ausloesen opens with Datei
+    Private Shared Sub DateiWaehlen(ByVal Ausloesen As Action, ByVal Datei As String)
+        Dim Flags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        MitDialog(Ausloesen, Sub(Dateiwahl)
+                                 Dim Dialog = CType(Dateiwahl.GetType().GetField("owner", Flags).GetValue(Dateiwahl), FileDialog)
+                                 CType(GetType(FileDialog).GetField("fileNameComboBox", Flags).GetValue(Dialog), ComboBox).Text = Datei
+                                 CType(GetType(FileDialog).GetField("openSaveButton", Flags).GetValue(Dialog), Button).PerformClick()
+                             End Sub)
+    End Sub
+
+    Private Shared Sub Ausfuehren(ByVal Datei As String, ByVal Befehl As String)
+        Using Verbindung As New Data.SQLite.SQLiteConnection("Data Source=" & Datei)
+            Verbindung.Open()
+            Using c As New Data.SQLite.SQLiteCommand(Befehl, Verbindung)
+                c.ExecuteNonQuery()
+            End Using
+        End Using
+    End Sub
+
+    ' J30: "Neue Datenbank" creates the file named and shows it; "Statistik erstellen" counts its
+    ' records, and without a database asks for one first
+    <Fact>
+    Public Sub J30_Datenbankwerkzeug_NeuUndStatistik()
+        Starten()
+        TableWizard.ExportSettings.dbName = ""
+        Dim Datei As String = IO.Path.Combine(IO.Path.GetTempPath(), "Werkzeug" & Guid.NewGuid().ToString("N") & ".db")
+        Klicken("Button_Datenbankwerkzeug", Sub(f)
+                                                Dim d = CType(f, DatabaseTool.DatabaseDialog)
+                                                MitDialog(Sub() d.CommandButton_CreateStatistics.PerformClick(), Sub(m) Assert.Contains("Datenbank", Meldung(m)))
+                                                DateiWaehlen(Sub() d.CommandButton_Neu.PerformClick(), Datei)
+                                                Assert.True(IO.File.Exists(Datei))
+                                                Assert.Equal(Datei, d.TextBox_Dateiname.Text)
+                                                Ausfuehren(Datei, "CREATE TABLE Termini (Wort TEXT); INSERT INTO Termini VALUES ('Haus'), ('Baum'), ('Auto')")
+                                                MitDialog(Sub() d.CommandButton_CreateStatistics.PerformClick(), Sub(m) Assert.Contains("Gesamt: 3 Datensätze", Meldung(m)))
+                                            End Sub)
+        Assert.Equal(3, DatabaseTool.PubVars.vpmen.grvset.Datensaetze("Termini"))
+    End Sub
+
+    ' J30: "..." selects a database; its data, the import and export screens, Help and Esc
+    <Fact>
+    Public Sub J30_Datenbankwerkzeug_AuswahlDatenImportExport()
+        Starten()
+        Dim Datei As String = IO.Path.Combine(IO.Path.GetTempPath(), "Werkzeug" & Guid.NewGuid().ToString("N") & ".db")
+        Ausfuehren(Datei, "CREATE TABLE Kunden (Name TEXT); INSERT INTO Kunden VALUES ('Muster')")
+        Klicken("Button_Datenbankwerkzeug", Sub(f)
+                                                Dim d = CType(f, DatabaseTool.DatabaseDialog)
+                                                DateiWaehlen(Sub() d.CommandButton_SelectDatabase.PerformClick(), Datei)
+                                                Assert.Equal(IO.Path.GetFileName(Datei), d.TextBox_DateinameKurz.Text)
+                                                MitDialog(Sub() d.CommandButton_View.PerformClick(),
+                                                          Sub(v)
+                                                              Dim Raster = v.Controls.OfType(Of TabControl)().Single().TabPages(0).Controls.OfType(Of DataGridView)().Single()
+                                                              Assert.Equal("Muster", CType(Raster.DataSource, DataTable).Rows(0)("Name"))
+                                                          End Sub)
+                                                Dim Export = CType(MitDialog(Sub() d.CommandButton_Exportieren.PerformClick()), ExportTool.ExportOptionsForm)
+                                                Assert.Equal(Datei, Export.TextBox_Dateiname.Text)
+                                                Dim Import = Nacheinander(Sub() d.CommandButton_Importieren.PerformClick(), Sub(i, n) i.Close())
+                                                Assert.IsType(Of CsvImport2.CsvImportForm)(Import(0))
+                                                Assert.IsType(Of FieldMapping.ImportMappingForm)(Import(1))
+                                                Assert.True(d.Enabled)
+                                                d.CommandButton_Help.PerformClick()
+                                                Assert.EndsWith("Dateien.html", HelpViewer.LetzteDatei)
+                                                d.GetType().GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(d, {New KeyEventArgs(Keys.Escape)})
+                                                Assert.True(DatabaseTool.SearchTools.axAR)
+                                            End Sub)
     End Sub
 
 End Class
