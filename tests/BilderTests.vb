@@ -41,11 +41,6 @@ Public Class BilderTests
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(d.ListView_AvailableImages, New Object() {EventArgs.Empty})
     End Sub
 
-    ' The text of a message box
-    Private Shared Function Meldungstext(ByVal f As Form) As String
-        Return CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f))
-    End Function
-
     ' Runs Ausloesen and fails if it shows a message (which is closed)
     Private Shared Sub OhneMeldung(ByVal Ausloesen As Action)
         Dim Vorher As New List(Of Form)(Application.OpenForms.Cast(Of Form)())
@@ -94,8 +89,8 @@ Public Class BilderTests
                                           d.OptionButton_Available.PerformClick()
                                           Assert.False(d.CommandButton_BildLaden.Visible)
                                           Assert.True(d.CommandButton_Select.Visible)
-                                          Using Meldung = MitDialog(Sub() d.CommandButton_Select.PerformClick())
-                                              Assert.Equal(ZalriDex.StringOperations.NACHRICHTEN_DIALOGE(45, ZalriDex.qde.bhk), Meldungstext(Meldung))
+                                          Using Box = MitDialog(Sub() d.CommandButton_Select.PerformClick())
+                                              Assert.Equal(ZalriDex.StringOperations.NACHRICHTEN_DIALOGE(45, ZalriDex.qde.bhk), Meldung(Box))
                                           End Using
                                       End Sub)
     End Sub
@@ -111,7 +106,7 @@ Public Class BilderTests
                                               ListeKlicken(d, 0)
                                               MitDialog(Sub() d.HandleKeyPress(New KeyEventArgs(Keys.Delete)),
                                                         Sub(m)
-                                                            Assert.Equal(ZalriDex.StringOperations.NACHRICHTEN_DIALOGE(46, ZalriDex.qde.bhk), Meldungstext(m))
+                                                            Assert.Equal(ZalriDex.StringOperations.NACHRICHTEN_DIALOGE(46, ZalriDex.qde.bhk), Meldung(m))
                                                             m.Controls.OfType(Of Button)().First(Function(b) b.Text = Antwort.ToString()).PerformClick()
                                                         End Sub).Dispose()
                                               Assert.Equal(Antwort = DialogResult.Yes, d.IsDisposed OrElse Not d.Visible)

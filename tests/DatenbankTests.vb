@@ -2,11 +2,6 @@
 ''' server and SQLite files.
 Public Class DatenbankTests
 
-    ' The text of a message box (on Mono a form that keeps its text in msgbox_text)
-    Private Shared Function Meldung(ByVal f As Form) As String
-        Return CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f))
-    End Function
-
     ' Clicks OK in a message box
     Private Shared Sub Ok(ByVal f As Form)
         f.GetType().GetMethod("OkClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {f, EventArgs.Empty})
@@ -200,15 +195,6 @@ Public Class DatenbankTests
     End Sub
 
     ' Answers the file dialog that Ausloesen opens with Datei
-    Private Shared Sub DateiWaehlen(ByVal Ausloesen As Action, ByVal Datei As String)
-        Dim Flags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
-        MitDialog(Ausloesen, Sub(Dateiwahl)
-                                 Dim Dialog = CType(Dateiwahl.GetType().GetField("owner", Flags).GetValue(Dateiwahl), FileDialog)
-                                 CType(GetType(FileDialog).GetField("fileNameComboBox", Flags).GetValue(Dialog), ComboBox).Text = Datei
-                                 CType(GetType(FileDialog).GetField("openSaveButton", Flags).GetValue(Dialog), Button).PerformClick()
-                             End Sub)
-    End Sub
-
     Private Shared Sub Ausfuehren(ByVal Datei As String, ByVal Befehl As String)
         Using Verbindung As New Data.SQLite.SQLiteConnection("Data Source=" & Datei)
             Verbindung.Open()

@@ -1,21 +1,6 @@
 ''' Statistics, document and translation screens (J7-J10), opened from the ribbon.
 Public Class DokumentTests
 
-    ' Picks a file in the file dialog that Ausloesen opens (Mono's dialog: the editable combo box
-    ' takes the name, the first button opens it).
-    Private Shared Sub DateiWaehlen(ByVal Ausloesen As Action, ByVal Datei As String)
-        MitDialog(Ausloesen, Sub(d)
-                                 Dim Alle As New List(Of Control)
-                                 Dim Sammeln As Action(Of Control) = Sub(c)
-                                                                         Alle.Add(c)
-                                                                         For Each k As Control In c.Controls : Sammeln(k) : Next
-                                                                     End Sub
-                                 Sammeln(d)
-                                 Alle.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = Datei
-                                 Alle.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "Open").PerformClick()
-                             End Sub)
-    End Sub
-
     Private Shared Function Datei(ByVal Name As String, ByVal Inhalt As String) As String
         Dim Pfad As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N") & Name)
         IO.File.WriteAllText(Pfad, Inhalt)

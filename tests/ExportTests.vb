@@ -1,12 +1,6 @@
 ''' Export and import screens (J1-J6, J31), opened from the ribbon.
 Public Class ExportTests
 
-    ' The text of a message box (on Mono a form that keeps its text in msgbox_text)
-    Private Shared Function Meldung(ByVal f As Form) As String
-        Dim Feld = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        Return CStr(Feld.GetValue(f))
-    End Function
-
     ' Clicks a ribbon button that first asks for a database file: answers the file dialog with
     ' Datei, hands the screen that opens next to Pruefen and closes it. Returns that screen.
     Private Shared Function MitDatenbank(ByVal Knopf As String, ByVal Datei As String, ByVal Pruefen As Action(Of Form)) As Form

@@ -50,4 +50,20 @@ Public Module Oberflaeche
         Return Gefunden
     End Function
 
+    ' The text of a message box (on Mono a form that keeps its text in msgbox_text)
+    Public Function Meldung(ByVal f As Form) As String
+        Return CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f))
+    End Function
+
+    ' Picks Datei in the file dialog that Ausloesen opens (Mono's dialog: its name box and its
+    ' open/save button)
+    Public Sub DateiWaehlen(ByVal Ausloesen As Action, ByVal Datei As String)
+        Dim Flags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        MitDialog(Ausloesen, Sub(Dateiwahl)
+                                 Dim Dialog = CType(Dateiwahl.GetType().GetField("owner", Flags).GetValue(Dateiwahl), FileDialog)
+                                 CType(GetType(FileDialog).GetField("fileNameComboBox", Flags).GetValue(Dialog), ComboBox).Text = Datei
+                                 CType(GetType(FileDialog).GetField("openSaveButton", Flags).GetValue(Dialog), Button).PerformClick()
+                             End Sub)
+    End Sub
+
 End Module
