@@ -1,13 +1,13 @@
 Namespace App.Connection
 
 ''' <summary>
-''' The app config: values by section and key in an XML file in the user's application data.
+''' The app config: values by section and key in an XML file in the program's settings folder.
 ''' </summary>
 Friend Module sr
 
     Friend ReadOnly Property Datei As String
         Get
-            Return IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), My.Settings.defaultProgID, "AppConfig.xml")
+            Return IO.Path.Combine(ExportTool.GlobaleKonstanten.DateienPfad, "AppConfig.xml")
         End Get
     End Property
 
@@ -40,7 +40,6 @@ Friend Module sr
             Gruppe.AppendChild(Knoten)
         End If
         Knoten.SetAttribute("value", Wert)
-        IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(Datei))
         Dokument.Save(Datei)
     End Sub
 
