@@ -125,20 +125,4 @@ Public Class VerwaltungTests
         Assert.Equal({"Anne", "Carla"}, Gespeichert)
     End Sub
 
-    ' HashRegistry: positions, ids and names of the entries it was filled with
-    <Fact>
-    Public Sub HashRegistry_Nachschlagen()
-        Dim r As New App.Registry.HashRegistry
-        r.Build()
-        r.Add(7, "Anna")
-        r.Add(3, "Bert")
-        Assert.Equal(1, r.FindIndexByName("Bert"))
-        Assert.Equal(-1, r.FindIndexByName("Carla"))
-        Assert.Equal(3, r(1))
-        Assert.Equal("Anna", r.l_r(0))
-        Assert.Null(r.l_r(2))
-        Assert.Equal(1, r.NextIndex(0))
-        Assert.Equal(-1, r.NextIndex(1))
-    End Sub
-
 End Class

@@ -14,9 +14,7 @@ Friend Module StartupHelper
         Call MsgBox(Hinweis, MsgBoxStyle.Information)
     End Sub
 
-    ' Lets the screens redraw while a long run goes on (progress window)
     Public Sub greq()
-        Call Application.DoEvents()
     End Sub
 
 End Module

@@ -30,8 +30,6 @@ Friend Class DatabaseSelectionForm
 
     Private Sub LinkHelpAnzeige()
 
-        Call HelpViewer.Anzeigen("Hilfe.chm", "Datenbankauswahl")
-
     End Sub
 
     Private Sub CheckBox_NurAktDB_Click(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -124,15 +122,6 @@ Friend Class DatabaseSelectionForm
     End Sub
 
     Private Sub SelectIndex(ByVal Schritt As Integer)
-
-        ' Moves the selection in the database list by Schritt, staying within the list.
-        If ListView_DBs.Items.Count = 0 Then Exit Sub
-        Dim Index As Integer = 0
-        If ListView_DBs.SelectedIndices.Count > 0 Then Index = ListView_DBs.SelectedIndices(0) + Schritt
-        Index = Math.Max(0, Math.Min(ListView_DBs.Items.Count - 1, Index))
-        ListView_DBs.SelectedItems.Clear()
-        ListView_DBs.Items(Index).Selected = True
-        ListView_DBs.Items(Index).EnsureVisible()
 
     End Sub
 #End Region

@@ -4,7 +4,6 @@
 ' </auto-generated>
 '------------------------------------------------------------------------------
 
-Option Strict On
 Option Explicit On
 
 Namespace My.Resources
@@ -40,7 +39,7 @@ Namespace My.Resources
             End Set
         End Property
 
-        ' Export and import (J1-J6)
+        ' Export and import
         Friend ReadOnly Property Datenexport_StringNoDatabase() As String
             Get
                 Return ResourceManager.GetString("Datenexport_StringNoDatabase", resourceCulture)
@@ -59,10 +58,7 @@ Namespace My.Resources
             End Get
         End Property
 
-
-        ' Statistics, document and translation (J7-J14)
-
-        ' Images, vocabulary, full text (J15-J17)
+        ' Images, vocabulary, full text
         Friend ReadOnly Property FrmImageSelection_ListView_Columns_Heading1() As String
             Get
                 Return ResourceManager.GetString("FrmImageSelection_ListView_Columns_Heading1", resourceCulture)
@@ -99,13 +95,6 @@ Namespace My.Resources
                 Return CType(obj, System.Drawing.Icon)
             End Get
         End Property
-
-
-        ' Options (J18-J24)
-
-        ' Databases and connections (J25-J31)
-
-        ' Administration (J32-J34)
 
     End Module
 End Namespace

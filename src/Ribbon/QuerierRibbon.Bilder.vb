@@ -1,4 +1,4 @@
-''' Ribbon buttons of the screens J15-J17.
+''' Ribbon buttons of the image selection, the vocabulary trainer and the full-text entries.
 Partial Public Class QuerierRibbon
 
     Private Sub BilderKnöpfe()

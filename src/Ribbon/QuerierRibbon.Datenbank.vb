@@ -1,4 +1,5 @@
-''' Ribbon buttons of the screens J25-J31.
+''' Ribbon buttons of the database and connection screens: repository settings, server connection,
+''' login, database type, connection type and the database tool.
 Partial Public Class QuerierRibbon
 
     Private Sub DatenbankKnöpfe()

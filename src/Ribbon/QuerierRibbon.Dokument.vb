@@ -1,4 +1,5 @@
-''' Ribbon buttons of the screens J7-J10.
+''' Ribbon buttons of the document screens: editing statistics, cost settings, document monitor
+''' and project files.
 Partial Public Class QuerierRibbon
 
     Private Sub DokumentKnöpfe()
@@ -8,7 +9,7 @@ Partial Public Class QuerierRibbon
         Knopf("Button_Projektdateien", "Projektdateien", AddressOf Projektdateien_Click)
     End Sub
 
-    ' J7: the editing statistics of the active document (words, characters, segments)
+    ' The editing statistics of the active document (words, characters, segments)
     Private Sub Bearbeitungsstatistik_Click(ByVal sender As Object, ByVal e As EventArgs)
         Dim Dialog As New DocumentStatistics.EditStatisticsForm
         Dim Doc As Microsoft.Office.Interop.Word.Document = Globals.ThisAddIn.Application.ActiveDocument
@@ -22,7 +23,7 @@ Partial Public Class QuerierRibbon
         Dialog.ShowDialog()
     End Sub
 
-    ' J8: cost settings; OK writes them into the active document
+    ' Cost settings; OK writes them into the active document
     Private Sub Kostenkalkulation_Click(ByVal sender As Object, ByVal e As EventArgs)
         Dim Dialog As New StatisticsSettings.StatisticsSettingsForm
         If Dialog.ShowDialog() = DialogResult.OK Then
@@ -30,12 +31,12 @@ Partial Public Class QuerierRibbon
         End If
     End Sub
 
-    ' J9: the document monitor
+    ' The document monitor
     Private Sub Dokumentmonitor_Click(ByVal sender As Object, ByVal e As EventArgs)
         DocumentInfo.DocumentInfoForm.GetDefaultInstance().Show()
     End Sub
 
-    ' J10: the translation project's files
+    ' The translation project's files
     Private Sub Projektdateien_Click(ByVal sender As Object, ByVal e As EventArgs)
         Dim Dialog As TranslationApp.TranslationForm = bn.UserForm1
         Dialog.Settings = New TranslationProjects.ProjectForm

@@ -1,4 +1,5 @@
-''' Ribbon buttons of the screens J1-J6.
+''' Ribbon buttons of the export and import screens: export options, CSV import format, import
+''' field mapping, bracket pairs, date/time input and the table selection.
 Partial Public Class QuerierRibbon
 
     Private Sub ExportKnöpfe()
@@ -23,13 +24,7 @@ Partial Public Class QuerierRibbon
     ' The export options offer the fields of the chosen database's first table.
     Private Sub ExportOptionen_Click(ByVal sender As Object, ByVal e As EventArgs)
         If Not DatenbankWählen() Then Return
-        ExportTool.Quellsystem.Tabelle = TableWizard.TableCatalog.Tables.FirstOrDefault()
-        Dim Dialog As New ExportTool.ExportOptionsForm
-        Dialog.TemplateName = IO.Path.GetFileNameWithoutExtension(TableWizard.ExportSettings.dbName)
-        Dialog.TextBox_DateinameKurz.Text = IO.Path.GetFileName(TableWizard.ExportSettings.dbName)
-        Dialog.TextBox_Dateiname.Text = TableWizard.ExportSettings.dbName
-        Dialog.ShowDialog()
-        Dialog.Dispose()
+        DatabaseTool.RecordTools.cvbn(True)
     End Sub
 
     Private Sub ExportOptionenEinfach_Click(ByVal sender As Object, ByVal e As EventArgs)
@@ -61,7 +56,7 @@ Partial Public Class QuerierRibbon
         Dialog.Dispose()
     End Sub
 
-    ' J31: the tables of the chosen database
+    ' The tables of the chosen database
     Private Sub Tabellenauswahl_Click(ByVal sender As Object, ByVal e As EventArgs)
         If Not DatenbankWählen() Then Return
         Dim Dialog As New TableWizard.TableSelectionForm

@@ -1,4 +1,5 @@
-''' Ribbon buttons of the screens J18-J24.
+''' Ribbon buttons of the option screens: optimisation, search options, metadata scope, Cap2ML
+''' options, storage mode, upgrade notice and Google API key.
 Partial Public Class QuerierRibbon
 
     Private Sub OptionenKnöpfe()

@@ -1,4 +1,5 @@
-''' Ribbon buttons of the screens J11-J14.
+''' Ribbon buttons of the translation and terminology screens: existing translations, terminology
+''' take-over, terminology editor and find/replace.
 Partial Public Class QuerierRibbon
 
     Private Sub TerminologieKnöpfe()

@@ -1,4 +1,4 @@
-''' Ribbon buttons of the screens J32-J34.
+''' Ribbon buttons of the administration screens: dial-up connection, default client and persons.
 Partial Public Class QuerierRibbon
 
     Private Sub VerwaltungKnöpfe()

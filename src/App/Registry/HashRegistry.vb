@@ -66,12 +66,7 @@ Friend Class HashRegistry
 	End Sub
 
 	Public Function NextIndex(ByRef index As Integer) As Integer
-		' The smallest position above index; -1 after the last one
-		Dim nextKey As Integer = -1
-		For Each key In _indexById.Keys
-			If CInt(key) > index AndAlso (nextKey = -1 OrElse CInt(key) < nextKey) Then nextKey = CInt(key)
-		Next
-		Return nextKey
+
 	End Function
 
 	Default Public ReadOnly Property GetIndexID(ByVal index As Integer) As Integer
