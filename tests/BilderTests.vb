@@ -128,7 +128,7 @@ Public Class BilderTests
                                          End Sub)
     End Sub
 
-    ' J17: the full-text entries open
+    ' J17: the full-text entries open; the empty dummy frame does not cover the list
     <Fact>
     Public Sub FtsEintraege_Oeffnet()
         Starten()
@@ -136,6 +136,7 @@ Public Class BilderTests
                                            Dim d = CType(f, WordSearch.WordSearchForm)
                                            Assert.Equal("FTS-Einträge", d.Text)
                                            Assert.Equal(4, d.ListView_Index.Columns.Count)
+                                           Assert.False(d.Frame_ListBoxDummy.Visible)
                                        End Sub)
     End Sub
 

@@ -64,5 +64,9 @@ Friend Class WordSearchForm
     Public Function GetColumnText(ByVal i As Integer) As String
         Return aktuellwort._entries(i)._keyText
     End Function
+    ' The empty dummy frame has the list's bounds; on Mono it would cover the list.
+    Private Sub WordSearchForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Frame_ListBoxDummy.Visible = False
+    End Sub
 End Class
 End Namespace
