@@ -79,6 +79,23 @@ Public Class DokumentTests
                                             End Sub)
     End Sub
 
+    ' J8: the controls the enable rules switch lie inside their frames and the form; no frame
+    ' covers OK
+    <Fact>
+    Public Sub Kostenkalkulation_SteuerelementeSichtbar()
+        Starten()
+        Klicken("Button_Kostenkalkulation", Sub(f)
+                                                Dim s As StatisticsSettings.StatisticsSettingsForm = CType(f, StatisticsSettings.StatisticsSettingsForm)
+                                                For Each c As Control In New Control() {s.CheckBox_CostTypeSaveOn, s.CheckBox_TranslatorStatWords, s.CheckBox_TranslatorStatTime, s.OptionButton_PerCharSave, s.OptionButton_TransSave, s.ComboBox_TRADOSViewMode, s.CommandButton_OK}
+                                                    Do Until c Is s
+                                                        Assert.True(c.Parent.ClientRectangle.Contains(c.Bounds), c.Name)
+                                                        c = c.Parent
+                                                    Loop
+                                                Next
+                                                Assert.False(s.Frame_DocStats.Bounds.IntersectsWith(s.CommandButton_OK.Bounds))
+                                            End Sub)
+    End Sub
+
     ' J9: the monitor opens at (0,0) with its title; Close closes it
     <Fact>
     Public Sub Dokumentmonitor_OeffnetObenLinks()

@@ -80,7 +80,7 @@ Namespace StatisticsSettings
 			' 
 			' CommandButton_OK
 			' 
-			Me.CommandButton_OK.Location = New System.Drawing.Point(208, 314)
+			Me.CommandButton_OK.Location = New System.Drawing.Point(208, 578)
 			Me.CommandButton_OK.DialogResult = System.Windows.Forms.DialogResult.OK
 			Me.CommandButton_OK.Name = "CommandButton_OK"
 			Me.CommandButton_OK.Size = New System.Drawing.Size(90, 23)
@@ -89,7 +89,7 @@ Namespace StatisticsSettings
 			' 
 			' CommandButton_Cancel
 			' 
-			Me.CommandButton_Cancel.Location = New System.Drawing.Point(304, 314)
+			Me.CommandButton_Cancel.Location = New System.Drawing.Point(304, 578)
 			Me.CommandButton_Cancel.DialogResult = System.Windows.Forms.DialogResult.Cancel
 			Me.CommandButton_Cancel.Name = "CommandButton_Cancel"
 			Me.CommandButton_Cancel.Size = New System.Drawing.Size(90, 23)
@@ -146,9 +146,9 @@ Namespace StatisticsSettings
 			Me.Frame_DocStats.Controls.Add(Me.Label_TypKosten)
 			Me.Frame_DocStats.Controls.Add(Me.CheckBox_Overview1Segs)
 			Me.Frame_DocStats.Controls.Add(Me.CommandButton_Help)
-			Me.Frame_DocStats.Location = New System.Drawing.Point(8, 328)
+			Me.Frame_DocStats.Location = New System.Drawing.Point(8, 412)
 			Me.Frame_DocStats.Name = "Frame_DocStats"
-			Me.Frame_DocStats.Size = New System.Drawing.Size(392, 134)
+			Me.Frame_DocStats.Size = New System.Drawing.Size(392, 158)
 			Me.Frame_DocStats.TabIndex = 18
 			Me.Frame_DocStats.TabStop = False
 			Me.Frame_DocStats.Text = "Dokumentstatistik"
@@ -379,9 +379,9 @@ Namespace StatisticsSettings
 			Me.Frame_TranslatorStats.Controls.Add(Me.Label_TranslatorStatType)
 			Me.Frame_TranslatorStats.Controls.Add(Me.ComboBox_TranslatorStatType)
 			Me.Frame_TranslatorStats.Controls.Add(Me.ComboBox_TRADOSViewMode)
-			Me.Frame_TranslatorStats.Location = New System.Drawing.Point(8, 176)
+			Me.Frame_TranslatorStats.Location = New System.Drawing.Point(8, 242)
 			Me.Frame_TranslatorStats.Name = "Frame_TranslatorStats"
-			Me.Frame_TranslatorStats.Size = New System.Drawing.Size(392, 90)
+			Me.Frame_TranslatorStats.Size = New System.Drawing.Size(392, 162)
 			Me.Frame_TranslatorStats.TabIndex = 17
 			Me.Frame_TranslatorStats.TabStop = False
 			Me.Frame_TranslatorStats.Text = "Übersetzerstatistik"
@@ -400,7 +400,7 @@ Namespace StatisticsSettings
 			Me.Frame_CostTime.Controls.Add(Me.CheckBox_Overview1Source)
 			Me.Frame_CostTime.Location = New System.Drawing.Point(7, 54)
 			Me.Frame_CostTime.Name = "Frame_CostTime"
-			Me.Frame_CostTime.Size = New System.Drawing.Size(394, 114)
+			Me.Frame_CostTime.Size = New System.Drawing.Size(394, 180)
 			Me.Frame_CostTime.TabIndex = 16
 			Me.Frame_CostTime.TabStop = False
 			Me.Frame_CostTime.Text = "Kosten/Zeiten"
@@ -540,7 +540,7 @@ Namespace StatisticsSettings
 			' StatisticsSettingsForm
 			' 
 			Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
-			Me.ClientSize = New System.Drawing.Size(408, 466)
+			Me.ClientSize = New System.Drawing.Size(408, 609)
 			Me.Controls.Add(Me.OptionButton_PerLineSave)
 			Me.Controls.Add(Me.CommandButton_SaveAsDefault)
 			Me.Controls.Add(Me.Frame_CostTime)
