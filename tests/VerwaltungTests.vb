@@ -125,6 +125,23 @@ Public Class VerwaltungTests
         Assert.Equal({"Anne", "Carla"}, Gespeichert)
     End Sub
 
+    ' J34: with humans of the same name, delete and edit act on the selected one (its own id)
+    <Fact>
+    Public Sub Personen_GleicheNamen()
+        Starten()
+        Dim Db = Datenbank("INSERT INTO Entries VALUES (4, 'human', 'Anna')", "INSERT INTO Entries VALUES (6, 'human', 'Anna')", "INSERT INTO Entries VALUES (8, 'human', 'Anna')")
+        Klicken("Button_Personen", Sub(f)
+                                        Dim d = CType(f, App.Editor.ProfileEditorForm)
+                                        d.ListBox_Available.SelectedIndex = 0
+                                        d.CommandButton_Delete.PerformClick()
+                                        d.ListBox_Available.SelectedIndex = 0
+                                        Antworten(Sub() d.CommandButton_Edit.PerformClick(), "Anne")
+                                    End Sub)
+        Dim Gespeichert As New List(Of String)
+        Db.l_cll("EntryID || ' ' || Name", "human", Gespeichert)
+        Assert.Equal({"6 Anne", "8 Anna"}, Gespeichert)
+    End Sub
+
     ' HashRegistry: positions, ids and names of the entries it was filled with
     <Fact>
     Public Sub HashRegistry_Nachschlagen()

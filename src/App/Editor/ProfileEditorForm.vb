@@ -59,8 +59,8 @@ Partial Friend Class ProfileEditorForm
 		My.Application.gj.RegisterFuellen("human", Me._editMap)
 		' The chosen human is renamed; an empty answer keeps the name.
 		Dim humanName As String = Me.ListBox_Available.SelectedItem.ToString()
-		Dim newName As String = InputBox("Name:", Me.Text, humanName)
-		If newName <> "" Then My.Application.gj.EintragUmbenennen(Me._editMap(Me._editMap.FindIndexByName(humanName)), newName)
+		Dim newName As String = InputBox("Neuer Name:", Me.Text, humanName)
+		If newName <> "" Then My.Application.gj.EintragUmbenennen(Me._editMap(Me.ListBox_Available.SelectedIndex), newName)
 
 		If Me._editMap Is Nothing = True Then
 			Me.RefreshList()
@@ -79,7 +79,7 @@ Partial Friend Class ProfileEditorForm
 			Me._editMap = New HashRegistry
 		End If
 		' Saved as a new human under the name given; an empty answer saves nothing.
-		Dim newName As String = InputBox("Save as:", Me.Text)
+		Dim newName As String = InputBox("Speichern unter:", Me.Text)
 		If newName <> "" Then My.Application.gj.EintragAnlegen("human", newName)
 
 		Me.RefreshList()
@@ -90,7 +90,7 @@ Partial Friend Class ProfileEditorForm
 
 		Me._editMap = New HashRegistry
 		' The new human is stored under the name given; an empty answer creates none.
-		Dim newName As String = InputBox("Name of the new human:", Me.Text)
+		Dim newName As String = InputBox("Name der neuen Person:", Me.Text)
 		If newName <> "" Then
 			My.Application.gj.EintragAnlegen("human", newName)
 			Me.RefreshList()
@@ -113,8 +113,7 @@ Partial Friend Class ProfileEditorForm
 			Exit Sub
 		End If
 		My.Application.gj.RegisterFuellen("human", map)
-		Dim humanName As String = Me.ListBox_Available.SelectedItem.ToString()
-		My.Application.gj.EintragLoeschen(map(map.FindIndexByName(humanName)))
+		My.Application.gj.EintragLoeschen(map(Me.ListBox_Available.SelectedIndex))
 		' Clearing _editMap means a later Save As starts from a new map.
 		Me._editMap = Nothing
 
