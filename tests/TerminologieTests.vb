@@ -157,6 +157,15 @@ Public Class TerminologieTests
         Assert.Equal(ZweiBegriffe, IO.File.ReadAllText(Datei))
     End Sub
 
+    ' J13: the editor's terminology file is closed with the editor (no handle is left open)
+    <Fact>
+    Public Sub Terminologie_SchliesstDatei()
+        Starten()
+        Dim Datei As String = TerminologieSchreiben(ZweiBegriffe)
+        Klicken("Button_Terminologie")
+        IO.File.Open(Datei, IO.FileMode.Open, IO.FileAccess.ReadWrite, IO.FileShare.None).Close()
+    End Sub
+
     ' J14: opens with its icon; the filter caption names database and table; ApplyFilter hid the
     ' value and function controls
     <Fact>

@@ -182,6 +182,11 @@ Partial Friend Class TerminologyForm
     If _datensaetzeAvailable Then _aktuelleTextID = Begriffe(0)
   End Sub
 
+  ' Die Terminologiedatei wird mit dem Fenster geschlossen (ohne Datensätze ist sie schon zu).
+  Private Sub TerminologyForm_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+    If TextMDir IsNot Nothing Then TextMDir.Close()
+  End Sub
+
 #End Region
 
 #Region "ControlFunctionality"
