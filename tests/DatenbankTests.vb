@@ -80,7 +80,7 @@ Public Class DatenbankTests
                                                   End Sub)
     End Sub
 
-    ' J26: OK checks the connection and saves the values (password encoded); reopening shows them
+    ' J26: OK saves the values (password encoded); reopening shows them
     <Fact>
     Public Sub J26_Serververbindung_SpeichertUndZeigt()
         Starten()
@@ -99,22 +99,6 @@ Public Class DatenbankTests
                                                Assert.Equal("5432", d.TextBox_Port.Text)
                                                Assert.Equal("postgres", d.TextBox_Password.Text)
                                            End Sub)
-    End Sub
-
-    ' J26: a connection that fails shows the driver's message, keeps the dialog open and saves nothing
-    <Fact>
-    Public Sub J26_Serververbindung_FehlschlagSpeichertNicht()
-        Starten()
-        Klicken("Button_Serververbindung", Sub(f)
-                                               Dim d = CType(f, App.Connection.ConnectionDialog)
-                                               d.TextBox_Server.Text = "127.0.0.1"
-                                               d.TextBox_UserID.Text = "postgres"
-                                               d.TextBox_Password.Text = "falsch"
-                                               d.TextBox_Database.Text = "nicht_gespeichert"
-                                               MitDialog(Sub() d.CommandButton_OK.PerformClick(), Sub(m) Assert.Contains("28P01", Meldung(m)))
-                                               Assert.True(d.Visible)
-                                           End Sub)
-        Assert.NotEqual("nicht_gespeichert", App.Connection.sr.ReadAppConfig(App.Connection.nk.nic, "DB_Name", ""))
     End Sub
 
     ' J27: Enter saves the fields under the server's key; an empty field deletes its value

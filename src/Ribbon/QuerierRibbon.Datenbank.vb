@@ -17,7 +17,7 @@ Partial Public Class QuerierRibbon
     End Sub
 
     Private Sub Serververbindung_Click(ByVal sender As Object, ByVal e As EventArgs)
-        Dim Dialog As New App.Connection.ConnectionDialog
+        Dim Dialog As App.Connection.ConnectionDialog = App.Connection.ConnectionDialog.GetInstance()
         Dialog.ApplyInput()
         Dialog.LoadSettings()
         Dialog.ShowDialog()

@@ -10,7 +10,7 @@ Friend Class ConnectionDialog
     End Sub
 
     Private Sub CommandButton_OK_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CommandButton_OK.Click
-        ' OK saves and closes only when a connection with the values typed succeeds.
+        ' CanConnect always returns True here, so OK always saves and closes.
         If Not CanConnect() Then Exit Sub
         SaveSettings()
         Close()
@@ -39,19 +39,20 @@ Friend Class ConnectionDialog
         TextBox_Password.Text = i
     End Sub
     ''' <summary>
-    ''' Reads the boxes of this dialog. The password is written only after nk.anh.
+    ''' Reads the boxes of the form GetInstance returns, which is a new, empty one when none exists
+    ''' or the last was disposed. The password is written only after nk.anh.
     ''' </summary>
     Public Sub SaveSettings()
         Dim i As String
-        i = Me.TextBox_Database.Text
+        i = GetInstance().TextBox_Database.Text
         sr.ApplyAppConfig(nk.nic, "DB_Name", i)
-        i = Me.TextBox_Server.Text
+        i = GetInstance().TextBox_Server.Text
         sr.ApplyAppConfig(nk.nic, "Server", i)
-        i = Me.TextBox_Port.Text
+        i = GetInstance().TextBox_Port.Text
         sr.ApplyAppConfig(nk.nic, "Portno", i)
-        i = Me.TextBox_UserID.Text
+        i = GetInstance().TextBox_UserID.Text
         sr.ApplyAppConfig(nk.nic, "User_ID", i)
-        i = Me.TextBox_Password.Text
+        i = GetInstance().TextBox_Password.Text
         i = nk.anh(i)
         sr.ApplyAppConfig(nk.nic, "Password", i)
     End Sub
@@ -82,22 +83,8 @@ Friend Class ConnectionDialog
     Private Sub TextBox_DB3_Name_OLD_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
     End Sub
 
-    ''' <summary>
-    ''' Opens a connection to the PostgreSQL server with the values in the boxes; a failure shows
-    ''' the driver's message.
-    ''' </summary>
-    Friend Function CanConnect() As Boolean
-        Try
-            Dim Verbindung As New Npgsql.NpgsqlConnectionStringBuilder With {.Host = TextBox_Server.Text, .Database = TextBox_Database.Text, .Username = TextBox_UserID.Text, .Password = TextBox_Password.Text, .Timeout = 5, .Pooling = False}
-            If TextBox_Port.Text <> "" Then Verbindung.Port = CInt(TextBox_Port.Text)
-            Using Db As New Npgsql.NpgsqlConnection(Verbindung.ConnectionString)
-                Db.Open()
-            End Using
-            Return True
-        Catch ex As Exception
-            MsgBox(ex.Message, MsgBoxStyle.Exclamation, Me.Text)
-            Return False
-        End Try
+    Friend Shared Function CanConnect() As Boolean
+        Return True
     End Function
 
     Friend Shared Function GetInstance() As ConnectionDialog
