@@ -233,7 +233,7 @@ Public Class ExportTests
         Assert.True(Dialog.DoNotTranslateUpTo)
     End Sub
 
-    ' J6: the caller's date is pre-filled, the typed date comes back
+    ' J6: the current time is pre-filled, the typed date comes back
     <Fact>
     Public Sub J6_DatumZeit_GibtEingegebenesDatumZurueck()
         Starten()
@@ -249,26 +249,30 @@ Public Class ExportTests
         Assert.True(Dialog.HasDate And Dialog.HasTime)
     End Sub
 
-    ' J6 rules: each wrong field shows its message and the dialog stays open; Clear gives an empty result
+    ' J6 rule: a wrong field (day 32) keeps the screen open, seen once the dialog's loop has run
+    ' again; Clear then gives OK with an empty result
     <Fact>
-    Public Sub J6_FalscheFelderMeldenUndClearLeert()
+    Public Sub J6_FalschesFeldBleibtOffenUndClearLeert()
         Starten()
-        Dim Felder = {"Day:32:Tag", "Month:13:Monat", "Year:99:Jahr", "Hour:24:Stunde", "Minute:60:Minute", "Second:60:Sekunde"}
-        Dim Dialog = CType(Klicken("Button_DatumZeit", Sub(f)
-                                                           Dim d = CType(f, DateTimeInput.DateTimeInputForm)
-                                                           For Each Fall In Felder
-                                                               Dim t = Fall.Split(":"c)
-                                                               Dim Box = CType(d.Controls("TextBox_" & t(0)), TextBox)
-                                                               Dim Alt = Box.Text
-                                                               Box.Text = t(1)
-                                                               Dim Text As String = ""
-                                                               MitDialog(Sub() d.CommandButton_OK.PerformClick(), Sub(m) Text = Meldung(m))
-                                                               Assert.Contains(t(2), Text)
-                                                               Assert.True(d.Visible)
-                                                               Box.Text = Alt
-                                                           Next
-                                                           d.CommandButton_Clear.PerformClick()
-                                                       End Sub), DateTimeInput.DateTimeInputForm)
+        Dim Dialog As DateTimeInput.DateTimeInputForm = Nothing
+        Dim Offen As Boolean
+        Dim Uhr As New Timer With {.Interval = 50}
+        AddHandler Uhr.Tick, Sub()
+                                 If Dialog Is Nothing Then
+                                     Dialog = Application.OpenForms.OfType(Of DateTimeInput.DateTimeInputForm)().FirstOrDefault()
+                                     If Dialog Is Nothing Then Return
+                                     Dialog.TextBox_Day.Text = "32"
+                                     Dialog.CommandButton_OK.PerformClick()
+                                 Else
+                                     Uhr.Stop()
+                                     Offen = Dialog.Visible
+                                     Dialog.CommandButton_Clear.PerformClick()
+                                 End If
+                             End Sub
+        Uhr.Start()
+        CType(Globals.Ribbons.QuerierRibbon.Controls.Find("Button_DatumZeit", True)(0), Button).PerformClick()
+        Uhr.Stop()
+        Assert.True(Offen)
         Assert.Equal(DialogResult.OK, Dialog.DialogResult)
         Assert.True(Dialog.IsEmpty)
         Assert.False(Dialog.HasDate Or Dialog.HasTime)

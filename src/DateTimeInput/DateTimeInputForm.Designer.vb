@@ -76,7 +76,6 @@ Me.CommandButton_Help.UseVisualStyleBackColor = False
 Me.CommandButton_OK.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
 Me.CommandButton_OK.BackColor = System.Drawing.SystemColors.Control
 Me.CommandButton_OK.Cursor = System.Windows.Forms.Cursors.Default
-Me.CommandButton_OK.DialogResult = System.Windows.Forms.DialogResult.OK
 Me.CommandButton_OK.ForeColor = System.Drawing.SystemColors.ControlText
 Me.CommandButton_OK.Location = New System.Drawing.Point(17, 342)
 Me.CommandButton_OK.Name = "CommandButton_OK"

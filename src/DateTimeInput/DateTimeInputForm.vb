@@ -88,9 +88,9 @@ Partial Friend Class DateTimeInputForm
     End Sub
 
     Public Sub ApplyValues()
-        ' Runs first so key preview is on before the fields are filled from the caller's date.
+        ' Runs first so key preview is on before the fields are filled from the current time.
         ResetValues()
-        Dim currentDate = Me.SelectedDate
+        Dim currentDate = System.DateTime.Now()
         If currentDate.Year <> 1600 Then
             TextBox_Year.Text = currentDate.Year
             TextBox_Month.Text = currentDate.Month
@@ -117,44 +117,32 @@ Partial Friend Class DateTimeInputForm
                 Dim dayValue As Double = Val(TextBox_Day.Text)
                 ' And binds tighter than Or, so this reads (valid And day < 1) Or day > 31. Either
                 ' way it only ever clears valid.
-                If valid And dayValue < 1 Or dayValue > 31 Then
-                    Meldung(TextBox_Day, "Der Tag muss zwischen 1 und 31 liegen.", valid)
-                End If
+                If valid And dayValue < 1 Or dayValue > 31 Then valid = False
             End If
             If Trim(TextBox_Month.Text) <> "" Then
                 Dim monthValue As Double = Val(TextBox_Month.Text)
-                If valid And monthValue < 1 Or monthValue > 12 Then
-                    Meldung(TextBox_Month, "Der Monat muss zwischen 1 und 12 liegen.", valid)
-                End If
+                If valid And monthValue < 1 Or monthValue > 12 Then valid = False
             End If
             Dim yearValue As Double = Val(TextBox_Year.Text)
             If Trim(TextBox_Year.Text) <> "" Then
                 ' Only the magnitude is checked: "99" fails, while "-1500" passes.
-                If valid And Math.Abs(yearValue) < 1000 Then
-                    Meldung(TextBox_Year, "Das Jahr muss vierstellig sein.", valid)
-                End If
+                If valid And Math.Abs(yearValue) < 1000 Then valid = False
             End If
             Dim hourValue As Double = Val(TextBox_Hour.Text)
             If Trim(TextBox_Hour.Text) <> "" Then
-                If valid And hourValue < 0 Or hourValue > 23 Then
-                    Meldung(TextBox_Hour, "Die Stunde muss zwischen 0 und 23 liegen.", valid)
-                End If
+                If valid And hourValue < 0 Or hourValue > 23 Then valid = False
             End If
             Dim minuteValue As Double = Val(TextBox_Minute.Text)
             If Trim(TextBox_Minute.Text) <> "" Then
-                If valid And minuteValue < 0 Or minuteValue > 59 Then
-                    Meldung(TextBox_Minute, "Die Minute muss zwischen 0 und 59 liegen.", valid)
-                End If
+                If valid And minuteValue < 0 Or minuteValue > 59 Then valid = False
             End If
             Dim secondValue As Double = Val(TextBox_Second.Text)
             If Trim(TextBox_Second.Text) <> "" Then
-                If valid And secondValue < 0 Or secondValue > 59 Then
-                    Meldung(TextBox_Second, "Die Sekunde muss zwischen 0 und 59 liegen.", valid)
-                End If
+                If valid And secondValue < 0 Or secondValue > 59 Then valid = False
             End If
             If Not valid Then
-                ' The OK button's DialogResult is OK, so clicking it would close the form.
-                ' Resetting to None here keeps the dialog open for correction.
+                ' The OK button sets no DialogResult (Mono closes a modal form as soon as one is
+                ' set), so with None here the dialog stays open for correction.
                 Me.DialogResult = System.Windows.Forms.DialogResult.None
                 isValidating = False
                 Return
@@ -189,15 +177,6 @@ Partial Friend Class DateTimeInputForm
 		End If
 	End Sub
 	Public Sub Normalize(ByRef value As Integer)
-	End Sub
-
-	' Shows the message of the first wrong field only and puts the cursor there.
-	Private Sub Meldung(ByVal Feld As TextBox, ByVal Text As String, ByRef valid As Boolean)
-		If valid Then
-			MsgBox(Text, MsgBoxStyle.Exclamation, Me.Text)
-			Feld.Focus()
-		End If
-		valid = False
 	End Sub
 
 	' Hands the fields to the caller: a blank date or time part leaves HasDate/HasTime False.

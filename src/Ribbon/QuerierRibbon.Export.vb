@@ -56,7 +56,6 @@ Partial Public Class QuerierRibbon
 
     Private Sub DatumZeit_Click(ByVal sender As Object, ByVal e As EventArgs)
         Dim Dialog As New DateTimeInput.DateTimeInputForm
-        Dialog.SelectedDate = Now
         Dialog.ShowDialog()
         Dialog.Dispose()
     End Sub
