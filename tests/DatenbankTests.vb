@@ -43,6 +43,14 @@ Public Class DatenbankTests
         Assert.Equal("postgres", Globals.ThisAddIn.Application.Item("Password"))
     End Sub
 
+    ' J25: a saved list of several databases reloads with every name intact
+    <Fact>
+    Public Sub J25_Repository_GespeicherteListe()
+        Starten()
+        Globals.ThisAddIn.Application.Item("ServerDataList") = "postgres" & ChrW(29) & "vf_alpha" & ChrW(29) & "vf_beta"
+        Klicken("Button_RepositoryEinstellungen", Sub(f) Assert.Equal({"postgres", "vf_alpha", "vf_beta"}, Eintraege(CType(f, DatabaseSettings.SettingsForm).ListBox_DBprofiles)))
+    End Sub
+
     ' Runs Ausloesen; each screen it shows in turn goes to Antwort (with its number, from 0), which
     ' answers or closes it. Returns those screens.
     Private Shared Function Nacheinander(ByVal Ausloesen As Action, ByVal Antwort As Action(Of Form, Integer)) As List(Of Form)

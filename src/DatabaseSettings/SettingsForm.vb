@@ -268,7 +268,7 @@ Partial Friend Class SettingsForm
             ' one character before calling SetDataBase, so the two must stay in step.
             StringTransfer = StringItem + ChrW(29)
             StringPosition = InStr(StringPosition + 1, StringList, ChrW(29))
-            StringPosition = StringPosition + Len(ChrW(29))
+            StringPosition = StringPosition + 1
             Me.ListBox_DBprofiles.Items.Add(New ListBoxItem(StringTransfer, StringTransfer))
         Loop
 
