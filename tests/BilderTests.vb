@@ -115,6 +115,22 @@ Public Class BilderTests
         Next
     End Sub
 
+    ' J15: Auswählen takes the chosen image and closes; its file stays in the store
+    <Fact>
+    Public Sub Bildauswahl_AuswaehlenBehaeltDatei()
+        Starten()
+        Dim Ordner As String = Bildspeicher()
+        Klicken("Button_BildAuswahl", Sub(f)
+                                          Dim d = CType(f, ImageSelection.ImageSelectionForm)
+                                          ListeKlicken(d, 0)
+                                          ' the source switch that shows Auswählen also empties the list
+                                          d.CommandButton_Select.Visible = True
+                                          d.CommandButton_Select.PerformClick()
+                                          Assert.False(d.Visible)
+                                      End Sub)
+        Assert.True(IO.File.Exists(IO.Path.Combine(Ordner, "Blau.png")))
+    End Sub
+
     ' J16: the trainer opens with the layout of its .resx
     <Fact>
     Public Sub Vokabeltrainer_OeffnetMitLayout()

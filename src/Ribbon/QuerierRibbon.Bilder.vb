@@ -18,6 +18,8 @@ Partial Public Class QuerierRibbon
         End With
         Dialog.RefreshImageList()
         Dialog.ShowDialog()
+        ' Ended by "Löschen" (not "Auswählen"): the entry taken out leaves the store with its file.
+        If Dialog._imageState IsNot Nothing AndAlso Not Dialog._isFileSource Then IO.File.Delete(Dialog._imageState.EntfernteDatei)
     End Sub
 
     Private Sub Vokabeltrainer_Click(ByVal sender As Object, ByVal e As EventArgs)

@@ -8,9 +8,13 @@ Namespace App.Dialogs
             _tabelle = Tabelle
         End Sub
 
-        ' Removes entry Nummer: its image file leaves the image store and its row the table.
+        ' The image file of the entry den took out last
+        Public EntfernteDatei As String
+
+        ' Takes entry Nummer out of the table and remembers its image file, which stays in the
+        ' image store (the ribbon deletes it when the dialog ended by "Löschen").
         Public Sub den(ByVal Nummer As Integer)
-            IO.File.Delete(CStr(_tabelle.Rows.Item(Nummer).Item("Pfad")))
+            EntfernteDatei = CStr(_tabelle.Rows.Item(Nummer).Item("Pfad"))
             _tabelle.Rows.RemoveAt(Nummer)
         End Sub
     End Class
