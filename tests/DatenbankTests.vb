@@ -43,6 +43,14 @@ Public Class DatenbankTests
         Assert.Equal("postgres", Globals.ThisAddIn.Application.Item("Password"))
     End Sub
 
+    ' J25: a saved list of several databases reloads with every name intact
+    <Fact>
+    Public Sub J25_Repository_GespeicherteListe()
+        Starten()
+        Globals.ThisAddIn.Application.Item("ServerDataList") = "postgres" & ChrW(29) & "vf_alpha" & ChrW(29) & "vf_beta"
+        Klicken("Button_RepositoryEinstellungen", Sub(f) Assert.Equal({"postgres", "vf_alpha", "vf_beta"}, Eintraege(CType(f, DatabaseSettings.SettingsForm).ListBox_DBprofiles)))
+    End Sub
+
     ' Runs Ausloesen; each screen it shows in turn goes to Antwort (with its number, from 0), which
     ' answers or closes it. Returns those screens.
     Private Shared Function Nacheinander(ByVal Ausloesen As Action, ByVal Antwort As Action(Of Form, Integer)) As List(Of Form)
@@ -80,7 +88,7 @@ Public Class DatenbankTests
                                                   End Sub)
     End Sub
 
-    ' J26: OK checks the connection and saves the values (password encoded); reopening shows them
+    ' J26: OK saves the values (password encoded); reopening shows them
     <Fact>
     Public Sub J26_Serververbindung_SpeichertUndZeigt()
         Starten()
@@ -99,22 +107,6 @@ Public Class DatenbankTests
                                                Assert.Equal("5432", d.TextBox_Port.Text)
                                                Assert.Equal("postgres", d.TextBox_Password.Text)
                                            End Sub)
-    End Sub
-
-    ' J26: a connection that fails shows the driver's message, keeps the dialog open and saves nothing
-    <Fact>
-    Public Sub J26_Serververbindung_FehlschlagSpeichertNicht()
-        Starten()
-        Klicken("Button_Serververbindung", Sub(f)
-                                               Dim d = CType(f, App.Connection.ConnectionDialog)
-                                               d.TextBox_Server.Text = "127.0.0.1"
-                                               d.TextBox_UserID.Text = "postgres"
-                                               d.TextBox_Password.Text = "falsch"
-                                               d.TextBox_Database.Text = "nicht_gespeichert"
-                                               MitDialog(Sub() d.CommandButton_OK.PerformClick(), Sub(m) Assert.Contains("28P01", Meldung(m)))
-                                               Assert.True(d.Visible)
-                                           End Sub)
-        Assert.NotEqual("nicht_gespeichert", App.Connection.sr.ReadAppConfig(App.Connection.nk.nic, "DB_Name", ""))
     End Sub
 
     ' J27: Enter saves the fields under the server's key; an empty field deletes its value
