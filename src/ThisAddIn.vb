@@ -11,14 +11,10 @@ Public Class ThisAddIn
     Public Sub ThisAddIn_Startup(ByVal sender As Object, ByVal e As System.EventArgs)
         Globals.ThisAddIn = Me
         Globals.Ribbons.QuerierRibbon = New QuerierRibbon
-        ' Repository settings (DatabaseSettings.SettingsForm): the local PostgreSQL server
+        ' Repository settings (DatabaseSettings.SettingsForm): no repository yet, the user enters the server
         Application.Item("ControlObject") = New DatabaseSettings.ControlOptions
-        Application.Item("ServerDataList") = "postgres"
-        Application.Item("ServerDataLast") = 0
-        Application.Item("ServerData") = "127.0.0.1"
-        Application.Item("PortData") = 5432
-        Application.Item("UserID") = "postgres"
-        Application.Item("Password") = "postgres"
+        Application.Item("ServerDataList") = ""
+        Application.Item("ServerDataLast") = -1
         Application.Item("MaxTimeSingle") = 30
         Application.Item("MaxTimeComplex") = 120
     End Sub

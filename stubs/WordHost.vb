@@ -1,7 +1,8 @@
 ' Stand-in for Microsoft Word and the VSTO runtime, which this machine lacks: Word's object model
 ' (only the members the add-in calls) and the Sub Main that plays Word. It opens the document named
 ' on the command line (a plain text file), starts the add-in and shows a window with the document's
-' name, text, document variables and bookmarks, and the add-in's ribbon.
+' name, text, document variables and bookmarks, and the add-in's ribbon; an error that the add-in
+' lets through shows as a message, and the window stays usable.
 
 Namespace Microsoft.Office.Interop.Word
 
@@ -20,12 +21,9 @@ Namespace Microsoft.Office.Interop.Word
                 _Werte(Key) = value
             End Set
         End Property
-
-        Public ReadOnly Property Tasks As New List(Of Task)
     End Class
 
     Public Class Task
-        Public Property Name As String
     End Class
 
     Public Class Documents
@@ -42,7 +40,6 @@ Namespace Microsoft.Office.Interop.Word
             doc.Content.Text = System.IO.File.ReadAllText(doc.FullName)
             Add(doc)
             _Application.ActiveDocument = doc
-            _Application.Tasks.Add(New Task With {.Name = doc.Name})
             Return doc
         End Function
     End Class
@@ -96,12 +93,6 @@ Namespace Microsoft.Office.Interop.Word
             _Document = doc
         End Sub
 
-        Public ReadOnly Property Document As Document
-            Get
-                Return _Document
-            End Get
-        End Property
-
         Public Property Text As String
             Get
                 If Me Is _Document.Content Then Return _Text
@@ -125,8 +116,23 @@ Namespace Microsoft.Office.Interop.Word
     End Class
 
     Public Class Variable
+        Private ReadOnly _Document As Document
+        Private _Value As String
         Public Property Name As String
+
+        Public Sub New(ByVal doc As Document)
+            _Document = doc
+        End Sub
+
         Public Property Value As String
+            Get
+                Return _Value
+            End Get
+            Set(ByVal value As String)
+                _Value = value
+                _Document.OnChanged()
+            End Set
+        End Property
     End Class
 
     Public Class Variables
@@ -138,9 +144,9 @@ Namespace Microsoft.Office.Interop.Word
         End Sub
 
         Public Overloads Function Add(ByVal Name As String, Optional ByVal Value As Object = Nothing) As Variable
-            Dim v As New Variable With {.Name = Name, .Value = CStr(Value)}
+            Dim v As New Variable(_Document) With {.Name = Name}
             MyBase.Add(v)
-            _Document.OnChanged()
+            v.Value = CStr(Value)
             Return v
         End Function
 
@@ -196,6 +202,8 @@ Public Module WordHost
     <STAThread>
     Public Sub Main(ByVal args As String())
         System.Windows.Forms.Application.EnableVisualStyles()
+        ' Word reports an error that an add-in lets through and goes on
+        AddHandler System.Windows.Forms.Application.ThreadException, Sub(s, e) MessageBox.Show(e.Exception.Message, "Word")
         Dim Fenster As Form = Starten(If(args.Length > 0, args(0), Nothing))
         System.Windows.Forms.Application.Run(Fenster)
     End Sub

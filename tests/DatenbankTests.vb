@@ -11,23 +11,33 @@ Public Class DatenbankTests
         Return Liste.Items.Cast(Of Object).Select(Function(i) i.ToString()).ToArray()
     End Function
 
+    ' J25: the user types the server's login; each field queries the server at once, the boxes of
+    ' the refused tries are closed
+    Private Shared Sub Anmelden(ByVal d As DatabaseSettings.SettingsForm)
+        Nacheinander(Sub()
+                         d.TextBox_Server.Text = "127.0.0.1"
+                         d.TextBox_Port.Text = "5432"
+                         d.TextBox_UserID.Text = "postgres"
+                         d.TextBox_Password.Text = "postgres"
+                     End Sub, Sub(m, i) m.Close())
+    End Sub
+
     ' J25: "List..." lists the server's databases; selecting one stores it; Help; OK saves the encodings
     <Fact>
     Public Sub J25_Repository_ListetUndWaehlt()
         Starten()
         Klicken("Button_RepositoryEinstellungen", Sub(f)
                                                       Dim d = CType(f, DatabaseSettings.SettingsForm)
-                                                      Assert.Equal("127.0.0.1", d.TextBox_Server.Text)
+                                                      Anmelden(d)
                                                       d.CommandButton_GetDBprofiles.PerformClick()
                                                       Assert.Contains("postgres", Eintraege(d.ListBox_DBprofiles))
                                                       d.ListBox_DBprofiles.SelectedIndex = Array.IndexOf(Eintraege(d.ListBox_DBprofiles), "postgres")
                                                       Assert.Equal(d.ListBox_DBprofiles.SelectedIndex, CInt(Globals.ThisAddIn.Application.Item("ServerDataLast")))
                                                       d.ComboBox_EncodingMethod.SelectedIndex = 1
-                                                      d.CommandButton_Help.PerformClick()
+                                                      Assert.EndsWith("Thema: " & CInt(DatabaseSettings.rdbC1_V3Help.HelpIndex_WindowConnectionStringToADatabase), Meldung(MitDialog(Sub() d.CommandButton_Help.PerformClick())))
                                                       d.CommandButton_OK.PerformClick()
                                                   End Sub)
         Assert.Equal("UNICODE", Globals.ThisAddIn.Application.Item("StringEncoding"))
-        Assert.Equal(CStr(CInt(DatabaseSettings.rdbC1_V3Help.HelpIndex_WindowConnectionStringToADatabase)), HelpViewer.LetztesThema)
     End Sub
 
     ' J25: a refused login shows the driver's error, lists nothing and keeps the stored password
@@ -36,6 +46,7 @@ Public Class DatenbankTests
         Starten()
         Klicken("Button_RepositoryEinstellungen", Sub(f)
                                                       Dim d = CType(f, DatabaseSettings.SettingsForm)
+                                                      Anmelden(d)
                                                       Dim Box = MitDialog(Sub() d.TextBox_Password.Text = "falsch", Sub(m) Assert.Contains("28P01", Meldung(m)))
                                                       Assert.NotNull(Box)
                                                       Assert.Empty(d.ListBox_DBprofiles.Items)
@@ -68,7 +79,7 @@ Public Class DatenbankTests
         Starten()
         Klicken("Button_RepositoryEinstellungen", Sub(f)
                                                       Dim d = CType(f, DatabaseSettings.SettingsForm)
-                                                      d.CommandButton_GetDBprofiles.PerformClick()
+                                                      Anmelden(d)
                                                       d.ListBox_DBprofiles.SelectedIndex = Array.IndexOf(Eintraege(d.ListBox_DBprofiles), "postgres")
                                                       Dim Texte = Nacheinander(Sub() d.CommandButton_EditUserData.PerformClick(), Sub(m, i) If i = 0 Then Ok(m) Else m.Close()).Select(AddressOf Meldung).ToList()
                                                       Assert.Equal(2, Texte.Count)
@@ -146,12 +157,11 @@ Public Class DatenbankTests
         Starten()
         Dim Dialog = CType(Klicken("Button_Datenbanktyp", Sub(f)
                                                               Dim d = CType(f, App.DatabaseSetup.DatabaseTypeDialog)
-                                                              d.CommandButton_Help.PerformClick()
+                                                              Assert.EndsWith("Thema: DatabaseType", Meldung(MitDialog(Sub() d.CommandButton_Help.PerformClick())))
                                                               d.OptionButton_PostGreSQLODBC.Checked = True
                                                               d.CheckBox_EnableInverseFeatures.Checked = True
                                                               d.CommandButton_OK.PerformClick()
                                                           End Sub), App.DatabaseSetup.DatabaseTypeDialog)
-        Assert.Equal("DatabaseType", HelpViewer.LetztesThema)
         Assert.Equal("5", Dialog.DatabaseKind)
         Assert.Equal("0", Dialog.UseAccess)
         Assert.Equal("1", Dialog.InverseFeaturesEnabled)
@@ -244,8 +254,7 @@ Public Class DatenbankTests
                                                 Assert.IsType(Of CsvImport2.CsvImportForm)(Import(0))
                                                 Assert.IsType(Of FieldMapping.ImportMappingForm)(Import(1))
                                                 Assert.True(d.Enabled)
-                                                d.CommandButton_Help.PerformClick()
-                                                Assert.EndsWith("Dateien.html", HelpViewer.LetzteDatei)
+                                                Assert.Contains("Dateien.html" & vbCrLf, Meldung(MitDialog(Sub() d.CommandButton_Help.PerformClick())))
                                                 d.GetType().GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(d, {New KeyEventArgs(Keys.Escape)})
                                                 Assert.True(DatabaseTool.SearchTools.axAR)
                                             End Sub)

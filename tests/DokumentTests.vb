@@ -16,8 +16,7 @@ Public Class DokumentTests
                                                     Dim s As DocumentStatistics.EditStatisticsForm = CType(f, DocumentStatistics.EditStatisticsForm)
                                                     Assert.Equal("5 Wörter" & vbCrLf & "24 Zeichen", s.TextBox_WordCountSource.Text)
                                                     Assert.Equal("2", s.TextBox_Datenbanksegmente.Text)
-                                                    s.CommandButton_Help.PerformClick()
-                                                    Assert.Equal("46000", HelpViewer.LetztesThema)
+                                                    Assert.EndsWith("Thema: 46000", Meldung(MitDialog(Sub() s.CommandButton_Help.PerformClick())))
                                                     s.CommandButton_OK.PerformClick()
                                                     Offen = s.Visible
                                                 End Sub)

@@ -3,7 +3,6 @@ Public Module Oberflaeche
 
     ' Starts the Word stand-in on a new text document; returns its window (with the ribbon).
     Public Function Starten(Optional ByVal Text As String = "Ein Satz. Noch ein Satz.") As Form
-        HelpViewer.Stumm = True
         Dim Datei As String = IO.Path.Combine(IO.Path.GetTempPath(), "Testdokument" & Guid.NewGuid().ToString("N") & ".txt")
         IO.File.WriteAllText(Datei, Text)
         Dim Fenster As Form = WordHost.Starten(Datei)

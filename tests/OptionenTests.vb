@@ -66,12 +66,11 @@ Public Class OptionenTests
                 Assert.True(d.OptionButton_MinMatchValue.Checked)
                 Anklicken(d.CheckBox_TerminologiepaareAnzeigen)
                 Anklicken(d.OptionButton_NurHundertprozentige)
-                d.CommandButton_Help.PerformClick()
+                Assert.EndsWith("Thema: Suchoptionen", Meldung(MitDialog(Sub() d.CommandButton_Help.PerformClick())))
                 d.CommandButton_OK.PerformClick()
             End Sub)
         Assert.True(ThisAddIn.TransSuchOptionen.DBOption_DisplayResults)
         Assert.True(ThisAddIn.TransSuchOptionen.DBOption_OnlyExact)
-        Assert.Equal("Suchoptionen", HelpViewer.LetztesThema)
         Klicken("Button_Suchoptionen",
             Sub(f)
                 Dim d As TermOptions.OptionsForm = CType(f, TermOptions.OptionsForm)
@@ -186,8 +185,7 @@ Public Class OptionenTests
         Klicken("Button_Speichermodus",
             Sub(f)
                 Dim d As cj.StorageModeDialog = CType(f, cj.StorageModeDialog)
-                d.HandleKeyDown(New KeyEventArgs(Keys.F1))
-                Assert.Equal("Speichermodus", HelpViewer.LetztesThema)
+                Assert.EndsWith("Thema: Speichermodus", Meldung(MitDialog(Sub() d.HandleKeyDown(New KeyEventArgs(Keys.F1)))))
                 d.HandleKeyDown(New KeyEventArgs(Keys.Escape))
                 Assert.Equal(DialogResult.Cancel, d.DialogResult)
             End Sub)

@@ -68,6 +68,13 @@ Public Class TerminologieTests
                                                     End Sub)
     End Sub
 
+    ' J11 on an empty document: the screen opens with an empty list
+    <Fact>
+    Public Sub VorhandeneUebersetzungen_LeeresDokument()
+        Starten("")
+        Assert.NotNull(Klicken("Button_VorhandeneUebersetzungen", Sub(f) Assert.Empty(CType(f, TranslationDialogs.TranslationEditorForm).ListBox_ExistingTranslations.Items)))
+    End Sub
+
     ' J12: the terms of the terminology found in the document are listed; a click enables both
     ' take-over buttons; take-over closes with OK
     <Fact>

@@ -19,7 +19,7 @@ Partial Public Class QuerierRibbon
     Private Sub VorhandeneUebersetzungen_Click(ByVal sender As Object, ByVal e As EventArgs)
         Dim Absaetze() As String = Globals.ThisAddIn.Application.ActiveDocument.Content.Text.Split(New Char() {ControlChars.Cr, ControlChars.Lf}, StringSplitOptions.RemoveEmptyEntries)
         Dim Dialog As New TranslationDialogs.TranslationEditorForm
-        Dialog.SourceText = Absaetze(0)
+        Dialog.SourceText = If(Absaetze.Length > 0, Absaetze(0), "")
         Dialog.CurrentEntry = New App.Xml.XmlImporter
         For i As Integer = 1 To Absaetze.Length - 1
             Dialog.CurrentEntry.ein(Absaetze(i), Environment.UserName, "", Dialog.SourceText, False)

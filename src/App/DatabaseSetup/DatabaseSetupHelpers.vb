@@ -1,14 +1,10 @@
 Namespace App.DatabaseSetup
 
 ''' <summary>
-''' Helpers of the database type dialog: codes, Cancel, Help, the last key and the window
-''' functions of user32 (only on Windows; no job on this machine reaches them).
+''' Helpers of the database type dialog: codes, Cancel, Help, the last key and the constants of
+''' the user32 window functions (stubs/User32.vb).
 ''' </summary>
 Friend Module DatabaseSetupHelpers
-
-    Public Declare Function GetWindowLong Lib "user32" Alias "GetWindowLongA" (ByVal hWnd As IntPtr, ByVal nIndex As Integer) As Integer
-    Public Declare Function SetWindowLong Lib "user32" Alias "SetWindowLongA" (ByVal hWnd As IntPtr, ByVal nIndex As Integer, ByVal dwNewLong As Integer) As Integer
-    Public Declare Function GetSystemMetrics Lib "user32" (ByVal nIndex As Integer) As Integer
 
     Public Const WS_SIZEBOX As Integer = &H40000
     Public Const SM_CXFIXEDFRAME As Integer = 7
