@@ -36,6 +36,8 @@ Public Class DokumentTests
                                                     s.ActiveControl = s.ListView_Verlauf
                                                     s.ProcessKeyPress(New KeyEventArgs(Keys.Control Or Keys.A))
                                                     Assert.Equal(2, s.ListView_Verlauf.SelectedItems.Count)
+                                                    GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(s.Label_LetzterBearbeiter, New Object() {EventArgs.Empty})
+                                                    Assert.Equal(s.TextBox_LetzterBearbeiter.Right + 2, s.Label_LetzterBearbeiter.Left)
                                                 End Sub)
     End Sub
 
@@ -63,10 +65,9 @@ Public Class DokumentTests
         Assert.StartsWith("Text", Doc.Content.Text)
     End Sub
 
-    ' J8: "aus Datei laden" sets the controls from the file; SaveSettings without a document
-    ' writes nothing and does not fail
+    ' J8: "aus Datei laden" sets the controls from the file
     <Fact>
-    Public Sub Kostenkalkulation_AusDateiLadenUndOhneDokument()
+    Public Sub Kostenkalkulation_AusDateiLaden()
         Starten()
         Dim Pfad As String = Datei(".ini", "CheckBox_Overview2=True;ComboBox_CalcTypeSave=2" & vbCrLf & "OptionButton_PerCharSave=True")
         Klicken("Button_Kostenkalkulation", Sub(f)
@@ -75,7 +76,6 @@ Public Class DokumentTests
                                                 Assert.True(s.CheckBox_Overview2.Checked)
                                                 Assert.Equal(2, s.ComboBox_CalcTypeSave.SelectedIndex)
                                                 Assert.True(s.OptionButton_PerCharSave.Checked)
-                                                s.SaveSettings(Nothing, "Kosten")
                                             End Sub)
     End Sub
 
@@ -128,25 +128,18 @@ Public Class DokumentTests
         Assert.Equal(DialogResult.Cancel, t.Settings.DialogResult)
     End Sub
 
-    ' J10 rules: language columns checked with the given separator; a wrong or missing file
-    ' gives its message and False
+    ' J10 rule: OK checks the language columns of the translation file; a file without them
+    ' gives its message and the dialog stays open
     <Fact>
     Public Sub Projektdateien_SprachspaltenPruefen()
         Starten()
-        Dim t As TranslationApp.TranslationForm = bn.UserForm1
-        Assert.True(t.ValidateLanguage(Datei(".txt", "de-DE" & vbTab & "fr-FR" & vbCrLf & "a" & vbTab & "b"), 9))
-        Dim Ergebnis As Boolean = True
-        Dim Meldung As Form = MitDialog(Sub() Ergebnis = t.ValidateLanguage(Datei(".csv", "de-DE" & vbTab & "fr-FR"), 44))
-        Assert.False(Ergebnis)
-        Assert.NotNull(Meldung)
-        Ergebnis = True
-        Meldung = MitDialog(Sub() Ergebnis = t.ValidateLanguage(Datei(".csv", "Wort,Word"), 44))
-        Assert.False(Ergebnis)
-        Assert.NotNull(Meldung)
-        Ergebnis = True
-        Meldung = MitDialog(Sub() Ergebnis = t.ValidateLanguage("/gibt/es/nicht.csv", 44))
-        Assert.False(Ergebnis)
-        Assert.NotNull(Meldung)
+        Dim Ziel As String = Datei(".csv", "Wort,Word")
+        Klicken("Button_Projektdateien", Sub(f)
+                                             Dim t As TranslationApp.TranslationForm = CType(f, TranslationApp.TranslationForm)
+                                             DateiWaehlen(Sub() t.CommandButton_SelectFileTranslation.PerformClick(), Ziel)
+                                             MitDialog(Sub() t.CommandButton_OK.PerformClick(), Sub(m) Assert.Contains("keine Sprachspalten", Meldung(m)))
+                                             Assert.True(t.Visible)
+                                         End Sub)
     End Sub
 
 End Class

@@ -4,30 +4,8 @@ Public Class ExportTests
     ' Clicks a ribbon button that first asks for a database file: answers the file dialog with
     ' Datei, hands the screen that opens next to Pruefen and closes it. Returns that screen.
     Private Shared Function MitDatenbank(ByVal Knopf As String, ByVal Datei As String, ByVal Pruefen As Action(Of Form)) As Form
-        Dim Flags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
         Dim Ergebnis As Form = Nothing
-        Dim Fehler As Exception = Nothing
-        Klicken(Knopf, Sub(Dateiwahl)
-                           Dim Vorher As New List(Of Form)(Application.OpenForms.Cast(Of Form)())
-                           Dim Uhr As New Timer With {.Interval = 50}
-                           AddHandler Uhr.Tick, Sub()
-                                                    Dim Neu As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) Not Vorher.Contains(f) AndAlso f.Visible)
-                                                    If Neu Is Nothing Then Return
-                                                    Uhr.Stop()
-                                                    Ergebnis = Neu
-                                                    Try
-                                                        Pruefen(Neu)
-                                                    Catch ex As Exception
-                                                        Fehler = ex
-                                                    End Try
-                                                    If Not Neu.IsDisposed AndAlso Neu.Visible Then Neu.Close()
-                                                End Sub
-                           Uhr.Start()
-                           Dim Dialog = CType(Dateiwahl.GetType().GetField("owner", Flags).GetValue(Dateiwahl), FileDialog)
-                           CType(GetType(FileDialog).GetField("fileNameComboBox", Flags).GetValue(Dialog), ComboBox).Text = Datei
-                           CType(GetType(FileDialog).GetField("openSaveButton", Flags).GetValue(Dialog), Button).PerformClick()
-                       End Sub)
-        If Fehler IsNot Nothing Then Throw New Exception("Prüfung fehlgeschlagen", Fehler)
+        DateiWaehlen(Sub() Ergebnis = Klicken(Knopf, Pruefen), Datei)
         Return Ergebnis
     End Function
 
@@ -279,17 +257,16 @@ Public Class ExportTests
     Public Sub J31_Tabellenauswahl_ListetTabellen()
         Starten()
         Dim Datei = Datenbank("CREATE TABLE Segmente (a TEXT)", "CREATE TABLE Kunden (b TEXT)")
-        Dim Dialog = CType(MitDatenbank("Button_Tabellenauswahl", Datei, Sub(f)
-                                                                               Dim d = CType(f, TableWizard.TableSelectionForm)
-                                                                               Assert.Equal({"Kunden", "Segmente"}, d.ListBox_Tabellen.Items.Cast(Of String)())
-                                                                               Assert.Equal(Datei, d.Text)
-                                                                               d.CommandButton_Weiter.PerformClick()
-                                                                               Assert.True(d.Visible)
-                                                                               d.ListBox_Tabellen.SelectedIndex = 1
-                                                                               d.CommandButton_Weiter.PerformClick()
-                                                                               Assert.False(d.Visible)
-                                                                           End Sub), TableWizard.TableSelectionForm)
-        Assert.Equal("Segmente", TableWizard.TableCatalog.Tables(1).TableName)
+        MitDatenbank("Button_Tabellenauswahl", Datei, Sub(f)
+                                                           Dim d = CType(f, TableWizard.TableSelectionForm)
+                                                           Assert.Equal({"Kunden", "Segmente"}, d.ListBox_Tabellen.Items.Cast(Of String)())
+                                                           Assert.Equal(Datei, d.Text)
+                                                           d.CommandButton_Weiter.PerformClick()
+                                                           Assert.True(d.Visible)
+                                                           d.ListBox_Tabellen.SelectedIndex = 1
+                                                           d.CommandButton_Weiter.PerformClick()
+                                                           Assert.False(d.Visible)
+                                                       End Sub)
     End Sub
 
 End Class

@@ -19,7 +19,7 @@ Public Module Oberflaeche
     End Function
 
     ' Runs Ausloesen, which opens a screen (modal or not); on the screen's first idle moment
-    ' Pruefen sees it, then the screen is closed. Returns the screen.
+    ' Pruefen sees it, then the screen is closed. Returns the screen; fails when none opened.
     Public Function MitDialog(ByVal Ausloesen As Action, Optional ByVal Pruefen As Action(Of Form) = Nothing) As Form
         Dim Vorher As New List(Of Form)(Application.OpenForms.Cast(Of Form)())
         Dim Gefunden As Form = Nothing
@@ -39,13 +39,17 @@ Public Module Oberflaeche
                                  If Not Neu.IsDisposed AndAlso Neu.Visible Then Neu.Hide()
                              End Sub
         Uhr.Start()
-        Ausloesen()
-        Dim Ende As Date = Now.AddSeconds(10)
-        While Gefunden Is Nothing AndAlso Now < Ende
-            Application.DoEvents()
-            Threading.Thread.Sleep(10)
-        End While
-        Uhr.Stop()
+        Try
+            Ausloesen()
+            Dim Ende As Date = Now.AddSeconds(10)
+            While Gefunden Is Nothing AndAlso Now < Ende
+                Application.DoEvents()
+                Threading.Thread.Sleep(10)
+            End While
+        Finally
+            Uhr.Stop()
+        End Try
+        Assert.True(Gefunden IsNot Nothing, "Es hat sich kein Fenster geöffnet")
         If Fehler IsNot Nothing Then Throw New Exception("Prüfung fehlgeschlagen", Fehler)
         Return Gefunden
     End Function

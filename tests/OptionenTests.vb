@@ -28,25 +28,27 @@ Public Class OptionenTests
         Assert.IsType(Of Configuration.OptionsDialog)(Dialog)
     End Sub
 
-    ' J18: a settings file written by SaveSettings is read back by LoadSettings
+    ' J18: "Speichern…" writes the ticked boxes into a settings file; "Laden…" (in the dialog
+    ' opened again, boxes cleared) ticks them again
     <Fact>
     Public Sub Optimierung_DateiHinUndZurueck()
+        Starten()
         Dim Datei As String = IO.Path.Combine(IO.Path.GetTempPath(), "Optimierung" & Guid.NewGuid().ToString("N") & "." & bg.DocumentOptions.FileExtension())
-        Using Quelle As New Configuration.OptionsDialog
-            Quelle.CheckBox_InterneOptimieren.Checked = True
-            Quelle.CheckBox_InterneAggressivOptimieren.Checked = True
-            Quelle.SaveSettings(Datei)
-        End Using
-        Using Ziel As New Configuration.OptionsDialog
-            Ziel.CheckBox_InterneOptimieren.Checked = False
-            Ziel.CheckBox_InterneAggressivOptimieren.Checked = False
-            Ziel.LoadSettings(Datei)
-            Assert.True(Ziel.CheckBox_InterneOptimieren.Checked)
-            Assert.True(Ziel.CheckBox_InterneAggressivOptimieren.Checked)
-            Assert.True(Ziel.CheckBox_InterneAggressivOptimieren.Enabled)
-            Ziel.Close()
-        End Using
-        IO.File.Delete(Datei)
+        For Each Speichern As Boolean In {True, False}
+            Klicken("Button_Optimierungseinstellungen",
+                Sub(f)
+                    Dim d As Configuration.OptionsDialog = CType(f, Configuration.OptionsDialog)
+                    d.CheckBox_InterneOptimieren.Checked = Speichern
+                    d.CheckBox_InterneAggressivOptimieren.Checked = Speichern
+                    Dim Knopf As Button = If(Speichern, d.CommandButton_SaveSettings, d.CommandButton_LoadSettings)
+                    DateiWaehlen(AddressOf Knopf.PerformClick, Datei)
+                    Assert.True(IO.File.Exists(Datei))
+                    If Speichern Then Return
+                    Assert.True(d.CheckBox_InterneOptimieren.Checked)
+                    Assert.True(d.CheckBox_InterneAggressivOptimieren.Checked)
+                    Assert.True(d.CheckBox_InterneAggressivOptimieren.Enabled)
+                End Sub)
+        Next
     End Sub
 
     ' Activates a screen as a window manager does (Xvfb has none, so Mono raises no Activated)

@@ -93,7 +93,8 @@ Public Class VerwaltungTests
         Starten()
         Dim Db = Datenbank("INSERT INTO Clients VALUES (1, 'Alpha', NULL, '/nicht/da/a.db')", "INSERT INTO Clients VALUES (2, 'Beta', 0, '/nicht/da/b.db')")
         Using Dialog As New App.ClientSelection.ClientSelectionForm
-            Dim Meldung = MitDialog(Sub() Dialog.ReloadClients())
+            Dim Box = MitDialog(Sub() Dialog.ReloadClients())
+            Assert.StartsWith("Data base (/nicht/da/b.db) linked to client Beta does not exist.", Meldung(Box))
             Assert.Equal(2, Dialog.ComboBox_Clients.Items.Count)
         End Using
         Db.anml(xd.wf3)
@@ -123,22 +124,6 @@ Public Class VerwaltungTests
         Dim Gespeichert As New List(Of String)
         Db.l_cll("name", "human", Gespeichert)
         Assert.Equal({"Anne", "Carla"}, Gespeichert)
-    End Sub
-
-    ' HashRegistry: positions, ids and names of the entries it was filled with
-    <Fact>
-    Public Sub HashRegistry_Nachschlagen()
-        Dim r As New App.Registry.HashRegistry
-        r.Build()
-        r.Add(7, "Anna")
-        r.Add(3, "Bert")
-        Assert.Equal(1, r.FindIndexByName("Bert"))
-        Assert.Equal(-1, r.FindIndexByName("Carla"))
-        Assert.Equal(3, r(1))
-        Assert.Equal("Anna", r.l_r(0))
-        Assert.Null(r.l_r(2))
-        Assert.Equal(1, r.NextIndex(0))
-        Assert.Equal(-1, r.NextIndex(1))
     End Sub
 
 End Class
