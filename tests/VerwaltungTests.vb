@@ -93,7 +93,8 @@ Public Class VerwaltungTests
         Starten()
         Dim Db = Datenbank("INSERT INTO Clients VALUES (1, 'Alpha', NULL, '/nicht/da/a.db')", "INSERT INTO Clients VALUES (2, 'Beta', 0, '/nicht/da/b.db')")
         Using Dialog As New App.ClientSelection.ClientSelectionForm
-            Dim Meldung = MitDialog(Sub() Dialog.ReloadClients())
+            Dim Box = MitDialog(Sub() Dialog.ReloadClients())
+            Assert.StartsWith("Data base (/nicht/da/b.db) linked to client Beta does not exist.", Meldung(Box))
             Assert.Equal(2, Dialog.ComboBox_Clients.Items.Count)
         End Using
         Db.anml(xd.wf3)
