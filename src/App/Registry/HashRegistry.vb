@@ -119,9 +119,7 @@ Friend Class HashRegistry
 	End Sub
 
 	Public Function FindIndexByName(ByRef name As String) As Integer
-		' -1 for an unknown name
-		If _indexByName.ContainsKey(name) = True Then Return CInt(_indexByName(name))
-		Return -1
+
 	End Function
 
 	Default Public ReadOnly Property GetIndexID(ByVal name As String) As Integer
