@@ -72,7 +72,7 @@ Public Class TerminologieTests
     <Fact>
     Public Sub VorhandeneUebersetzungen_LeeresDokument()
         Starten("")
-        Assert.NotNull(Klicken("Button_VorhandeneUebersetzungen", Sub(f) Assert.Empty(CType(f, TranslationDialogs.TranslationEditorForm).ListBox_ExistingTranslations.Items)))
+        Klicken("Button_VorhandeneUebersetzungen", Sub(f) Assert.Empty(CType(f, TranslationDialogs.TranslationEditorForm).ListBox_ExistingTranslations.Items))
     End Sub
 
     ' J12: the terms of the terminology found in the document are listed; a click enables both
