@@ -57,12 +57,14 @@ Public Class BilderTests
     End Sub
 
     ' J15: the store's images listed, a click previews one; a loaded file becomes the request and
-    ' is inserted (the user looked up in the address book without a message)
+    ' is inserted (the user looked up in the address book without a message); a second file loads
+    ' in the same window
     <Fact>
     Public Sub Bildauswahl_ListeVorschauLadenEinfuegen()
         Starten()
         Bildspeicher()
         Dim Neu As String = Bild(IO.Path.GetTempPath(), "Neu" & Guid.NewGuid().ToString("N"), 70, Color.Green)
+        Dim Zweit As String = Bild(IO.Path.GetTempPath(), "Zweit" & Guid.NewGuid().ToString("N"), 90, Color.Yellow)
         Klicken("Button_BildAuswahl", Sub(f)
                                           Dim d = CType(f, ImageSelection.ImageSelectionForm)
                                           Assert.Equal(New String() {"Blau", "Rot"}, d.ListView_AvailableImages.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).ToArray())
@@ -75,15 +77,20 @@ Public Class BilderTests
                                           Assert.Equal(IO.File.ReadAllBytes(Neu), d._remarkInfo.nrp.ibild_request.bild)
                                           Assert.Equal("png", d._remarkInfo.nrp.req_format)
                                           Assert.Matches("^\{OM:\[Image:Neu:.*Testdokument[0-9a-f]+\.Ole\]OM\}$", d._remarkInfo.nrl)
+                                          d.TextBox_Titel.Text = "Zweit"
+                                          d.TextBox_GeladenesBild.Text = Zweit
+                                          OhneMeldung(Sub() d.CommandButton_BildLaden.PerformClick())
+                                          Assert.Equal(IO.File.ReadAllBytes(Zweit), d._remarkInfo.nrp.ibild_request.bild)
+                                          Assert.Equal("Zweit", d._remarkInfo.nrp.titel)
                                       End Sub)
     End Sub
 
-    ' J15: the switch to the existing images shows Auswählen instead of Bild laden; Auswählen with
-    ' no row chosen gives message 45
+    ' J15: the switch to the existing images shows Auswählen instead of Bild laden and lists them;
+    ' Auswählen with no row chosen gives message 45; a chosen stored image is inserted
     <Fact>
     Public Sub Bildauswahl_QuelleWechselnNichtsAusgewaehlt()
         Starten()
-        Bildspeicher()
+        Dim Ordner As String = Bildspeicher()
         Klicken("Button_BildAuswahl", Sub(f)
                                           Dim d = CType(f, ImageSelection.ImageSelectionForm)
                                           d.OptionButton_Available.PerformClick()
@@ -92,6 +99,11 @@ Public Class BilderTests
                                           Using Box = MitDialog(Sub() d.CommandButton_Select.PerformClick())
                                               Assert.Equal(ZalriDex.StringOperations.NACHRICHTEN_DIALOGE(45, ZalriDex.qde.bhk), Meldung(Box))
                                           End Using
+                                          ListeKlicken(d, 1)
+                                          Assert.Equal(50, d.Image1.Image.Width)
+                                          OhneMeldung(Sub() d.CommandButton_SelectAndClose.PerformClick())
+                                          Assert.Equal(IO.File.ReadAllBytes(IO.Path.Combine(Ordner, "Rot.png")), d._remarkInfo.nrp.ibild_request.bild)
+                                          Assert.Equal("Rot", d._remarkInfo.nrp.titel)
                                       End Sub)
     End Sub
 
@@ -122,9 +134,8 @@ Public Class BilderTests
         Dim Ordner As String = Bildspeicher()
         Klicken("Button_BildAuswahl", Sub(f)
                                           Dim d = CType(f, ImageSelection.ImageSelectionForm)
+                                          d.OptionButton_Available.PerformClick()
                                           ListeKlicken(d, 0)
-                                          ' the source switch that shows Auswählen also empties the list
-                                          d.CommandButton_Select.Visible = True
                                           d.CommandButton_Select.PerformClick()
                                           Assert.False(d.Visible)
                                       End Sub)

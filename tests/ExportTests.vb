@@ -174,13 +174,17 @@ Public Class ExportTests
                                                                  Assert.Equal("Importzuordnungen", d.Text)
                                                                  Assert.Equal(New Point(424, 388), d.CommandButton_ImportvorgangStarten.Location)
                                                                  d.TextBox_Regel.Text = "Sprache = 'de'" & vbLf & "Status = 1"
+                                                                 Assert.Same(d.TabPage_Rule, d.TextBox_Wert.Parent)
                                                                  d.TextBox_Standardwert.Text = "unbekannt"
+                                                                 d.TextBox_Wert.Text = "Deutsch"
                                                                  d.CommandButton_ZuordnungenSichern.PerformClick()
                                                                  d.TextBox_Regel.Text = ""
                                                                  d.TextBox_Standardwert.Text = ""
+                                                                 d.TextBox_Wert.Text = ""
                                                                  d.CommandButton_ZuordnungenLaden.PerformClick()
                                                                  Assert.Equal("Sprache = 'de'" & vbNewLine & "Status = 1", d.TextBox_Regel.Text)
                                                                  Assert.Equal("unbekannt", d.TextBox_Standardwert.Text)
+                                                                 Assert.Equal("Deutsch", d.TextBox_Wert.Text)
                                                                  Assert.EndsWith("Thema: Zuordnungseinstellungen", Meldung(MitDialog(Sub() d.CommandButton_Help.PerformClick())))
                                                                  d.CommandButton_ImportvorgangStarten.PerformClick()
                                                                  Assert.False(d.Visible)

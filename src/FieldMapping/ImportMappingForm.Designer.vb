@@ -346,6 +346,7 @@ Partial Class ImportMappingForm
         Me.TabPage_Rule.Controls.Add(Me.Label_Wenn)
         Me.TabPage_Rule.Controls.Add(Me.Label_FelderZalriDex)
         Me.TabPage_Rule.Controls.Add(Me.ComboBox_Wert)
+        Me.TabPage_Rule.Controls.Add(Me.TextBox_Wert)
         Me.TabPage_Rule.Controls.Add(Me.TextBox_Regel)
         resources.ApplyResources(Me.TabPage_Rule, "TabPage_Rule")
         Me.TabPage_Rule.Name = "TabPage_Rule"

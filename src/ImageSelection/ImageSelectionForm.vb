@@ -73,13 +73,7 @@ Partial Friend Class ImageSelectionForm
         _imageBytes = Nothing
         _remarkInfo = New App.Images.ImagePickerForm
 
-        ' Die Liste der vorhandenen Bilder aus dem Bildspeicher füllen
-        _availableImages = TerminologyEditor2.TermEditorForm.Bildspeicher()
-        Me.ListView_AvailableImages.Items.Clear()
-        For k = 0 To _availableImages.Length - 1
-            Me.ListView_AvailableImages.Items.Add(New ListViewItem(New String() {_availableImages(k).Title, _availableImages(k).Summary, _availableImages(k).Source}))
-        Next
-        Me.ListView_AvailableImages.Tag = ImageObjektListeToDataTable(_availableImages)
+        Call VorhandeneBilderListen()
 
         Me._isClosing = False
 
@@ -152,12 +146,18 @@ Partial Friend Class ImageSelectionForm
         Dim EineDatei As System.IO.Stream
         Dim i As Integer
         Dim bild2 As Byte()
+        Dim Pfad As String
+        Dim Titel As String
 
         Try
 
             If Frame_Optionen.Visible Then
                 If _imageOptions.crn(_isAvailableSource) Then
+                    Pfad = Me.TextBox_GeladenesBild.Text
+                    Titel = Me.TextBox_Titel.Text
                     ClearAll(sender, e)
+                    Me.TextBox_GeladenesBild.Text = Pfad
+                    Me.TextBox_Titel.Text = Titel
                 End If
             Else
                 Me.OptionButton_Datei.Checked = True
@@ -726,6 +726,20 @@ Fehler_CommandButton_SelectAndClose:
         ' height.
         ClearAll(sender, e)
         ToggleFormSize(sender, e)
+        If Me.OptionButton_Available.Checked Then Call VorhandeneBilderListen()
+
+    End Sub
+
+    Private Sub VorhandeneBilderListen()
+        Dim k As Integer
+
+        ' Die Liste der vorhandenen Bilder aus dem Bildspeicher füllen
+        _availableImages = TerminologyEditor2.TermEditorForm.Bildspeicher()
+        Me.ListView_AvailableImages.Items.Clear()
+        For k = 0 To _availableImages.Length - 1
+            Me.ListView_AvailableImages.Items.Add(New ListViewItem(New String() {_availableImages(k).Title, _availableImages(k).Summary, _availableImages(k).Source}))
+        Next
+        Me.ListView_AvailableImages.Tag = ImageObjektListeToDataTable(_availableImages)
 
     End Sub
 
