@@ -101,9 +101,11 @@ Friend Class BracketSettingsForm
     End Sub
     Public Sub SelectListItem(ByVal index As Integer)
         Dim item As ListViewItem
-        Me.ListView_Klammern.Items.Clear()
-        item = Me.ListView_Klammern.Items.Add("")
-        item.SubItems.Add("")
+        If index >= 0 AndAlso index < Me.ListView_Klammern.Items.Count Then
+            item = Me.ListView_Klammern.Items.Item(index)
+            item.Selected = True
+            item.EnsureVisible()
+        End If
     End Sub
 End Class
 End Namespace
