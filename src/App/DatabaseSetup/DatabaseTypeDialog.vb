@@ -159,7 +159,7 @@ Friend Class DatabaseTypeDialog
         'INIファイル
         '－－－－－－－－－－－－－－－－－－－－
         '使用するデータベースタイプ
-        If (CType(exportOptions("GlobalOptions", "DatabaseType", ""), Integer) And &H1) = &H1 Then
+        If (CInt(Val(exportOptions("GlobalOptions", "DatabaseType", ""))) And &H1) = &H1 Then
 
             ' DatabaseTypeChanged is never cleared here; it is set only when the stored
             ' DatabaseType has bit 1 set, Flags is Nothing and one of the first four options is
