@@ -36,10 +36,9 @@ Friend Class HashRegistry
 	Public Sub GetRange(ByRef index As Integer, ByRef value As Integer)
 		Dim previousKey As Integer
 		Try
-			' Hashtable gives its keys in no defined order, so the key found is the first one met
-			' above index, not always the smallest. If the first key met is already above index,
-			' previousKey is still 0.
-			For Each key In _indexById.Keys
+			' The keys are taken in ascending order, so the key found is the smallest one above
+			' index. If the smallest key is already above index, previousKey is still 0.
+			For Each key In _indexById.Keys.Cast(Of Object)().OrderBy(Function(k) CInt(k))
 				Dim currentKey = CInt(key)
 				If currentKey > index Then
 					value = l_r(previousKey)
@@ -76,10 +75,7 @@ Friend Class HashRegistry
 				If _indexById.ContainsKey(index) = True Then
 					Return _indexById(index)
 				End If
-				' The argument is overwritten with 1 after a miss, so the scan compares keys
-				' against 1, not the requested id.
-				index = 1
-				For Each key In _indexById.Keys
+				For Each key In _indexById.Keys.Cast(Of Object)().OrderBy(Function(k) CInt(k))
 					Dim currentKey = CInt(key)
 					If currentKey > index Then
 						If currentKey < previousKey Then
@@ -102,7 +98,7 @@ Friend Class HashRegistry
 	Public Sub LookupRange(ByRef name As String, ByRef index As Integer)
 		Try
 			Dim nameIndex = CInt(_indexByName(name))
-			For Each key In _indexById.Keys
+			For Each key In _indexById.Keys.Cast(Of Object)().OrderByDescending(Function(k) CInt(k))
 				Dim currentKey = CType(key, Integer)
 				If currentKey < nameIndex Then
 					name = l_r(currentKey)
