@@ -131,7 +131,7 @@ Partial Class OptionsDialog
         Me.CommandButton_Help.BackColor = System.Drawing.SystemColors.Control
         Me.CommandButton_Help.FlatStyle = System.Windows.Forms.FlatStyle.System
         Me.CommandButton_Help.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.CommandButton_Help.Location = New System.Drawing.Point(365, 201)
+        Me.CommandButton_Help.Location = New System.Drawing.Point(365, 9)
         Me.CommandButton_Help.Margin = New System.Windows.Forms.Padding(8)
         Me.CommandButton_Help.Name = "CommandButton_Help"
         Me.CommandButton_Help.Size = New System.Drawing.Size(98, 32)
