@@ -61,7 +61,7 @@ Friend Class OptionsDialog
     End Sub
 
     Private Sub CommandButton_LoadSettings_Click(sender As Object, e As System.EventArgs) Handles CommandButton_LoadSettings.Click
-        Dim openDialog As New OpenFileDialog()
+        Using openDialog As New OpenFileDialog()
         Dim extension As String
 
         ' Blocks a second file dialog. A cancelled dialog clears the flag; after a file is chosen
@@ -89,6 +89,7 @@ Friend Class OptionsDialog
         If Not Me.Visible Then
             Me.ShowDialog()
         End If
+        End Using
     End Sub
 
     Public Sub LoadSettings(fileName As String)
@@ -133,7 +134,7 @@ Friend Class OptionsDialog
     End Sub
 
     Private Sub CommandButton_SaveSettings_Click(sender As Object, e As System.EventArgs) Handles CommandButton_SaveSettings.Click
-        Dim saveDialog As New SaveFileDialog()
+        Using saveDialog As New SaveFileDialog()
         Dim extension As String
 
         If Me.isFileDialogBusy = True Then
@@ -153,6 +154,7 @@ Friend Class OptionsDialog
         End If
         Me.Hide()
         Me.SaveSettings(saveDialog.FileName)
+        End Using
     End Sub
 
     Private Sub OptionsDialog_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
