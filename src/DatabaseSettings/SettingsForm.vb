@@ -15,6 +15,12 @@ Partial Friend Class SettingsForm
 
     Private IsInitialising As Boolean
 
+    Private EncodingSettingsCleared As Boolean
+    Private SavedStringEncoding As Object
+    Private SavedStringEncodingPos As Object
+    Private SavedPasswordEncoding As Object
+    Private SavedPasswordEncodingPos As Object
+
 '==========
 
     Public Sub New()
@@ -26,6 +32,7 @@ Partial Friend Class SettingsForm
     Private Sub CommandButton_OK_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CommandButton_OK.Click
 
         Me.SaveSettings()
+        Me.EncodingSettingsCleared = False
         ' Hide keeps the form and its public fields available to the caller after OK.
         Me.EncryptPassword = False
         Me.Hide()
@@ -35,6 +42,13 @@ Partial Friend Class SettingsForm
 
     Private Sub CommandButton_Cancel_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CommandButton_Cancel.Click
         ' Cancel leaves the settings unsaved and EncryptPassword True.
+        If Me.EncodingSettingsCleared Then
+            Globals.ThisAddIn.Application.Item("StringEncoding") = Me.SavedStringEncoding
+            Globals.ThisAddIn.Application.Item("StringEncodingPos") = Me.SavedStringEncodingPos
+            Globals.ThisAddIn.Application.Item("PasswordEncoding") = Me.SavedPasswordEncoding
+            Globals.ThisAddIn.Application.Item("PasswordEncodingPos") = Me.SavedPasswordEncodingPos
+            Me.EncodingSettingsCleared = False
+        End If
         Me.EncryptPassword = True
         Me.Hide()
     End Sub
@@ -87,7 +101,8 @@ Partial Friend Class SettingsForm
                 End If
             End With
         Catch ex As Exception
-            ' Any failure ends here without a message, so the cursor reset below still runs.
+            ' Any failure ends here with a message, so the cursor reset below still runs.
+            MsgBoxAdv(ex.Message)
             System.Windows.Forms.Application.DoEvents()
         End Try
 
@@ -235,10 +250,15 @@ Partial Friend Class SettingsForm
                 .SelectedIndex = Globals.ThisAddIn.Application.Item("PasswordEncodingPos")
             End With
 
+                Me.SavedStringEncoding = Globals.ThisAddIn.Application.Item("StringEncoding")
+                Me.SavedStringEncodingPos = Globals.ThisAddIn.Application.Item("StringEncodingPos")
+                Me.SavedPasswordEncoding = Globals.ThisAddIn.Application.Item("PasswordEncoding")
+                Me.SavedPasswordEncodingPos = Globals.ThisAddIn.Application.Item("PasswordEncodingPos")
+                Me.EncodingSettingsCleared = True
                 'delete settings
                 Globals.ThisAddIn.Application.Item("StringEncoding") = ""
-                ' The stored values are cleared once read. Only SaveSettings, reached through OK,
-                ' writes them again, so after Cancel they stay empty and 0.
+                ' The stored values are cleared once read. SaveSettings, reached through OK,
+                ' writes them again, and Cancel restores the values read here.
                 Globals.ThisAddIn.Application.Item("StringEncodingPos") = 0
                 Globals.ThisAddIn.Application.Item("PasswordEncoding") = ""
                 Globals.ThisAddIn.Application.Item("PasswordEncodingPos") = 0
