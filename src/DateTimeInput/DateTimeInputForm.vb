@@ -113,7 +113,7 @@ Partial Friend Class DateTimeInputForm
             ' A blank field is skipped, so an all-blank form validates and closes with OK.
             If Trim(TextBox_Day.Text) <> "" Then
                 ' Val reads the leading number and gives 0 for non-numeric text: "12abc" is 12,
-                ' and "abc" is 0, which fails here but passes as an hour.
+                ' and "abc" is 0, which fails here; the time fields reject non-numeric text.
                 Dim dayValue As Double = Val(TextBox_Day.Text)
                 ' And binds tighter than Or, so this reads (valid And day < 1) Or day > 31. Either
                 ' way it only ever clears valid.
@@ -125,20 +125,26 @@ Partial Friend Class DateTimeInputForm
             End If
             Dim yearValue As Double = Val(TextBox_Year.Text)
             If Trim(TextBox_Year.Text) <> "" Then
-                ' Only the magnitude is checked: "99" fails, while "-1500" passes.
-                If valid And Math.Abs(yearValue) < 1000 Then valid = False
+                ' Years outside 1000 to 9999 fail: "99" and "-1500" both fail.
+                If valid And yearValue < 1000 Or yearValue > 9999 Then valid = False
             End If
             Dim hourValue As Double = Val(TextBox_Hour.Text)
             If Trim(TextBox_Hour.Text) <> "" Then
-                If valid And hourValue < 0 Or hourValue > 23 Then valid = False
+                If Not IsNumeric(TextBox_Hour.Text) Or valid And hourValue < 0 Or hourValue > 23 Then valid = False
             End If
             Dim minuteValue As Double = Val(TextBox_Minute.Text)
             If Trim(TextBox_Minute.Text) <> "" Then
-                If valid And minuteValue < 0 Or minuteValue > 59 Then valid = False
+                If Not IsNumeric(TextBox_Minute.Text) Or valid And minuteValue < 0 Or minuteValue > 59 Then valid = False
             End If
             Dim secondValue As Double = Val(TextBox_Second.Text)
             If Trim(TextBox_Second.Text) <> "" Then
-                If valid And secondValue < 0 Or secondValue > 59 Then valid = False
+                If Not IsNumeric(TextBox_Second.Text) Or valid And secondValue < 0 Or secondValue > 59 Then valid = False
+            End If
+            If valid And Trim(TextBox_Day.Text) <> "" And Trim(TextBox_Month.Text) <> "" Then
+                ' Without a year, a leap year is assumed so 29 February is allowed.
+                Dim yearForDays As Integer = 2000
+                If Trim(TextBox_Year.Text) <> "" Then yearForDays = CInt(Int(yearValue))
+                If Val(TextBox_Day.Text) > Date.DaysInMonth(yearForDays, CInt(Int(Val(TextBox_Month.Text)))) Then valid = False
             End If
             If Not valid Then
                 ' The OK button sets no DialogResult (Mono closes a modal form as soon as one is
