@@ -11,6 +11,7 @@ Partial Friend Class DocumentInfoForm
 
     Private Sub ListView_Liste_MouseDoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListView_Liste.MouseDoubleClick
 
+        If ListView_Liste.SelectedItems.Count = 0 Then Return
         Dim item As ListViewItem = ListView_Liste.SelectedItems(0)
         If item.Selected Then
             Dim index As Integer = 0
