@@ -403,7 +403,7 @@ m:      MyBase.Dispose(i)
         'TextBox_LetzterBearbeiter
         '
         Me.TextBox_LetzterBearbeiter.Enabled = False
-        Me.TextBox_LetzterBearbeiter.Location = New System.Drawing.Point(119, 111)
+        Me.TextBox_LetzterBearbeiter.Location = New System.Drawing.Point(119, 137)
         Me.TextBox_LetzterBearbeiter.Name = "TextBox_LetzterBearbeiter"
         Me.TextBox_LetzterBearbeiter.Size = New System.Drawing.Size(199, 20)
         Me.TextBox_LetzterBearbeiter.TabIndex = 1
@@ -420,7 +420,7 @@ m:      MyBase.Dispose(i)
         'TextBox_FirstEditor
         '
         Me.TextBox_FirstEditor.Enabled = False
-        Me.TextBox_FirstEditor.Location = New System.Drawing.Point(119, 137)
+        Me.TextBox_FirstEditor.Location = New System.Drawing.Point(119, 111)
         Me.TextBox_FirstEditor.Name = "TextBox_FirstEditor"
         Me.TextBox_FirstEditor.Size = New System.Drawing.Size(199, 20)
         Me.TextBox_FirstEditor.TabIndex = 0
