@@ -98,6 +98,8 @@ Namespace ExportTool
             '
             'Page_Page2
             '
+            Me.Page_Page2.Controls.Add(Me.ComboBox_TMXVersion)
+            Me.Page_Page2.Controls.Add(Me.Label_TMXVersion)
             Me.Page_Page2.Controls.Add(Me.CommandButton_Help)
             Me.Page_Page2.Controls.Add(Me.CheckBox_Unicode)
             Me.Page_Page2.Controls.Add(Me.Label_ContentDelimiterRepl)
