@@ -413,7 +413,6 @@ Partial Class ImportMappingForm
         resources.ApplyResources(Me, "$this")
         Me.BackColor = System.Drawing.Color.WhiteSmoke
         Me.CancelButton = Me.CommandButton_Cancel
-        Me.Controls.Add(Me.CheckBox_AddWithoutPrompt)
         Me.Controls.Add(Me.TabControl1)
         Me.Controls.Add(Me.CommandButton_ZuordnungenLaden)
         Me.Controls.Add(Me.CommandButton_ZuordnungenSichern)
