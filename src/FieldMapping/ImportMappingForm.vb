@@ -19,13 +19,14 @@ Friend Class ImportMappingForm
     Private Shared instance As ImportMappingForm
 	
     Private Sub CommandButton_ImportvorgangStarten_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CommandButton_ImportvorgangStarten.Click
+        ImportConfirmed = True
         Me.Close()
     End Sub
 	
     Private Sub CommandButton_Cancel_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CommandButton_Cancel.Click
-        ' Runs the same routine as the load button. The designer makes this the form's
+        ' Closes the form without confirming the import. The designer makes this the form's
         ' CancelButton, so pressing Escape triggers it too.
-        Einstellungen_Zuordnungen_Laden()
+        Me.Close()
     End Sub
 	
     Private Sub CommandButton_Help_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CommandButton_Help.Click
