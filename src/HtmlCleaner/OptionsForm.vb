@@ -307,6 +307,10 @@ Partial Friend Class OptionsForm
             qz.fu.hna(ID, "Tags", "AddNewLine", ("Nein"))
         End If
 
+        specialExternals = ""
+        For Each tagEntry In Me.ListBox_SpezielleExterne.Items()
+            specialExternals = specialExternals & (vw.PurgeSpaces(tagEntry) & vbNewLine)
+        Next
         qz.fu.hna(ID, "Tags", "Spezielle Externe", specialExternals)
         qz.fu.hna(ID, "Tags", "BrIndexGrenze", CStr(vy.margin))
         qz.fu.hna(ID, "Tags", "OutputChar", CStr(vy.qo(0)))
@@ -369,7 +373,7 @@ Partial Friend Class OptionsForm
 
     Public Sub ProcessKeyInput(ByVal e As System.Windows.Forms.KeyEventArgs)
         ' Damit ESC funktioniert, muss der PreviewButton den Focus haben.
-        If CommandButton_Vorschau.Focus And e.KeyValue = 27 Then
+        If CommandButton_Vorschau.Focused And e.KeyValue = 27 Then
             Me.Close()
         End If
     End Sub
