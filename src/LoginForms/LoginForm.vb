@@ -8,7 +8,7 @@ Friend Class LoginForm
     End Sub
 
     Private Sub CommandButton_OK_Click(sender As Object, e As EventArgs) Handles CommandButton_OK.Click
-        Confirmed = False
+        Confirmed = True
         SaveSettings()
         Close()
     End Sub
@@ -70,7 +70,7 @@ Friend Class LoginForm
             Close()
         End If
         If e.KeyCode = Keys.Enter Then
-            Confirmed = False
+            Confirmed = True
             SaveSettings()
             Close()
         End If
