@@ -51,7 +51,7 @@ Partial Class RasDialerForm
         Me.CheckBox_AutoHangUp.Cursor = System.Windows.Forms.Cursors.Default
         Me.CheckBox_AutoHangUp.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CheckBox_AutoHangUp.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.CheckBox_AutoHangUp.Location = New System.Drawing.Point(240, 18)
+        Me.CheckBox_AutoHangUp.Location = New System.Drawing.Point(8, 18)
         Me.CheckBox_AutoHangUp.Name = "CheckBox_AutoHangUp"
         Me.CheckBox_AutoHangUp.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.CheckBox_AutoHangUp.Size = New System.Drawing.Size(89, 19)
@@ -66,7 +66,7 @@ Partial Class RasDialerForm
         Me.CheckBox_AutoDialIn.Cursor = System.Windows.Forms.Cursors.Default
         Me.CheckBox_AutoDialIn.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CheckBox_AutoDialIn.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.CheckBox_AutoDialIn.Location = New System.Drawing.Point(240, 3)
+        Me.CheckBox_AutoDialIn.Location = New System.Drawing.Point(8, 3)
         Me.CheckBox_AutoDialIn.Name = "CheckBox_AutoDialIn"
         Me.CheckBox_AutoDialIn.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.CheckBox_AutoDialIn.Size = New System.Drawing.Size(90, 16)
@@ -135,7 +135,7 @@ Partial Class RasDialerForm
         Me.CommandButton_Help.Cursor = System.Windows.Forms.Cursors.Default
         Me.CommandButton_Help.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CommandButton_Help.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.CommandButton_Help.Location = New System.Drawing.Point(247, 184)
+        Me.CommandButton_Help.Location = New System.Drawing.Point(8, 185)
         Me.CommandButton_Help.Name = "CommandButton_Help"
         Me.CommandButton_Help.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.CommandButton_Help.Size = New System.Drawing.Size(55, 19)
