@@ -192,10 +192,15 @@ Partial Friend Class TerminologyForm
 #Region "ControlFunctionality"
 
   ''' <summary>
-  ''' The value goes through the clipboard and overwrites whatever the user had there. SetText
-  ''' rejects null or empty text, and by then the clipboard is already cleared.
+  ''' The value goes through the clipboard and overwrites whatever the user had there. Null or
+  ''' empty text is shown directly and leaves the clipboard untouched.
   ''' </summary>
   Public Sub ShowFieldValue(ByVal pText As String, ByVal pTextbox As System.Windows.Forms.TextBox)
+    If String.IsNullOrEmpty(pText) Then
+      pTextbox.Text = String.Empty
+      Exit Sub
+    End If
+
     'Leere die Zwischenablage
     My.Computer.Clipboard.Clear()
 
