@@ -390,8 +390,8 @@ Partial Class TranslationForm
         Me.ClientSize = New System.Drawing.Size(1297, 568)
         Me.Controls.Add(Me.CommandButton_Help)
         Me.Controls.Add(Me.MultiPage1)
-        Me.Controls.Add(Me.ComboBox_TargetLang)
-        Me.Controls.Add(Me.Label_TargetLang)
+        Me.Page_Page1.Controls.Add(Me.ComboBox_TargetLang)
+        Me.Page_Page1.Controls.Add(Me.Label_TargetLang)
         Me.Controls.Add(Me.CommandButton_Cancel)
         Me.Controls.Add(Me.CommandButton_OK)
         Me.Name = "TranslationForm"
