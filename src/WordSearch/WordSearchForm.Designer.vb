@@ -271,7 +271,6 @@ Partial Class WordSearchForm
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(596, 381)
         Me.Controls.Add(Me.ListView_Index)
-        Me.Controls.Add(Me.Label_Behälter)
         Me.Controls.Add(Me.Label_NoOfWords)
         Me.Controls.Add(Me.Label_NumberOfWords)
         Me.Controls.Add(Me.CheckBox_SortingLowerUpperCase)
