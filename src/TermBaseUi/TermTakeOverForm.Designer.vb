@@ -7,6 +7,9 @@ Partial Class TermTakeOverForm
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
         Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
         Finally
             MyBase.Dispose(disposing)
         End Try
