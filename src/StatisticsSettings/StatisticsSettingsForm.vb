@@ -62,20 +62,21 @@ Namespace StatisticsSettings
 
 		'Einstellungen aus einer Datei laden (Zeilen oder ;-getrennt: Name=Wert)
 		Private Sub ut()
-			Dim Dialog As New OpenFileDialog
-			Dialog.Title = "Einstellungen laden"
-			Dialog.Filter = "Einstellungen (*.ini)|*.ini|Alle Dateien (*.*)|*.*"
-			If Dialog.ShowDialog() <> DialogResult.OK Then Exit Sub
+			Using Dialog As New OpenFileDialog
+				Dialog.Title = "Einstellungen laden"
+				Dialog.Filter = "Einstellungen (*.ini)|*.ini|Alle Dateien (*.*)|*.*"
+				If Dialog.ShowDialog() <> DialogResult.OK Then Exit Sub
 
-			For Each Eintrag As String In IO.File.ReadAllText(Dialog.FileName).Split(New Char() {";"c, ControlChars.Cr, ControlChars.Lf}, StringSplitOptions.RemoveEmptyEntries)
-				Dim Teile() As String = Eintrag.Split("="c)
-				Dim Gefunden() As Control = Me.Controls.Find(Teile(0).Trim(), True)
-				If Teile.Length = 2 AndAlso Gefunden.Length > 0 Then
-					If TypeOf Gefunden(0) Is CheckBox Then CType(Gefunden(0), CheckBox).Checked = CBool(Teile(1))
-					If TypeOf Gefunden(0) Is RadioButton Then CType(Gefunden(0), RadioButton).Checked = CBool(Teile(1))
-					If TypeOf Gefunden(0) Is ComboBox Then CType(Gefunden(0), ComboBox).SelectedIndex = CInt(Teile(1))
-				End If
-			Next
+				For Each Eintrag As String In IO.File.ReadAllText(Dialog.FileName).Split(New Char() {";"c, ControlChars.Cr, ControlChars.Lf}, StringSplitOptions.RemoveEmptyEntries)
+					Dim Teile() As String = Eintrag.Split("="c)
+					Dim Gefunden() As Control = Me.Controls.Find(Teile(0).Trim(), True)
+					If Teile.Length = 2 AndAlso Gefunden.Length > 0 Then
+						If TypeOf Gefunden(0) Is CheckBox Then CType(Gefunden(0), CheckBox).Checked = CBool(Teile(1))
+						If TypeOf Gefunden(0) Is RadioButton Then CType(Gefunden(0), RadioButton).Checked = CBool(Teile(1))
+						If TypeOf Gefunden(0) Is ComboBox Then CType(Gefunden(0), ComboBox).SelectedIndex = CInt(Teile(1))
+					End If
+				Next
+			End Using
 			Call SetTranslatorStatEnabled(False)
 		End Sub
 
