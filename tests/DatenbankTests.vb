@@ -22,7 +22,8 @@ Public Class DatenbankTests
                      End Sub, Sub(m, i) m.Close())
     End Sub
 
-    ' J25: "List..." lists the server's databases; selecting one stores it; Help; OK saves the encodings
+    ' J25: "List..." lists the server's databases; selecting one stores it; Help; OK saves the
+    ' encodings, Cancel on the next opening keeps them
     <Fact>
     Public Sub J25_Repository_ListetUndWaehlt()
         Starten()
@@ -37,6 +38,8 @@ Public Class DatenbankTests
                                                       Assert.EndsWith("Thema: " & CInt(DatabaseSettings.rdbC1_V3Help.HelpIndex_WindowConnectionStringToADatabase), Meldung(MitDialog(Sub() d.CommandButton_Help.PerformClick())))
                                                       d.CommandButton_OK.PerformClick()
                                                   End Sub)
+        Assert.Equal("UNICODE", Globals.ThisAddIn.Application.Item("StringEncoding"))
+        Klicken("Button_RepositoryEinstellungen", Sub(f) CType(f, DatabaseSettings.SettingsForm).CommandButton_Cancel.PerformClick())
         Assert.Equal("UNICODE", Globals.ThisAddIn.Application.Item("StringEncoding"))
     End Sub
 

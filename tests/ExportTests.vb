@@ -165,9 +165,9 @@ Public Class ExportTests
         Assert.Equal("'", Dialog.ContentDelimiter)
     End Sub
 
-    ' J4: opens with its .resx layout; mappings saved and loaded, Help, Start closes
+    ' J4: opens with its .resx layout; mappings saved and loaded, Help, Start closes; Cancel closes
     <Fact>
-    Public Sub J4_Importzuordnung_SichernLadenHilfeStart()
+    Public Sub J4_Importzuordnung_SichernLadenHilfeStartAbbrechen()
         Starten()
         Dim Dialog = CType(Klicken("Button_Importzuordnung", Sub(f)
                                                                  Dim d = CType(f, FieldMapping.ImportMappingForm)
@@ -190,6 +190,10 @@ Public Class ExportTests
                                                                  Assert.False(d.Visible)
                                                              End Sub), FieldMapping.ImportMappingForm)
         Assert.IsType(Of FieldMapping.ImportMappingForm)(Dialog)
+        Klicken("Button_Importzuordnung", Sub(f)
+                                              CType(f, FieldMapping.ImportMappingForm).CommandButton_Cancel.PerformClick()
+                                              Assert.False(f.Visible)
+                                          End Sub)
     End Sub
 
     ' J5: pairs are added, updated and removed; OK sets the flags
@@ -230,8 +234,8 @@ Public Class ExportTests
         Assert.True(Dialog.HasDate And Dialog.HasTime)
     End Sub
 
-    ' J6 rule: a wrong field (day 32) keeps the screen open, seen once the dialog's loop has run
-    ' again; Clear then gives OK with an empty result
+    ' J6 rule: a wrong field (day 32, 31 February, year -1500) keeps the screen open, seen once the
+    ' dialog's loop has run again; Clear then gives OK with an empty result
     <Fact>
     Public Sub J6_FalschesFeldBleibtOffenUndClearLeert()
         Starten()
@@ -243,6 +247,10 @@ Public Class ExportTests
                                      Dialog = Application.OpenForms.OfType(Of DateTimeInput.DateTimeInputForm)().FirstOrDefault()
                                      If Dialog Is Nothing Then Return
                                      Dialog.TextBox_Day.Text = "32"
+                                     Dialog.CommandButton_OK.PerformClick()
+                                     Dialog.TextBox_Day.Text = "31" : Dialog.TextBox_Month.Text = "2"
+                                     Dialog.CommandButton_OK.PerformClick()
+                                     Dialog.TextBox_Day.Text = "1" : Dialog.TextBox_Year.Text = "-1500"
                                      Dialog.CommandButton_OK.PerformClick()
                                  Else
                                      Uhr.Stop()

@@ -146,6 +146,7 @@ Public Class OptionenTests
             Sub(f)
                 Dim d As HtmlCleaner.OptionsForm = CType(f, HtmlCleaner.OptionsForm)
                 d.ListBox_Interne.Items.Add(" b ")
+                d.ListBox_SpezielleExterne.Items.Add(" x ")
                 d.CheckBox_InterneOptimieren.Checked = True
                 d.CheckBox_OnlyInPTags.Checked = True
                 Assert.True(d.OptimizeInternal)
@@ -156,6 +157,7 @@ Public Class OptionenTests
         Dim Zeilen() As String = IO.File.ReadAllLines(Datei)
         Assert.Equal("[Tags]", Zeilen(0))
         Assert.Contains("Verarbeitet=b", Zeilen)
+        Assert.Contains("Spezielle Externe=x", Zeilen)
         Assert.Equal(1, Zeilen.Count(Function(z) z.StartsWith("Optimieren=")))
         Assert.Contains("Optimieren=Nein", Zeilen)
         Assert.Contains("AggressivOptimieren=Nein", Zeilen)
