@@ -101,8 +101,9 @@ Partial Friend Class SettingsForm
                 End If
             End With
         Catch ex As Exception
-            ' Any failure ends here with a message, so the cursor reset below still runs.
-            MsgBoxAdv(ex.Message)
+            ' Any failure ends here, so the cursor reset below still runs. A click on List... shows
+            ' it; the query that RefreshControls runs on each edit stays quiet.
+            If eventSender Is Me.CommandButton_GetDBprofiles Then MsgBoxAdv(ex.Message)
             System.Windows.Forms.Application.DoEvents()
         End Try
 
