@@ -97,9 +97,9 @@ Public Class VerwaltungTests
             Assert.StartsWith("Data base (/nicht/da/b.db) linked to client Beta does not exist.", Meldung(Box))
             Assert.Equal(2, Dialog.ComboBox_Clients.Items.Count)
         End Using
-        Db.anml(xd.wf3)
-        Db.awff(1, xd.wf3)
-        Assert.True(IsDBNull(Db.adro(2, xd.wf3)))
+        Db.anml(Kennungen.Mandantentabelle)
+        Db.awff(1, Kennungen.Mandantentabelle)
+        Assert.True(IsDBNull(Db.adro(2, Kennungen.Mandantentabelle)))
     End Sub
 
     ' J34: humans listed; create, edit, save as and delete change the store and the list

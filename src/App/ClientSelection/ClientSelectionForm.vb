@@ -9,7 +9,7 @@ Friend Class ClientSelectionForm
 
 #Region " Buttons and ComboBox Clients "
     Private Sub CommandButton_Help_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CommandButton_Help.Click
-        Call AppDefaults.StartupHelper.pntk(c2)
+        Call AppDefaults.StartupHelper.pntk(HilfeStandardmandant)
     End Sub
 
     Public Sub ReloadClients()
@@ -17,8 +17,8 @@ Friend Class ClientSelectionForm
         ' Each client is checked first (RefreshClients reports and unlinks a missing database
         ' file and loads the table again), then the combo and the list are filled.
         Dim row As Integer
-        CurrentDb.anml(xd.wf3)
-        Do While CurrentDb.awff(row, xd.wf3)
+        CurrentDb.anml(Kennungen.Mandantentabelle)
+        Do While CurrentDb.awff(row, Kennungen.Mandantentabelle)
             Call Me.RefreshClients()
             row += 1
         Loop
@@ -26,9 +26,9 @@ Friend Class ClientSelectionForm
         Me.ComboBox_Clients.Items.Clear()
         Me.ListView_Clients.Items.Clear()
         row = 0
-        Do While CurrentDb.awff(row, xd.wf3)
-            Me.ComboBox_Clients.Items.Add(CurrentDb.adro(1, xd.wf3))
-            Me.ListView_Clients.Items.Add(New System.Windows.Forms.ListViewItem(New String() {CStr(CurrentDb.adro(1, xd.wf3)), CStr(If(IsDBNull(CurrentDb.adro(3, xd.wf3)), "", CurrentDb.adro(3, xd.wf3)))}))
+        Do While CurrentDb.awff(row, Kennungen.Mandantentabelle)
+            Me.ComboBox_Clients.Items.Add(CurrentDb.adro(1, Kennungen.Mandantentabelle))
+            Me.ListView_Clients.Items.Add(New System.Windows.Forms.ListViewItem(New String() {CStr(CurrentDb.adro(1, Kennungen.Mandantentabelle)), CStr(If(IsDBNull(CurrentDb.adro(3, Kennungen.Mandantentabelle)), "", CurrentDb.adro(3, Kennungen.Mandantentabelle)))}))
             row += 1
         Loop
 
@@ -54,20 +54,20 @@ Friend Class ClientSelectionForm
 
         ' The database path in column 3 is checked on disk only when column 2 holds neither True
         ' nor a null value.
-        If IsDBNull(CurrentDb.adro(2, xd.wf3)) OrElse CurrentDb.adro(2, xd.wf3) = True Then
+        If IsDBNull(CurrentDb.adro(2, Kennungen.Mandantentabelle)) OrElse CurrentDb.adro(2, Kennungen.Mandantentabelle) = True Then
         Else
             ' A missing file is reported with the client from column 1 and the path from column 3,
             ' then amnc is given the row's column 0 value.
-            If System.IO.File.Exists(CurrentDb.adro(3, xd.wf3)) = False Then
-                xn.wj5 = "Q0XxR0xu1"
-                xh.yf0.anpd("Data base (" & CurrentDb.adro(3, xd.wf3) & ") linked to client " & CurrentDb.adro(1, xd.wf3) & " does not exist. Automatic query of existing client's database or permanent deletion of the link to this database is required.")
-                CurrentDb.amnc(2, Nothing, CurrentDb.adro(0, xd.wf3), xd.wf3)
+            If System.IO.File.Exists(CurrentDb.adro(3, Kennungen.Mandantentabelle)) = False Then
+                Programmstand.Schritt = "Q0XxR0xu1"
+                Benutzermeldungen.Fehlermeldung.Anzeigen("Data base (" & CurrentDb.adro(3, Kennungen.Mandantentabelle) & ") linked to client " & CurrentDb.adro(1, Kennungen.Mandantentabelle) & " does not exist. Automatic query of existing client's database or permanent deletion of the link to this database is required.")
+                CurrentDb.amnc(2, Nothing, CurrentDb.adro(0, Kennungen.Mandantentabelle), Kennungen.Mandantentabelle)
             End If
         End If
 
-        xn.wj5 = "fy7zI1ll6"
-        CurrentDb.anml(xd.wf3)
-        CurrentDb.awff(0, xd.wf3)
+        Programmstand.Schritt = "fy7zI1ll6"
+        CurrentDb.anml(Kennungen.Mandantentabelle)
+        CurrentDb.awff(0, Kennungen.Mandantentabelle)
 
         Call Me.ProcessKey(New System.Windows.Forms.KeyEventArgs(System.Windows.Forms.Keys.Delete))
 
