@@ -97,9 +97,9 @@ Public Class VerwaltungTests
             Assert.StartsWith("Data base (/nicht/da/b.db) linked to client Beta does not exist.", Meldung(Box))
             Assert.Equal(2, Dialog.ComboBox_Clients.Items.Count)
         End Using
-        Db.anml(Kennungen.Mandantentabelle)
-        Db.awff(1, Kennungen.Mandantentabelle)
-        Assert.True(IsDBNull(Db.adro(2, Kennungen.Mandantentabelle)))
+        Db.TabelleLaden(Kennungen.Mandantentabelle)
+        Db.ZeileWaehlen(1, Kennungen.Mandantentabelle)
+        Assert.True(IsDBNull(Db.FeldLesen(2, Kennungen.Mandantentabelle)))
     End Sub
 
     ' J34: humans listed; create, edit, save as and delete change the store and the list
@@ -122,7 +122,7 @@ Public Class VerwaltungTests
                                         Assert.Equal({"Anne", "Carla"}, Namen(d))
                                     End Sub)
         Dim Gespeichert As New List(Of String)
-        Db.l_cll("name", "human", Gespeichert)
+        Db.ListeFuellen("name", "human", Gespeichert)
         Assert.Equal({"Anne", "Carla"}, Gespeichert)
     End Sub
 
@@ -139,7 +139,7 @@ Public Class VerwaltungTests
                                         Antworten(Sub() d.CommandButton_Edit.PerformClick(), "Anne")
                                     End Sub)
         Dim Gespeichert As New List(Of String)
-        Db.l_cll("EntryID || ' ' || Name", "human", Gespeichert)
+        Db.ListeFuellen("EntryID || ' ' || Name", "human", Gespeichert)
         Assert.Equal({"6 Anne", "8 Anna"}, Gespeichert)
     End Sub
 

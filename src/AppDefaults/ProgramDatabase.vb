@@ -3,7 +3,7 @@ Imports System.Data.SQLite
 ''' <summary>
 ''' The program's own data: a SQLite file in the user's application data folder with the client
 ''' table and the program's named entries (such as the humans). Tables are read like recordsets:
-''' anml loads one, awff moves to one of its rows, adro reads a column of that row, amnc writes a
+''' TabelleLaden loads one, ZeileWaehlen moves to one of its rows, FeldLesen reads a column of that row, FeldSchreiben writes a
 ''' column of a row.
 ''' </summary>
 Friend Class ProgramDatabase
@@ -21,24 +21,24 @@ Friend Class ProgramDatabase
 
 #Region " Recordsets "
     ' Loads a table in the order of its first column; the current row is the first
-    Public Sub anml(ByVal Tabelle As String)
+    Public Sub TabelleLaden(ByVal Tabelle As String)
         Tabellen(Tabelle) = Lesen("SELECT * FROM " & Tabelle & " ORDER BY 1")
         Zeilen(Tabelle) = 0
     End Sub
 
     ' Moves to a row of a loaded table; False past its last row
-    Public Function awff(ByVal Zeile As Integer, ByVal Tabelle As String) As Boolean
+    Public Function ZeileWaehlen(ByVal Zeile As Integer, ByVal Tabelle As String) As Boolean
         Zeilen(Tabelle) = Zeile
         Return Zeile < Tabellen(Tabelle).Rows.Count
     End Function
 
     ' A column of the current row (DBNull when empty)
-    Public Function adro(ByVal Spalte As Integer, ByVal Tabelle As String) As Object
+    Public Function FeldLesen(ByVal Spalte As Integer, ByVal Tabelle As String) As Object
         Return Tabellen(Tabelle).Rows(Zeilen(Tabelle))(Spalte)
     End Function
 
     ' Writes Wert (Nothing: empty) into a column of the row whose first column holds Schluessel
-    Public Sub amnc(ByVal Spalte As Integer, ByVal Wert As Object, ByVal Schluessel As Object, ByVal Tabelle As String)
+    Public Sub FeldSchreiben(ByVal Spalte As Integer, ByVal Wert As Object, ByVal Schluessel As Object, ByVal Tabelle As String)
         Dim Spalten As DataColumnCollection = Tabellen(Tabelle).Columns
         Call Ausfuehren("UPDATE " & Tabelle & " SET " & Spalten(Spalte).ColumnName & " = @p0 WHERE " & Spalten(0).ColumnName & " = @p1", Wert, Schluessel)
     End Sub
@@ -46,13 +46,13 @@ Friend Class ProgramDatabase
 
 #Region " Named entries "
     ' Adds the field Feld of each entry of kind Art to Liste
-    Public Sub l_cll(ByVal Feld As String, ByVal Art As String, ByVal Liste As List(Of String))
+    Public Sub ListeFuellen(ByVal Feld As String, ByVal Art As String, ByVal Liste As List(Of String))
         For Each Zeile As DataRow In Lesen("SELECT " & Feld & " FROM Entries WHERE Kind = @p0 ORDER BY EntryID", Art).Rows
             Liste.Add(CStr(Zeile(0)))
         Next
     End Sub
 
-    ' Fills Register with the entries of kind Art, in the order l_cll lists them
+    ' Fills Register with the entries of kind Art, in the order ListeFuellen lists them
     Public Sub RegisterFuellen(ByVal Art As String, ByVal Register As App.Registry.HashRegistry)
         Call Register.Build()
         For Each Zeile As DataRow In Lesen("SELECT EntryID, Name FROM Entries WHERE Kind = @p0 ORDER BY EntryID", Art).Rows

@@ -17,8 +17,8 @@ Friend Class ClientSelectionForm
         ' Each client is checked first (RefreshClients reports and unlinks a missing database
         ' file and loads the table again), then the combo and the list are filled.
         Dim row As Integer
-        CurrentDb.anml(Kennungen.Mandantentabelle)
-        Do While CurrentDb.awff(row, Kennungen.Mandantentabelle)
+        CurrentDb.TabelleLaden(Kennungen.Mandantentabelle)
+        Do While CurrentDb.ZeileWaehlen(row, Kennungen.Mandantentabelle)
             Call Me.RefreshClients()
             row += 1
         Loop
@@ -26,9 +26,9 @@ Friend Class ClientSelectionForm
         Me.ComboBox_Clients.Items.Clear()
         Me.ListView_Clients.Items.Clear()
         row = 0
-        Do While CurrentDb.awff(row, Kennungen.Mandantentabelle)
-            Me.ComboBox_Clients.Items.Add(CurrentDb.adro(1, Kennungen.Mandantentabelle))
-            Me.ListView_Clients.Items.Add(New System.Windows.Forms.ListViewItem(New String() {CStr(CurrentDb.adro(1, Kennungen.Mandantentabelle)), CStr(If(IsDBNull(CurrentDb.adro(3, Kennungen.Mandantentabelle)), "", CurrentDb.adro(3, Kennungen.Mandantentabelle)))}))
+        Do While CurrentDb.ZeileWaehlen(row, Kennungen.Mandantentabelle)
+            Me.ComboBox_Clients.Items.Add(CurrentDb.FeldLesen(1, Kennungen.Mandantentabelle))
+            Me.ListView_Clients.Items.Add(New System.Windows.Forms.ListViewItem(New String() {CStr(CurrentDb.FeldLesen(1, Kennungen.Mandantentabelle)), CStr(If(IsDBNull(CurrentDb.FeldLesen(3, Kennungen.Mandantentabelle)), "", CurrentDb.FeldLesen(3, Kennungen.Mandantentabelle)))}))
             row += 1
         Loop
 
@@ -54,20 +54,20 @@ Friend Class ClientSelectionForm
 
         ' The database path in column 3 is checked on disk only when column 2 holds neither True
         ' nor a null value.
-        If IsDBNull(CurrentDb.adro(2, Kennungen.Mandantentabelle)) OrElse CurrentDb.adro(2, Kennungen.Mandantentabelle) = True Then
+        If IsDBNull(CurrentDb.FeldLesen(2, Kennungen.Mandantentabelle)) OrElse CurrentDb.FeldLesen(2, Kennungen.Mandantentabelle) = True Then
         Else
             ' A missing file is reported with the client from column 1 and the path from column 3,
-            ' then amnc is given the row's column 0 value.
-            If System.IO.File.Exists(CurrentDb.adro(3, Kennungen.Mandantentabelle)) = False Then
+            ' then FeldSchreiben is given the row's column 0 value.
+            If System.IO.File.Exists(CurrentDb.FeldLesen(3, Kennungen.Mandantentabelle)) = False Then
                 Programmstand.Schritt = "Q0XxR0xu1"
-                Benutzermeldungen.Fehlermeldung.Anzeigen("Data base (" & CurrentDb.adro(3, Kennungen.Mandantentabelle) & ") linked to client " & CurrentDb.adro(1, Kennungen.Mandantentabelle) & " does not exist. Automatic query of existing client's database or permanent deletion of the link to this database is required.")
-                CurrentDb.amnc(2, Nothing, CurrentDb.adro(0, Kennungen.Mandantentabelle), Kennungen.Mandantentabelle)
+                Benutzermeldungen.Fehlermeldung.Anzeigen("Data base (" & CurrentDb.FeldLesen(3, Kennungen.Mandantentabelle) & ") linked to client " & CurrentDb.FeldLesen(1, Kennungen.Mandantentabelle) & " does not exist. Automatic query of existing client's database or permanent deletion of the link to this database is required.")
+                CurrentDb.FeldSchreiben(2, Nothing, CurrentDb.FeldLesen(0, Kennungen.Mandantentabelle), Kennungen.Mandantentabelle)
             End If
         End If
 
         Programmstand.Schritt = "fy7zI1ll6"
-        CurrentDb.anml(Kennungen.Mandantentabelle)
-        CurrentDb.awff(0, Kennungen.Mandantentabelle)
+        CurrentDb.TabelleLaden(Kennungen.Mandantentabelle)
+        CurrentDb.ZeileWaehlen(0, Kennungen.Mandantentabelle)
 
         Call Me.ProcessKey(New System.Windows.Forms.KeyEventArgs(System.Windows.Forms.Keys.Delete))
 

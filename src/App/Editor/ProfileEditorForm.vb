@@ -24,7 +24,7 @@ Partial Friend Class ProfileEditorForm
 		' other type.
 		Me.ListBox_Available.Items.Clear()
 		Dim profileNames As New List(Of String)
-		My.Application.gj.l_cll("name", "human", profileNames)
+		My.Application.gj.ListeFuellen("name", "human", profileNames)
 		For Each profileName In profileNames
 			Me.ListBox_Available.Items.Add(New ko.Class_String(profileName))
 		Next
