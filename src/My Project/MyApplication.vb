@@ -3,14 +3,14 @@ Namespace My
     Partial Friend Class MyApplication
 
         ' The program's store of named entries (the humans and the like): its database
-        Public ReadOnly Property gj As ProgramDatabase
+        Public ReadOnly Property Programmdatenbank As ProgramDatabase
             Get
                 Return CurrentDb
             End Get
         End Property
 
         ' The screen the humans list was opened from, shown again when the list closes
-        Public f_h As Form
+        Public PersonenlisteAufrufer As Form
 
     End Class
 

@@ -24,7 +24,7 @@ Partial Friend Class ProfileEditorForm
 		' other type.
 		Me.ListBox_Available.Items.Clear()
 		Dim profileNames As New List(Of String)
-		My.Application.gj.ListeFuellen("name", "human", profileNames)
+		My.Application.Programmdatenbank.ListeFuellen("name", "human", profileNames)
 		For Each profileName In profileNames
 			Me.ListBox_Available.Items.Add(New ko.Class_String(profileName))
 		Next
@@ -37,10 +37,10 @@ Partial Friend Class ProfileEditorForm
 
 	Private Sub CommandButton_Close_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CommandButton_Close.Click
 
-		' The form closes first; f_h.b_ra then runs only when f_h is set.
+		' The form closes first; PersonenlisteAufrufer.b_ra then runs only when PersonenlisteAufrufer is set.
 		Me.Close()
-		If My.Application.f_h Is Nothing = False Then
-			My.Application.f_h.b_ra()
+		If My.Application.PersonenlisteAufrufer Is Nothing = False Then
+			My.Application.PersonenlisteAufrufer.b_ra()
 		End If
 
 	End Sub
@@ -56,11 +56,11 @@ Partial Friend Class ProfileEditorForm
 			Exit Sub
 		End If
 		Me._editMap = New HashRegistry
-		My.Application.gj.RegisterFuellen("human", Me._editMap)
+		My.Application.Programmdatenbank.RegisterFuellen("human", Me._editMap)
 		' The chosen human is renamed; an empty answer keeps the name.
 		Dim humanName As String = Me.ListBox_Available.SelectedItem.ToString()
 		Dim newName As String = InputBox("Neuer Name:", Me.Text, humanName)
-		If newName <> "" Then My.Application.gj.EintragUmbenennen(Me._editMap(Me.ListBox_Available.SelectedIndex), newName)
+		If newName <> "" Then My.Application.Programmdatenbank.EintragUmbenennen(Me._editMap(Me.ListBox_Available.SelectedIndex), newName)
 
 		If Me._editMap Is Nothing = True Then
 			Me.RefreshList()
@@ -80,7 +80,7 @@ Partial Friend Class ProfileEditorForm
 		End If
 		' Saved as a new human under the name given; an empty answer saves nothing.
 		Dim newName As String = InputBox("Speichern unter:", Me.Text)
-		If newName <> "" Then My.Application.gj.EintragAnlegen("human", newName)
+		If newName <> "" Then My.Application.Programmdatenbank.EintragAnlegen("human", newName)
 
 		Me.RefreshList()
 
@@ -92,7 +92,7 @@ Partial Friend Class ProfileEditorForm
 		' The new human is stored under the name given; an empty answer creates none.
 		Dim newName As String = InputBox("Name der neuen Person:", Me.Text)
 		If newName <> "" Then
-			My.Application.gj.EintragAnlegen("human", newName)
+			My.Application.Programmdatenbank.EintragAnlegen("human", newName)
 			Me.RefreshList()
 		End If
 
@@ -112,8 +112,8 @@ Partial Friend Class ProfileEditorForm
 			Me.RefreshList()
 			Exit Sub
 		End If
-		My.Application.gj.RegisterFuellen("human", map)
-		My.Application.gj.EintragLoeschen(map(Me.ListBox_Available.SelectedIndex))
+		My.Application.Programmdatenbank.RegisterFuellen("human", map)
+		My.Application.Programmdatenbank.EintragLoeschen(map(Me.ListBox_Available.SelectedIndex))
 		' Clearing _editMap means a later Save As starts from a new map.
 		Me._editMap = Nothing
 
