@@ -37,10 +37,10 @@ Partial Friend Class ProfileEditorForm
 
 	Private Sub CommandButton_Close_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CommandButton_Close.Click
 
-		' The form closes first; PersonenlisteAufrufer.b_ra then runs only when PersonenlisteAufrufer is set.
+		' The form closes first; PersonenlisteAufrufer.WiederAnzeigen then runs only when PersonenlisteAufrufer is set.
 		Me.Close()
 		If My.Application.PersonenlisteAufrufer Is Nothing = False Then
-			My.Application.PersonenlisteAufrufer.b_ra()
+			My.Application.PersonenlisteAufrufer.WiederAnzeigen()
 		End If
 
 	End Sub
@@ -161,7 +161,7 @@ Partial Friend Class ProfileEditorForm
 
 	Private Sub Form_Closed(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
-		FormsManager.j()
+		FormsManager.DokumentfensterAktivieren()
 
 	End Sub
 
