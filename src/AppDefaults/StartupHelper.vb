@@ -5,12 +5,12 @@ Namespace AppDefaults
 Friend Module StartupHelper
 
     ' Shows a topic of the program's help
-    Public Sub pntk(ByVal Thema As Object)
+    Public Sub HilfeAnzeigen(ByVal Thema As Object)
         Call HelpViewer.Anzeigen(My.Application.Info.AssemblyName & ".chm", Thema)
     End Sub
 
     ' Shows a notice
-    Public Sub ears(ByVal Hinweis As String)
+    Public Sub HinweisAnzeigen(ByVal Hinweis As String)
         Call MsgBox(Hinweis, MsgBoxStyle.Information)
     End Sub
 

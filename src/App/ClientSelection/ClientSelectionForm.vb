@@ -9,7 +9,7 @@ Friend Class ClientSelectionForm
 
 #Region " Buttons and ComboBox Clients "
     Private Sub CommandButton_Help_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CommandButton_Help.Click
-        Call AppDefaults.StartupHelper.pntk(HilfeStandardmandant)
+        Call AppDefaults.StartupHelper.HilfeAnzeigen(HilfeStandardmandant)
     End Sub
 
     Public Sub ReloadClients()
@@ -35,11 +35,11 @@ Friend Class ClientSelectionForm
     End Sub
 
     Private Sub CommandButton_DeleteClient_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CommandButton_DeleteClient.Click
-        Call AppDefaults.StartupHelper.ears("Delete all client's records in the database or cancel the operation")
+        Call AppDefaults.StartupHelper.HinweisAnzeigen("Delete all client's records in the database or cancel the operation")
     End Sub
 
     Private Sub CommandButton_EditClient_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CommandButton_EditClient.Click
-        Call AppDefaults.StartupHelper.ears("Edit client's profile")
+        Call AppDefaults.StartupHelper.HinweisAnzeigen("Edit client's profile")
     End Sub
 
     Private Sub ComboBox_Clients_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox_Clients.SelectedIndexChanged
@@ -47,7 +47,7 @@ Friend Class ClientSelectionForm
     End Sub
 
     Private Sub CommandButton_AddClient_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CommandButton_AddClient.Click
-        Call AppDefaults.StartupHelper.ears("Add new client's profile")
+        Call AppDefaults.StartupHelper.HinweisAnzeigen("Add new client's profile")
     End Sub
 
     Public Sub RefreshClients()
