@@ -41,11 +41,11 @@ Friend Class HashRegistry
 			For Each key In _indexById.Keys.Cast(Of Object)().OrderBy(Function(k) CInt(k))
 				Dim currentKey = CInt(key)
 				If currentKey > index Then
-					value = l_r(previousKey)
+					value = NameAt(previousKey)
 					If previousKey >= 0 AndAlso previousKey < _indexByName.Count Then
 						' The index is replaced by the name's index when previousKey is within the
 						' name count, otherwise by 1.
-						index = CInt(_indexByName(l_r(previousKey)))
+						index = CInt(_indexByName(NameAt(previousKey)))
 					Else
 						index = 1
 					End If
@@ -53,9 +53,9 @@ Friend Class HashRegistry
 				End If
 				previousKey = currentKey
 			Next
-			value = l_r(previousKey)
+			value = NameAt(previousKey)
 			If previousKey >= 0 AndAlso previousKey < _indexByName.Count Then
-				index = CInt(_indexByName(l_r(previousKey)))
+				index = CInt(_indexByName(NameAt(previousKey)))
 			Else
 				index = 1
 			End If
@@ -101,14 +101,14 @@ Friend Class HashRegistry
 			For Each key In _indexById.Keys.Cast(Of Object)().OrderByDescending(Function(k) CInt(k))
 				Dim currentKey = CType(key, Integer)
 				If currentKey < nameIndex Then
-					name = l_r(currentKey)
+					name = NameAt(currentKey)
 					index = currentKey
 					Exit Sub
 				End If
 			Next
 			' On an empty name table this gives -1.
 			index = CInt(_indexByName.Count - 1)
-			name = l_r(index)
+			name = NameAt(index)
 		Catch ex As Exception
 			Throw
 		End Try
@@ -160,7 +160,7 @@ Friend Class HashRegistry
 	''' <summary>
 	''' The name at a position; Nothing when no name has it.
 	''' </summary>
-	Public Function l_r(ByVal index As Integer) As String
+	Public Function NameAt(ByVal index As Integer) As String
 		For Each entry As DictionaryEntry In _indexByName
 			If CInt(entry.Value) = index Then Return CStr(entry.Key)
 		Next
