@@ -107,7 +107,7 @@ Friend Class HashRegistry
 				End If
 			Next
 			' On an empty name table this gives -1.
-			index = CInt(_indexByName.Count - 1)
+			index = _indexByName.Count - 1
 			name = NameAt(index)
 		Catch ex As Exception
 			Throw
