@@ -116,7 +116,7 @@ Public Class OptionenTests
         SaveSetting("cap2ml", "Options", "FensterPosY", "120")
         SaveSetting("cap2ml", "Options", "FensterPosH", "600")
         SaveSetting("cap2ml", "Options", "FensterPosB", "560")
-        HtmlCleaner.qz.rd.kx = True
+        HtmlCleaner.qz.Quelldatei.MitAutocadErstellt = True
         Try
             Klicken("Button_Cap2MLOptionen",
                 Sub(f)
@@ -125,14 +125,14 @@ Public Class OptionenTests
                     Assert.Equal("Windows 1252", d.ComboBox_Zeichensatz1.SelectedItem)
                     Assert.Contains("iso-8859-2", d.ComboBox_Zeichensatz2.Items.Cast(Of String)())
                     Assert.False(d.Frame_Charsets.Enabled)
-                    Assert.Contains("Autocad", IO.File.ReadAllText(HtmlCleaner.uh.ol))
+                    Assert.Contains("Autocad", IO.File.ReadAllText(HtmlCleaner.Konvertierungsdateien.Protokolldatei))
                     d.Left = 33
                 End Sub)
         Finally
-            HtmlCleaner.qz.rd.kx = False
+            HtmlCleaner.qz.Quelldatei.MitAutocadErstellt = False
         End Try
         Assert.Equal("33", GetSetting("cap2ml", "Options", "FensterPosX", ""))
-        Assert.False(IO.File.Exists(HtmlCleaner.uh.ol))
+        Assert.False(IO.File.Exists(HtmlCleaner.Konvertierungsdateien.Protokolldatei))
     End Sub
 
     ' J21: the checkboxes refresh the options (Change_Value); "Als Standard-Preset speichern" writes
@@ -140,7 +140,7 @@ Public Class OptionenTests
     <Fact>
     Public Sub Cap2ML_PresetInMtsettings()
         Starten()
-        Dim Datei As String = IO.Path.Combine(HtmlCleaner.oz.iha.DateiPfad, "mtsettings.ini")
+        Dim Datei As String = IO.Path.Combine(HtmlCleaner.oz.Einstellungsordner.DateiPfad, "mtsettings.ini")
         IO.File.Delete(Datei)
         Klicken("Button_Cap2MLOptionen",
             Sub(f)

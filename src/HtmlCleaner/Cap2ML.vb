@@ -4,7 +4,7 @@ Namespace oz
 ''' <summary>
 ''' Der Einstellungsordner von Cap2ML (mtsettings.ini, conversion.log).
 ''' </summary>
-Friend Module iha
+Friend Module Einstellungsordner
 
     Public ReadOnly Property DateiPfad As String
         Get
@@ -13,7 +13,7 @@ Friend Module iha
     End Property
 
     ' Legt den Einstellungsordner an, falls es ihn noch nicht gibt
-    Public Sub iom(ByVal Pfad As String)
+    Public Sub OrdnerAnlegen(ByVal Pfad As String)
         System.IO.Directory.CreateDirectory(Pfad)
     End Sub
 
@@ -24,14 +24,14 @@ Namespace mq
 ''' <summary>
 ''' Welche ISO-8859-Zeichensätze auf diesem Rechner zur Verfügung stehen.
 ''' </summary>
-Friend Module io
+Friend Module Zeichensaetze
 
-    Public ReadOnly Property arn As Boolean = Verfuegbar("iso-8859-1")
-    Public ReadOnly Property aro As Boolean = Verfuegbar("iso-8859-2")
-    Public ReadOnly Property ard As Boolean = Verfuegbar("iso-8859-3")
-    Public ReadOnly Property arr As Boolean = Verfuegbar("iso-8859-4")
-    Public ReadOnly Property arp As Boolean = Verfuegbar("iso-8859-5")
-    Public ReadOnly Property ape As Boolean = Verfuegbar("iso-8859-9")
+    Public ReadOnly Property Iso8859_1 As Boolean = Verfuegbar("iso-8859-1")
+    Public ReadOnly Property Iso8859_2 As Boolean = Verfuegbar("iso-8859-2")
+    Public ReadOnly Property Iso8859_3 As Boolean = Verfuegbar("iso-8859-3")
+    Public ReadOnly Property Iso8859_4 As Boolean = Verfuegbar("iso-8859-4")
+    Public ReadOnly Property Iso8859_5 As Boolean = Verfuegbar("iso-8859-5")
+    Public ReadOnly Property Iso8859_9 As Boolean = Verfuegbar("iso-8859-9")
 
     Private Function Verfuegbar(ByVal Zeichensatz As String) As Boolean
         Try
@@ -49,20 +49,20 @@ Namespace qz
 ''' <summary>
 ''' Die zu konvertierende Datei.
 ''' </summary>
-Friend Module rd
+Friend Module Quelldatei
 
     ' True, wenn die Datei mit Autocad erstellt wurde
-    Public kx As Boolean
+    Public MitAutocadErstellt As Boolean
 
 End Module
 
 ''' <summary>
 ''' Schreiben in Einstellungsdateien (INI-Format).
 ''' </summary>
-Friend Module fu
+Friend Module IniDatei
 
     ' Schreibt Schluessel=Wert in den Abschnitt [Abschnitt] der Datei (legt beides an, wenn nötig)
-    Public Sub hna(ByVal Datei As String, ByVal Abschnitt As String, ByVal Schluessel As String, ByVal Wert As String)
+    Public Sub WertSchreiben(ByVal Datei As String, ByVal Abschnitt As String, ByVal Schluessel As String, ByVal Wert As String)
         Dim Zeilen As New List(Of String)
         Dim Zeile As String = Schluessel & "=" & Wert
         Dim Index As Integer
@@ -91,25 +91,25 @@ End Namespace
 ''' <summary>
 ''' Zustand der Konvertierung.
 ''' </summary>
-Friend Module vy
+Friend Module Konvertierungszustand
 
     ' False, wenn die Datei keine Umlaute in der Form &auml; enthalten kann
     Public enthaeltUmlaute As Boolean = True
     ' Indexgrenze für Zeilenumbrüche (BrIndexGrenze)
-    Public margin As Integer
+    Public BrIndexGrenze As Integer
     ' Ausgabezeichen (OutputChar)
-    Public qo(0) As String
+    Public Ausgabezeichen(0) As String
 
 End Module
 
 ''' <summary>
 ''' Protokoll der Konvertierung und Textfunktionen.
 ''' </summary>
-Friend Module vw
+Friend Module ProtokollUndText
 
     ' Hängt eine Zeile an conversion.log an
     Public Sub History(ByVal Meldung As String)
-        System.IO.File.AppendAllText(uh.ol, Meldung & vbNewLine)
+        System.IO.File.AppendAllText(Konvertierungsdateien.Protokolldatei, Meldung & vbNewLine)
     End Sub
 
     ' Entfernt alle Leerzeichen
@@ -122,22 +122,22 @@ End Module
 ''' <summary>
 ''' Darstellung des Einstellungsfensters.
 ''' </summary>
-Friend Module ilz
+Friend Module Fensterdarstellung
 
     ' True: Schaltflächen und Zeichensatz-Rahmen grau darstellen
-    Public ss As Boolean
+    Public GrauDarstellen As Boolean
 
 End Module
 
 ''' <summary>
 ''' Dateien der Konvertierung.
 ''' </summary>
-Friend Module uh
+Friend Module Konvertierungsdateien
 
     ' Das Konvertierungsprotokoll conversion.log
-    Public ReadOnly Property ol As String
+    Public ReadOnly Property Protokolldatei As String
         Get
-            Return System.IO.Path.Combine(oz.iha.DateiPfad, "conversion.log")
+            Return System.IO.Path.Combine(oz.Einstellungsordner.DateiPfad, "conversion.log")
         End Get
     End Property
 
@@ -146,9 +146,9 @@ End Module
 ''' <summary>
 ''' Tastatursteuerung des Einstellungsfensters.
 ''' </summary>
-Friend Module vl
+Friend Module Tastatursteuerung
 
-    Public Sub zj(ByVal e As System.Windows.Forms.KeyEventArgs)
+    Public Sub TasteVerarbeiten(ByVal e As System.Windows.Forms.KeyEventArgs)
         OptionsForm.GetInstance.ProcessKeyInput(e)
     End Sub
 

@@ -34,31 +34,31 @@ Partial Friend Class OptionsForm
         Dim posB As String
         CoInitialize(0)
         SuppressChange = True
-        oz.iha.iom(oz.iha.DateiPfad)
+        oz.Einstellungsordner.OrdnerAnlegen(oz.Einstellungsordner.DateiPfad)
         Me.ComboBox_Zeichensatz1.Items.Clear()
         Me.ComboBox_Zeichensatz1.Items.Add("Windows 1252")
         'Wird die Datei mit Autocad erstellt, fallen alle ISO_8859-Zeichen raus.
         'Dateien mit anderen Zeichensätzen sollte daher außerhalb von Autocad erstellt werden.
-        If mq.io.arn Then Me.ComboBox_Zeichensatz1.Items.Add("ISO 8859-1")
-        If mq.io.aro Then Me.ComboBox_Zeichensatz1.Items.Add("ISO 8859-2")
-        If mq.io.ard Then Me.ComboBox_Zeichensatz1.Items.Add("ISO 8859-3")
-        If mq.io.arr Then Me.ComboBox_Zeichensatz1.Items.Add("ISO 8859-4")
-        If mq.io.arp Then Me.ComboBox_Zeichensatz1.Items.Add("ISO 8859-5")
-        If mq.io.ape Then Me.ComboBox_Zeichensatz1.Items.Add("ISO 8859-9")
+        If mq.Zeichensaetze.Iso8859_1 Then Me.ComboBox_Zeichensatz1.Items.Add("ISO 8859-1")
+        If mq.Zeichensaetze.Iso8859_2 Then Me.ComboBox_Zeichensatz1.Items.Add("ISO 8859-2")
+        If mq.Zeichensaetze.Iso8859_3 Then Me.ComboBox_Zeichensatz1.Items.Add("ISO 8859-3")
+        If mq.Zeichensaetze.Iso8859_4 Then Me.ComboBox_Zeichensatz1.Items.Add("ISO 8859-4")
+        If mq.Zeichensaetze.Iso8859_5 Then Me.ComboBox_Zeichensatz1.Items.Add("ISO 8859-5")
+        If mq.Zeichensaetze.Iso8859_9 Then Me.ComboBox_Zeichensatz1.Items.Add("ISO 8859-9")
         ' Windows 1252 is always added above, so this selection always succeeds; the same holds
         ' for iso-8859-1 below.
         Me.ComboBox_Zeichensatz1.SelectedItem = "Windows 1252"
         Me.ComboBox_Zeichensatz2.Items.Clear()
         Me.ComboBox_Zeichensatz2.Items.Add("iso-8859-1")
-        If mq.io.aro Then Me.ComboBox_Zeichensatz2.Items.Add("iso-8859-2")
-        If mq.io.ard Then Me.ComboBox_Zeichensatz2.Items.Add("iso-8859-3")
-        If mq.io.arr Then Me.ComboBox_Zeichensatz2.Items.Add("iso-8859-4")
-        If mq.io.arp Then Me.ComboBox_Zeichensatz2.Items.Add("iso-8859-5")
-        If mq.io.ape Then Me.ComboBox_Zeichensatz2.Items.Add("iso-8859-9")
+        If mq.Zeichensaetze.Iso8859_2 Then Me.ComboBox_Zeichensatz2.Items.Add("iso-8859-2")
+        If mq.Zeichensaetze.Iso8859_3 Then Me.ComboBox_Zeichensatz2.Items.Add("iso-8859-3")
+        If mq.Zeichensaetze.Iso8859_4 Then Me.ComboBox_Zeichensatz2.Items.Add("iso-8859-4")
+        If mq.Zeichensaetze.Iso8859_5 Then Me.ComboBox_Zeichensatz2.Items.Add("iso-8859-5")
+        If mq.Zeichensaetze.Iso8859_9 Then Me.ComboBox_Zeichensatz2.Items.Add("iso-8859-9")
         Me.ComboBox_Zeichensatz2.SelectedItem = "iso-8859-1"
-        If qz.rd.kx Then
+        If qz.Quelldatei.MitAutocadErstellt Then
             ' Eine Datei, die Autocad erzeugt hat, kann unmöglich Umlaute in der Form &auml; enthalten.
-            vy.enthaeltUmlaute = False
+            Konvertierungszustand.enthaeltUmlaute = False
             Me.ComboBox_Zeichensatz1.Enabled = False
             Me.ComboBox_Zeichensatz2.Enabled = False
             ' Disabling the frame also disables its combo boxes, so the charsets cannot be changed
@@ -69,7 +69,7 @@ Partial Friend Class OptionsForm
             ' (ä = Chr245) um. Da diese Zeichen nicht als ASCII-Zeichen reinkommen können, hat die Option
             ' Zeichensatz keine Bedeutung.
 
-            vw.History("Autocad has no escape-char problem.")
+            ProtokollUndText.History("Autocad has no escape-char problem.")
         End If
 
         ' Die Einstellungen aus der Datei mtsettings.ini auslesen und im Formular anzeigen.
@@ -77,7 +77,7 @@ Partial Friend Class OptionsForm
         ' Both tag lists are empty after loading; they are filled only when entries are added.
         Call ApplyOptions()
 
-        If ilz.ss Then
+        If Fensterdarstellung.GrauDarstellen Then
 
             ' Only the colours change; the controls stay enabled.
             Me.Frame_Charsets.BackColor = System.Drawing.Color.Gray
@@ -125,7 +125,7 @@ Partial Friend Class OptionsForm
         SaveSetting("cap2ml", "Options", "FensterPosH", (CStr(posH)))
         SaveSetting("cap2ml", "Options", "FensterPosB", (CStr(posB)))
 
-        DeleteShell(uh.ol)
+        DeleteShell(Konvertierungsdateien.Protokolldatei)
         'Berechtigt zum Löschen der Datei conversion.log
 
     End Sub
@@ -270,50 +270,50 @@ Partial Friend Class OptionsForm
         ' Each entry is followed by vbNewLine, so two entries give two lines, each with a trailing
         ' line break, and an empty list writes an empty string.
         For Each tagEntry In Me.ListBox_Interne.Items()
-            purgedTag = vw.PurgeSpaces(tagEntry)
+            purgedTag = ProtokollUndText.PurgeSpaces(tagEntry)
             internalTags = internalTags & (purgedTag & vbNewLine)
         Next
 
-        qz.fu.hna(ID, "Tags", "Verarbeitet", internalTags)
+        qz.IniDatei.WertSchreiben(ID, "Tags", "Verarbeitet", internalTags)
 
         ' Inline Option
         If Me.CheckBox_InterneOptimieren.Checked = True Then
             ' Written as "Ja" or "Nein" to match the readers, which test only for "Ja".
-            qz.fu.hna(ID, "Tags", "Optimieren", ("Ja"))
+            qz.IniDatei.WertSchreiben(ID, "Tags", "Optimieren", ("Ja"))
         Else
-            qz.fu.hna(ID, "Tags", "Optimieren", ("Nein"))
+            qz.IniDatei.WertSchreiben(ID, "Tags", "Optimieren", ("Nein"))
         End If
 
         'Aggressiv Inline Option
         If Me.CheckBox_InterneAggressivOptimieren.Checked = True Then
-            qz.fu.hna(ID, "Tags", "AggressivOptimieren", ("Ja"))
+            qz.IniDatei.WertSchreiben(ID, "Tags", "AggressivOptimieren", ("Ja"))
         Else
-            qz.fu.hna(ID, "Tags", "AggressivOptimieren", ("Nein"))
+            qz.IniDatei.WertSchreiben(ID, "Tags", "AggressivOptimieren", ("Nein"))
         End If
 
         'SPAN-Tag löschen Option
         If Me.CheckBox_DeleteSPANTags.Checked = True Then
-            qz.fu.hna(ID, "Tags", "SpanTagsEntfernen", ("Ja"))
+            qz.IniDatei.WertSchreiben(ID, "Tags", "SpanTagsEntfernen", ("Ja"))
         Else
-            qz.fu.hna(ID, "Tags", "SpanTagsEntfernen", ("Nein"))
+            qz.IniDatei.WertSchreiben(ID, "Tags", "SpanTagsEntfernen", ("Nein"))
         End If
 
         'Alle Tags markieren Option
         If Me.CheckBox_OnlyInPTags.Checked = True Then
             ' This checkbox is stored under the key AddNewLine, not under a name matching the
             ' checkbox.
-            qz.fu.hna(ID, "Tags", "AddNewLine", ("Ja"))
+            qz.IniDatei.WertSchreiben(ID, "Tags", "AddNewLine", ("Ja"))
         Else
-            qz.fu.hna(ID, "Tags", "AddNewLine", ("Nein"))
+            qz.IniDatei.WertSchreiben(ID, "Tags", "AddNewLine", ("Nein"))
         End If
 
         specialExternals = ""
         For Each tagEntry In Me.ListBox_SpezielleExterne.Items()
-            specialExternals = specialExternals & (vw.PurgeSpaces(tagEntry) & vbNewLine)
+            specialExternals = specialExternals & (ProtokollUndText.PurgeSpaces(tagEntry) & vbNewLine)
         Next
-        qz.fu.hna(ID, "Tags", "Spezielle Externe", specialExternals)
-        qz.fu.hna(ID, "Tags", "BrIndexGrenze", CStr(vy.margin))
-        qz.fu.hna(ID, "Tags", "OutputChar", CStr(vy.qo(0)))
+        qz.IniDatei.WertSchreiben(ID, "Tags", "Spezielle Externe", specialExternals)
+        qz.IniDatei.WertSchreiben(ID, "Tags", "BrIndexGrenze", CStr(Konvertierungszustand.BrIndexGrenze))
+        qz.IniDatei.WertSchreiben(ID, "Tags", "OutputChar", CStr(Konvertierungszustand.Ausgabezeichen(0)))
 
         purgedTag = Nothing
         internalTags = Nothing
@@ -334,7 +334,7 @@ Partial Friend Class OptionsForm
 
 
         ' FindStringExact ignores case and returns -1 when the stored name is not in the list,
-        ' which clears the selection; "ISO 8859-1" is only listed when mq.io.arn is set.
+        ' which clears the selection; "ISO 8859-1" is only listed when mq.Zeichensaetze.Iso8859_1 is set.
         OptionsForm.GetInstance.ComboBox_Zeichensatz1.SelectedIndex = OptionsForm.GetInstance.ComboBox_Zeichensatz1.FindStringExact(charsetText)
 
         charsetMeta = GetSetting("cap2ml", "Options", "Zeichensatz2", "iso-8859-1")
@@ -363,7 +363,7 @@ Partial Friend Class OptionsForm
     End Sub
 
     Private Sub OptionsForm_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
-        vl.zj(e)
+        Tastatursteuerung.TasteVerarbeiten(e)
     End Sub
 
     ' Diese Funktion wird beim Start des Forms aufgerufen.
@@ -387,7 +387,7 @@ Partial Friend Class OptionsForm
 
     ' Schreibt die Einstellungen als Standard-Preset in mtsettings.ini
     Private Sub CommandButton_SaveAsDefault_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CommandButton_SaveAsDefault.Click
-        SaveSettings(System.IO.Path.Combine(oz.iha.DateiPfad, "mtsettings.ini"))
+        SaveSettings(System.IO.Path.Combine(oz.Einstellungsordner.DateiPfad, "mtsettings.ini"))
     End Sub
 
     ' Übernimmt die Optionen aus den Checkboxen (nicht während des Ladens)
