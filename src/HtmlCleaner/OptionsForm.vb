@@ -73,9 +73,9 @@ Partial Friend Class OptionsForm
         End If
 
         ' Die Einstellungen aus der Datei mtsettings.ini auslesen und im Formular anzeigen.
-        Call ResetToDefaults()
+        Call ClearInternalTags()
         ' Both tag lists are empty after loading; they are filled only when entries are added.
-        Call ApplyOptions()
+        Call ClearSpecialExternalTags()
 
         If Fensterdarstellung.GrauDarstellen Then
 
@@ -119,23 +119,23 @@ Partial Friend Class OptionsForm
         posB = GetInstance.Width
 
         ' These four keys must match those read in OptionsForm_Load and written in
-        ' RemoveAttribute.
+        ' SaveWindowPosition.
         SaveSetting("cap2ml", "Options", "FensterPosX", (CStr(posX)))
         SaveSetting("cap2ml", "Options", "FensterPosY", (CStr(posY)))
         SaveSetting("cap2ml", "Options", "FensterPosH", (CStr(posH)))
         SaveSetting("cap2ml", "Options", "FensterPosB", (CStr(posB)))
 
-        DeleteShell(Konvertierungsdateien.Protokolldatei)
+        DeleteFile(Konvertierungsdateien.Protokolldatei)
         'Berechtigt zum Löschen der Datei conversion.log
 
     End Sub
 
-    Public Function GetInternalTagsText() As String
+    Public Function GetFileCharsetText() As String
         ' Die Bezeichnung des Zeichensatzes der Datei zurückliefern.
         Return (Me.ComboBox_Zeichensatz1.Text)
     End Function
 
-    Public Function GetSpecialExternalTagsText() As String
+    Public Function GetMetaCharsetText() As String
         ' Die Bezeichnung des Zeichensatzes für das Meta-Tag zurückliefern.
         Return (Me.ComboBox_Zeichensatz2.Text)
     End Function
@@ -144,7 +144,7 @@ Partial Friend Class OptionsForm
     ''' Joins the internal-tag entries with commas and no spaces, e.g. items "b", "i", "u" give
     ''' "b,i,u"; the loop starts at the second item because the first is taken before it.
     ''' </summary>
-    Public Function GetMainBracketsText() As String
+    Public Function GetInternalTagList() As String
 
         ' Die Einträge der ListBox Interne durch Kommas getrennt als String
         ' zurückliegefern.
@@ -165,12 +165,12 @@ Partial Friend Class OptionsForm
 
     End Function
 
-    Public Sub ResetToDefaults()
+    Public Sub ClearInternalTags()
         Me.ListBox_Interne.Items.Clear()
 
     End Sub
 
-    Public Function GetSpecialBracketsText() As String
+    Public Function GetSpecialExternalTagList() As String
         ' Die Einträge der ListBox SpeziellenExternen zurückliefern.
         Dim index As Integer
         Dim result As String
@@ -184,18 +184,18 @@ Partial Friend Class OptionsForm
 
             Return (result)
         Else
-            ' An empty list returns the string "False", as in GetMainBracketsText.
+            ' An empty list returns the string "False", as in GetInternalTagList.
             Return (False)
         End If
     End Function
 
-    Public Sub ApplyOptions()
+    Public Sub ClearSpecialExternalTags()
         ' Die SpeziellenExternen ListBox leeren
         Me.ListBox_SpezielleExterne.Items.Clear()
 
     End Sub
 
-    Public Sub AddInternalTag(ByVal value As String)
+    Public Sub SetOptimizeInternal(ByVal value As String)
         ' Die Interne optimieren - Checkbox entsprechend setzen.
         If (value) = "Ja" Then
             Me.CheckBox_InterneOptimieren.Checked = True
@@ -204,7 +204,7 @@ Partial Friend Class OptionsForm
         End If
     End Sub
 
-    Public Sub RemoveInternalTag(ByVal value As String)
+    Public Sub SetOptimizeAggressive(ByVal value As String)
         ' Die Aggressiv optimieren - Checkbox entsprechend setzen.
         If (value) = "Ja" Then
             Me.CheckBox_InterneAggressivOptimieren.Checked = True
@@ -213,7 +213,7 @@ Partial Friend Class OptionsForm
         End If
     End Sub
 
-    Public Sub AddSpecialExternalTag(ByVal value As String)
+    Public Sub SetDeleteSpanTags(ByVal value As String)
         ' Die SPAN-Tags-löschen - Checkbox entsprechend setzen.
         If (value) = "Ja" Then
             Me.CheckBox_DeleteSPANTags.Checked = True
@@ -222,7 +222,7 @@ Partial Friend Class OptionsForm
         End If
     End Sub
 
-    Public Sub RemoveSpecialExternalTag(ByVal value As String)
+    Public Sub SetOnlyInPTags(ByVal value As String)
         ' Alle Tags marken - Checkbox entsprechend setzen.
         If (value) = "Ja" Then
             Me.CheckBox_OnlyInPTags.Checked = True
@@ -322,7 +322,7 @@ Partial Friend Class OptionsForm
     ''' <summary>
     ''' The fileName argument is not used; both charsets come from the registry.
     ''' </summary>
-    Public Sub AddAttribute(ByVal fileName As String)
+    Public Sub LoadCharsets(ByVal fileName As String)
         ' Liest die Einstellungen aus der Datei mtsettings.ini
 
         Dim charsetText, charsetMeta As String
@@ -342,7 +342,7 @@ Partial Friend Class OptionsForm
 
     End Sub
 
-    Public Sub RemoveAttribute(ByVal fileName As String)
+    Public Sub SaveWindowPosition(ByVal fileName As String)
         ' Schreibt die Einstellung in die Datei mtsettings.ini
         ' Einstellung des Fenster s - merken.
         Dim posX, posY, posH, posB As Long
@@ -378,7 +378,7 @@ Partial Friend Class OptionsForm
         End If
     End Sub
 
-    Public Sub SelectTab(ByVal index As Integer)
+    Public Sub ResetPresetName(ByVal index As Integer)
         ' The index argument is not used; the preset name is always reset to Vorlage.dat.
         SaveSetting("cap2ml", "Options", "PresetText", "Vorlage.dat")
         Exit Sub
@@ -408,7 +408,7 @@ Partial Friend Class OptionsForm
     End Sub
 
     ' Löscht die Datei
-    Private Sub DeleteShell(ByVal Datei As String)
+    Private Sub DeleteFile(ByVal Datei As String)
         System.IO.File.Delete(Datei)
     End Sub
 #End Region
