@@ -169,7 +169,7 @@ Public Class OptionenTests
     <Fact>
     Public Sub Speichermodus_WahlGespeichertUndWiederGezeigt()
         Starten()
-        nst.Dat_TMP.chv(False)
+        nst.Dat_TMP.TemporaerSetzen(False)
         Klicken("Button_Speichermodus",
             Sub(f)
                 Dim d As cj.StorageModeDialog = CType(f, cj.StorageModeDialog)
@@ -178,7 +178,7 @@ Public Class OptionenTests
                 d.CommandButton_OK.PerformClick()
                 Assert.Equal(DialogResult.OK, d.DialogResult)
             End Sub)
-        Assert.True(nst.Dat_TMP.chu)
+        Assert.True(nst.Dat_TMP.IstTemporaer)
         Klicken("Button_Speichermodus", Sub(f) Assert.True(CType(f, cj.StorageModeDialog).OptionButton_Temporary.Checked))
     End Sub
 

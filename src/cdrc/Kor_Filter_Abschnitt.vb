@@ -5,12 +5,12 @@ Namespace cdrc
 Friend Module Kor_Filter_Abschnitt
 
     ' OK: mit dem gespeicherten Speichermodus weiter, der Dialog schließt
-    Public Sub sohz()
+    Public Sub Bestaetigen()
         cj.StorageModeDialog._defaultInstance.DialogResult = DialogResult.OK
     End Sub
 
     ' Abbrechen: der Dialog schließt
-    Public Sub kohz()
+    Public Sub Abbrechen()
         cj.StorageModeDialog._defaultInstance.DialogResult = DialogResult.Cancel
     End Sub
 

@@ -18,13 +18,13 @@ Partial Class StorageModeDialog
 
     Private Sub CommandButton_Cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CommandButton_Cancel.Click
         ' Cancel leaves in place any value already saved by the option clicks.
-        Call cdrc.Kor_Filter_Abschnitt.kohz()
+        Call cdrc.Kor_Filter_Abschnitt.Abbrechen()
     End Sub
 
     Private Sub CommandButton_OK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CommandButton_OK.Click
         ' The choice is written again on OK, so it is stored even if no option was clicked.
-        nst.Dat_TMP.chv(OptionButton_Temporary.Checked)
-        Call cdrc.Kor_Filter_Abschnitt.sohz()
+        nst.Dat_TMP.TemporaerSetzen(OptionButton_Temporary.Checked)
+        Call cdrc.Kor_Filter_Abschnitt.Bestaetigen()
     End Sub
 
     Private Sub CommandButton_Help_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CommandButton_Help.Click
@@ -32,12 +32,12 @@ Partial Class StorageModeDialog
     End Sub
 
     Private Sub OptionButton_Dauerhaft_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OptionButton_Dauerhaft.Click
-        Call RC_Farbe_Save(sender, e)
+        Call SaveSelection(sender, e)
 
     End Sub
 
     Private Sub OptionButton_Temporary_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OptionButton_Temporary.Click
-        Call RC_Farbe_Save(sender, e)
+        Call SaveSelection(sender, e)
 
     End Sub
 
@@ -49,8 +49,8 @@ Partial Class StorageModeDialog
     ''' </summary>
     ''' <param name="sender">The source of the event.</param>
     ''' <param name="e">The <see cref="System.Windows.Forms.KeyEventArgs"/> instance containing the event data.</param>
-    Private Sub RC_Farbe_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
-        Call Zuweisen.Rechtsklickfenster(e)
+    Private Sub StorageModeDialog_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+        Call Zuweisen.TasteVerarbeiten(e)
     End Sub
 
 
@@ -62,7 +62,7 @@ Partial Class StorageModeDialog
         Initialisierung = True
 
         ' Both buttons sit in the same form's Controls, so checking one unchecks the other.
-        Select Case nst.Dat_TMP.chu
+        Select Case nst.Dat_TMP.IstTemporaer
             Case True
                 OptionButton_Temporary.Checked = True
             Case False
@@ -76,14 +76,14 @@ Partial Class StorageModeDialog
     ''' </summary>
     ''' <param name="e">The <see cref="System.Windows.Forms.KeyEventArgs" /> instance containing the event data.</param>
     Public Sub HandleKeyDown(ByVal e As KeyEventArgs)
-        Call Zuweisen.Rechtsklickfenster(e)
+        Call Zuweisen.TasteVerarbeiten(e)
     End Sub
 
     ''' <summary>
     ''' Sets the focus.
     ''' </summary>
-    ''' <param name="Meldung">The requested option.</param>
-    Public Sub SetSelectedOption(ByVal Meldung As Integer)
+    ''' <param name="requestedOption">The requested option.</param>
+    Public Sub FocusOption(ByVal requestedOption As Integer)
         Try
 
             ' Any exception from Focus is swallowed, so callers always continue.
@@ -95,7 +95,7 @@ Partial Class StorageModeDialog
     ''' <summary>
     ''' Saves the setting.
     ''' </summary>
-    Private Sub RC_Farbe_Save(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SaveSelection(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
         ' While ApplySelection writes the stored value into the buttons, the click handlers return
         ' here, so that value is not written back.
@@ -103,9 +103,9 @@ Partial Class StorageModeDialog
 
         Select Case OptionButton_Temporary.Checked
             Case True
-                nst.Dat_TMP.chv(True)
+                nst.Dat_TMP.TemporaerSetzen(True)
             Case False
-                nst.Dat_TMP.chv(False)
+                nst.Dat_TMP.TemporaerSetzen(False)
         End Select
 
     End Sub

@@ -5,7 +5,7 @@ Namespace cj
 Friend Module Zuweisen
 
     ' Enter = OK, Esc = Abbrechen, F1 = Hilfe
-    Public Sub Rechtsklickfenster(ByVal e As KeyEventArgs)
+    Public Sub TasteVerarbeiten(ByVal e As KeyEventArgs)
         Dim Dialog As StorageModeDialog = StorageModeDialog._defaultInstance
         Select Case e.KeyCode
             Case Keys.Enter

@@ -5,12 +5,12 @@ Namespace nst
 Friend Module Dat_TMP
 
     ' Speichert die Wahl: True = temporär, False = dauerhaft
-    Public Sub chv(ByVal Temporaer As Boolean)
+    Public Sub TemporaerSetzen(ByVal Temporaer As Boolean)
         SaveSetting(My.Settings.defaultProgID, "Optionen", "TemporaerSpeichern", CStr(Temporaer))
     End Sub
 
     ' Liefert die gespeicherte Wahl (ohne Eintrag: dauerhaft)
-    Public Function chu() As Boolean
+    Public Function IstTemporaer() As Boolean
         Return CBool(GetSetting(My.Settings.defaultProgID, "Optionen", "TemporaerSpeichern", CStr(False)))
     End Function
 
