@@ -313,7 +313,7 @@ Partial Friend Class OptionsForm
         Next
         qz.IniDatei.WertSchreiben(ID, "Tags", "Spezielle Externe", specialExternals)
         qz.IniDatei.WertSchreiben(ID, "Tags", "BrIndexGrenze", CStr(Konvertierungszustand.BrIndexGrenze))
-        qz.IniDatei.WertSchreiben(ID, "Tags", "OutputChar", CStr(Konvertierungszustand.Ausgabezeichen(0)))
+        qz.IniDatei.WertSchreiben(ID, "Tags", "OutputChar", Konvertierungszustand.Ausgabezeichen(0))
 
         purgedTag = Nothing
         internalTags = Nothing
