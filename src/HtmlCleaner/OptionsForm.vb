@@ -373,7 +373,7 @@ Partial Friend Class OptionsForm
 
     Public Sub ProcessKeyInput(ByVal e As System.Windows.Forms.KeyEventArgs)
         ' Damit ESC funktioniert, muss der PreviewButton den Focus haben.
-        If CommandButton_Vorschau.Focused And e.KeyValue = 27 Then
+        If CommandButton_Vorschau.Focused And e.KeyValue = Keys.Escape Then
             Me.Close()
         End If
     End Sub
