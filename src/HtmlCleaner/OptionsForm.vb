@@ -231,27 +231,19 @@ Partial Friend Class OptionsForm
         End If
     End Sub
     Private Sub CheckBox_InterneOptimieren_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox_InterneOptimieren.CheckedChanged
-        Dim currentForm As OptionsForm
-        currentForm = GetInstance()
-        currentForm.Change_Value()
+        GetInstance().Change_Value()
     End Sub
 
     Private Sub CheckBox_InterneAggressivOptimieren_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox_InterneAggressivOptimieren.CheckedChanged
-        Dim currentForm As OptionsForm
-        currentForm = GetInstance()
-        currentForm.Change_Value()
+        GetInstance().Change_Value()
     End Sub
 
     Private Sub CheckBox_DeleteSPANTags_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox_DeleteSPANTags.CheckedChanged
-        Dim currentForm As OptionsForm
-        currentForm = GetInstance()
-        currentForm.Change_Value()
+        GetInstance().Change_Value()
     End Sub
 
     Private Sub CheckBox_OnlyInPTags_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox_OnlyInPTags.CheckedChanged
-        Dim currentForm As OptionsForm
-        currentForm = GetInstance()
-        currentForm.Change_Value()
+        GetInstance().Change_Value()
     End Sub
 
     Public Sub SaveSettings(ByVal ID As String)
