@@ -66,7 +66,7 @@ Module DatabaseHelper
         End Function
 
         ' The image object of a stored image, read anew from the image store by its place there.
-        Public Function aky(ByVal Schluessel As ZalriDex.aaq) As ZalriDex.ImageObject
+        Public Function aky(ByVal Schluessel As ZalriDex.Bildschluessel) As ZalriDex.ImageObject
             Dim Objekt As New ZalriDex.ImageObject
             Objekt.ObjektDaten = TerminologyEditor2.TermEditorForm.Bildspeicher()(Schluessel.Index).Thumbnail
             Return Objekt

@@ -172,11 +172,11 @@ Partial Friend Class ImageSelectionForm
             End Try
 
 
-            Dim ImageTyp As nv.aqi
+            Dim ImageTyp As nv.Bildtyp
             Try
                 ' A Nothing result means the type was not recognised. The method then leaves
                 ' without a message, although the preview already shows the file.
-                ImageTyp = nr.xc.cnd(Me.TextBox_GeladenesBild.Text)
+                ImageTyp = nr.Bilderkennung.BildtypErmitteln(Me.TextBox_GeladenesBild.Text)
                 If ImageTyp Is Nothing Then
                     Exit Sub
                 End If
@@ -204,7 +204,7 @@ Partial Friend Class ImageSelectionForm
             Me.TextBox_GeladenesBildKurz.Text = "{OM:[Image:" + Me.TextBox_Titel.Text + ":" + Me._imagePath + "" + ".Ole]OM}"
             Me.TextBox_GeladenesBildKurz.AccessibleName = ""
 
-            Me.Image1.Tag = GetImageObjektFromReqImageClass(Me.Image1.Image, ImageTyp.ane)
+            Me.Image1.Tag = GetImageObjektFromReqImageClass(Me.Image1.Image, ImageTyp.Bildformat)
 
             ' The file bytes, title, remark and format are kept only when _remarkInfo and its nrp
             ' exist. Otherwise only the preview and tag change.
@@ -457,7 +457,7 @@ Partial Friend Class ImageSelectionForm
 
             Else
 
-                Bildobjekt = ListElement.aky(New aaq(Me.ListView_AvailableImages.SelectedIndices.Item(0)))
+                Bildobjekt = ListElement.aky(New Bildschluessel(Me.ListView_AvailableImages.SelectedIndices.Item(0)))
 
                 ' Anmelden an .hbild_request
 
@@ -519,7 +519,7 @@ Partial Friend Class ImageSelectionForm
     Private Sub CommandButton_SelectAndClose_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CommandButton_SelectAndClose.Click
         Dim Aussehen As String
 
-        Dim Ausgelesen As aaq
+        Dim Ausgelesen As Bildschluessel
         Dim Elementnummer As Integer
         Dim Messer As Size
 
@@ -573,7 +573,7 @@ Partial Friend Class ImageSelectionForm
                 Aussehen = "(ext.) " & Aussehen
             End If
 
-            Ausgelesen = New aaq(Aussehen)
+            Ausgelesen = New Bildschluessel(Aussehen)
 
             _titleInfo = New TerminologyEditor2.TermEditorForm(Me.ListView_AvailableImages.Tag, Ausgelesen)
             ' Only the first stored record returned for that title is used.

@@ -8,9 +8,9 @@ Namespace TerminologyEditor2
         Public Shared cpa As String
 
         Private _tabelle As DataTable
-        Private _schluessel as ZalriDex.aaq
+        Private _schluessel as ZalriDex.Bildschluessel
 
-        Public Sub New(ByVal Tabelle As DataTable, ByVal Schluessel As ZalriDex.aaq)
+        Public Sub New(ByVal Tabelle As DataTable, ByVal Schluessel As ZalriDex.Bildschluessel)
             _tabelle = Tabelle
             _schluessel = Schluessel
         End Sub
@@ -22,7 +22,7 @@ Namespace TerminologyEditor2
             Dateien.Sort(StringComparer.OrdinalIgnoreCase)
             Dim Liste As New List(Of DbTools.DatabaseHelper.PageRecord)
             For Each Datei As String In Dateien
-                If ZalriDex.nr.xc.cnd(Datei) Is Nothing Then Continue For
+                If ZalriDex.nr.Bilderkennung.BildtypErmitteln(Datei) Is Nothing Then Continue For
                 Dim Eintrag As New DbTools.DatabaseHelper.PageRecord
                 Eintrag.Title = IO.Path.GetFileNameWithoutExtension(Datei)
                 Eintrag.Path = Datei
@@ -44,7 +44,7 @@ Namespace TerminologyEditor2
                     Anfrage.nrp.titel = CStr(Zeile.Item("Titel"))
                     Anfrage.nrp.anmerkung = CStr(Zeile.Item("Anmerkung"))
                     Anfrage.nrp.ibild_request.bild = IO.File.ReadAllBytes(Datei)
-                    Anfrage.nrp.req_format = ZalriDex.nr.xc.cnd(Datei).ExtensionWithOutPoint()
+                    Anfrage.nrp.req_format = ZalriDex.nr.Bilderkennung.BildtypErmitteln(Datei).ExtensionWithOutPoint()
                     Anfrage.nrl = "{OM:[Image:" & Anfrage.nrp.titel & ":" & Datei & ".Ole]OM}"
                     Ergebnis.Add(Anfrage)
                     If NurErste Then Exit For

@@ -26,7 +26,7 @@ Namespace ZalriDex
     End Class
 
     ''' The key of a stored image: its place in the image store or its title.
-    Friend Class aaq
+    Friend Class Bildschluessel
         Public Index As Integer
         Public Titel As String
 

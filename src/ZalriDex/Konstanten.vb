@@ -50,8 +50,8 @@ End Namespace
 Namespace ZalriDex.nv
 
     ''' The type of an image file: its format and its extension.
-    Friend Class aqi
-        Public ane As System.Drawing.Imaging.ImageFormat
+    Friend Class Bildtyp
+        Public Bildformat As System.Drawing.Imaging.ImageFormat
         Public Endung As String
 
         Public Function ExtensionWithOutPoint() As String
@@ -63,22 +63,22 @@ End Namespace
 
 Namespace ZalriDex.nr
 
-    Friend Class xc
+    Friend Class Bilderkennung
 
         ' The image type of a file from its first bytes; Nothing when it is no known image type.
-        Public Shared Function cnd(ByVal Datei As String) As nv.aqi
+        Public Shared Function BildtypErmitteln(ByVal Datei As String) As nv.Bildtyp
             Dim Kopf(7) As Byte
             Using Strom As IO.FileStream = IO.File.OpenRead(Datei)
                 Strom.Read(Kopf, 0, Kopf.Length)
             End Using
             If Kopf(0) = &H89 AndAlso Kopf(1) = &H50 AndAlso Kopf(2) = &H4E AndAlso Kopf(3) = &H47 Then
-                Return New nv.aqi With {.ane = System.Drawing.Imaging.ImageFormat.Png, .Endung = "png"}
+                Return New nv.Bildtyp With {.Bildformat = System.Drawing.Imaging.ImageFormat.Png, .Endung = "png"}
             ElseIf Kopf(0) = &HFF AndAlso Kopf(1) = &HD8 Then
-                Return New nv.aqi With {.ane = System.Drawing.Imaging.ImageFormat.Jpeg, .Endung = "jpg"}
+                Return New nv.Bildtyp With {.Bildformat = System.Drawing.Imaging.ImageFormat.Jpeg, .Endung = "jpg"}
             ElseIf Kopf(0) = &H47 AndAlso Kopf(1) = &H49 AndAlso Kopf(2) = &H46 Then
-                Return New nv.aqi With {.ane = System.Drawing.Imaging.ImageFormat.Gif, .Endung = "gif"}
+                Return New nv.Bildtyp With {.Bildformat = System.Drawing.Imaging.ImageFormat.Gif, .Endung = "gif"}
             ElseIf Kopf(0) = &H42 AndAlso Kopf(1) = &H4D Then
-                Return New nv.aqi With {.ane = System.Drawing.Imaging.ImageFormat.Bmp, .Endung = "bmp"}
+                Return New nv.Bildtyp With {.Bildformat = System.Drawing.Imaging.ImageFormat.Bmp, .Endung = "bmp"}
             End If
             Return Nothing
         End Function
