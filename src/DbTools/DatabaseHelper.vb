@@ -57,23 +57,23 @@ Module DatabaseHelper
         Public Thumbnail() As Byte
 
         ' The image object of record Nummer of Liste: its stored bytes, as the preview shows them.
-        Public Function akx(ByVal Liste As PageRecord(), ByVal Nummer As Integer) As ZalriDex.ImageObject
+        Public Function ImageObjectAt(ByVal Liste As PageRecord(), ByVal Nummer As Integer) As ZalriDex.ImageObject
             Dim Objekt As New ZalriDex.ImageObject
             Objekt.ObjektDaten = Liste(Nummer).Thumbnail
-            Objekt.pzz = Objekt.ObjektDaten
-            Objekt.ahx()
+            Objekt.Nutzdaten = Objekt.ObjektDaten
+            Objekt.BreiteLesen()
             Return Objekt
         End Function
 
         ' The image object of a stored image, read anew from the image store by its place there.
-        Public Function aky(ByVal Schluessel As ZalriDex.Bildschluessel) As ZalriDex.ImageObject
+        Public Function ReadImageObject(ByVal Schluessel As ZalriDex.Bildschluessel) As ZalriDex.ImageObject
             Dim Objekt As New ZalriDex.ImageObject
             Objekt.ObjektDaten = TerminologyEditor2.TermEditorForm.Bildspeicher()(Schluessel.Index).Thumbnail
             Return Objekt
         End Function
 
         ' The record of Liste whose image is Breite pixels wide, or Nothing.
-        Public Shared Function akz(ByVal Liste As PageRecord(), ByVal Breite As String) As ZalriDex.ImageObjektListe
+        Public Shared Function FindByWidth(ByVal Liste As PageRecord(), ByVal Breite As String) As ZalriDex.ImageObjektListe
             If Liste Is Nothing Then Return Nothing
             For Nummer As Integer = 0 To Liste.Length - 1
                 Using Bild As Image = Image.FromStream(New IO.MemoryStream(Liste(Nummer).Thumbnail))

@@ -116,9 +116,9 @@ Partial Friend Class ImageSelectionForm
             Objekt = CType(Me.Image1.Tag, ImageObject)
 
             ' A width of 0 means no lookup is done. Otherwise the width, as text, is the key
-            ' passed to akz.
+            ' passed to FindByWidth.
             If Objekt.Width <> 0 Then
-                Liste = DbTools.DatabaseHelper.PageRecord.akz(Me._availableImages, Objekt.Width.ToString)
+                Liste = DbTools.DatabaseHelper.PageRecord.FindByWidth(Me._availableImages, Objekt.Width.ToString)
             Else
                 Liste = Nothing
             End If
@@ -306,7 +306,7 @@ Partial Friend Class ImageSelectionForm
         End If
 
         If Objekt.Width <> 0 Then
-            Liste = DbTools.DatabaseHelper.PageRecord.akz(Me._availableImages, Objekt.Width.ToString)
+            Liste = DbTools.DatabaseHelper.PageRecord.FindByWidth(Me._availableImages, Objekt.Width.ToString)
         Else
             Me.Image1.Tag = Nothing
             Exit Sub
@@ -453,17 +453,17 @@ Partial Friend Class ImageSelectionForm
                 Liste = _availableImages
                 ' This assumes at least one row is selected. SelectedIndices.Item(0) throws when
                 ' the selection is empty.
-                Bildobjekt = ListElement.akx(Liste, Me.ListView_AvailableImages.SelectedIndices.Item(0))
+                Bildobjekt = ListElement.ImageObjectAt(Liste, Me.ListView_AvailableImages.SelectedIndices.Item(0))
 
             Else
 
-                Bildobjekt = ListElement.aky(New Bildschluessel(Me.ListView_AvailableImages.SelectedIndices.Item(0)))
+                Bildobjekt = ListElement.ReadImageObject(New Bildschluessel(Me.ListView_AvailableImages.SelectedIndices.Item(0)))
 
                 ' Anmelden an .hbild_request
 
-                Call Bildobjekt.akv(Bildobjekt)
+                Call Bildobjekt.NutzdatenUebernehmen(Bildobjekt)
 
-                Bildobjekt.ahx()
+                Bildobjekt.BreiteLesen()
                 Me.TextBox_GeladenesBild.Text = vbNullString
                 Me.TextBox_GeladenesBildKurz.Text = vbNullString
                 Me.TextBox_Titel.Text = vbNullString
@@ -479,11 +479,11 @@ Partial Friend Class ImageSelectionForm
 
             ' Only byte-array payloads are drawn. Other payload types keep the previous picture,
             ' but the tag is still replaced.
-            If TypeOf Bildobjekt.pzz Is Byte() Then
+            If TypeOf Bildobjekt.Nutzdaten Is Byte() Then
 
                 ' Byte-Stream von Bildobjekt in MemoryStream schreiben.
 
-                Me.Image1.Image = Image.FromStream(New System.IO.MemoryStream(TryCast(Bildobjekt.pzz, Byte())))
+                Me.Image1.Image = Image.FromStream(New System.IO.MemoryStream(TryCast(Bildobjekt.Nutzdaten, Byte())))
 
             Else
             End If

@@ -5,16 +5,16 @@ Namespace ZalriDex
     Friend Class ImageObject
         Public Width As Integer
         Public ObjektDaten As Byte()
-        Public pzz As Object
+        Public Nutzdaten As Object
 
         ' Takes the data of Quelle as this object's payload.
-        Public Sub akv(ByVal Quelle As ImageObject)
-            Me.pzz = Quelle.ObjektDaten
+        Public Sub NutzdatenUebernehmen(ByVal Quelle As ImageObject)
+            Me.Nutzdaten = Quelle.ObjektDaten
         End Sub
 
         ' Reads the width of the payload image.
-        Public Sub ahx()
-            Using Bild As Image = Image.FromStream(New IO.MemoryStream(CType(Me.pzz, Byte())))
+        Public Sub BreiteLesen()
+            Using Bild As Image = Image.FromStream(New IO.MemoryStream(CType(Me.Nutzdaten, Byte())))
                 Me.Width = Bild.Width
             End Using
         End Sub
@@ -48,7 +48,7 @@ Namespace ZalriDex
                 Bild.Save(Puffer, Format)
                 Objekt.ObjektDaten = Puffer.ToArray()
             End Using
-            Objekt.pzz = Objekt.ObjektDaten
+            Objekt.Nutzdaten = Objekt.ObjektDaten
             Objekt.Width = Bild.Width
             Return Objekt
         End Function
@@ -57,7 +57,7 @@ Namespace ZalriDex
         Public Function GetImageObjektFromReqImageClass(ByVal Bild As Image, ByVal Anfrage As App.Images.ImagePickerForm) As ImageObject
             Dim Objekt As New ImageObject
             Objekt.ObjektDaten = Anfrage.nrp.ibild_request.bild
-            Objekt.pzz = Objekt.ObjektDaten
+            Objekt.Nutzdaten = Objekt.ObjektDaten
             Objekt.Width = Bild.Width
             Return Objekt
         End Function
