@@ -374,11 +374,11 @@ Partial Friend Class ImageSelectionForm
             xn_userid = xn_user.SelectSingleNode("child::*[local-name()='" & Replace(Replace(Replace(Replace(xv.Constants.BearbeitetFuer, "Ä", "Ae"), "Ü", "Ue"), "Ö", "Oe"), "ß", "ss") & "']")
 
             If App.Search.SearchSession.ici.bpw = qde.bhs Then
-                Position = New cv.qe(xv.bzv.[with], DatenbankZugriff, xv.Constants.MedTexisUserId).hso(xn_userid.InnerText, xv.gqf.bbo)
-            ElseIf xv.Constants.slcEX = xv.gqf.dist Then
+                Position = New cv.Benutzersuche(xv.Tabellennamen.Instanz, DatenbankZugriff, xv.Constants.MedTexisUserId).ZeileFinden(xn_userid.InnerText, xv.Adressbuchart.bbo)
+            ElseIf xv.Constants.VerwendetesAdressbuch = xv.Adressbuchart.dist Then
                 ' Single quotes are doubled so the contact ID stays inside the SQL string literal:
                 ' "ab'c" becomes "ab''c".
-                Position = DatenbankZugriff.agl("SELECT rowid FROM " + xv.Constants.tbSQLiteAddressbookMapping + _
+                Position = DatenbankZugriff.ZahlAbfragen("SELECT rowid FROM " + xv.Constants.tbSQLiteAddressbookMapping + _
                                                 " WHERE ContactId = '" + Replace(xn_userid.InnerText, "'", "''") + "'")
             End If
 
@@ -418,9 +418,9 @@ Partial Friend Class ImageSelectionForm
             xn_userid = xn_user.SelectSingleNode("child::*[local-name()='" & Replace(Replace(Replace(Replace(xv.Constants.BearbeitetFuer, "Ä", "Ae"), "Ü", "Ue"), "Ö", "Oe"), "ß", "ss") & "']")
 
             If App.Search.SearchSession.ici.bpw = qde.bhs Then
-                Position = New cv.qe(xv.bzv.[with], DatenbankZugriff, xv.Constants.MedTexisUserId).hso(xn_userid.InnerText, xv.gqf.bbo)
-            ElseIf xv.Constants.slcEX = xv.gqf.dist Then
-                Position = DatenbankZugriff.agl("SELECT rowid FROM " + xv.Constants.tbSQLiteAddressbookMapping + _
+                Position = New cv.Benutzersuche(xv.Tabellennamen.Instanz, DatenbankZugriff, xv.Constants.MedTexisUserId).ZeileFinden(xn_userid.InnerText, xv.Adressbuchart.bbo)
+            ElseIf xv.Constants.VerwendetesAdressbuch = xv.Adressbuchart.dist Then
+                Position = DatenbankZugriff.ZahlAbfragen("SELECT rowid FROM " + xv.Constants.tbSQLiteAddressbookMapping + _
                                                 " WHERE ContactId = '" + Replace(xn_userid.InnerText, "'", "''") + "'")
             End If
 
@@ -566,9 +566,9 @@ Partial Friend Class ImageSelectionForm
 
             Aussehen = CType(Me.ListView_AvailableImages.Tag, DataTable).Rows.Item(Elementnummer).Item(0)
 
-            ' For the table named by xyd(cad), a true value in column 2 prefixes the title, so
-            ' "Logo" becomes "(ext.) Logo".
-            If CType(Me.ListView_AvailableImages.Tag, DataTable).TableName = xv.bzv.[with].xyd(xv.cbm.cad) AndAlso _
+            ' For the table named by Tabellenname(cad), a true value in column 2 prefixes the title,
+            ' so "Logo" becomes "(ext.) Logo".
+            If CType(Me.ListView_AvailableImages.Tag, DataTable).TableName = xv.Tabellennamen.Instanz.Tabellenname(xv.Tabellenart.cad) AndAlso _
                         CType(Me.ListView_AvailableImages.Tag, DataTable).Rows.Item(Elementnummer).Item(2) = True Then
                 Aussehen = "(ext.) " & Aussehen
             End If

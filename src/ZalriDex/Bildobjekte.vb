@@ -62,10 +62,10 @@ Namespace ZalriDex
             Return Objekt
         End Function
 
-        ' The image list as a table named xyd(cad): Titel, Anmerkung, Extern (all images of the store
-        ' lie in it), HinzugefuegtVon, Pfad.
+        ' The image list as a table named Tabellenname(cad): Titel, Anmerkung, Extern (all images of
+        ' the store lie in it), HinzugefuegtVon, Pfad.
         Public Function ImageObjektListeToDataTable(ByVal Liste As DbTools.DatabaseHelper.PageRecord()) As DataTable
-            Dim Tabelle As New DataTable(xv.bzv.[with].xyd(xv.cbm.cad))
+            Dim Tabelle As New DataTable(xv.Tabellennamen.Instanz.Tabellenname(xv.Tabellenart.cad))
             Tabelle.Columns.Add("Titel", GetType(String))
             Tabelle.Columns.Add("Anmerkung", GetType(String))
             Tabelle.Columns.Add("Extern", GetType(Boolean))

@@ -6,7 +6,7 @@ Namespace ZalriDex.iTM
 
         ' Runs a query with the values @0, @1, ... and returns its first value as a number (0 when
         ' there is none).
-        Public Function agl(ByVal Sql As String, ByVal ParamArray Werte() As Object) As Integer
+        Public Function ZahlAbfragen(ByVal Sql As String, ByVal ParamArray Werte() As Object) As Integer
             Using Verbindung As New System.Data.SQLite.SQLiteConnection("Data Source=" & Datei)
                 Verbindung.Open()
                 Using Befehl As New System.Data.SQLite.SQLiteCommand(Sql, Verbindung)

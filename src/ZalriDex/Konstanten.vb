@@ -18,27 +18,27 @@ Namespace ZalriDex.xv
         Public Const MedTexisUserId As String = "UserId"
         Public Const tbSQLiteAddressbookMapping As String = "AddressbookMapping"
         ' The address book of this installation is the SQLite one.
-        Public Const slcEX As gqf = gqf.dist
+        Public Const VerwendetesAdressbuch As Adressbuchart = Adressbuchart.dist
     End Module
 
     ''' Kinds of address book.
-    Friend Enum gqf
+    Friend Enum Adressbuchart
         bbo
         dist
     End Enum
 
     ''' Kinds of table.
-    Friend Enum cbm
+    Friend Enum Tabellenart
         cad
     End Enum
 
     ''' The table names of the program.
-    Friend Class bzv
-        Public Shared ReadOnly [with] As New bzv
+    Friend Class Tabellennamen
+        Public Shared ReadOnly Instanz As New Tabellennamen
 
-        Public Function xyd(ByVal Art As cbm) As String
+        Public Function Tabellenname(ByVal Art As Tabellenart) As String
             Select Case Art
-                Case cbm.cad
+                Case Tabellenart.cad
                     Return "Bilder"
             End Select
             Return ""
@@ -90,20 +90,20 @@ End Namespace
 Namespace ZalriDex.cv
 
     ''' Looks a user up in the address book mapping.
-    Friend Class qe
-        Private _tabellen As xv.bzv
+    Friend Class Benutzersuche
+        Private _tabellen As xv.Tabellennamen
         Private _zugriff As iTM.SQLiteZugriff
         Private _spalte As String
 
-        Public Sub New(ByVal Tabellen As xv.bzv, ByVal Zugriff As iTM.SQLiteZugriff, ByVal Spalte As String)
+        Public Sub New(ByVal Tabellen As xv.Tabellennamen, ByVal Zugriff As iTM.SQLiteZugriff, ByVal Spalte As String)
             _tabellen = Tabellen
             _zugriff = Zugriff
             _spalte = Spalte
         End Sub
 
         ' The row of the user Wert in the mapping (0 when it is not there).
-        Public Function hso(ByVal Wert As String, ByVal Art As xv.gqf) As Integer
-            Return _zugriff.agl("SELECT rowid FROM " & xv.Constants.tbSQLiteAddressbookMapping & " WHERE " & _spalte & " = @0", Wert)
+        Public Function ZeileFinden(ByVal Wert As String, ByVal Art As xv.Adressbuchart) As Integer
+            Return _zugriff.ZahlAbfragen("SELECT rowid FROM " & xv.Constants.tbSQLiteAddressbookMapping & " WHERE " & _spalte & " = @0", Wert)
         End Function
     End Class
 
