@@ -6,7 +6,7 @@ Public Class BilderTests
     ' image store with a blue image 30 and a red one 50 pixels wide. Returns the store's folder.
     Private Shared Function Bildspeicher() As String
         Dim Ordner As String = IO.Path.Combine(IO.Path.GetTempPath(), "AppDaten" & Guid.NewGuid().ToString("N"))
-        App.Search.SearchSession.ici.crp = Ordner & IO.Path.DirectorySeparatorChar
+        App.Search.SearchSession.Current.AppDataFolder = Ordner & IO.Path.DirectorySeparatorChar
         TerminologyEditor2.TermEditorForm.coz = IO.Path.Combine(Ordner, "Bilder")
         IO.Directory.CreateDirectory(TerminologyEditor2.TermEditorForm.coz)
         IO.Directory.CreateDirectory(IO.Path.Combine(Ordner, "App"))
@@ -97,7 +97,7 @@ Public Class BilderTests
                                           Assert.False(d.CommandButton_BildLaden.Visible)
                                           Assert.True(d.CommandButton_Select.Visible)
                                           Using Box = MitDialog(Sub() d.CommandButton_Select.PerformClick())
-                                              Assert.Equal(ZalriDex.StringOperations.NACHRICHTEN_DIALOGE(45, ZalriDex.qde.bhk), Meldung(Box))
+                                              Assert.Equal(ZalriDex.StringOperations.NACHRICHTEN_DIALOGE(45, ZalriDex.Programmvariante.bhk), Meldung(Box))
                                           End Using
                                           ListeKlicken(d, 1)
                                           Assert.Equal(50, d.Image1.Image.Width)
@@ -118,7 +118,7 @@ Public Class BilderTests
                                               ListeKlicken(d, 0)
                                               MitDialog(Sub() d.HandleKeyPress(New KeyEventArgs(Keys.Delete)),
                                                         Sub(m)
-                                                            Assert.Equal(ZalriDex.StringOperations.NACHRICHTEN_DIALOGE(46, ZalriDex.qde.bhk), Meldung(m))
+                                                            Assert.Equal(ZalriDex.StringOperations.NACHRICHTEN_DIALOGE(46, ZalriDex.Programmvariante.bhk), Meldung(m))
                                                             m.Controls.OfType(Of Button)().First(Function(b) b.Text = Antwort.ToString()).PerformClick()
                                                         End Sub).Dispose()
                                               Assert.Equal(Antwort = DialogResult.Yes, d.IsDisposed OrElse Not d.Visible)

@@ -29,8 +29,8 @@ Partial Friend Class ImageSelectionForm
         Dim Versionsteile() As String
 
         ' This sets the index of the last version field used for the folder suffix. It is 11 when
-        ' bpw equals bhs and 12 otherwise.
-        If App.Search.SearchSession.ici.bpw = qde.bhs Then
+        ' ProgramVariant equals bhs and 12 otherwise.
+        If App.Search.SearchSession.Current.ProgramVariant = Programmvariante.bhs Then
             myPart = 11
         Else
             myPart = 12
@@ -47,11 +47,11 @@ Partial Friend Class ImageSelectionForm
         Dim Pfad As String
         Me.ListView_AvailableImages.Columns.Item(0).Text = My.Resources.FrmImageSelection_ListView_Columns_Heading1
 
-        ' When coz is empty, the image folder is derived from crp, the assembly name, the version
-        ' suffix and AppDaten_Images. Either way Pfad ends in a backslash before it is stored in
-        ' cpa.
+        ' When coz is empty, the image folder is derived from AppDataFolder, the assembly name, the
+        ' version suffix and AppDaten_Images. Either way Pfad ends in a backslash before it is stored
+        ' in cpa.
         If TerminologyEditor2.TermEditorForm.coz = vbNullString Then
-            Pfad = App.Search.SearchSession.ici.crp & My.Application.Info.AssemblyName & myVersion & "\" & xv.Constants.AppDaten_Images & "\"
+            Pfad = App.Search.SearchSession.Current.AppDataFolder & My.Application.Info.AssemblyName & myVersion & "\" & xv.Constants.AppDaten_Images & "\"
         Else
             Pfad = TerminologyEditor2.TermEditorForm.coz & "\"
         End If
@@ -271,7 +271,7 @@ Partial Friend Class ImageSelectionForm
 
         Auswählen = True
         If Me.ListView_AvailableImages.SelectedItems.Count = 0 Then
-            MsgBox(NACHRICHTEN_DIALOGE(45, qde.bhk))
+            MsgBox(NACHRICHTEN_DIALOGE(45, Programmvariante.bhk))
             Auswählen = False
             Exit Function
         End If
@@ -321,13 +321,13 @@ Partial Friend Class ImageSelectionForm
         Dim Meldung As MsgBoxResult
 
         If Me.ListView_AvailableImages.SelectedItems.Count = 0 Then
-            MsgBox(NACHRICHTEN_DIALOGE(45, qde.bhk))
+            MsgBox(NACHRICHTEN_DIALOGE(45, Programmvariante.bhk))
             Exit Sub
         End If
 
         ' The default button is the second one, so Enter means No. Any answer but Yes, including
         ' Cancel or closing the box, aborts the delete.
-        Meldung = MsgBox(NACHRICHTEN_DIALOGE(46, qde.bhk), MsgBoxStyle.Critical + MsgBoxStyle.YesNoCancel + MsgBoxStyle.DefaultButton2)
+        Meldung = MsgBox(NACHRICHTEN_DIALOGE(46, Programmvariante.bhk), MsgBoxStyle.Critical + MsgBoxStyle.YesNoCancel + MsgBoxStyle.DefaultButton2)
 
         If Meldung <> MsgBoxResult.Yes Then
             Exit Sub
@@ -356,7 +356,7 @@ Partial Friend Class ImageSelectionForm
         Dim Position As Integer
         Dim CorrectForNACHRICHTEN_DIALOGE As Integer
 
-        If App.Search.SearchSession.ici.bpw = qde.bhs Then
+        If App.Search.SearchSession.Current.ProgramVariant = Programmvariante.bhs Then
             CorrectForNACHRICHTEN_DIALOGE = 0
         Else
             CorrectForNACHRICHTEN_DIALOGE = 2
@@ -373,7 +373,7 @@ Partial Friend Class ImageSelectionForm
             xn_user = XMLroot.SelectSingleNode("child::*[local-name()='" & Replace(Replace(Replace(Replace(xv.Constants.User_Settings, "Ä", "Ae"), "Ü", "Ue"), "Ö", "Oe"), "ß", "ss") & "']")
             xn_userid = xn_user.SelectSingleNode("child::*[local-name()='" & Replace(Replace(Replace(Replace(xv.Constants.BearbeitetFuer, "Ä", "Ae"), "Ü", "Ue"), "Ö", "Oe"), "ß", "ss") & "']")
 
-            If App.Search.SearchSession.ici.bpw = qde.bhs Then
+            If App.Search.SearchSession.Current.ProgramVariant = Programmvariante.bhs Then
                 Position = New cv.Benutzersuche(xv.Tabellennamen.Instanz, DatenbankZugriff, xv.Constants.MedTexisUserId).ZeileFinden(xn_userid.InnerText, xv.Adressbuchart.bbo)
             ElseIf xv.Constants.VerwendetesAdressbuch = xv.Adressbuchart.dist Then
                 ' Single quotes are doubled so the contact ID stays inside the SQL string literal:
@@ -394,7 +394,7 @@ Partial Friend Class ImageSelectionForm
         Dim Position As Integer
         Dim CorrectForNACHRICHTEN_DIALOGE As Integer
 
-        If App.Search.SearchSession.ici.bpw = qde.bhs Then
+        If App.Search.SearchSession.Current.ProgramVariant = Programmvariante.bhs Then
             CorrectForNACHRICHTEN_DIALOGE = 0
         Else
             CorrectForNACHRICHTEN_DIALOGE = 2
@@ -411,13 +411,13 @@ Partial Friend Class ImageSelectionForm
         ' Without a settings document or root element, message 81 is shown and nothing is looked
         ' up.
         If XMLroot Is Nothing Then
-            MsgBox(NACHRICHTEN_DIALOGE(81, qde.bhk))
+            MsgBox(NACHRICHTEN_DIALOGE(81, Programmvariante.bhk))
             Exit Sub
         Else
             xn_user = XMLroot.SelectSingleNode("child::*[local-name()='" & Replace(Replace(Replace(Replace(xv.Constants.User_Settings, "Ä", "Ae"), "Ü", "Ue"), "Ö", "Oe"), "ß", "ss") & "']")
             xn_userid = xn_user.SelectSingleNode("child::*[local-name()='" & Replace(Replace(Replace(Replace(xv.Constants.BearbeitetFuer, "Ä", "Ae"), "Ü", "Ue"), "Ö", "Oe"), "ß", "ss") & "']")
 
-            If App.Search.SearchSession.ici.bpw = qde.bhs Then
+            If App.Search.SearchSession.Current.ProgramVariant = Programmvariante.bhs Then
                 Position = New cv.Benutzersuche(xv.Tabellennamen.Instanz, DatenbankZugriff, xv.Constants.MedTexisUserId).ZeileFinden(xn_userid.InnerText, xv.Adressbuchart.bbo)
             ElseIf xv.Constants.VerwendetesAdressbuch = xv.Adressbuchart.dist Then
                 Position = DatenbankZugriff.ZahlAbfragen("SELECT rowid FROM " + xv.Constants.tbSQLiteAddressbookMapping + _
@@ -619,7 +619,7 @@ Partial Friend Class ImageSelectionForm
 
 Fehler_CommandButton_SelectAndClose:
 
-        MsgBox(NACHRICHTEN_DIALOGE(23, qde.bhk))
+        MsgBox(NACHRICHTEN_DIALOGE(23, Programmvariante.bhk))
 
 
     End Sub

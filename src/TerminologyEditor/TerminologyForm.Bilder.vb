@@ -18,7 +18,7 @@ Partial Friend Class TerminologyForm
   ' The user settings (Benutzereinstellungen.xml in the program's app data folder); Nothing when
   ' missing.
   Public Function crf() As XmlDocument
-    Dim Datei As String = App.Search.SearchSession.ici.crp & My.Application.Info.AssemblyName & IO.Path.DirectorySeparatorChar & "Benutzereinstellungen.xml"
+    Dim Datei As String = App.Search.SearchSession.Current.AppDataFolder & My.Application.Info.AssemblyName & IO.Path.DirectorySeparatorChar & "Benutzereinstellungen.xml"
     If Not IO.File.Exists(Datei) Then Return Nothing
     Dim Dokument As New XmlDocument
     Dokument.Load(Datei)

@@ -25,7 +25,7 @@ Namespace ZalriDex.iTM
 
         Public ReadOnly Property DatenbankZugriff As SQLiteZugriff
             Get
-                Return New SQLiteZugriff With {.Datei = App.Search.SearchSession.ici.crp & My.Application.Info.AssemblyName & IO.Path.DirectorySeparatorChar & "Adressbuch.db3"}
+                Return New SQLiteZugriff With {.Datei = App.Search.SearchSession.Current.AppDataFolder & My.Application.Info.AssemblyName & IO.Path.DirectorySeparatorChar & "Adressbuch.db3"}
             End Get
         End Property
     End Module
@@ -37,7 +37,7 @@ Namespace ZalriDex.StringOperations
     Friend Module Meldungen
 
         ' The text of the dialog message Nummer.
-        Public Function NACHRICHTEN_DIALOGE(ByVal Nummer As Integer, ByVal Sprache As qde) As String
+        Public Function NACHRICHTEN_DIALOGE(ByVal Nummer As Integer, ByVal Sprache As Programmvariante) As String
             Select Case Nummer
                 Case 23
                     Return "Das Bild konnte nicht eingefügt werden."

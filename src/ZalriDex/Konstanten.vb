@@ -1,7 +1,8 @@
 Namespace ZalriDex
 
-    ''' The program's variants (SearchSession.ici.bpw) and the languages of its messages.
-    Public Enum qde
+    ''' The program's variants (SearchSession.Current.ProgramVariant) and the languages of its
+    ''' messages.
+    Public Enum Programmvariante
         bhk = 0
         bhs = 1
     End Enum

@@ -3,8 +3,8 @@ Namespace App.Search
     Public Class SearchSession
 
         ' Image selection: the session of the program, its variant and its app data folder.
-        Friend Shared ici As New SearchSession
-        Public bpw As ZalriDex.qde
-        Public crp As String = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & IO.Path.DirectorySeparatorChar
+        Friend Shared Current As New SearchSession
+        Public ProgramVariant As ZalriDex.Programmvariante
+        Public AppDataFolder As String = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & IO.Path.DirectorySeparatorChar
     End Class
 End Namespace
