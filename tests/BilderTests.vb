@@ -74,14 +74,14 @@ Public Class BilderTests
                                           d.TextBox_GeladenesBild.Text = Neu
                                           OhneMeldung(Sub() d.CommandButton_BildLaden.PerformClick())
                                           Assert.Equal(70, d.Image1.Image.Width)
-                                          Assert.Equal(IO.File.ReadAllBytes(Neu), d._remarkInfo.nrp.ibild_request.bild)
-                                          Assert.Equal("png", d._remarkInfo.nrp.req_format)
-                                          Assert.Matches("^\{OM:\[Image:Neu:.*Testdokument[0-9a-f]+\.Ole\]OM\}$", d._remarkInfo.nrl)
+                                          Assert.Equal(IO.File.ReadAllBytes(Neu), d._imageRequest.nrp.ibild_request.bild)
+                                          Assert.Equal("png", d._imageRequest.nrp.req_format)
+                                          Assert.Matches("^\{OM:\[Image:Neu:.*Testdokument[0-9a-f]+\.Ole\]OM\}$", d._imageRequest.nrl)
                                           d.TextBox_Titel.Text = "Zweit"
                                           d.TextBox_GeladenesBild.Text = Zweit
                                           OhneMeldung(Sub() d.CommandButton_BildLaden.PerformClick())
-                                          Assert.Equal(IO.File.ReadAllBytes(Zweit), d._remarkInfo.nrp.ibild_request.bild)
-                                          Assert.Equal("Zweit", d._remarkInfo.nrp.titel)
+                                          Assert.Equal(IO.File.ReadAllBytes(Zweit), d._imageRequest.nrp.ibild_request.bild)
+                                          Assert.Equal("Zweit", d._imageRequest.nrp.titel)
                                       End Sub)
     End Sub
 
@@ -102,8 +102,8 @@ Public Class BilderTests
                                           ListeKlicken(d, 1)
                                           Assert.Equal(50, d.Image1.Image.Width)
                                           OhneMeldung(Sub() d.CommandButton_SelectAndClose.PerformClick())
-                                          Assert.Equal(IO.File.ReadAllBytes(IO.Path.Combine(Ordner, "Rot.png")), d._remarkInfo.nrp.ibild_request.bild)
-                                          Assert.Equal("Rot", d._remarkInfo.nrp.titel)
+                                          Assert.Equal(IO.File.ReadAllBytes(IO.Path.Combine(Ordner, "Rot.png")), d._imageRequest.nrp.ibild_request.bild)
+                                          Assert.Equal("Rot", d._imageRequest.nrp.titel)
                                       End Sub)
     End Sub
 

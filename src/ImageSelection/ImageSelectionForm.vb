@@ -8,9 +8,9 @@ Partial Friend Class ImageSelectionForm
     Public _selectedImage As App.Search.SearchSession
     Public _imageOptions As TerminologyEditor.TerminologyForm
     Public _titleInfo As TerminologyEditor2.TermEditorForm
-    Public _remarkInfo As App.Images.ImagePickerForm
-    Public _imageState As App.Dialogs.EntryEditForm
-    Public _isFileSource As Boolean
+    Public _imageRequest As App.Images.ImagePickerForm
+    Public _entryEditor As App.Dialogs.EntryEditForm
+    Public _isChosen As Boolean
     Public _isAvailableSource As Boolean
     Public _imagePath As String
     Private _isModified As Boolean
@@ -71,7 +71,7 @@ Partial Friend Class ImageSelectionForm
 
         _availableImages = Nothing
         _imageBytes = Nothing
-        _remarkInfo = New App.Images.ImagePickerForm
+        _imageRequest = New App.Images.ImagePickerForm
 
         Call VorhandeneBilderListen()
 
@@ -100,7 +100,7 @@ Partial Friend Class ImageSelectionForm
         ' This restores the tag saved when the list was refreshed or an image was last chosen.
         Me.Image1.Tag = _previousTag
 
-        Me._isFileSource = False
+        Me._isChosen = False
 
         Me.Close()
 
@@ -140,12 +140,12 @@ Partial Friend Class ImageSelectionForm
     End Sub
     Private Sub CommandButton_BildLaden_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CommandButton_BildLaden.Click
 
-        Dim iReq As Integer
+        Dim Dateilaenge As Integer
 
         'Befehl zum Einbetten des Bildes als  OM:ben
         Dim EineDatei As System.IO.Stream
         Dim i As Integer
-        Dim bild2 As Byte()
+        Dim Dateidaten As Byte()
         Dim Pfad As String
         Dim Titel As String
 
@@ -190,12 +190,12 @@ Partial Friend Class ImageSelectionForm
             EineDatei = My.Computer.FileSystem.OpenFile(Me.TextBox_GeladenesBild.Text, IO.FileMode.Open)
             ' Assigning the Long length to an Integer throws for files over Integer.MaxValue
             ' bytes. The outer Catch then reports the failure.
-            iReq = EineDatei.Length()
+            Dateilaenge = EineDatei.Length()
 
             ' The buffer is sized to the stream length and filled by a single Read call. i
             ' receives the count actually read.
-            bild2 = New Byte(EineDatei.Length() - 1) {}
-            i = EineDatei.Read(bild2, 0, EineDatei.Length)
+            Dateidaten = New Byte(EineDatei.Length() - 1) {}
+            i = EineDatei.Read(Dateidaten, 0, EineDatei.Length)
             EineDatei.Close()
 
             ' This builds the placeholder from the title as it stands at load time. Title "Abb1"
@@ -206,16 +206,16 @@ Partial Friend Class ImageSelectionForm
 
             Me.Image1.Tag = GetImageObjektFromReqImageClass(Me.Image1.Image, ImageTyp.Bildformat)
 
-            ' The file bytes, title, remark and format are kept only when _remarkInfo and its nrp
+            ' The file bytes, title, remark and format are kept only when _imageRequest and its nrp
             ' exist. Otherwise only the preview and tag change.
-            If _remarkInfo Is Nothing OrElse _remarkInfo.nrp Is Nothing Then
+            If _imageRequest Is Nothing OrElse _imageRequest.nrp Is Nothing Then
             Else
-                _remarkInfo.nrp.anmerkung = TextBox_Anmerkungen.Text
-                _remarkInfo.nrp.titel = TextBox_Titel.Text
-                _remarkInfo.nrl = TextBox_GeladenesBildKurz.Text
-                _remarkInfo.nrp.ibild_request.bild = bild2
-                _remarkInfo.nrp.ole = vbNullString
-                _remarkInfo.nrp.req_format = ImageTyp.ExtensionWithOutPoint()
+                _imageRequest.nrp.anmerkung = TextBox_Anmerkungen.Text
+                _imageRequest.nrp.titel = TextBox_Titel.Text
+                _imageRequest.nrl = TextBox_GeladenesBildKurz.Text
+                _imageRequest.nrp.ibild_request.bild = Dateidaten
+                _imageRequest.nrp.ole = vbNullString
+                _imageRequest.nrp.req_format = ImageTyp.ExtensionWithOutPoint()
             End If
 
             ' A successful load goes straight on to the insert step without a second click.
@@ -276,16 +276,16 @@ Partial Friend Class ImageSelectionForm
             Exit Function
         End If
 
-        _imageState = New App.Dialogs.EntryEditForm(ImageObjektListeToDataTable(_availableImages))
+        _entryEditor = New App.Dialogs.EntryEditForm(ImageObjektListeToDataTable(_availableImages))
 
 
         ' Only the first selected row is used, even if several are selected.
-        _imageState.den(Me.ListView_AvailableImages.SelectedIndices.Item(0))
+        _entryEditor.den(Me.ListView_AvailableImages.SelectedIndices.Item(0))
 
         _previousTag = Me.Image1.Tag
 
         ' This is set only after a successful selection. Cancel and Delete reset it to False.
-        Me._isFileSource = True
+        Me._isChosen = True
 
     End Function
 
@@ -333,14 +333,14 @@ Partial Friend Class ImageSelectionForm
             Exit Sub
         End If
 
-        _imageState = New App.Dialogs.EntryEditForm(ImageObjektListeToDataTable(_availableImages))
+        _entryEditor = New App.Dialogs.EntryEditForm(ImageObjektListeToDataTable(_availableImages))
 
 
-        _imageState.den(Me.ListView_AvailableImages.SelectedIndices.Item(0))
+        _entryEditor.den(Me.ListView_AvailableImages.SelectedIndices.Item(0))
 
         ' After the delete, the Cancel handler is reused to restore the saved tag and close the
         ' dialog.
-        _isFileSource = False
+        _isChosen = False
         CommandButton_Cancel_Click(sender, e)
         Exit Sub
 
@@ -517,9 +517,9 @@ Partial Friend Class ImageSelectionForm
     End Sub
 
     Private Sub CommandButton_SelectAndClose_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CommandButton_SelectAndClose.Click
-        Dim Aussehen As String
+        Dim Bildtitel As String
 
-        Dim Ausgelesen As Bildschluessel
+        Dim Schluessel As Bildschluessel
         Dim Elementnummer As Integer
         Dim Messer As Size
 
@@ -532,14 +532,14 @@ Partial Friend Class ImageSelectionForm
             ' Date in Me.Image1 umfüllen, in private variable ablegen
 
             If _imageOptions.crn(_isAvailableSource) Then
-                _remarkInfo = _imageOptions.aaf
-                Me.Image1.Image = System.Drawing.Image.FromStream(New System.IO.MemoryStream(_remarkInfo.nrp.ibild_request.bild))
+                _imageRequest = _imageOptions.aaf
+                Me.Image1.Image = System.Drawing.Image.FromStream(New System.IO.MemoryStream(_imageRequest.nrp.ibild_request.bild))
 
-                Me.Image1.Tag = GetImageObjektFromReqImageClass(Me.Image1.Image, _remarkInfo)
+                Me.Image1.Tag = GetImageObjektFromReqImageClass(Me.Image1.Image, _imageRequest)
 
             Else
-                _remarkInfo.nrp = Nothing
-                _remarkInfo.nrl = vbNullString
+                _imageRequest.nrp = Nothing
+                _imageRequest.nrl = vbNullString
                 Me._isClosing = False
                 Me.Image1.Image = Nothing
                 Me.Image1.Tag = vbNullString
@@ -564,24 +564,24 @@ Partial Friend Class ImageSelectionForm
 
             ' Bildtitel einlesen
 
-            Aussehen = CType(Me.ListView_AvailableImages.Tag, DataTable).Rows.Item(Elementnummer).Item(0)
+            Bildtitel = CType(Me.ListView_AvailableImages.Tag, DataTable).Rows.Item(Elementnummer).Item(0)
 
             ' For the table named by Tabellenname(cad), a true value in column 2 prefixes the title,
             ' so "Logo" becomes "(ext.) Logo".
             If CType(Me.ListView_AvailableImages.Tag, DataTable).TableName = xv.Tabellennamen.Instanz.Tabellenname(xv.Tabellenart.cad) AndAlso _
                         CType(Me.ListView_AvailableImages.Tag, DataTable).Rows.Item(Elementnummer).Item(2) = True Then
-                Aussehen = "(ext.) " & Aussehen
+                Bildtitel = "(ext.) " & Bildtitel
             End If
 
-            Ausgelesen = New Bildschluessel(Aussehen)
+            Schluessel = New Bildschluessel(Bildtitel)
 
-            _titleInfo = New TerminologyEditor2.TermEditorForm(Me.ListView_AvailableImages.Tag, Ausgelesen)
+            _titleInfo = New TerminologyEditor2.TermEditorForm(Me.ListView_AvailableImages.Tag, Schluessel)
             ' Only the first stored record returned for that title is used.
-            _remarkInfo = _titleInfo.AbGespeicherteDaten(False).Item(0)
+            _imageRequest = _titleInfo.AbGespeicherteDaten(False).Item(0)
 
         End If
 
-        If _titleInfo Is Nothing OrElse _remarkInfo Is Nothing OrElse _remarkInfo.nrp.ibild_request Is Nothing OrElse _remarkInfo.nrp.ibild_request.bild Is Nothing Then
+        If _titleInfo Is Nothing OrElse _imageRequest Is Nothing OrElse _imageRequest.nrp.ibild_request Is Nothing OrElse _imageRequest.nrp.ibild_request.bild Is Nothing Then
             Fals_AnfrageBild_Null_Then_Exit(sender, e)
             Exit Sub
 
@@ -589,7 +589,7 @@ Partial Friend Class ImageSelectionForm
 
         Messer = Me.Image1.Size
 
-        Me.Image1.Image = New System.Drawing.Bitmap(New System.IO.MemoryStream(_remarkInfo.nrp.ibild_request.bild))
+        Me.Image1.Image = New System.Drawing.Bitmap(New System.IO.MemoryStream(_imageRequest.nrp.ibild_request.bild))
 
 
         If Me.Image1.Image Is Nothing Then

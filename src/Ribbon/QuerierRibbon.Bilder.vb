@@ -19,7 +19,7 @@ Partial Public Class QuerierRibbon
         Dialog.RefreshImageList()
         Dialog.ShowDialog()
         ' Ended by "Löschen" (not "Auswählen"): the entry taken out leaves the store with its file.
-        If Dialog._imageState IsNot Nothing AndAlso Not Dialog._isFileSource Then IO.File.Delete(Dialog._imageState.EntfernteDatei)
+        If Dialog._entryEditor IsNot Nothing AndAlso Not Dialog._isChosen Then IO.File.Delete(Dialog._entryEditor.EntfernteDatei)
     End Sub
 
     Private Sub Vokabeltrainer_Click(ByVal sender As Object, ByVal e As EventArgs)

@@ -6,7 +6,7 @@ Partial Friend Class TerminologyForm
   ' The image request of the open image selection.
   Public ReadOnly Property aaf As App.Images.ImagePickerForm
     Get
-      Return ImageSelection.ImageSelectionForm._instance._remarkInfo
+      Return ImageSelection.ImageSelectionForm._instance._imageRequest
     End Get
   End Property
 
@@ -27,7 +27,7 @@ Partial Friend Class TerminologyForm
 
   ' The image is taken from the existing images: the selection starts a new request.
   Public Sub cro()
-    ImageSelection.ImageSelectionForm._instance._remarkInfo = New App.Images.ImagePickerForm
+    ImageSelection.ImageSelectionForm._instance._imageRequest = New App.Images.ImagePickerForm
   End Sub
 
 End Class
