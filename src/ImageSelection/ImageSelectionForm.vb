@@ -432,7 +432,6 @@ Partial Friend Class ImageSelectionForm
         ' Zeige Einzelheiten des Bildes im ListView
         Dim ListElement As New DbTools.DatabaseHelper.PageRecord
         Dim Bildobjekt As ImageObject
-        Dim Liste As DbTools.DatabaseHelper.PageRecord()
         Dim Messer As Size
 
 
@@ -450,10 +449,9 @@ Partial Friend Class ImageSelectionForm
 
                 ' Bildobjekt von _availableImages übergeben.
 
-                Liste = _availableImages
                 ' This assumes at least one row is selected. SelectedIndices.Item(0) throws when
                 ' the selection is empty.
-                Bildobjekt = ListElement.ImageObjectAt(Liste, Me.ListView_AvailableImages.SelectedIndices.Item(0))
+                Bildobjekt = ListElement.ImageObjectAt(_availableImages, Me.ListView_AvailableImages.SelectedIndices.Item(0))
 
             Else
 
