@@ -9,10 +9,10 @@ Friend Class EditStatisticsForm
     Shared defaultInstance As EditStatisticsForm
 
     Private Sub CommandButton_Help_Click(ByVal i As Object, ByVal m As System.EventArgs) Handles CommandButton_Help.Click
-        If Not hf.gpf(Me.CommandButton_Help) Then
+        If Not hf.KnopfBenutzbar(Me.CommandButton_Help) Then
             Return
         End If
-        gc.gqe(46000)
+        gc.ThemaAnzeigen(46000)
     End Sub
 
     Private Sub CommandButton_OK_Click(ByVal i As Object, ByVal m As System.EventArgs) Handles CommandButton_OK.Click
