@@ -25,7 +25,7 @@ Friend Class EditStatisticsForm
         Label_LetzterBearbeiter.Location = New Point(TextBox_LetzterBearbeiter.Left + TextBox_LetzterBearbeiter.Width + 2, Label_LetzterBearbeiter.Top)
         Label_LetzterBearbeiter.Visible = True
 
-        hk.vq(Me.Label_LetzterBearbeiter)
+        hk.NachVorne(Me.Label_LetzterBearbeiter)
     End Sub
 
     ''' <summary>
@@ -56,7 +56,7 @@ ExitHandler:
         On Error GoTo ExitHandler
 
         If i.Control AndAlso i.KeyCode = Keys.A Then
-            hk.up(Me.ActiveControl)
+            hk.AllesAuswählen(Me.ActiveControl)
         End If
 ExitHandler:
     End Sub

@@ -4,7 +4,7 @@ Namespace hk
 ''' </summary>
 Module Steuerelemente
     ' Ctrl+A: selects everything in the control
-    Public Sub up(ByVal Element As Control)
+    Public Sub AllesAuswählen(ByVal Element As Control)
         If TypeOf Element Is TextBoxBase Then
             CType(Element, TextBoxBase).SelectAll()
         ElseIf TypeOf Element Is ListView Then
@@ -15,7 +15,7 @@ Module Steuerelemente
     End Sub
 
     ' Brings the control in front of the controls that overlap it
-    Public Sub vq(ByVal Element As Control)
+    Public Sub NachVorne(ByVal Element As Control)
         Element.BringToFront()
     End Sub
 End Module
