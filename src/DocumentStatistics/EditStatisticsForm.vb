@@ -64,7 +64,7 @@ ExitHandler:
     Public Sub SelectHistoryEntry(ByVal i As Integer)
         On Error GoTo ExitHandler
 
-        hg.hn("00B7", i)
+        hg.AuswahlMerken("00B7", i)
 ExitHandler:
     End Sub
     Private Sub EditStatisticsForm_Activated(ByVal i As Object, ByVal m As System.EventArgs) Handles MyBase.Activated
