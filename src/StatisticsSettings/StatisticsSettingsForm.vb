@@ -36,13 +36,13 @@ Namespace StatisticsSettings
 
 		Public Sub SetTranslatorStatEnabled(ByVal enabled As Boolean)
 
-			Call vj.um(Me, -1, -1, False, False, rn)
+			Call vj.RegelnAnwenden(Me, -1, -1, False, False, rn)
 
 		End Sub
 
 		Public Sub SetCostStatsEnabled(ByVal enabled As Boolean)
 
-			Call vj.um(Me, -1, -1, False, False, rn)
+			Call vj.RegelnAnwenden(Me, -1, -1, False, False, rn)
 
 		End Sub
 
