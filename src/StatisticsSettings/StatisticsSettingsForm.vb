@@ -36,18 +36,18 @@ Namespace StatisticsSettings
 
 		Public Sub SetTranslatorStatEnabled(ByVal enabled As Boolean)
 
-			Call vj.RegelnAnwenden(Me, -1, -1, False, False, rn)
+			Call vj.RegelnAnwenden(Me, -1, -1, False, False, Freigaberegeln)
 
 		End Sub
 
 		Public Sub SetCostStatsEnabled(ByVal enabled As Boolean)
 
-			Call vj.RegelnAnwenden(Me, -1, -1, False, False, rn)
+			Call vj.RegelnAnwenden(Me, -1, -1, False, False, Freigaberegeln)
 
 		End Sub
 
 		'Freigaberegeln nach der aktuellen Auswahl
-		Private ReadOnly Property rn() As Dictionary(Of Control, Boolean)
+		Private ReadOnly Property Freigaberegeln() As Dictionary(Of Control, Boolean)
 			Get
 				Dim Kosten As Boolean = CheckBox_CostTypeSaveOn.Checked AndAlso ComboBox_CalcTypeSave.SelectedIndex >= 0 AndAlso ComboBox_DocAreaSave.SelectedIndex >= 0
 				Dim Regeln As New Dictionary(Of Control, Boolean)
@@ -61,7 +61,7 @@ Namespace StatisticsSettings
 		End Property
 
 		'Einstellungen aus einer Datei laden (Zeilen oder ;-getrennt: Name=Wert)
-		Private Sub ut()
+		Private Sub EinstellungenAusDateiLaden()
 			Using Dialog As New OpenFileDialog
 				Dialog.Title = "Einstellungen laden"
 				Dialog.Filter = "Einstellungen (*.ini)|*.ini|Alle Dateien (*.*)|*.*"
@@ -93,7 +93,7 @@ Namespace StatisticsSettings
 		End Function
 
 		'Einstellungen als Dokumentvariable (AlsVariable) oder als Textmarke ins Dokument schreiben
-		Private Sub ob(ByRef Doc As Microsoft.Office.Interop.Word.Document, ByVal AlsVariable As Boolean, ByVal Mode As String, ByVal Zusatzbezeichnung As String)
+		Private Sub EinstellungenSchreiben(ByRef Doc As Microsoft.Office.Interop.Word.Document, ByVal AlsVariable As Boolean, ByVal Mode As String, ByVal Zusatzbezeichnung As String)
 			If Doc Is Nothing Then Exit Sub
 
 			Dim Name As String = "Statistik" & Mode & Zusatzbezeichnung
@@ -134,7 +134,7 @@ Namespace StatisticsSettings
 
 		Private Sub CommandButton_LoadSettings_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CommandButton_LoadSettings.Click
 
-			Call ut()
+			Call EinstellungenAusDateiLaden()
 
 		End Sub
 
@@ -150,15 +150,15 @@ Namespace StatisticsSettings
 
 			'Bei Bedarf auch die zusätzlich zu speichernden Werte eintragen
 
-			Call ob(Doc, True, Mode, Zusatzbezeichnung)
+			Call EinstellungenSchreiben(Doc, True, Mode, Zusatzbezeichnung)
 
 			' The call above runs even when Doc is Nothing; the two writes here, first with True
 			' and then with False, run only for an actual document.
 			If Not Doc Is Nothing Then
 
 				'Als Doc- und als Bookmarkvariable eintragen!
-				Call ob(Doc, True, Mode, Zusatzbezeichnung)
-				Call ob(Doc, False, Mode, Zusatzbezeichnung)
+				Call EinstellungenSchreiben(Doc, True, Mode, Zusatzbezeichnung)
+				Call EinstellungenSchreiben(Doc, False, Mode, Zusatzbezeichnung)
 
 			End If
 		End Sub
