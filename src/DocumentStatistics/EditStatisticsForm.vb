@@ -17,7 +17,7 @@ Friend Class EditStatisticsForm
 
     Private Sub CommandButton_OK_Click(ByVal i As Object, ByVal m As System.EventArgs) Handles CommandButton_OK.Click
 
-        wd()
+        CloseWindow()
 
     End Sub
     Private Sub Label_LetzterBearbeiter_DoubleClick(ByVal i As Object, ByVal m As System.EventArgs) Handles Label_LetzterBearbeiter.DoubleClick
@@ -43,12 +43,12 @@ ExitHandler:
 
     Private Sub EditStatisticsForm_Deactivate(ByVal i As Object, ByVal m As System.EventArgs) Handles MyBase.Deactivate
         ' Same call as the OK button, so leaving the form acts like pressing OK.
-        wd()
+        CloseWindow()
 
     End Sub
 
     ' Closes the statistics window
-    Private Sub wd()
+    Private Sub CloseWindow()
         Me.Close()
     End Sub
 
