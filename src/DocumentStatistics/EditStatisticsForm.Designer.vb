@@ -5,12 +5,12 @@ Partial Class EditStatisticsForm
 
     'Das Formular überschreibt den Löschvorgang, um die Komponentenliste zu bereinigen.
     <System.Diagnostics.DebuggerNonUserCode()> _
-    Protected Overrides Sub Dispose(ByVal i As Boolean)
-        On Error GoTo m
-        If i AndAlso components IsNot Nothing Then
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        On Error GoTo BaseDispose
+        If disposing AndAlso components IsNot Nothing Then
             components.Dispose()
         End If
-m:      MyBase.Dispose(i)
+BaseDispose: MyBase.Dispose(disposing)
     End Sub
 
     'Wird vom Windows Form-Designer benötigt.

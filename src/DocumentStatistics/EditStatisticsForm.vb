@@ -8,19 +8,19 @@ Friend Class EditStatisticsForm
     Dim stateText As String
     Shared defaultInstance As EditStatisticsForm
 
-    Private Sub CommandButton_Help_Click(ByVal i As Object, ByVal m As System.EventArgs) Handles CommandButton_Help.Click
+    Private Sub CommandButton_Help_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CommandButton_Help.Click
         If Not hf.KnopfBenutzbar(Me.CommandButton_Help) Then
             Return
         End If
         gc.ThemaAnzeigen(46000)
     End Sub
 
-    Private Sub CommandButton_OK_Click(ByVal i As Object, ByVal m As System.EventArgs) Handles CommandButton_OK.Click
+    Private Sub CommandButton_OK_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CommandButton_OK.Click
 
         CloseWindow()
 
     End Sub
-    Private Sub Label_LetzterBearbeiter_DoubleClick(ByVal i As Object, ByVal m As System.EventArgs) Handles Label_LetzterBearbeiter.DoubleClick
+    Private Sub Label_LetzterBearbeiter_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label_LetzterBearbeiter.DoubleClick
         ' Places the label 2 pixels right of the text box, e.g. 119 + 199 + 2 = 320.
         Label_LetzterBearbeiter.Location = New Point(TextBox_LetzterBearbeiter.Left + TextBox_LetzterBearbeiter.Width + 2, Label_LetzterBearbeiter.Top)
         Label_LetzterBearbeiter.Visible = True
@@ -32,16 +32,16 @@ Friend Class EditStatisticsForm
     ''' KeyPreview is set in the designer, so this handler sees keys before the focused control
     ''' does.
     ''' </summary>
-    Private Sub EditStatisticsForm_KeyDown(ByVal i As Object, ByVal m As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
+    Private Sub EditStatisticsForm_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         ' Any error while handling a key is swallowed, so a keystroke never raises out of the
         ' form.
         On Error GoTo ExitHandler
 
-        ProcessKeyPress(m)
+        ProcessKeyPress(e)
 ExitHandler:
     End Sub
 
-    Private Sub EditStatisticsForm_Deactivate(ByVal i As Object, ByVal m As System.EventArgs) Handles MyBase.Deactivate
+    Private Sub EditStatisticsForm_Deactivate(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Deactivate
         ' Same call as the OK button, so leaving the form acts like pressing OK.
         CloseWindow()
 
@@ -52,22 +52,22 @@ ExitHandler:
         Me.Close()
     End Sub
 
-    Public Sub ProcessKeyPress(ByVal i As System.Windows.Forms.KeyEventArgs)
+    Public Sub ProcessKeyPress(ByVal e As System.Windows.Forms.KeyEventArgs)
         On Error GoTo ExitHandler
 
-        If i.Control AndAlso i.KeyCode = Keys.A Then
+        If e.Control AndAlso e.KeyCode = Keys.A Then
             hk.AllesAuswählen(Me.ActiveControl)
         End If
 ExitHandler:
     End Sub
 
-    Public Sub SelectHistoryEntry(ByVal i As Integer)
+    Public Sub SelectHistoryEntry(ByVal index As Integer)
         On Error GoTo ExitHandler
 
-        hg.AuswahlMerken("00B7", i)
+        hg.AuswahlMerken("00B7", index)
 ExitHandler:
     End Sub
-    Private Sub EditStatisticsForm_Activated(ByVal i As Object, ByVal m As System.EventArgs) Handles MyBase.Activated
+    Private Sub EditStatisticsForm_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
         TextBox_WordCountSource.Focus()
     End Sub
 
