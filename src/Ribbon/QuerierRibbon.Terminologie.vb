@@ -53,7 +53,7 @@ Partial Public Class QuerierRibbon
 
     ' Find/replace on the document's terminology: its file is the database, Begriff its table.
     Private Sub SuchenErsetzen_Click(ByVal sender As Object, ByVal e As EventArgs)
-        ng.rx.meia = IO.Path.GetFileName(Terminologiedatei())
+        ng.Suchdatenbank.Name = IO.Path.GetFileName(Terminologiedatei())
         pb.bkf.oh.Namen.Clear()
         pb.bkf.oh.Namen.Add("Begriff")
         pb.bkf.oh.Aktuell = 0

@@ -1,7 +1,7 @@
 Namespace ng
 ''' <summary>Die Datenbank, auf der Suchen/Ersetzen arbeitet.</summary>
-Module rx
+Module Suchdatenbank
     ''' <summary>Der Name der Datenbank.</summary>
-    Public meia As String = ""
+    Public Name As String = ""
 End Module
 End Namespace
