@@ -179,7 +179,7 @@ Partial Friend Class FindReplaceForm
     Public Sub ResetFilters()
         ' The frame caption is rebuilt whole on every call and replaces the designer text
         ' "Filtereinstellungen und Aktion". If either lookup throws, the previous caption stays.
-        Me.Frame_Filter.Text = " Ausgangsdaten " & ng.Suchdatenbank.Name & " Tabelle: " & pb.bkf.oh.gjw(-1)
+        Me.Frame_Filter.Text = " Ausgangsdaten " & ng.Suchdatenbank.Name & " Tabelle: " & pb.Suchtabellen.Liste.Tabellenname(-1)
     End Sub
 
 #End Region

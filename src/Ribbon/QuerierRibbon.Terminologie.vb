@@ -54,9 +54,9 @@ Partial Public Class QuerierRibbon
     ' Find/replace on the document's terminology: its file is the database, Begriff its table.
     Private Sub SuchenErsetzen_Click(ByVal sender As Object, ByVal e As EventArgs)
         ng.Suchdatenbank.Name = IO.Path.GetFileName(Terminologiedatei())
-        pb.bkf.oh.Namen.Clear()
-        pb.bkf.oh.Namen.Add("Begriff")
-        pb.bkf.oh.Aktuell = 0
+        pb.Suchtabellen.Liste.Namen.Clear()
+        pb.Suchtabellen.Liste.Namen.Add("Begriff")
+        pb.Suchtabellen.Liste.Aktuell = 0
         Dim Dialog As New FindReplace.FindReplaceForm
         Dialog.ResetFilters()
         Dialog.ApplyFilter()

@@ -1,7 +1,7 @@
 Namespace pb
 ''' <summary>Die Tabellen der Datenbank, auf der Suchen/Ersetzen arbeitet.</summary>
-Module bkf
-    Public oh As New Tabellen
+Module Suchtabellen
+    Public Liste As New Tabellen
 End Module
 
 Friend Class Tabellen
@@ -10,7 +10,7 @@ Friend Class Tabellen
     Public Aktuell As Integer
 
     ''' <summary>Der Name der Tabelle an der Position; -1 für die aktuelle.</summary>
-    Public Function gjw(ByVal Index As Integer) As String
+    Public Function Tabellenname(ByVal Index As Integer) As String
         If Index = -1 Then Index = Aktuell
         Return Namen(Index)
     End Function
