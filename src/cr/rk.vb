@@ -1,5 +1,5 @@
 Namespace cr
     ''' Options of a form whose state is saved with the statistics export.
-    Friend Class rk
+    Friend Class Formularoptionen
     End Class
 End Namespace

@@ -79,7 +79,7 @@ Partial Friend Module StatisticsExporter
 
   Public Sub SaveFormState(ByRef firstCheckBox As CheckBox, ByRef secondCheckBox As CheckBox, ByRef thirdCheckBox As CheckBox, ByRef fourthCheckBox As CheckBox,
       ByRef fifthCheckBox As CheckBox, ByRef sourceComboBox As ComboBox, ByRef targetComboBox As ComboBox, ByRef itemListView As ListView,
-      ByRef formOptions As cr.rk, ByRef preTranslate As TranslationTools.Dialogs.PreTranslateForm)
+      ByRef formOptions As cr.Formularoptionen, ByRef preTranslate As TranslationTools.Dialogs.PreTranslateForm)
   End Sub
 
   ''' <summary>
@@ -88,7 +88,7 @@ Partial Friend Module StatisticsExporter
   ''' </summary>
   Public Sub LoadFormState(ByRef firstCheckBox As CheckBox, ByRef secondCheckBox As CheckBox, ByRef thirdCheckBox As CheckBox, ByRef fourthCheckBox As CheckBox,
       ByRef fifthCheckBox As CheckBox, ByRef sourceComboBox As ComboBox, ByRef targetComboBox As ComboBox, ByRef itemListView As ListView,
-      ByRef formOptions As cr.rk, ByRef preTranslate As TranslationTools.Dialogs.PreTranslateForm)
+      ByRef formOptions As cr.Formularoptionen, ByRef preTranslate As TranslationTools.Dialogs.PreTranslateForm)
   End Sub
 
   Public Sub ApplyFormControls(ByRef firstCheckBox As CheckBox, ByRef secondCheckBox As CheckBox, ByRef thirdCheckBox As CheckBox, ByRef fourthCheckBox As CheckBox,
