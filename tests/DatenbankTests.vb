@@ -114,7 +114,7 @@ Public Class DatenbankTests
                                                d.TextBox_Database.Text = "postgres"
                                                d.CommandButton_OK.PerformClick()
                                            End Sub)
-        Assert.NotEqual("postgres", App.Connection.sr.ReadAppConfig(App.Connection.nk.nic, "Password", ""))
+        Assert.NotEqual("postgres", App.Connection.AppConfig.ReadAppConfig(App.Connection.ServerConnection.Section, "Password", ""))
         Klicken("Button_Serververbindung", Sub(f)
                                                Dim d = CType(f, App.Connection.ConnectionDialog)
                                                Assert.Equal("5432", d.TextBox_Port.Text)

@@ -28,14 +28,14 @@ Friend Module aod
     ''' Saves the connection type chosen.
     ''' </summary>
     Public Sub aodas()
-        App.Connection.sr.ApplyAppConfig("ConnectionType", "DatabaseType", CStr(Verbindungsart))
+        App.Connection.AppConfig.ApplyAppConfig("ConnectionType", "DatabaseType", CStr(Verbindungsart))
     End Sub
 
     ''' <summary>
     ''' The connection type saved.
     ''' </summary>
     Public Function aodbd() As Integer
-        Return CInt(App.Connection.sr.ReadAppConfig("ConnectionType", "DatabaseType", "1"))
+        Return CInt(App.Connection.AppConfig.ReadAppConfig("ConnectionType", "DatabaseType", "1"))
     End Function
 
 End Module

@@ -3,7 +3,7 @@ Namespace App.Connection
 ''' <summary>
 ''' The app config: values by section and key in an XML file in the program's settings folder.
 ''' </summary>
-Friend Module sr
+Friend Module AppConfig
 
     Friend ReadOnly Property Datei As String
         Get
@@ -57,21 +57,21 @@ End Module
 ''' <summary>
 ''' The server connection's section of the app config and its password encoding.
 ''' </summary>
-Friend Module nk
+Friend Module ServerConnection
 
-    Public Const nic As String = "ServerConnection"
+    Public Const Section As String = "ServerConnection"
 
     ''' <summary>
-    ''' Decodes a stored password (see anh).
+    ''' Decodes a stored password (see EncodePassword).
     ''' </summary>
-    Public Function ana(Optional ByVal Kodierung As System.Text.Encoding = Nothing, Optional ByVal Text As String = "") As String
+    Public Function DecodePassword(Optional ByVal Kodierung As System.Text.Encoding = Nothing, Optional ByVal Text As String = "") As String
         Return If(Kodierung, System.Text.Encoding.UTF8).GetString(Convert.FromBase64String(Text))
     End Function
 
     ''' <summary>
     ''' Encodes a password for the app config.
     ''' </summary>
-    Public Function anh(ByVal Text As String, Optional ByVal Kodierung As System.Text.Encoding = Nothing) As String
+    Public Function EncodePassword(ByVal Text As String, Optional ByVal Kodierung As System.Text.Encoding = Nothing) As String
         Return Convert.ToBase64String(If(Kodierung, System.Text.Encoding.UTF8).GetBytes(Text))
     End Function
 
@@ -82,7 +82,7 @@ Friend Module ConnectionHelp
     ''' <summary>
     ''' Opens the help of the server connection.
     ''' </summary>
-    Public Sub anji()
+    Public Sub ShowConnectionHelp()
         HelpViewer.Anzeigen(IO.Path.Combine(System.Windows.Forms.Application.StartupPath, "Server.chm"), "ServerSettings")
     End Sub
 

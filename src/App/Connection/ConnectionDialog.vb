@@ -20,41 +20,41 @@ Friend Class ConnectionDialog
         Close()
     End Sub
     Private Sub CommandButton_Help_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CommandButton_Help.Click
-        anji()
+        ShowConnectionHelp()
     End Sub
 
     Public Sub ApplyInput()
         Dim i As String
         ' A key missing from the settings yields an empty string, leaving its box blank.
-        i = sr.ReadAppConfig(nk.nic, "Server", "")
+        i = AppConfig.ReadAppConfig(ServerConnection.Section, "Server", "")
         TextBox_Server.Text = i
-        i = sr.ReadAppConfig(nk.nic, "DB_Name", "")
+        i = AppConfig.ReadAppConfig(ServerConnection.Section, "DB_Name", "")
         TextBox_Database.Text = i
-        i = sr.ReadAppConfig(nk.nic, "Portno", "")
+        i = AppConfig.ReadAppConfig(ServerConnection.Section, "Portno", "")
         TextBox_Port.Text = i
-        i = sr.ReadAppConfig(nk.nic, "User_ID", "")
+        i = AppConfig.ReadAppConfig(ServerConnection.Section, "User_ID", "")
         TextBox_UserID.Text = i
-        ' The stored password passes through nk.ana before it is shown.
-        i = nk.ana(, sr.ReadAppConfig(nk.nic, "Password", ""))
+        ' The stored password passes through DecodePassword before it is shown.
+        i = ServerConnection.DecodePassword(, AppConfig.ReadAppConfig(ServerConnection.Section, "Password", ""))
         TextBox_Password.Text = i
     End Sub
     ''' <summary>
     ''' Reads the boxes of the form GetInstance returns, which is a new, empty one when none exists
-    ''' or the last was disposed. The password is written only after nk.anh.
+    ''' or the last was disposed. The password is written only after EncodePassword.
     ''' </summary>
     Public Sub SaveSettings()
         Dim i As String
         i = GetInstance().TextBox_Database.Text
-        sr.ApplyAppConfig(nk.nic, "DB_Name", i)
+        AppConfig.ApplyAppConfig(ServerConnection.Section, "DB_Name", i)
         i = GetInstance().TextBox_Server.Text
-        sr.ApplyAppConfig(nk.nic, "Server", i)
+        AppConfig.ApplyAppConfig(ServerConnection.Section, "Server", i)
         i = GetInstance().TextBox_Port.Text
-        sr.ApplyAppConfig(nk.nic, "Portno", i)
+        AppConfig.ApplyAppConfig(ServerConnection.Section, "Portno", i)
         i = GetInstance().TextBox_UserID.Text
-        sr.ApplyAppConfig(nk.nic, "User_ID", i)
+        AppConfig.ApplyAppConfig(ServerConnection.Section, "User_ID", i)
         i = GetInstance().TextBox_Password.Text
-        i = nk.anh(i)
-        sr.ApplyAppConfig(nk.nic, "Password", i)
+        i = ServerConnection.EncodePassword(i)
+        AppConfig.ApplyAppConfig(ServerConnection.Section, "Password", i)
     End Sub
 
     Public Sub LoadSettings()
@@ -67,7 +67,7 @@ Friend Class ConnectionDialog
         Dim KeyCode As Integer = eventArgs.KeyCode
         Select Case KeyCode
             Case System.Windows.Forms.Keys.F1
-                anji()
+                ShowConnectionHelp()
         End Select
     End Sub
 
