@@ -189,13 +189,13 @@ Public Class DatenbankTests
     Public Sub J29_Verbindungstyp_GespeichertUndGezeigt()
         Starten()
         Klicken("Button_Verbindungstyp", Sub(f) CType(f, ConnectionDialogs.ConnectionTypeForm).OptionButton_MySQL.PerformClick())
-        Assert.Equal(6, ConnectionDialogs.aod.aodbd())
+        Assert.Equal(6, ConnectionDialogs.ConnectionTypeStore.SavedConnectionType())
         Klicken("Button_Verbindungstyp", Sub(f)
                                              Dim d = CType(f, ConnectionDialogs.ConnectionTypeForm)
                                              Assert.True(d.OptionButton_MySQL.Checked)
                                              d.OptionButton_Local.PerformClick()
                                          End Sub)
-        Assert.Equal(1, ConnectionDialogs.aod.aodbd())
+        Assert.Equal(1, ConnectionDialogs.ConnectionTypeStore.SavedConnectionType())
     End Sub
 
     ' Answers the file dialog that Ausloesen opens with Datei

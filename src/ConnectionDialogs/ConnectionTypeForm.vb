@@ -15,33 +15,33 @@ Friend Class ConnectionTypeForm
             ' checked button acts.
             If eventSender.Checked Then
 
-                aod.aodbg()
+                ConnectionTypeStore.ChooseServer()
 
                 ' DoNotShowAgain is True only for this block and is False again once the block
                 ' ends.
                 DoNotShowAgain = True
                 CheckBox_DoNotShowAgain.Checked = False 'otherwise the next time the cfg = 1 and the start page is not shown
 
-                If Not isUpdating Then aod.aodas()
+                If Not isUpdating Then ConnectionTypeStore.SaveConnectionType()
                 DoNotShowAgain = False
             End If
         End If
     End Sub
 
     ''' <summary>
-    ''' Same steps as the MetaTexis handler; only the first aod call differs.
+    ''' Same steps as the MetaTexis handler; only the first ConnectionTypeStore call differs.
     ''' </summary>
     Private Sub OptionButton_Local_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles OptionButton_Local.CheckedChanged
         If Me.Visible Then
 
             If eventSender.Checked Then
 
-                aod.aodbf()
+                ConnectionTypeStore.ChooseLocal()
 
                 DoNotShowAgain = True
                 CheckBox_DoNotShowAgain.Checked = False 'otherwise the next time the cfg = 1 and the start page is not shown, because cfg is read before the config file has been written
 
-                If Not isUpdating Then aod.aodas()
+                If Not isUpdating Then ConnectionTypeStore.SaveConnectionType()
                 DoNotShowAgain = False
             End If
         End If
@@ -52,12 +52,12 @@ Friend Class ConnectionTypeForm
 
             If eventSender.Checked Then
 
-                aod.aodbh()
+                ConnectionTypeStore.ChooseLogoport()
 
                 DoNotShowAgain = True
                 CheckBox_DoNotShowAgain.Checked = False 'otherwise the next time the cfg = 1 and the start page is not shown, because cfg is read before the config file has been written
 
-                If Not isUpdating Then aod.aodas()
+                If Not isUpdating Then ConnectionTypeStore.SaveConnectionType()
                 DoNotShowAgain = False
             End If
         End If
@@ -68,26 +68,26 @@ Friend Class ConnectionTypeForm
 
             If eventSender.Checked Then
 
-                aod.aodbi()
+                ConnectionTypeStore.ChooseMySQL()
 
                 DoNotShowAgain = True
                 CheckBox_DoNotShowAgain.Checked = False 'otherwise the next time the cfg = 1 and the start page is not shown
 
-                If Not isUpdating Then aod.aodas()
+                If Not isUpdating Then ConnectionTypeStore.SaveConnectionType()
                 DoNotShowAgain = False
             End If
         End If
     End Sub
 
     ''' <summary>
-    ''' Reads the stored type code from aodbd and sets the options to match: code 7 changes nothing,
-    ''' and any code not listed disables every option.
+    ''' Reads the stored type code from SavedConnectionType and sets the options to match: code 7
+    ''' changes nothing, and any code not listed disables every option.
     ''' </summary>
     Public Sub ApplySelection()
 
         Dim databaseType As Integer
 
-        databaseType = aod.aodbd()
+        databaseType = ConnectionTypeStore.SavedConnectionType()
 
         Select Case databaseType
             Case 1
