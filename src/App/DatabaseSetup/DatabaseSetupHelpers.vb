@@ -19,28 +19,28 @@ Friend Module DatabaseSetupHelpers
     ''' <summary>
     ''' The code of a choice: "1" when set, "0" when not.
     ''' </summary>
-    Public Function agto(ByVal Wert As Object) As String
+    Public Function ChoiceCode(ByVal Wert As Object) As String
         Return If(CBool(Wert), "1", "0")
     End Function
 
     ''' <summary>
     ''' Cancel: the dialog shown (DatabaseTypeDialog.CurrentInstance) returns Cancel.
     ''' </summary>
-    Public Sub mgg()
+    Public Sub CancelDialog()
         DatabaseTypeDialog.CurrentInstance.DialogResult = System.Windows.Forms.DialogResult.Cancel
     End Sub
 
     ''' <summary>
     ''' Opens the help of the database type.
     ''' </summary>
-    Public Sub mgf()
+    Public Sub ShowDatabaseTypeHelp()
         HelpViewer.Anzeigen(IO.Path.Combine(System.Windows.Forms.Application.StartupPath, "DatabaseSetup.chm"), "DatabaseType")
     End Sub
 
     ''' <summary>
     ''' The key held down at the moment (with its modifiers), Keys.None when none is.
     ''' </summary>
-    Public Function mae() As System.Windows.Forms.Keys
+    Public Function PressedKey() As System.Windows.Forms.Keys
         Return Tasten.Taste
     End Function
 

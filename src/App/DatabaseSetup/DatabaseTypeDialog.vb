@@ -29,7 +29,7 @@ Friend Class DatabaseTypeDialog
         '－－－－－－－－－－－－－－－－－－－－
         'キャンセルボタン
         '－－－－－－－－－－－－－－－－－－－－
-        mgg()
+        CancelDialog()
 
         ' Cancel skips SelectType, so the result fields keep their earlier values.
         Me.Close()
@@ -39,7 +39,7 @@ Friend Class DatabaseTypeDialog
         '－－－－－－－－－－－－－－－－－－－－
         'ヘルプボタン
         '－－－－－－－－－－－－－－－－－－－－
-        mgf()
+        ShowDatabaseTypeHelp()
 
     End Sub
 
@@ -170,8 +170,8 @@ Friend Class DatabaseTypeDialog
             End If
         End If
 
-        UseAccess = agto(OptionButton_Access.Checked)
-        UseSqlServer = agto(OptionButton_MSSQLServer.Checked)
+        UseAccess = ChoiceCode(OptionButton_Access.Checked)
+        UseSqlServer = ChoiceCode(OptionButton_MSSQLServer.Checked)
 
         If OptionButton_MySQL.Checked = True Then
             DatabaseKind = "2"
@@ -187,7 +187,7 @@ Friend Class DatabaseTypeDialog
             DatabaseKind = ""
         End If
 
-        InverseFeaturesEnabled = agto(CheckBox_EnableInverseFeatures.CheckState)
+        InverseFeaturesEnabled = ChoiceCode(CheckBox_EnableInverseFeatures.CheckState)
         ' CheckState converts implicitly: Unchecked gives False, Checked and Indeterminate give
         ' True.
         DoNotShowAgain = CheckBox_DoNotShowAgain.CheckState
@@ -201,13 +201,13 @@ Friend Class DatabaseTypeDialog
         Try
             ' Masking with Keys.KeyCode drops modifier bits, so Shift+Return also counts; any
             ' exception leaves focus unchanged.
-            If (mae() And System.Windows.Forms.Keys.KeyCode) = System.Windows.Forms.Keys.Return AndAlso CommandButton_OK.Enabled = True Then
+            If (PressedKey() And System.Windows.Forms.Keys.KeyCode) = System.Windows.Forms.Keys.Return AndAlso CommandButton_OK.Enabled = True Then
                 '［OK］ボタン（ReturnKey）
                 CommandButton_OK.Focus()
                 Return
             End If
 
-            If (mae() And System.Windows.Forms.Keys.KeyCode) = System.Windows.Forms.Keys.Escape AndAlso CommandButton_Cancel.Enabled = True Then
+            If (PressedKey() And System.Windows.Forms.Keys.KeyCode) = System.Windows.Forms.Keys.Escape AndAlso CommandButton_Cancel.Enabled = True Then
                 '［キャンセル］ボタン（Escapeキー）
                 CommandButton_Cancel.Focus()
                 Return
