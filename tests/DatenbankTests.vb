@@ -224,7 +224,7 @@ Public Class DatenbankTests
                                                 Ausfuehren(Datei, "CREATE TABLE Termini (Wort TEXT); INSERT INTO Termini VALUES ('Haus'), ('Baum'), ('Auto')")
                                                 MitDialog(Sub() d.CommandButton_CreateStatistics.PerformClick(), Sub(m) Assert.Contains("Gesamt: 3 Datensätze", Meldung(m)))
                                             End Sub)
-        Assert.Equal(3, DatabaseTool.PubVars.vpmen.grvset.Datensaetze("Termini"))
+        Assert.Equal(3, DatabaseTool.PubVars.Zustand.LetzteStatistik.Datensaetze("Termini"))
     End Sub
 
     ' J30: "..." selects a database; its data, the import and export screens, Help and Esc
@@ -250,7 +250,7 @@ Public Class DatenbankTests
                                                 Assert.True(d.Enabled)
                                                 Assert.Contains("Dateien.html" & vbCrLf, Meldung(MitDialog(Sub() d.CommandButton_Help.PerformClick())))
                                                 d.GetType().GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(d, {New KeyEventArgs(Keys.Escape)})
-                                                Assert.True(DatabaseTool.SearchTools.axAR)
+                                                Assert.True(DatabaseTool.SearchTools.AbbruchAngefordert)
                                             End Sub)
     End Sub
 

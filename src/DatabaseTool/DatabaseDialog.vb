@@ -18,17 +18,17 @@ Friend Class DatabaseDialog
 
     Private Sub CommandButton_Neu_Click(ByVal sender As Object, ByVal e As EventArgs) Handles CommandButton_Neu.Click
 
-        DatabaseTool.PubVars.vpmen.grvset.ClearAggregate()
+        DatabaseTool.PubVars.Zustand.LetzteStatistik.ClearAggregate()
 
-        Call DatabaseTool.DBTools.axnb()
+        Call DatabaseTool.DBTools.NeueDatenbank()
 
     End Sub
 
     Private Sub CommandButton_SelectDatabase_Click(ByVal sender As Object, ByVal e As EventArgs) Handles CommandButton_SelectDatabase.Click
 
-        DatabaseTool.PubVars.vpmen.grvset.ClearAggregate()
+        DatabaseTool.PubVars.Zustand.LetzteStatistik.ClearAggregate()
 
-        Call DatabaseTool.DBTools.convk()
+        Call DatabaseTool.DBTools.DatenbankAuswaehlen()
 
     End Sub
 
@@ -43,19 +43,19 @@ Friend Class DatabaseDialog
     Private Sub CommandButton_Importieren_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CommandButton_Importieren.Click
 
         ' The flag picks the direction: False imports, True (the export button) exports.
-        Call DatabaseTool.RecordTools.cvbn(False)
+        Call DatabaseTool.RecordTools.ImportierenOderExportieren(False)
 
     End Sub
 
     Private Sub CommandButton_Exportieren_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CommandButton_Exportieren.Click
 
-        Call DatabaseTool.RecordTools.cvbn(True)
+        Call DatabaseTool.RecordTools.ImportierenOderExportieren(True)
 
     End Sub
 
     Private Sub CommandButton_Help_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CommandButton_Help.Click
 
-        Call DatabaseTool.OpenFile(PubVars.vpmen.vpufil & "\Hilfedateien\Dateien.html", True)
+        Call DatabaseTool.OpenFile(PubVars.Zustand.Programmordner & "\Hilfedateien\Dateien.html", True)
 
         ' Puts the dialog back in front and focused after the help file is opened.
         Me.BringToFront()
@@ -65,7 +65,7 @@ Friend Class DatabaseDialog
 
     Private Sub CommandButton_View_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CommandButton_View.Click
 
-        Call DatabaseTool.DBTools.butg()
+        Call DatabaseTool.DBTools.DatenAnzeigen()
 
     End Sub
 
@@ -75,7 +75,7 @@ Friend Class DatabaseDialog
             Case Keys.Escape
                 ' Marks Escape as handled before the cancel handler runs.
                 e.Handled = True
-                DatabaseTool.SearchTools.axAR = True
+                DatabaseTool.SearchTools.AbbruchAngefordert = True
                 CommandButton_Cancel_Click(CommandButton_Cancel, New System.EventArgs())
             Case Else
 
@@ -85,7 +85,7 @@ Friend Class DatabaseDialog
 
     Private Sub CommandButton_CreateStatistics_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CommandButton_CreateStatistics.Click
 
-        Call DatabaseTool.DBTools.stk()
+        Call DatabaseTool.DBTools.StatistikErstellen()
 
     End Sub
 

@@ -8,12 +8,12 @@ Namespace DatabaseTool
 ''' </summary>
 Friend Module PubVars
 
-    Public ReadOnly vpmen As New Menue
+    Public ReadOnly Zustand As New Menue
 
     Friend Class Menue
         ' The program folder (help files beside App.exe)
-        Public vpufil As String = AppDomain.CurrentDomain.BaseDirectory.TrimEnd(IO.Path.DirectorySeparatorChar)
-        Public ReadOnly grvset As New Statistik
+        Public Programmordner As String = AppDomain.CurrentDomain.BaseDirectory.TrimEnd(IO.Path.DirectorySeparatorChar)
+        Public ReadOnly LetzteStatistik As New Statistik
     End Class
 
     ''' <summary>
@@ -33,7 +33,7 @@ End Module
 ''' Set by Esc in the database tool: a running operation stops.
 ''' </summary>
 Friend Module SearchTools
-    Public axAR As Boolean
+    Public AbbruchAngefordert As Boolean
 End Module
 
 ''' <summary>
@@ -46,7 +46,7 @@ Friend Module DBTools
     ''' <summary>
     ''' Creates a new, empty database file under a name the user gives.
     ''' </summary>
-    Public Sub axnb()
+    Public Sub NeueDatenbank()
         Using Auswahl As New SaveFileDialog With {.Filter = Filter, .DefaultExt = "db", .Title = "Neue Datenbank"}
             If Auswahl.ShowDialog() <> DialogResult.OK Then Exit Sub
             SQLiteConnection.CreateFile(Auswahl.FileName)
@@ -57,7 +57,7 @@ Friend Module DBTools
     ''' <summary>
     ''' Selects an existing database file.
     ''' </summary>
-    Public Sub convk()
+    Public Sub DatenbankAuswaehlen()
         Using Auswahl As New OpenFileDialog With {.Filter = Filter, .Title = "Datenbank auswählen"}
             If Auswahl.ShowDialog() <> DialogResult.OK Then Exit Sub
             Anzeigen(Auswahl.FileName)
@@ -76,7 +76,7 @@ Friend Module DBTools
     ''' <summary>
     ''' Shows the data of the database, one tab per table.
     ''' </summary>
-    Public Sub butg()
+    Public Sub DatenAnzeigen()
         If Not Gewaehlt() Then Exit Sub
         Using Ansicht As New Form With {.Text = "Daten: " & IO.Path.GetFileName(TableWizard.ExportSettings.dbName), .Size = New Size(700, 450), .StartPosition = FormStartPosition.CenterParent}
             Dim Reiter As New TabControl With {.Dock = DockStyle.Fill}
@@ -96,20 +96,20 @@ Friend Module DBTools
     End Sub
 
     ''' <summary>
-    ''' Counts the records of each table (kept in grvset) and shows the figures.
+    ''' Counts the records of each table (kept in LetzteStatistik) and shows the figures.
     ''' </summary>
-    Public Sub stk()
+    Public Sub StatistikErstellen()
         If Not Gewaehlt() Then Exit Sub
         Dim Text As New System.Text.StringBuilder
         Dim Summe As Long = 0
-        PubVars.vpmen.grvset.ClearAggregate()
+        PubVars.Zustand.LetzteStatistik.ClearAggregate()
         Using Verbindung As SQLiteConnection = Oeffnen()
             For Each Name As String In TableWizard.TableCatalog.Tables.Select(Function(t) t.TableName)
                 Using Befehl As New SQLiteCommand("SELECT COUNT(*) FROM " & Bezeichner(Name), Verbindung)
-                    PubVars.vpmen.grvset.Datensaetze(Name) = CLng(Befehl.ExecuteScalar())
+                    PubVars.Zustand.LetzteStatistik.Datensaetze(Name) = CLng(Befehl.ExecuteScalar())
                 End Using
-                Summe += PubVars.vpmen.grvset.Datensaetze(Name)
-                Text.AppendLine(Name & ": " & PubVars.vpmen.grvset.Datensaetze(Name) & " Datensätze")
+                Summe += PubVars.Zustand.LetzteStatistik.Datensaetze(Name)
+                Text.AppendLine(Name & ": " & PubVars.Zustand.LetzteStatistik.Datensaetze(Name) & " Datensätze")
             Next
         End Using
         Text.AppendLine("Gesamt: " & Summe & " Datensätze")

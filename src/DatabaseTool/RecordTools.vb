@@ -9,7 +9,7 @@ Friend Module RecordTools
     ''' Exportieren False: the CSV import format, then the import field mapping; True: the export
     ''' options with the fields of the database's first table.
     ''' </summary>
-    Public Sub cvbn(ByVal Exportieren As Boolean)
+    Public Sub ImportierenOderExportieren(ByVal Exportieren As Boolean)
         If Not DBTools.Gewaehlt() Then Exit Sub
         If Exportieren Then
             Dim Datei As String = TableWizard.ExportSettings.dbName

@@ -24,7 +24,7 @@ Partial Public Class QuerierRibbon
     ' The export options offer the fields of the chosen database's first table.
     Private Sub ExportOptionen_Click(ByVal sender As Object, ByVal e As EventArgs)
         If Not DatenbankWählen() Then Return
-        DatabaseTool.RecordTools.cvbn(True)
+        DatabaseTool.RecordTools.ImportierenOderExportieren(True)
     End Sub
 
     Private Sub ExportOptionenEinfach_Click(ByVal sender As Object, ByVal e As EventArgs)
