@@ -5,7 +5,7 @@ Partial Friend Class SettingsForm
     Public ServerName As String
     Private ConnectionDb As ProfileCollections.DbProfileList
 
-    Public Port As Integer
+    Public ProfileIndex As Integer
     Public UseSinglePort As Boolean = False
 
     Public MaxTimeSingle As Integer
@@ -114,7 +114,7 @@ Partial Friend Class SettingsForm
 '==========
 
     Private Sub CommandButton_EditUserData_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CommandButton_EditUserData.Click
-        Me.Port = Me.ListBox_DBprofiles.SelectedIndex
+        Me.ProfileIndex = Me.ListBox_DBprofiles.SelectedIndex
 
         Dim myServerDataLast As Integer
         Dim myListBoxItem As ListBoxItem
@@ -294,10 +294,10 @@ Partial Friend Class SettingsForm
         Loop
 
         'select the last item in the list box
-        Port = Globals.ThisAddIn.Application.Item("ServerDataLast")
-        If Port > -1 Then
+        ProfileIndex = Globals.ThisAddIn.Application.Item("ServerDataLast")
+        If ProfileIndex > -1 Then
             With Me.ListBox_DBprofiles
-                .SelectedIndex = Port
+                .SelectedIndex = ProfileIndex
                 Me.TextBox_Server.Text = CStr(Globals.ThisAddIn.Application.Item("ServerData"))
                 Me.TextBox_Port.Text = CStr(Globals.ThisAddIn.Application.Item("PortData"))
                 Me.TextBox_UserID.Text = CStr(Globals.ThisAddIn.Application.Item("UserID"))
@@ -319,8 +319,8 @@ Partial Friend Class SettingsForm
     Public Sub SaveSettings()
 
         ' Position 0 is stored as ASCII and 1 as UNICODE. Any other value falls back to INTERNAL.
-        Dim JJ As Integer = sOData.DbOperSettings.EO.Position(Me.ComboBox_EncodingMethod.SelectedItem)
-        Select Case JJ
+        Dim SelectedPosition As Integer = sOData.DbOperSettings.EO.Position(Me.ComboBox_EncodingMethod.SelectedItem)
+        Select Case SelectedPosition
             Case 0
                 Globals.ThisAddIn.Application.Item("StringEncoding") = "ASCII"
             Case 1
@@ -328,12 +328,12 @@ Partial Friend Class SettingsForm
             Case Else
                 Globals.ThisAddIn.Application.Item("StringEncoding") = "INTERNAL"
         End Select
-        Globals.ThisAddIn.Application.Item("StringEncodingPos") = JJ
+        Globals.ThisAddIn.Application.Item("StringEncodingPos") = SelectedPosition
 
         ' Position 1 is ASTERISK, which matches the masking rule in
         ' ComboBox_PasswordEncoding_SelectedIndexChanged.
-        JJ = sOData.DbOperSettings.PWO.Position(Me.ComboBox_PasswordEncoding.SelectedItem)
-        Select Case JJ
+        SelectedPosition = sOData.DbOperSettings.PWO.Position(Me.ComboBox_PasswordEncoding.SelectedItem)
+        Select Case SelectedPosition
             Case 0
                 Globals.ThisAddIn.Application.Item("PasswordEncoding") = "TEXT"
             Case 1
@@ -341,7 +341,7 @@ Partial Friend Class SettingsForm
             Case Else
                 Globals.ThisAddIn.Application.Item("PasswordEncoding") = "ENCODED"
         End Select
-        Globals.ThisAddIn.Application.Item("PasswordEncodingPos") = JJ
+        Globals.ThisAddIn.Application.Item("PasswordEncodingPos") = SelectedPosition
 
     End Sub
 
