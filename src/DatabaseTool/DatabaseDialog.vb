@@ -93,12 +93,12 @@ Friend Class DatabaseDialog
     ''' Only Enter (KeyValue 13) acts here. It opens the data view at most once per load, and every
     ''' other key is left unhandled.
     ''' </summary>
-    Public Sub HandleShortcut(ByVal KeyAscii As System.Windows.Forms.KeyEventArgs)
+    Public Sub HandleShortcut(ByVal e As System.Windows.Forms.KeyEventArgs)
 
-        Select Case KeyAscii.KeyValue
+        Select Case e.KeyValue
             Case 13
                 If _returnHandled = False Then
-                    KeyAscii.Handled = True
+                    e.Handled = True
                     ' CommandButton_View_Click does not read its sender, so the button passed here
                     ' has no effect.
                     CommandButton_View_Click(CommandButton_SelectDatabase, New System.EventArgs())

@@ -76,7 +76,7 @@ Friend Class LoginForm
         End If
     End Sub
 
-    Public Sub ProcessKeyDown(KeyAscii As System.Windows.Forms.KeyEventArgs)
+    Public Sub ProcessKeyDown(e As System.Windows.Forms.KeyEventArgs)
     End Sub
 
     Public Sub ProcessKeyCode(KeyAscii As Integer)

@@ -59,8 +59,8 @@ Friend Class RasDialerForm
     ''' Only Escape, F1 and Return are handled here. Other keys are ignored and the event is not
     ''' marked handled.
     ''' </summary>
-    Public Sub ProcessKeyPress(ByVal intKeyCode As System.Windows.Forms.KeyEventArgs)
-        Select Case intKeyCode.KeyCode
+    Public Sub ProcessKeyPress(ByVal e As System.Windows.Forms.KeyEventArgs)
+        Select Case e.KeyCode
             Case Keys.Escape
                 Call CommandButton_Cancel_Click(CommandButton_Cancel, New System.EventArgs())
             Case Keys.F1

@@ -71,8 +71,8 @@ Partial Friend Class TableSelectionForm
     ''' The index value is not used to select a row; continuing still requires a row already
     ''' selected in the list.
     ''' </summary>
-    Public Sub SelectTable(ByVal e As Integer)
-        If e >= 0 Then
+    Public Sub SelectTable(ByVal index As Integer)
+        If index >= 0 Then
             Call Me.CommandButton_Weiter_Click(Me.CommandButton_Weiter, New EventArgs)
         End If
     End Sub
