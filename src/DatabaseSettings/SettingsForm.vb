@@ -64,23 +64,23 @@ Partial Friend Class SettingsForm
         Dim myStringEncoding As String
         Dim myPasswordEncoding As String
         Dim myServerClientProgID As String
-        Dim myControl As ControlOptions = CObj(Globals.ThisAddIn.Application.Item("ControlObject"))
+        Dim myControl As ControlOptions = Globals.ThisAddIn.Application.Item("ControlObject")
 
         Me.Cursor = System.Windows.Forms.Cursors.WaitCursor
         ' Lets the wait cursor paint before the blocking server call.
         System.Windows.Forms.Application.DoEvents()
 
-        myServer = CStr(Me.TextBox_Server.Text)
+        myServer = Me.TextBox_Server.Text
         ' Port text that cannot be parsed is sent as 0.
         If Not Integer.TryParse(Me.TextBox_Port.Text, myPort) Then myPort = 0
 
-        myUserId = CStr(Me.TextBox_UserID.Text)
-        myPassword = CStr(Me.TextBox_Password.Text)
+        myUserId = Me.TextBox_UserID.Text
+        myPassword = Me.TextBox_Password.Text
 
-        myStringEncoding = CStr(Me.ComboBox_EncodingMethod.Text)
-        myPasswordEncoding = CStr(Me.ComboBox_PasswordEncoding.Text)
+        myStringEncoding = Me.ComboBox_EncodingMethod.Text
+        myPasswordEncoding = Me.ComboBox_PasswordEncoding.Text
 
-        myServerClientProgID = CStr(Me.TextBox_ServerClient.Text)
+        myServerClientProgID = Me.TextBox_ServerClient.Text
 
         Try
             'add a global parameter according to the settings in the connection dialog
