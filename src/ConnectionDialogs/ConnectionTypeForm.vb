@@ -85,11 +85,7 @@ Friend Class ConnectionTypeForm
     ''' </summary>
     Public Sub ApplySelection()
 
-        Dim databaseType As Integer
-
-        databaseType = ConnectionTypeStore.SavedConnectionType()
-
-        Select Case databaseType
+        Select Case ConnectionTypeStore.SavedConnectionType()
             Case 1
                 OptionButton_Local.Checked = True
             Case 2 'MS Access

@@ -24,37 +24,24 @@ Friend Class ConnectionDialog
     End Sub
 
     Public Sub ApplyInput()
-        Dim i As String
         ' A key missing from the settings yields an empty string, leaving its box blank.
-        i = AppConfig.ReadAppConfig(ServerConnection.Section, "Server", "")
-        TextBox_Server.Text = i
-        i = AppConfig.ReadAppConfig(ServerConnection.Section, "DB_Name", "")
-        TextBox_Database.Text = i
-        i = AppConfig.ReadAppConfig(ServerConnection.Section, "Portno", "")
-        TextBox_Port.Text = i
-        i = AppConfig.ReadAppConfig(ServerConnection.Section, "User_ID", "")
-        TextBox_UserID.Text = i
+        TextBox_Server.Text = AppConfig.ReadAppConfig(ServerConnection.Section, "Server", "")
+        TextBox_Database.Text = AppConfig.ReadAppConfig(ServerConnection.Section, "DB_Name", "")
+        TextBox_Port.Text = AppConfig.ReadAppConfig(ServerConnection.Section, "Portno", "")
+        TextBox_UserID.Text = AppConfig.ReadAppConfig(ServerConnection.Section, "User_ID", "")
         ' The stored password passes through DecodePassword before it is shown.
-        i = ServerConnection.DecodePassword(, AppConfig.ReadAppConfig(ServerConnection.Section, "Password", ""))
-        TextBox_Password.Text = i
+        TextBox_Password.Text = ServerConnection.DecodePassword(, AppConfig.ReadAppConfig(ServerConnection.Section, "Password", ""))
     End Sub
     ''' <summary>
     ''' Reads the boxes of the form GetInstance returns, which is a new, empty one when none exists
     ''' or the last was disposed. The password is written only after EncodePassword.
     ''' </summary>
     Public Sub SaveSettings()
-        Dim i As String
-        i = GetInstance().TextBox_Database.Text
-        AppConfig.ApplyAppConfig(ServerConnection.Section, "DB_Name", i)
-        i = GetInstance().TextBox_Server.Text
-        AppConfig.ApplyAppConfig(ServerConnection.Section, "Server", i)
-        i = GetInstance().TextBox_Port.Text
-        AppConfig.ApplyAppConfig(ServerConnection.Section, "Portno", i)
-        i = GetInstance().TextBox_UserID.Text
-        AppConfig.ApplyAppConfig(ServerConnection.Section, "User_ID", i)
-        i = GetInstance().TextBox_Password.Text
-        i = ServerConnection.EncodePassword(i)
-        AppConfig.ApplyAppConfig(ServerConnection.Section, "Password", i)
+        AppConfig.ApplyAppConfig(ServerConnection.Section, "DB_Name", GetInstance().TextBox_Database.Text)
+        AppConfig.ApplyAppConfig(ServerConnection.Section, "Server", GetInstance().TextBox_Server.Text)
+        AppConfig.ApplyAppConfig(ServerConnection.Section, "Portno", GetInstance().TextBox_Port.Text)
+        AppConfig.ApplyAppConfig(ServerConnection.Section, "User_ID", GetInstance().TextBox_UserID.Text)
+        AppConfig.ApplyAppConfig(ServerConnection.Section, "Password", ServerConnection.EncodePassword(GetInstance().TextBox_Password.Text))
     End Sub
 
     Public Sub LoadSettings()
@@ -64,8 +51,7 @@ Friend Class ConnectionDialog
     ''' KeyPreview is set on the form, so F1 reaches this handler even while a text box has focus.
     ''' </summary>
     Private Sub Form_ServerSettings_KeyDown(ByVal eventSender As Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
-        Dim KeyCode As Integer = eventArgs.KeyCode
-        Select Case KeyCode
+        Select Case eventArgs.KeyCode
             Case System.Windows.Forms.Keys.F1
                 ShowConnectionHelp()
         End Select
