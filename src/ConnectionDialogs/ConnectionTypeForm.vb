@@ -113,18 +113,17 @@ Friend Class ConnectionTypeForm
         ProcessKeyDown(eventArgs)
     End Sub
     Public Sub ProcessKeyDown(ByVal eventArgs As System.Windows.Forms.KeyEventArgs)
-        ' KeyCode 27 is Keys.Escape.
         Dim keyCode As Integer = eventArgs.KeyCode
         ReadSelection(keyCode)
 
-        If keyCode = 27 Then 'Cancel All with the ESC key
+        If keyCode = Keys.Escape Then 'Cancel All with the ESC key
             Me.Close()
         End If
     End Sub
 
     Public Sub ReadSelection(ByRef keyCode As Integer)
         Select Case keyCode
-            Case 27
+            Case Keys.Escape
                 Me.Close()
         End Select
     End Sub

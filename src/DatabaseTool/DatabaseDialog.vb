@@ -96,7 +96,7 @@ Friend Class DatabaseDialog
     Public Sub HandleShortcut(ByVal e As System.Windows.Forms.KeyEventArgs)
 
         Select Case e.KeyValue
-            Case 13
+            Case Keys.Enter
                 If _returnHandled = False Then
                     e.Handled = True
                     ' CommandButton_View_Click does not read its sender, so the button passed here
