@@ -41,10 +41,10 @@ Public Class TerminologieTests
                                                         Assert.False(Dialog.Visible)
                                                     End Sub)
         Assert.True(Word.Enabled)
-        Dim Neu As App.Messages.MessageItem = Dialog.CurrentEntry.ebm().Item(3)
-        Assert.Equal("Drei", Neu.hap())
-        Assert.Equal("Quelle", Neu.hao())
-        Assert.Equal(Environment.UserName, Neu.hap2())
+        Dim Neu As App.Messages.MessageItem = Dialog.CurrentEntry.Uebersetzungen().Item(3)
+        Assert.Equal("Drei", Neu.Uebersetzung())
+        Assert.Equal("Quelle", Neu.Ausgangstext())
+        Assert.Equal(Environment.UserName, Neu.Uebersetzer())
         Assert.NotEmpty(Neu.Created)
     End Sub
 
@@ -64,7 +64,7 @@ Public Class TerminologieTests
                                                         Dialog.TextBox_NewTranslation.Text = " "
                                                         Dialog.CommandButton_TakeOver.PerformClick()
                                                         Assert.True(Dialog.Visible)
-                                                        Assert.Equal(2, Dialog.CurrentEntry.ebm().Count)
+                                                        Assert.Equal(2, Dialog.CurrentEntry.Uebersetzungen().Count)
                                                     End Sub)
     End Sub
 

@@ -23,9 +23,9 @@ Partial Public Class QuerierRibbon
         Dialog.SourceText = If(Absaetze.Length > 0, Absaetze(0), "")
         Dialog.CurrentEntry = New App.Xml.XmlImporter
         For i As Integer = 1 To Absaetze.Length - 1
-            Dialog.CurrentEntry.ein(Absaetze(i), Environment.UserName, "", Dialog.SourceText, False)
+            Dialog.CurrentEntry.UebersetzungAufnehmen(Absaetze(i), Environment.UserName, "", Dialog.SourceText, False)
         Next
-        Dialog.TranslationIndex = Dialog.CurrentEntry.ebm().Count
+        Dialog.TranslationIndex = Dialog.CurrentEntry.Uebersetzungen().Count
         Dialog.ResetForm()
         Modal(Dialog)
     End Sub

@@ -62,9 +62,9 @@ Partial Friend Class TranslationEditorForm
                 Translator = value(0)
             End If
             ' The lookup key is only the text before the first "|" of the row.
-            Dim indexOf = CurrentEntry.hae(Translator)
-            Me.TextBox_Translation.Text = CurrentEntry.ebm().Item(indexOf).hap()
-            Me.TextBox_Ausgangstext.Text = CurrentEntry.ebm().Item(indexOf).hao()
+            Dim indexOf = CurrentEntry.PositionDerUebersetzung(Translator)
+            Me.TextBox_Translation.Text = CurrentEntry.Uebersetzungen().Item(indexOf).Uebersetzung()
+            Me.TextBox_Ausgangstext.Text = CurrentEntry.Uebersetzungen().Item(indexOf).Ausgangstext()
             Me.ResetForm()
         End Using
     End Sub
@@ -76,11 +76,11 @@ Partial Friend Class TranslationEditorForm
             Dim translatedText2 = ""
             If Me.CheckBox_ShowTranslatorInfo.Checked Then
                 ' Without the checkbox the second text stays empty.
-                translatedText2 = CurrentEntry.ebm().Item(TranslationIndex).hap2()
+                translatedText2 = CurrentEntry.Uebersetzungen().Item(TranslationIndex).Uebersetzer()
             End If
 
             ' On False the dialog stays open, so the user can correct the input.
-            If CurrentEntry.ein(translatedText1, translatedText2, Comment, SourceText, True) Then
+            If CurrentEntry.UebersetzungAufnehmen(translatedText1, translatedText2, Comment, SourceText, True) Then
                 Me.Hide()
             End If
         End Using
@@ -105,9 +105,9 @@ Partial Friend Class TranslationEditorForm
     Public Sub ResetForm()
         isLoading = True
         Me.ListBox_ExistingTranslations.Items.Clear()
-        For i As Integer = 1 To CurrentEntry.ebm().Count
-            With CurrentEntry.ebm().Item(i)
-                Me.ListBox_ExistingTranslations.Items.Add(.Key & "|" & .hap() & "|" & .Author & "|" & .Created)
+        For i As Integer = 1 To CurrentEntry.Uebersetzungen().Count
+            With CurrentEntry.Uebersetzungen().Item(i)
+                Me.ListBox_ExistingTranslations.Items.Add(.Key & "|" & .Uebersetzung() & "|" & .Author & "|" & .Created)
             End With
         Next
         Me.TextBox_NewTranslation.Text = ""

@@ -51,17 +51,17 @@ Friend Class MessageItem
     Public Length As Integer
 
     ''' <summary>Der Ausgangstext.</summary>
-    Public Function hao() As String
+    Public Function Ausgangstext() As String
         Return Source
     End Function
 
     ''' <summary>Die Übersetzung.</summary>
-    Public Function hap() As String
+    Public Function Uebersetzung() As String
         Return Target
     End Function
 
     ''' <summary>Der Übersetzer der Übersetzung.</summary>
-    Public Function hap2() As String
+    Public Function Uebersetzer() As String
         Return Author
     End Function
 End Class
@@ -73,15 +73,15 @@ Friend Class XmlImporter
     Friend Warnings As App.Collections2.MessageList
 
     ''' <summary>Die vorhandenen Übersetzungen (Messages).</summary>
-    Public Function ebm() As App.Collections2.MessageList
+    Public Function Uebersetzungen() As App.Collections2.MessageList
         If Messages Is Nothing Then Messages = New App.Collections2.MessageList
         Return Messages
     End Function
 
     ''' <summary>Position (ab 1) der Übersetzung mit dem Schlüssel; 0, wenn es keine gibt.</summary>
-    Public Function hae(ByVal Schluessel As String) As Integer
-        For i As Integer = 1 To ebm().Count
-            If ebm().Item(i).Key = Schluessel Then Return i
+    Public Function PositionDerUebersetzung(ByVal Schluessel As String) As Integer
+        For i As Integer = 1 To Uebersetzungen().Count
+            If Uebersetzungen().Item(i).Key = Schluessel Then Return i
         Next
         Return 0
     End Function
@@ -91,22 +91,22 @@ Friend Class XmlImporter
     ''' aktuelle Datum. Mit Pruefen wird eine leere oder schon vorhandene Übersetzung abgelehnt
     ''' (False).
     ''' </summary>
-    Public Function ein(ByVal Uebersetzung As String, ByVal Uebersetzer As String, ByVal Kommentar As String, ByVal Ausgangstext As String, ByVal Pruefen As Boolean) As Boolean
+    Public Function UebersetzungAufnehmen(ByVal Uebersetzung As String, ByVal Uebersetzer As String, ByVal Kommentar As String, ByVal Ausgangstext As String, ByVal Pruefen As Boolean) As Boolean
         If Pruefen Then
             If Uebersetzung.Trim = "" Then Return False
-            For i As Integer = 1 To ebm().Count
-                If ebm().Item(i).Target = Uebersetzung Then Return False
+            For i As Integer = 1 To Uebersetzungen().Count
+                If Uebersetzungen().Item(i).Target = Uebersetzung Then Return False
             Next
         End If
         Dim Eintrag As New App.Messages.MessageItem
-        Eintrag.Number = ebm().Count + 1
+        Eintrag.Number = Uebersetzungen().Count + 1
         Eintrag.Key = CStr(Eintrag.Number)
         Eintrag.Source = Ausgangstext
         Eintrag.Target = Uebersetzung
         Eintrag.Comment = Kommentar
         Eintrag.Author = Uebersetzer
         If Uebersetzer <> "" Then Eintrag.Created = Now.ToString("dd.MM.yyyy HH:mm")
-        ebm().Add(Eintrag)
+        Uebersetzungen().Add(Eintrag)
         Return True
     End Function
 End Class
