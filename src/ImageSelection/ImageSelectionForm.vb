@@ -152,7 +152,7 @@ Partial Friend Class ImageSelectionForm
         Try
 
             If Frame_Optionen.Visible Then
-                If _imageOptions.crn(_isAvailableSource) Then
+                If _imageOptions.AnfrageHatBild(_isAvailableSource) Then
                     Pfad = Me.TextBox_GeladenesBild.Text
                     Titel = Me.TextBox_Titel.Text
                     ClearAll(sender, e)
@@ -362,7 +362,7 @@ Partial Friend Class ImageSelectionForm
             CorrectForNACHRICHTEN_DIALOGE = 2
         End If
 
-        XMLdoc = _imageOptions.crf
+        XMLdoc = _imageOptions.Benutzereinstellungen
 
         If Not XMLdoc Is Nothing Then
 
@@ -400,7 +400,7 @@ Partial Friend Class ImageSelectionForm
             CorrectForNACHRICHTEN_DIALOGE = 2
         End If
 
-        XMLdoc = _imageOptions.crf()
+        XMLdoc = _imageOptions.Benutzereinstellungen()
 
         If Not XMLdoc Is Nothing Then
             XMLroot = XMLdoc.DocumentElement
@@ -529,8 +529,8 @@ Partial Friend Class ImageSelectionForm
             ' Bild aus Datei einlesen, OLE bereitstellen, Titel, Kurztitel und ID bereitstellen
             ' Date in Me.Image1 umfüllen, in private variable ablegen
 
-            If _imageOptions.crn(_isAvailableSource) Then
-                _imageRequest = _imageOptions.aaf
+            If _imageOptions.AnfrageHatBild(_isAvailableSource) Then
+                _imageRequest = _imageOptions.OffeneBildanfrage
                 Me.Image1.Image = System.Drawing.Image.FromStream(New System.IO.MemoryStream(_imageRequest.nrp.ibild_request.bild))
 
                 Me.Image1.Tag = GetImageObjektFromReqImageClass(Me.Image1.Image, _imageRequest)
@@ -709,7 +709,7 @@ Fehler_CommandButton_SelectAndClose:
 
             CommandButton_BildLaden.Visible = False
 
-            _imageOptions.cro()
+            _imageOptions.NeueBildanfrage()
 
         Else
             Me.OptionButton_Datei.Checked = True

@@ -4,20 +4,20 @@ Namespace TerminologyEditor
 Partial Friend Class TerminologyForm
 
   ' The image request of the open image selection.
-  Public ReadOnly Property aaf As App.Images.ImagePickerForm
+  Public ReadOnly Property OffeneBildanfrage As App.Images.ImagePickerForm
     Get
       Return ImageSelection.ImageSelectionForm._instance._imageRequest
     End Get
   End Property
 
   ' True when the image selection is open (Verfuegbar) and its request holds an image.
-  Public Function crn(ByVal Verfuegbar As Boolean) As Boolean
-    Return Verfuegbar AndAlso Not aaf Is Nothing AndAlso Not aaf.nrp Is Nothing AndAlso Not aaf.nrp.ibild_request.bild Is Nothing
+  Public Function AnfrageHatBild(ByVal Verfuegbar As Boolean) As Boolean
+    Return Verfuegbar AndAlso Not OffeneBildanfrage Is Nothing AndAlso Not OffeneBildanfrage.nrp Is Nothing AndAlso Not OffeneBildanfrage.nrp.ibild_request.bild Is Nothing
   End Function
 
   ' The user settings (Benutzereinstellungen.xml in the program's app data folder); Nothing when
   ' missing.
-  Public Function crf() As XmlDocument
+  Public Function Benutzereinstellungen() As XmlDocument
     Dim Datei As String = App.Search.SearchSession.Current.AppDataFolder & My.Application.Info.AssemblyName & IO.Path.DirectorySeparatorChar & "Benutzereinstellungen.xml"
     If Not IO.File.Exists(Datei) Then Return Nothing
     Dim Dokument As New XmlDocument
@@ -26,7 +26,7 @@ Partial Friend Class TerminologyForm
   End Function
 
   ' The image is taken from the existing images: the selection starts a new request.
-  Public Sub cro()
+  Public Sub NeueBildanfrage()
     ImageSelection.ImageSelectionForm._instance._imageRequest = New App.Images.ImagePickerForm
   End Sub
 
