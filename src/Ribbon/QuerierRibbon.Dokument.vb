@@ -38,7 +38,7 @@ Partial Public Class QuerierRibbon
 
     ' The translation project's files
     Private Sub Projektdateien_Click(ByVal sender As Object, ByVal e As EventArgs)
-        Dim Dialog As TranslationApp.TranslationForm = bn.UserForm1
+        Dim Dialog As TranslationApp.TranslationForm = bn.Projektdialog
         Dialog.Settings = New TranslationProjects.ProjectForm
         Dialog.ShowDialog()
     End Sub

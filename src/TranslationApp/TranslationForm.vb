@@ -14,8 +14,8 @@ Friend Class TranslationForm
 
         ' When the helper returns False, both boxes keep their earlier text.
         If CheckBox_AusgangstextOeffnen() = True Then
-            TextBox_Ausgangstext.Text = bn.CommonDialog1.FileName
-            TextBox_AusgangstextKurz.Text = bn.CommonDialog1.SafeFileName
+            TextBox_Ausgangstext.Text = bn.Dateiauswahl.FileName
+            TextBox_AusgangstextKurz.Text = bn.Dateiauswahl.SafeFileName
         End If
     End Sub
 
@@ -27,8 +27,8 @@ Friend Class TranslationForm
     Private Sub CommandButton_SelectFileTranslation_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
         Handles CommandButton_SelectFileTranslation.Click
         If CheckBox_ÜbersetzungOeffnen() = True Then
-            TextBox_Translation.Text = bn.CommonDialog1.FileName
-            TextBox_TranslationKurz.Text = bn.CommonDialog1.SafeFileName
+            TextBox_Translation.Text = bn.Dateiauswahl.FileName
+            TextBox_TranslationKurz.Text = bn.Dateiauswahl.SafeFileName
         End If
     End Sub
 
@@ -36,7 +36,7 @@ Friend Class TranslationForm
         Handles CommandButton_Cancel.Click
 
         ' Settings must be assigned before this button is used.
-        bn.UserForm1.DialogResult = Windows.Forms.DialogResult.Cancel
+        bn.Projektdialog.DialogResult = Windows.Forms.DialogResult.Cancel
         Me.Settings.Dialogresult = MsgBoxResult.Cancel
         Me.Close()
 
@@ -48,7 +48,7 @@ Friend Class TranslationForm
         Dim separator As String
         ' The separator follows the filter index of the last file dialog, so both files are
         ' checked with the same one. Index 2 gives a tab; any other index gives a comma.
-        Select Case bn.CommonDialog1.FilterIndex
+        Select Case bn.Dateiauswahl.FilterIndex
             Case 1
                 separator = ","
             Case 2
@@ -104,13 +104,13 @@ Friend Class TranslationForm
     End Sub
 
     Private Function CheckBox_AusgangstextOeffnen() As Boolean
-        bn.CommonDialog1.Title = "Ausgangstext öffnen"
-        Return bn.CommonDialog1.ShowDialog() = Windows.Forms.DialogResult.OK
+        bn.Dateiauswahl.Title = "Ausgangstext öffnen"
+        Return bn.Dateiauswahl.ShowDialog() = Windows.Forms.DialogResult.OK
     End Function
 
     Private Function CheckBox_ÜbersetzungOeffnen() As Boolean
-        bn.CommonDialog1.Title = "Übersetzung öffnen"
-        Return bn.CommonDialog1.ShowDialog() = Windows.Forms.DialogResult.OK
+        bn.Dateiauswahl.Title = "Übersetzung öffnen"
+        Return bn.Dateiauswahl.ShowDialog() = Windows.Forms.DialogResult.OK
     End Function
 
     ' The file's first line names its language columns (e.g. de-DE and en-US), at least two

@@ -4,14 +4,14 @@ Namespace bn
 ''' filter 2: tab-separated) and the translation project dialog itself.
 ''' </summary>
 Module Dialoge
-    Public CommonDialog1 As New OpenFileDialog With {.Filter = "CSV-Dateien (*.csv)|*.csv|Tabulatorgetrennte Dateien (*.txt)|*.txt"}
-    Private _UserForm1 As TranslationApp.TranslationForm
+    Public Dateiauswahl As New OpenFileDialog With {.Filter = "CSV-Dateien (*.csv)|*.csv|Tabulatorgetrennte Dateien (*.txt)|*.txt"}
+    Private _Projektdialog As TranslationApp.TranslationForm
 
     ' The project dialog; a new one once the previous one has been disposed
-    Public ReadOnly Property UserForm1() As TranslationApp.TranslationForm
+    Public ReadOnly Property Projektdialog() As TranslationApp.TranslationForm
         Get
-            If _UserForm1 Is Nothing OrElse _UserForm1.IsDisposed Then _UserForm1 = New TranslationApp.TranslationForm
-            Return _UserForm1
+            If _Projektdialog Is Nothing OrElse _Projektdialog.IsDisposed Then _Projektdialog = New TranslationApp.TranslationForm
+            Return _Projektdialog
         End Get
     End Property
 End Module
