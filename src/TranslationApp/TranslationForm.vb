@@ -13,7 +13,7 @@ Friend Class TranslationForm
         Handles CommandButton_SelectFileSource.Click
 
         ' When the helper returns False, both boxes keep their earlier text.
-        If CheckBox_AusgangstextOeffnen() = True Then
+        If AusgangstextOeffnen() = True Then
             TextBox_Ausgangstext.Text = bn.Dateiauswahl.FileName
             TextBox_AusgangstextKurz.Text = bn.Dateiauswahl.SafeFileName
         End If
@@ -26,7 +26,7 @@ Friend Class TranslationForm
 
     Private Sub CommandButton_SelectFileTranslation_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
         Handles CommandButton_SelectFileTranslation.Click
-        If CheckBox_ÜbersetzungOeffnen() = True Then
+        If ÜbersetzungOeffnen() = True Then
             TextBox_Translation.Text = bn.Dateiauswahl.FileName
             TextBox_TranslationKurz.Text = bn.Dateiauswahl.SafeFileName
         End If
@@ -103,12 +103,12 @@ Friend Class TranslationForm
         End If
     End Sub
 
-    Private Function CheckBox_AusgangstextOeffnen() As Boolean
+    Private Function AusgangstextOeffnen() As Boolean
         bn.Dateiauswahl.Title = "Ausgangstext öffnen"
         Return bn.Dateiauswahl.ShowDialog() = Windows.Forms.DialogResult.OK
     End Function
 
-    Private Function CheckBox_ÜbersetzungOeffnen() As Boolean
+    Private Function ÜbersetzungOeffnen() As Boolean
         bn.Dateiauswahl.Title = "Übersetzung öffnen"
         Return bn.Dateiauswahl.ShowDialog() = Windows.Forms.DialogResult.OK
     End Function
