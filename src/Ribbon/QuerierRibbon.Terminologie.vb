@@ -34,7 +34,7 @@ Partial Public Class QuerierRibbon
     Private Sub TerminologieUebernehmen_Click(ByVal sender As Object, ByVal e As EventArgs)
         Dim Text As String = Globals.ThisAddIn.Application.ActiveDocument.Content.Text
         TermBaseUi.TermTakeOverForm.Instance = New TermBaseUi.TermTakeOverForm
-        Dim Dialog As TermBaseUi.TermTakeOverForm = TermBaseUi.TermTakeOverForm.CreateInstance()
+        Dim Dialog As TermBaseUi.TermTakeOverForm = TermBaseUi.TermTakeOverForm.GetInstance()
         For Each Eintrag As XmlElement In TerminologyEditor.MyXML.Laden(Terminologiedatei()).SelectNodes("/Terminologie/Begriff/*[@ID]")
             Dim Wert As String = Eintrag.GetAttribute("Wert")
             If Wert <> "" AndAlso Text.Contains(Wert) Then

@@ -192,7 +192,7 @@ Friend Class TermTakeOverForm
     ''' Hands back the existing Instance and constructs nothing, so the result is Nothing until
     ''' Instance has been assigned.
     ''' </summary>
-    Friend Shared Function CreateInstance() As TermTakeOverForm
+    Friend Shared Function GetInstance() As TermTakeOverForm
         Return Instance
     End Function
 
@@ -201,82 +201,82 @@ Friend Class TermTakeOverForm
     ''' The item argument is ignored here and in the helpers below; each one targets a single field
     ''' of the one shared form.
     ''' </summary>
-    Friend Shared Sub SetItemValue(ByVal item As Object, ByVal value As Object)
+    Friend Shared Sub SetTranslationId(ByVal item As Object, ByVal value As Object)
         Instance.translationId = value
     End Sub
 
 
-    Friend Shared Function GetItemValue(ByVal item As Object) As Object
+    Friend Shared Function GetTranslationId(ByVal item As Object) As Object
         Return Instance.translationId
     End Function
 
 
-    Friend Shared Sub SetItemFlag(ByVal item As Object, ByVal value As Boolean)
+    Friend Shared Sub SetFirstOpen(ByVal item As Object, ByVal value As Boolean)
         Instance.isFirstOpen = value
     End Sub
 
 
-    Friend Shared Sub SetItemCount(ByVal item As Object, ByVal value As Integer)
+    Friend Shared Sub SetTerminologyCount(ByVal item As Object, ByVal value As Integer)
         Instance.terminologyCount = value
     End Sub
 
-    Friend Shared Sub SetItemText(ByVal item As Object, ByVal value As Object)
+    Friend Shared Sub SetSources(ByVal item As Object, ByVal value As Object)
         ' The value must be a PathPair array or Nothing, otherwise the assignment fails at run
         ' time with InvalidCastException.
         Instance.sources = value
     End Sub
 
-    Friend Shared Sub SetItemTag(ByVal item As Object, ByVal value As Object)
+    Friend Shared Sub SetEntryCount(ByVal item As Object, ByVal value As Object)
         ' The value is converted to Integer, so a non-numeric value throws.
         Instance.entryCount = value
     End Sub
 
-    Friend Shared Sub SetItemSize(ByVal item As Object, ByVal value As System.Drawing.Size)
+    Friend Shared Sub SetFormSize(ByVal item As Object, ByVal value As System.Drawing.Size)
         Instance.Size = value
     End Sub
 
-    Friend Shared Function GetItemTag(ByVal item As Object) As Object
+    Friend Shared Function GetAttributes(ByVal item As Object) As Object
         Return Instance.attributes
     End Function
 
-    Friend Shared Function GetItemAt(ByVal index As Integer) As Object
+    Friend Shared Function GetAttribute(ByVal index As Integer) As Object
         ' Zero-based index into attributes; it throws if attributes is Nothing or the index is
         ' outside its bounds.
         Return Instance.attributes(index)
     End Function
 
 
-    Friend Shared Sub SetItemOwner(ByVal item As Object, ByVal value As Object)
+    Friend Shared Sub SetAttributes(ByVal item As Object, ByVal value As Object)
         Instance.attributes = value
     End Sub
 
-    Friend Shared Function GetItemOwner(ByVal item As Object) As Object
+    Friend Shared Function GetCurrentRecords(ByVal item As Object) As Object
         Return Instance.currentRecords
     End Function
 
 
-    Friend Shared Sub SetItemParent(ByVal item As Object, ByVal value As Object)
+    Friend Shared Sub SetCurrentRecords(ByVal item As Object, ByVal value As Object)
         Instance.currentRecords = value
     End Sub
-    Friend Shared Sub SetItemChecked(ByVal item As Object, ByVal value As Boolean)
+    Friend Shared Sub SetWindowShown(ByVal item As Object, ByVal value As Boolean)
         Instance.isWindowShown = value
     End Sub
 
-    Friend Shared Sub SetItemData(ByVal item As Object, ByVal value As Object)
+    Friend Shared Sub SetAttributeCount(ByVal item As Object, ByVal value As Object)
         Instance.attributeCount = value
     End Sub
 
-    Friend Shared Sub ClearItem(ByVal item As Object)
+    Friend Shared Sub HideTerminologyLabel(ByVal item As Object)
         Instance.Label_Terminologie.Visible = False
     End Sub
 
 
-    Friend Shared Function GetItemIndex(ByVal item As Object) As Integer
+    Friend Shared Function GetSourceCount(ByVal item As Object) As Integer
         Return Instance.sourceCount
     End Function
 
 
-    Friend Shared Function GetItemCount(ByVal item As Object) As Integer
+    Friend Shared Function GetDictionaryEntryCount(ByVal item As Object) As Integer
         Return Instance.dictionaryEntryCount
     End Function
 
@@ -286,53 +286,53 @@ Friend Class TermTakeOverForm
     End Function
 
 
-    Friend Shared Function GetItemByPosition(ByVal index As Integer, ByVal position As Integer) As Object
+    Friend Shared Function GetProposal(ByVal index As Integer, ByVal position As Integer) As Object
         ' The position argument is ignored; only index selects the proposal.
         Return Instance.proposals(index)
     End Function
 
 
-    Friend Shared Sub SetItemPosition(ByVal item As Object, ByVal position As Integer)
+    Friend Shared Sub CopyTerminologyId(ByVal item As Object, ByVal position As Integer)
         ' Copies the entry at position into the slot given by item, which is converted to an
         ' index; both must lie within terminologyIds.
         Instance.terminologyIds(item) = Instance.terminologyIds(position)
     End Sub
 
 
-    Friend Shared Function GetItemAtColumn(ByVal item As Object, ByVal column As Integer) As Object
+    Friend Shared Function GetDictionaryId(ByVal item As Object, ByVal column As Integer) As Object
         ' The item is ignored; column is the index into dictionaryIds.
         Return Instance.dictionaryIds(column)
     End Function
 
 
-    Friend Shared Function GetItemLabel(ByVal item As Object) As Object
+    Friend Shared Function GetTerminologyCount(ByVal item As Object) As Object
         Return Instance.terminologyCount
     End Function
 
 
-    Friend Shared Function GetItemKey(ByVal item As Object) As Object
+    Friend Shared Function GetSources(ByVal item As Object) As Object
         Return Instance.sources
     End Function
 
 
-    Friend Shared Function GetItemSource(ByVal item As Object) As Object
+    Friend Shared Function GetEntryCount(ByVal item As Object) As Object
         Return Instance.entryCount
     End Function
 
-    Friend Shared Function GetItemTarget(ByVal item As Object) As Object
+    Friend Shared Function GetTerminologyIds(ByVal item As Object) As Object
         Return Instance.terminologyIds
     End Function
 
 
-    Friend Shared Sub SetItemTarget(ByVal item As Object, ByVal value As Object)
+    Friend Shared Sub SetOriginLevels(ByVal item As Object, ByVal value As Object)
         Instance.originLevels = value
     End Sub
 
-    Friend Shared Function HasItem(ByVal item As Object) As Boolean
+    Friend Shared Function GetFirstOpen(ByVal item As Object) As Boolean
         Return Instance.isFirstOpen
     End Function
 
-    Friend Shared Sub RemoveItem(ByVal item As Object)
+    Friend Shared Sub HideForm(ByVal item As Object)
         ' Hides the form instead of closing it, so its fields keep their values for the next
         ' display.
         Instance.Hide()
