@@ -23,10 +23,10 @@ Partial Friend Class CsvImportForm
     End Sub
 	
 	Private Sub CommandButton_Cancel_Click(ByVal sender As Object, ByVal e As EventArgs) Handles CommandButton_Cancel.Click
-		Me.RefreshPreview()
+		Me.HideDialog()
     End Sub
 	
-	Public Sub RefreshPreview()
+	Public Sub HideDialog()
 		' Hide keeps the instance alive, so callers can read FieldSeparator and FieldNames after
 		' the dialog closes.
 		Me.Hide()
@@ -45,7 +45,7 @@ Partial Friend Class CsvImportForm
 		' they are; only otherwise is the preset applied.
 		If Me.CheckBox_FirstLineWithFieldNames.CheckState = System.Windows.Forms.CheckState.Checked Then
 		Else
-			Me.ShowPreview()
+			Me.ApplyPresetFormat()
 		End If
     End Sub
 	
@@ -71,7 +71,7 @@ Partial Friend Class CsvImportForm
 	''' Matches the combo text exactly, so only "CSV" and "TXT" overwrite the boxes. Any other text
 	''' leaves them unchanged but still sets FormatApplied.
 	''' </summary>
-	Public Sub ShowPreview()
+	Public Sub ApplyPresetFormat()
 		'es wird ein bestimmtes Format vorgegeben
 		Select Case Me.ComboBox_VordefinierteFormate.Text
 			Case "CSV"
@@ -126,7 +126,7 @@ Partial Friend Class CsvImportForm
         ' TextChanged stops because the second pass writes identical text, which raises no further
         ' event.
         If Me.SettingsRead = False Then
-            Me.ShowPreview()
+            Me.ApplyPresetFormat()
         End If
     End Sub
 	
