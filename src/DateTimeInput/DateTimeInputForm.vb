@@ -87,9 +87,9 @@ Partial Friend Class DateTimeInputForm
         Me.Close()
     End Sub
 
-    Public Sub ApplyValues()
+    Public Sub FillWithCurrentTime()
         ' Runs first so key preview is on before the fields are filled from the current time.
-        ResetValues()
+        EnableKeyPreview()
         Dim currentDate = System.DateTime.Now()
         If currentDate.Year <> 1600 Then
             TextBox_Year.Text = currentDate.Year
@@ -100,7 +100,7 @@ Partial Friend Class DateTimeInputForm
             TextBox_Second.Text = currentDate.Second
         End If
     End Sub
-	Public Sub ResetValues()
+	Public Sub EnableKeyPreview()
 		' The form sees key presses before the focused text box, so F1 works from any field.
 		Me.KeyPreview = True
 	End Sub
@@ -160,14 +160,14 @@ Partial Friend Class DateTimeInputForm
 		End If
 	End Sub
 	Private Sub DateTimeInputForm_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
-		' Guards against Load running again while ApplyValues is filling the fields.
+		' Guards against Load running again while FillWithCurrentTime is filling the fields.
 		If (isLoading) Then
 			Exit Sub
 		End If
 		
 		isLoading = True
 		
-		ApplyValues()
+		FillWithCurrentTime()
 		isLoading = False
 	End Sub
 	Private Sub DateTimeInputForm_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
