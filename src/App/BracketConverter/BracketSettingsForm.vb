@@ -78,7 +78,7 @@ Friend Class BracketSettingsForm
     Private Sub UpdateFrameState(ByVal sender As Object, ByVal e As EventArgs)
         Me.Frame_BracketsOnly.Enabled = Me.CheckBox_DoNotTranslateFirstChars.Checked
     End Sub
-    Public Sub ResetToDefaults()
+    Public Sub SetInitialFocus()
         If Me.TextBox_NeueKlammer1.Enabled Then
             Me.TextBox_NeueKlammer1.Focus()
         Else
