@@ -148,7 +148,6 @@ Namespace ExportTool
 
             Try
                 Dim IniDateiName As String
-                Dim Inhalt As String
 
                 If Me.MultiPage1.Tag.ToString Is Nothing Then
 
@@ -164,7 +163,6 @@ Namespace ExportTool
                 ' gets no message.
                 If Dir(PfadFunktionen.Kombinieren(New String() {GlobaleKonstanten.DateienPfad, IniDateiName})) <> "" Then
 
-                    Dim typFeld As Integer
                     Dim itemListeExport As ListViewItem
 
                     ' Mono's FindItemWithText throws on an empty list where .NET returns Nothing.
@@ -319,7 +317,6 @@ Namespace ExportTool
             Dim itemListeExport As ListViewItem
             Dim amZeichen As Integer
             Dim _insmaltext As String
-            Dim typFeld As Integer
 
             itemListeExport = Me.ListView_ListeExport.FindItemWithText("_insmaltext", False, 0)
 
