@@ -72,7 +72,7 @@ Friend Class OptionsDialog
         End If
         Me.isFileDialogBusy = True
         extension = bg.DocumentOptions.FileExtension()
-        openDialog.Filter = "Optimierungseinstellungen (*." + extension.ToString + ")|*." + extension.ToString + "|Alle Dateien (*.*)|*.*"
+        openDialog.Filter = "Optimierungseinstellungen (*." + extension + ")|*." + extension + "|Alle Dateien (*.*)|*.*"
         openDialog.CheckFileExists = True
         openDialog.Multiselect = False
         openDialog.Title = "Optimierungseinstellungen laden"
@@ -143,7 +143,7 @@ Friend Class OptionsDialog
         End If
         Me.isFileDialogBusy = True
         extension = bg.DocumentOptions.FileExtension()
-        saveDialog.Filter = "Optimierungseinstellungen (*." + extension.ToString + ")|*." + extension.ToString + "|Alle Dateien (*.*)|*.*"
+        saveDialog.Filter = "Optimierungseinstellungen (*." + extension + ")|*." + extension + "|Alle Dateien (*.*)|*.*"
         saveDialog.CheckFileExists = False
         saveDialog.AddExtension = True
         saveDialog.Title = "Optimierungseinstellungen speichern"
