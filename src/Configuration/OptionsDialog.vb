@@ -112,7 +112,6 @@ Friend Class OptionsDialog
 
     Public Sub ResetToDefaults()
         Dim defaults As bg.DocumentOptions
-        Dim notOptimize As Boolean
 
         defaults = New bg.DocumentOptions
 
@@ -124,10 +123,9 @@ Friend Class OptionsDialog
 
         Me.CheckBox_InterneOptimieren.Checked = defaults.OptimizeInternal
         Me.CheckBox_InterneOptimieren.Enabled = True
-        notOptimize = defaults.OptimizeInternal = False
         Me.CheckBox_InterneAggressivOptimieren.Checked = defaults.OptimizeAggressively
         ' The aggressive box is enabled exactly when the default turns plain optimization on.
-        Me.CheckBox_InterneAggressivOptimieren.Enabled = Not notOptimize
+        Me.CheckBox_InterneAggressivOptimieren.Enabled = defaults.OptimizeInternal
 
         Me.isFileDialogBusy = False
         Me.SaveAsDefault = True

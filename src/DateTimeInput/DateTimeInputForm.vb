@@ -73,14 +73,12 @@ Partial Friend Class DateTimeInputForm
     Private Sub CommandButton_Clear_Click( _
             ByVal sender As Object, _
             ByVal e As System.EventArgs) Handles CommandButton_Clear.Click
-        Dim emptyText As String _
-            = ""
-        TextBox_Year.Text = emptyText
-        TextBox_Month.Text = emptyText
-        TextBox_Day.Text = emptyText
-        TextBox_Hour.Text = emptyText
-        TextBox_Minute.Text = emptyText
-        TextBox_Second.Text = emptyText
+        TextBox_Year.Text = ""
+        TextBox_Month.Text = ""
+        TextBox_Day.Text = ""
+        TextBox_Hour.Text = ""
+        TextBox_Minute.Text = ""
+        TextBox_Second.Text = ""
         ' The caller gets OK with every field blank.
         ErgebnisÜbernehmen()
         Me.DialogResult = System.Windows.Forms.DialogResult.OK

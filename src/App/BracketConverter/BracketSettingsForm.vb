@@ -48,9 +48,7 @@ Friend Class BracketSettingsForm
         Me.Hide()
     End Sub
     Public Function GetUpToText() As String
-        Dim upToText As String
-        upToText = Me.TextBox_UpToString.Text
-        Return upToText
+        Return Me.TextBox_UpToString.Text
     End Function
     Public Sub SetUpToText(ByVal upToText As String)
         Me.TextBox_UpToString.Text = upToText
@@ -67,11 +65,9 @@ Friend Class BracketSettingsForm
     Private Sub CommandButton_SaveAsDefault_Click(ByVal sender As Object, ByVal e As EventArgs) Handles CommandButton_SaveAsDefault.Click
     End Sub
     Public Sub LoadSettingsFile(ByVal settingsName As String)
-        Dim previousControl As Control
         Dim focusControl As Control
         Me.m_UpToText = settingsName
-        previousControl = Me.ActiveControl
-        focusControl = previousControl
+        focusControl = Me.ActiveControl
         If focusControl Is Nothing Then focusControl = Me.ListView_Klammern
         focusControl.Focus()
     End Sub
