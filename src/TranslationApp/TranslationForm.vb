@@ -37,7 +37,7 @@ Friend Class TranslationForm
 
         ' Settings must be assigned before this button is used.
         bn.Projektdialog.DialogResult = Windows.Forms.DialogResult.Cancel
-        Me.Settings.Dialogresult = MsgBoxResult.Cancel
+        Me.Settings.DialogResult = Windows.Forms.DialogResult.Cancel
         Me.Close()
 
     End Sub
@@ -69,7 +69,7 @@ Friend Class TranslationForm
         End If
 
 
-        Me.Settings.Dialogresult = MsgBoxResult.Ok
+        Me.Settings.DialogResult = Windows.Forms.DialogResult.OK
         Me.Settings.Show()
         Me.Close()
     End Sub
