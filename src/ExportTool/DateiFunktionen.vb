@@ -5,7 +5,7 @@ Namespace ExportTool
     Friend Module DateiFunktionen
 
         ' Copies the file name out of a path: "C:\Daten\Projekt.CSV.opt" gives "Projekt.CSV.opt".
-        Public Function Kopieren(ByVal Pfad As String) As String
+        Public Function Dateiname(ByVal Pfad As String) As String
             Return IO.Path.GetFileName(Pfad)
         End Function
 

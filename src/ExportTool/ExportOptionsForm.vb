@@ -480,7 +480,7 @@ Namespace ExportTool
 
 
                 'Kontrolle, ob Datenbankname mit dem aktuellen Text korrespondiert
-                Me.QuelleBezeichnung = DateiFunktionen.Kopieren(Me.Quelldatei)
+                Me.QuelleBezeichnung = DateiFunktionen.Dateiname(Me.Quelldatei)
                 ' The database name ends at the first dot of the options file name.
                 ErstesZeichen = InStr(Me.QuelleBezeichnung, ".")
                 Me.QuelleBezeichnung = Strings.Left(Me.QuelleBezeichnung, ErstesZeichen - 1)
