@@ -7,8 +7,8 @@ Public Class BilderTests
     Private Shared Function Bildspeicher() As String
         Dim Ordner As String = IO.Path.Combine(IO.Path.GetTempPath(), "AppDaten" & Guid.NewGuid().ToString("N"))
         App.Search.SearchSession.Current.AppDataFolder = Ordner & IO.Path.DirectorySeparatorChar
-        TerminologyEditor2.TermEditorForm.coz = IO.Path.Combine(Ordner, "Bilder")
-        IO.Directory.CreateDirectory(TerminologyEditor2.TermEditorForm.coz)
+        TerminologyEditor2.TermEditorForm.GewaehlterBildordner = IO.Path.Combine(Ordner, "Bilder")
+        IO.Directory.CreateDirectory(TerminologyEditor2.TermEditorForm.GewaehlterBildordner)
         IO.Directory.CreateDirectory(IO.Path.Combine(Ordner, "App"))
         IO.File.WriteAllText(IO.Path.Combine(Ordner, "App", "Benutzereinstellungen.xml"), "<Einstellungen><Benutzereinstellungen><BearbeitetFür>anna</BearbeitetFür></Benutzereinstellungen></Einstellungen>")
         Using v As New SQLiteConnection("Data Source=" & IO.Path.Combine(Ordner, "App", "Adressbuch.db3"))
@@ -17,9 +17,9 @@ Public Class BilderTests
                 b.ExecuteNonQuery()
             End Using
         End Using
-        Bild(TerminologyEditor2.TermEditorForm.coz, "Blau", 30, Color.Blue)
-        Bild(TerminologyEditor2.TermEditorForm.coz, "Rot", 50, Color.Red)
-        Return TerminologyEditor2.TermEditorForm.coz
+        Bild(TerminologyEditor2.TermEditorForm.GewaehlterBildordner, "Blau", 30, Color.Blue)
+        Bild(TerminologyEditor2.TermEditorForm.GewaehlterBildordner, "Rot", 50, Color.Red)
+        Return TerminologyEditor2.TermEditorForm.GewaehlterBildordner
     End Function
 
     ' A PNG file Name.png, Breite pixels wide
@@ -74,14 +74,14 @@ Public Class BilderTests
                                           d.TextBox_GeladenesBild.Text = Neu
                                           OhneMeldung(Sub() d.CommandButton_BildLaden.PerformClick())
                                           Assert.Equal(70, d.Image1.Image.Width)
-                                          Assert.Equal(IO.File.ReadAllBytes(Neu), d._imageRequest.nrp.ibild_request.bild)
-                                          Assert.Equal("png", d._imageRequest.nrp.req_format)
-                                          Assert.Matches("^\{OM:\[Image:Neu:.*Testdokument[0-9a-f]+\.Ole\]OM\}$", d._imageRequest.nrl)
+                                          Assert.Equal(IO.File.ReadAllBytes(Neu), d._imageRequest.Bild.ibild_request.bild)
+                                          Assert.Equal("png", d._imageRequest.Bild.req_format)
+                                          Assert.Matches("^\{OM:\[Image:Neu:.*Testdokument[0-9a-f]+\.Ole\]OM\}$", d._imageRequest.Platzhalter)
                                           d.TextBox_Titel.Text = "Zweit"
                                           d.TextBox_GeladenesBild.Text = Zweit
                                           OhneMeldung(Sub() d.CommandButton_BildLaden.PerformClick())
-                                          Assert.Equal(IO.File.ReadAllBytes(Zweit), d._imageRequest.nrp.ibild_request.bild)
-                                          Assert.Equal("Zweit", d._imageRequest.nrp.titel)
+                                          Assert.Equal(IO.File.ReadAllBytes(Zweit), d._imageRequest.Bild.ibild_request.bild)
+                                          Assert.Equal("Zweit", d._imageRequest.Bild.titel)
                                       End Sub)
     End Sub
 
@@ -102,8 +102,8 @@ Public Class BilderTests
                                           ListeKlicken(d, 1)
                                           Assert.Equal(50, d.Image1.Image.Width)
                                           OhneMeldung(Sub() d.CommandButton_SelectAndClose.PerformClick())
-                                          Assert.Equal(IO.File.ReadAllBytes(IO.Path.Combine(Ordner, "Rot.png")), d._imageRequest.nrp.ibild_request.bild)
-                                          Assert.Equal("Rot", d._imageRequest.nrp.titel)
+                                          Assert.Equal(IO.File.ReadAllBytes(IO.Path.Combine(Ordner, "Rot.png")), d._imageRequest.Bild.ibild_request.bild)
+                                          Assert.Equal("Rot", d._imageRequest.Bild.titel)
                                       End Sub)
     End Sub
 

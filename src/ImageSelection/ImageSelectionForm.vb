@@ -47,18 +47,18 @@ Partial Friend Class ImageSelectionForm
         Dim Pfad As String
         Me.ListView_AvailableImages.Columns.Item(0).Text = My.Resources.FrmImageSelection_ListView_Columns_Heading1
 
-        ' When coz is empty, the image folder is derived from AppDataFolder, the assembly name, the
-        ' version suffix and AppDaten_Images. Either way Pfad ends in a backslash before it is stored
-        ' in cpa.
-        If TerminologyEditor2.TermEditorForm.coz = vbNullString Then
+        ' When GewaehlterBildordner is empty, the image folder is derived from AppDataFolder, the
+        ' assembly name, the version suffix and AppDaten_Images. Either way Pfad ends in a backslash
+        ' before it is stored in Bildordner.
+        If TerminologyEditor2.TermEditorForm.GewaehlterBildordner = vbNullString Then
             Pfad = App.Search.SearchSession.Current.AppDataFolder & My.Application.Info.AssemblyName & myVersion & "\" & xv.Constants.AppDaten_Images & "\"
         Else
-            Pfad = TerminologyEditor2.TermEditorForm.coz & "\"
+            Pfad = TerminologyEditor2.TermEditorForm.GewaehlterBildordner & "\"
         End If
 
         Me.CommandButton_Cancel.Text = My.Resources.Common_CancelButtonCaption
         Me.Label_Anmerkungen.Text = My.Resources.Common_Annotations
-        TerminologyEditor2.TermEditorForm.cpa = Pfad
+        TerminologyEditor2.TermEditorForm.Bildordner = Pfad
 
 
         Me.TextBox_GeladenesBild.Text = vbNullString
@@ -206,16 +206,16 @@ Partial Friend Class ImageSelectionForm
 
             Me.Image1.Tag = GetImageObjektFromReqImageClass(Me.Image1.Image, ImageTyp.Bildformat)
 
-            ' The file bytes, title, remark and format are kept only when _imageRequest and its nrp
+            ' The file bytes, title, remark and format are kept only when _imageRequest and its Bild
             ' exist. Otherwise only the preview and tag change.
-            If _imageRequest Is Nothing OrElse _imageRequest.nrp Is Nothing Then
+            If _imageRequest Is Nothing OrElse _imageRequest.Bild Is Nothing Then
             Else
-                _imageRequest.nrp.anmerkung = TextBox_Anmerkungen.Text
-                _imageRequest.nrp.titel = TextBox_Titel.Text
-                _imageRequest.nrl = TextBox_GeladenesBildKurz.Text
-                _imageRequest.nrp.ibild_request.bild = Dateidaten
-                _imageRequest.nrp.ole = vbNullString
-                _imageRequest.nrp.req_format = ImageTyp.ExtensionWithOutPoint()
+                _imageRequest.Bild.anmerkung = TextBox_Anmerkungen.Text
+                _imageRequest.Bild.titel = TextBox_Titel.Text
+                _imageRequest.Platzhalter = TextBox_GeladenesBildKurz.Text
+                _imageRequest.Bild.ibild_request.bild = Dateidaten
+                _imageRequest.Bild.ole = vbNullString
+                _imageRequest.Bild.req_format = ImageTyp.ExtensionWithOutPoint()
             End If
 
             ' A successful load goes straight on to the insert step without a second click.
@@ -280,7 +280,7 @@ Partial Friend Class ImageSelectionForm
 
 
         ' Only the first selected row is used, even if several are selected.
-        _entryEditor.den(Me.ListView_AvailableImages.SelectedIndices.Item(0))
+        _entryEditor.EintragEntfernen(Me.ListView_AvailableImages.SelectedIndices.Item(0))
 
         _previousTag = Me.Image1.Tag
 
@@ -336,7 +336,7 @@ Partial Friend Class ImageSelectionForm
         _entryEditor = New App.Dialogs.EntryEditForm(ImageObjektListeToDataTable(_availableImages))
 
 
-        _entryEditor.den(Me.ListView_AvailableImages.SelectedIndices.Item(0))
+        _entryEditor.EintragEntfernen(Me.ListView_AvailableImages.SelectedIndices.Item(0))
 
         ' After the delete, the Cancel handler is reused to restore the saved tag and close the
         ' dialog.
@@ -531,13 +531,13 @@ Partial Friend Class ImageSelectionForm
 
             If _imageOptions.AnfrageHatBild(_isAvailableSource) Then
                 _imageRequest = _imageOptions.OffeneBildanfrage
-                Me.Image1.Image = System.Drawing.Image.FromStream(New System.IO.MemoryStream(_imageRequest.nrp.ibild_request.bild))
+                Me.Image1.Image = System.Drawing.Image.FromStream(New System.IO.MemoryStream(_imageRequest.Bild.ibild_request.bild))
 
                 Me.Image1.Tag = GetImageObjektFromReqImageClass(Me.Image1.Image, _imageRequest)
 
             Else
-                _imageRequest.nrp = Nothing
-                _imageRequest.nrl = vbNullString
+                _imageRequest.Bild = Nothing
+                _imageRequest.Platzhalter = vbNullString
                 Me._isClosing = False
                 Me.Image1.Image = Nothing
                 Me.Image1.Tag = vbNullString
@@ -579,7 +579,7 @@ Partial Friend Class ImageSelectionForm
 
         End If
 
-        If _titleInfo Is Nothing OrElse _imageRequest Is Nothing OrElse _imageRequest.nrp.ibild_request Is Nothing OrElse _imageRequest.nrp.ibild_request.bild Is Nothing Then
+        If _titleInfo Is Nothing OrElse _imageRequest Is Nothing OrElse _imageRequest.Bild.ibild_request Is Nothing OrElse _imageRequest.Bild.ibild_request.bild Is Nothing Then
             Fals_AnfrageBild_Null_Then_Exit(sender, e)
             Exit Sub
 
@@ -587,7 +587,7 @@ Partial Friend Class ImageSelectionForm
 
         Messer = Me.Image1.Size
 
-        Me.Image1.Image = New System.Drawing.Bitmap(New System.IO.MemoryStream(_imageRequest.nrp.ibild_request.bild))
+        Me.Image1.Image = New System.Drawing.Bitmap(New System.IO.MemoryStream(_imageRequest.Bild.ibild_request.bild))
 
 
         If Me.Image1.Image Is Nothing Then

@@ -12,7 +12,7 @@ Partial Friend Class TerminologyForm
 
   ' True when the image selection is open (Verfuegbar) and its request holds an image.
   Public Function AnfrageHatBild(ByVal Verfuegbar As Boolean) As Boolean
-    Return Verfuegbar AndAlso Not OffeneBildanfrage Is Nothing AndAlso Not OffeneBildanfrage.nrp Is Nothing AndAlso Not OffeneBildanfrage.nrp.ibild_request.bild Is Nothing
+    Return Verfuegbar AndAlso Not OffeneBildanfrage Is Nothing AndAlso Not OffeneBildanfrage.Bild Is Nothing AndAlso Not OffeneBildanfrage.Bild.ibild_request.bild Is Nothing
   End Function
 
   ' The user settings (Benutzereinstellungen.xml in the program's app data folder); Nothing when

@@ -1,11 +1,11 @@
 Namespace TerminologyEditor2
 
-    ''' The image store of the terminology: the image files of the folder cpa.
+    ''' The image store of the terminology: the image files of the folder Bildordner.
     Friend Class TermEditorForm
         ' The folder chosen for the image store ("" means the one under the app data folder).
-        Public Shared coz As String = ""
+        Public Shared GewaehlterBildordner As String = ""
         ' The image store's folder in use, ending in a backslash.
-        Public Shared cpa As String
+        Public Shared Bildordner As String
 
         Private _tabelle As DataTable
         Private _schluessel as ZalriDex.Bildschluessel
@@ -18,7 +18,7 @@ Namespace TerminologyEditor2
         ' The stored images of the store, one record per image file, ordered by file name.
         Public Shared Function Bildspeicher() As DbTools.DatabaseHelper.PageRecord()
             Dim Dateien As New List(Of String)
-            If IO.Directory.Exists(cpa) Then Dateien.AddRange(IO.Directory.GetFiles(cpa))
+            If IO.Directory.Exists(Bildordner) Then Dateien.AddRange(IO.Directory.GetFiles(Bildordner))
             Dateien.Sort(StringComparer.OrdinalIgnoreCase)
             Dim Liste As New List(Of DbTools.DatabaseHelper.PageRecord)
             For Each Datei As String In Dateien
@@ -41,11 +41,11 @@ Namespace TerminologyEditor2
                 If CStr(Zeile.Item("Titel")) = _schluessel.Titel Then
                     Dim Anfrage As New App.Images.ImagePickerForm
                     Dim Datei As String = CStr(Zeile.Item("Pfad"))
-                    Anfrage.nrp.titel = CStr(Zeile.Item("Titel"))
-                    Anfrage.nrp.anmerkung = CStr(Zeile.Item("Anmerkung"))
-                    Anfrage.nrp.ibild_request.bild = IO.File.ReadAllBytes(Datei)
-                    Anfrage.nrp.req_format = ZalriDex.nr.Bilderkennung.BildtypErmitteln(Datei).ExtensionWithOutPoint()
-                    Anfrage.nrl = "{OM:[Image:" & Anfrage.nrp.titel & ":" & Datei & ".Ole]OM}"
+                    Anfrage.Bild.titel = CStr(Zeile.Item("Titel"))
+                    Anfrage.Bild.anmerkung = CStr(Zeile.Item("Anmerkung"))
+                    Anfrage.Bild.ibild_request.bild = IO.File.ReadAllBytes(Datei)
+                    Anfrage.Bild.req_format = ZalriDex.nr.Bilderkennung.BildtypErmitteln(Datei).ExtensionWithOutPoint()
+                    Anfrage.Platzhalter = "{OM:[Image:" & Anfrage.Bild.titel & ":" & Datei & ".Ole]OM}"
                     Ergebnis.Add(Anfrage)
                     If NurErste Then Exit For
                 End If

@@ -56,7 +56,7 @@ Namespace ZalriDex
         ' The image object of an image request: its data are the request's image bytes.
         Public Function GetImageObjektFromReqImageClass(ByVal Bild As Image, ByVal Anfrage As App.Images.ImagePickerForm) As ImageObject
             Dim Objekt As New ImageObject
-            Objekt.ObjektDaten = Anfrage.nrp.ibild_request.bild
+            Objekt.ObjektDaten = Anfrage.Bild.ibild_request.bild
             Objekt.Nutzdaten = Objekt.ObjektDaten
             Objekt.Width = Bild.Width
             Return Objekt

@@ -8,12 +8,12 @@ Namespace App.Dialogs
             _tabelle = Tabelle
         End Sub
 
-        ' The image file of the entry den took out last
+        ' The image file of the entry that EintragEntfernen took out last
         Public EntfernteDatei As String
 
         ' Takes entry Nummer out of the table and remembers its image file, which stays in the
         ' image store (the ribbon deletes it when the dialog ended by "Löschen").
-        Public Sub den(ByVal Nummer As Integer)
+        Public Sub EintragEntfernen(ByVal Nummer As Integer)
             EntfernteDatei = CStr(_tabelle.Rows.Item(Nummer).Item("Pfad"))
             _tabelle.Rows.RemoveAt(Nummer)
         End Sub

@@ -1,10 +1,10 @@
 Namespace App.Images
 
     ''' An image request: the image chosen in the image selection, with its title, remark, bytes,
-    ''' OLE placeholder and format (nrp), and the placeholder text that stands for it (nrl).
+    ''' OLE placeholder and format (Bild), and the placeholder text that stands for it (Platzhalter).
     Friend Class ImagePickerForm
-        Public nrp As Bildanfrage = New Bildanfrage
-        Public nrl As String
+        Public Bild As Bildanfrage = New Bildanfrage
+        Public Platzhalter As String
 
         Friend Class Bildanfrage
             Public anmerkung As String
