@@ -17,6 +17,10 @@ Public Module Oberflaeche
         Return MitDialog(Sub() CType(Ribbon.Controls.Find(Knopf, True)(0), Button).PerformClick(), Pruefen)
     End Function
 
+    ' The calls of MitDialog still waiting, oldest first: a new screen goes to the oldest, as
+    ' the screens open in the order of the calls (a file dialog before the screen it leads to)
+    Private ReadOnly Wartende As New List(Of Timer)
+
     ' Runs Ausloesen, which opens a screen (modal or not); on the screen's first idle moment
     ' Pruefen sees it, then the screen is closed. Returns the screen; fails when none opened.
     Public Function MitDialog(ByVal Ausloesen As Action, Optional ByVal Pruefen As Action(Of Form) = Nothing) As Form
@@ -26,8 +30,9 @@ Public Module Oberflaeche
         Dim Uhr As New Timer With {.Interval = 50}
         AddHandler Uhr.Tick, Sub()
                                  Dim Neu As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) Not Vorher.Contains(f) AndAlso f.Visible)
-                                 If Neu Is Nothing Then Return
+                                 If Neu Is Nothing OrElse Wartende(0) IsNot Uhr Then Return
                                  Uhr.Stop()
+                                 Wartende.Remove(Uhr)
                                  Gefunden = Neu
                                  Try
                                      If Pruefen IsNot Nothing Then Pruefen(Neu)
@@ -37,6 +42,7 @@ Public Module Oberflaeche
                                  If Not Neu.IsDisposed AndAlso Neu.Visible Then Neu.Close()
                                  If Not Neu.IsDisposed AndAlso Neu.Visible Then Neu.Hide()
                              End Sub
+        Wartende.Add(Uhr)
         Uhr.Start()
         Try
             Ausloesen()
@@ -47,6 +53,7 @@ Public Module Oberflaeche
             End While
         Finally
             Uhr.Stop()
+            Wartende.Remove(Uhr)
         End Try
         Assert.True(Gefunden IsNot Nothing, "Es hat sich kein Fenster geöffnet")
         If Fehler IsNot Nothing Then Throw New Exception("Prüfung fehlgeschlagen", Fehler)
