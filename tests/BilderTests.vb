@@ -56,9 +56,10 @@ Public Class BilderTests
         Assert.Null(Meldung)
     End Sub
 
-    ' J15: the store's images listed, a click previews one; a loaded file becomes the request and
-    ' is inserted (the user looked up in the address book without a message); a second file loads
-    ' in the same window
+    ' J15: the store's images listed (Up with no row chosen does nothing), a click previews one; a
+    ' loaded file becomes the request with the notes typed in their box, which lies inside the
+    ' window, and is inserted (the user looked up in the address book without a message); a second
+    ' file loads in the same window
     <Fact>
     Public Sub Bildauswahl_ListeVorschauLadenEinfuegen()
         Starten()
@@ -68,14 +69,18 @@ Public Class BilderTests
         Klicken("Button_BildAuswahl", Sub(f)
                                           Dim d = CType(f, ImageSelection.ImageSelectionForm)
                                           Assert.Equal(New String() {"Blau", "Rot"}, d.ListView_AvailableImages.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).ToArray())
+                                          d.HandleKeyPress(New KeyEventArgs(Keys.Up))
                                           ListeKlicken(d, 1)
                                           Assert.Equal(50, d.Image1.Image.Width)
+                                          Assert.True(d.ClientRectangle.Contains(d.TextBox_Anmerkungen.Bounds))
+                                          d.TextBox_Anmerkungen.Text = "Notiz"
                                           d.TextBox_Titel.Text = "Neu"
                                           d.TextBox_GeladenesBild.Text = Neu
                                           OhneMeldung(Sub() d.CommandButton_BildLaden.PerformClick())
                                           Assert.Equal(70, d.Image1.Image.Width)
                                           Assert.Equal(IO.File.ReadAllBytes(Neu), d._imageRequest.Bild.ibild_request.bild)
                                           Assert.Equal("png", d._imageRequest.Bild.req_format)
+                                          Assert.Equal("Notiz", d._imageRequest.Bild.anmerkung)
                                           Assert.Matches("^\{OM:\[Image:Neu:.*Testdokument[0-9a-f]+\.Ole\]OM\}$", d._imageRequest.Platzhalter)
                                           d.TextBox_Titel.Text = "Zweit"
                                           d.TextBox_GeladenesBild.Text = Zweit

@@ -122,7 +122,8 @@ Public Class DatenbankTests
                                            End Sub)
     End Sub
 
-    ' J27: Enter saves the fields under the server's key; an empty field deletes its value
+    ' J27: Enter saves the fields under the server's key, the password protected; an empty field
+    ' deletes its value
     <Fact>
     Public Sub J27_Anmeldung_SpeichertUndLoescht()
         Starten()
@@ -135,9 +136,11 @@ Public Class DatenbankTests
                                         d.CommandButton_OK.PerformClick()
                                     End Sub)
         Assert.Equal("5432", GetSetting(My.Settings.defaultProgID, "127.0.0.1", "Port", ""))
+        Assert.DoesNotContain("postgres", GetSetting(My.Settings.defaultProgID, "127.0.0.1", "Password", "postgres"))
         Klicken("Button_Anmeldung", Sub(f)
                                         Dim d = CType(f, LoginForms.LoginForm)
                                         Assert.Equal("postgres", d.TextBox_UserID.Text)
+                                        Assert.Equal("postgres", d.TextBox_Password.Text)
                                         d.TextBox_Port.Text = ""
                                         d.CommandButton_OK.PerformClick()
                                     End Sub)

@@ -172,15 +172,15 @@ Partial Class ImageSelectionForm
         '
         'TextBox_Anmerkungen
         '
-        Me.TextBox_Anmerkungen.Location = New System.Drawing.Point(244, 371)
+        Me.TextBox_Anmerkungen.Location = New System.Drawing.Point(9, 295)
         Me.TextBox_Anmerkungen.Name = "TextBox_Anmerkungen"
-        Me.TextBox_Anmerkungen.Size = New System.Drawing.Size(320, 20)
+        Me.TextBox_Anmerkungen.Size = New System.Drawing.Size(229, 20)
         Me.TextBox_Anmerkungen.TabIndex = 10
         '
         'Label_Anmerkungen
         '
         Me.Label_Anmerkungen.AutoSize = True
-        Me.Label_Anmerkungen.Location = New System.Drawing.Point(244, 354)
+        Me.Label_Anmerkungen.Location = New System.Drawing.Point(9, 279)
         Me.Label_Anmerkungen.Name = "Label_Anmerkungen"
         Me.Label_Anmerkungen.Size = New System.Drawing.Size(84, 13)
         Me.Label_Anmerkungen.TabIndex = 11

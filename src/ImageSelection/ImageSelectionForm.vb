@@ -645,9 +645,10 @@ Fehler_CommandButton_SelectAndClose:
 
         End If
 
-        ' Up on the first row and Down on the last do nothing. The bound comes from
-        ' _availableImages, so the list rows must match that array one to one.
-        If (e.KeyCode = System.Windows.Forms.Keys.Up OrElse e.KeyCode = System.Windows.Forms.Keys.Down) Then
+        ' Up on the first row and Down on the last do nothing, nor do they without a chosen row.
+        ' The bound comes from _availableImages, so the list rows must match that array one to one.
+        If (e.KeyCode = System.Windows.Forms.Keys.Up OrElse e.KeyCode = System.Windows.Forms.Keys.Down) AndAlso _
+                        Me.ListView_AvailableImages.SelectedIndices.Count > 0 Then
 
             BildNummer = Me.ListView_AvailableImages.SelectedIndices.Item(0)
 

@@ -40,7 +40,8 @@ Friend Class LoginForm
         End If
 
         If TextBox_Password.Text <> "" Then
-            SaveSetting(My.Settings.defaultProgID, ConnectionServer, "Password", TextBox_Password.Text)
+            ' The password is stored protected for this Windows user only.
+            SaveSetting(My.Settings.defaultProgID, ConnectionServer, "Password", Convert.ToBase64String(System.Security.Cryptography.ProtectedData.Protect(System.Text.Encoding.UTF8.GetBytes(TextBox_Password.Text), Nothing, System.Security.Cryptography.DataProtectionScope.CurrentUser)))
         ElseIf GetSetting(My.Settings.defaultProgID, ConnectionServer, "Password", "") <> "" Then
             DeleteSetting(My.Settings.defaultProgID, ConnectionServer, "Password")
         End If
@@ -59,6 +60,11 @@ Friend Class LoginForm
         TextBox_UserID.Text = GetSetting(My.Settings.defaultProgID, ConnectionServer, "UserID", "")
         TextBox_Port.Text = GetSetting(My.Settings.defaultProgID, ConnectionServer, "Port", "")
         TextBox_Password.Text = GetSetting(My.Settings.defaultProgID, ConnectionServer, "Password", "")
+        Try
+            TextBox_Password.Text = System.Text.Encoding.UTF8.GetString(System.Security.Cryptography.ProtectedData.Unprotect(Convert.FromBase64String(TextBox_Password.Text), Nothing, System.Security.Cryptography.DataProtectionScope.CurrentUser))
+        Catch
+            ' An empty value, or one saved in plain text before, is shown as it is stored.
+        End Try
 
 
         CommandButton_OK.Focus()

@@ -9,15 +9,15 @@ Friend Partial Class UserAccountForm
     Private _isLoaded As Boolean
     Private Shared _instance As UserAccountForm
     ''' <summary>
-    ''' Creates the single shared form on first use and reuses it afterwards. It always returns
-    ''' True, whoever the user is.
+    ''' Creates the single shared form on first use and reuses it afterwards. It returns True
+    ''' only when the user in _rights is an administrator.
     ''' </summary>
     Friend Shared Function IsAdministrator() As Boolean
         If _instance Is Nothing Then
             _instance = New UserAccountForm
             _instance._isLoaded = False
         End If
-        Return True
+        Return _instance._rights IsNot Nothing AndAlso _instance._rights.IsAdmin
     End Function
     ''' <summary>
     ''' Goes through IsAdministrator so the shared instance exists first; the result is never
